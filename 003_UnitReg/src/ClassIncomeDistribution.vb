@@ -1,0 +1,3 @@
+Public Class ClassIncomeDistribution
+
+End Class

@@ -1,0 +1,13 @@
+''' <summary>
+''' A form with nothing beyond its designer-generated setup.
+''' </summary>
+Public Class FormInc
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcHomeIncomeDistributionEvent
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

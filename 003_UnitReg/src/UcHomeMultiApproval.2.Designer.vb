@@ -1,0 +1,4 @@
+Partial Class UcHomeMultiApproval
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

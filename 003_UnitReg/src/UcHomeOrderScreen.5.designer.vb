@@ -1,0 +1,53 @@
+Partial Class UcHomeOrderScreen
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents pHeader As Global.System.Windows.Forms.Panel
+    Friend WithEvents LblHeaderDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PicLogo As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblTrnCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblValueDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOrderID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblOrderPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOrderUnits As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSettleMethod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblActualDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExpSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblAgentCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblAccountCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFundCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpActualSettle As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpExpSettleDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbAgentCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents cmbAccountCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents cmbFundCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents calcOrderPrice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcOrderUnits As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcCommAdj As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcUpfRebate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcBankCharges As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcBaseCommAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcUpfChargeAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cmbCampaignCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents cmbPlanCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents lblNetProceed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCommAdjustment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUpfrontRebate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBankCharges As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBaseCommAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUpfrontChargeAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCampaign As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblGrossProceed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtChequeNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblChequeNumber As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTrnCode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents DxValidateOrder As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents gcOrderList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvOrderList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccAccountCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTrnCode As DevExpress.XtraGrid.Columns.GridColumn
+End Class
