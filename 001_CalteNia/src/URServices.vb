@@ -49,8 +49,13 @@ Public Class URServices
 
             Dim wsHttpbinding As New CustomBinding()
 
+            ' Mono's WCF can build neither TransactionFlowBindingElement with the default protocol
+            ' ("Mono does not support DTC") nor secure-conversation channels ("channel type
+            ' IRequestSessionChannel is not supported"), so those two elements are added only when
+            ' not running on Mono.
+            Dim onMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
             Dim transactionFlowBindingElement As New TransactionFlowBindingElement()
-            wsHttpbinding.Elements.Add(transactionFlowBindingElement)
+            If Not onMono Then wsHttpbinding.Elements.Add(transactionFlowBindingElement)
 
             Dim WSS11SasSLbinding As SymmetricSecurityBindingElement = SecurityBindingElement.CreateUserNameForSslBindingElement()
 
@@ -68,7 +73,7 @@ Public Class URServices
 
             ' CustomBinding needs this order: transaction flow, security, encoding, then transport
             ' last.
-            wsHttpbinding.Elements.Add(customSecure)
+            If Not onMono Then wsHttpbinding.Elements.Add(customSecure)
 
             'Set service calls timeout
             wsHttpbinding.CloseTimeout = TimeSpan.FromMinutes(ServiceTimeout)

@@ -36,8 +36,8 @@ Public Class ClassCommonFunction
         End If
     End Function
 
-    Public Shared Function GetDateDefaultVal(ByVal v_sDateStr As String) As [Date]
-        Dim v_dtVariable As [Date]
+    Public Shared Function GetDateDefaultVal(ByVal v_sDateStr As String) As Date
+        Dim v_dtVariable As Date
 
         v_dtVariable = CalteNia.URServices.UtilitiesService.G_dtSysNow()
         ' UCase makes the key case-insensitive; any other string keeps the server time.

@@ -61,6 +61,7 @@ Public Class FormHomeChangePassword
                             ' History is written only after the service accepted the change, so a
                             ' failure here leaves the password changed but unlogged.
                             SettingService.Update_UserPasswordHst(DtDataLog)
+                            m_bSuceess = True
 
                             MessageBox.Show("Password changed successfully!", "Password Changed", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Me.Close()

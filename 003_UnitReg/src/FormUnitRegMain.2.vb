@@ -15,6 +15,7 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
+#If SCREEN_UCHomeUnitsTransferNew Then
     Private Sub BBIUnitsTransfer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUnitsTransfer.ItemClick
         Try
             Dim _Uc As New UCHomeUnitsTransferNew
@@ -23,6 +24,7 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
     Private Sub BBITransferringProcess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransferringProcess.ItemClick
         Try
@@ -89,13 +91,16 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(_Uc, "Enquiry Screen")
     End Sub
 
+#If SCREEN_FormCALSAVOProcessSequence Then
     Private Sub BBIProcessSequence_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIProcessSequence.ItemClick
         ' This screen opens modally through ShowDialog rather than as a tab. The ribbon window
         ' stays blocked until the dialog closes.
         Dim _FrmProcessSeq As New FormCALSAVOProcessSequence
         _FrmProcessSeq.ShowDialog()
     End Sub
+#End If
 
+#If SCREEN_UcHomeIntegration Then
     Private Sub BBIIntegration_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIntegration.ItemClick
         Try
             Dim _Uc As New UcHomeIntegration
@@ -104,7 +109,9 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOFundGrp Then
     Private Sub BBIFundGrp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundGrp.ItemClick
         Try
             Dim _Uc As New UcHomeCALSAVOFundGrp
@@ -113,7 +120,9 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
+#If SCREEN_UcHomePerfFeeEqualisation Then
     Private Sub BBIPerfFeeEqualisation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIPerfFeeEqualisation.ItemClick
         Try
             Dim _Uc As New UcHomePerfFeeEqualisation
@@ -122,7 +131,9 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
+#If SCREEN_UcEmailLog Then
     Private Sub BBIEmailActivityLog_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIEmailActivityLog.ItemClick
         Try
             Dim _Uc As New UcEmailLog
@@ -133,7 +144,9 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
+#If SCREEN_UCHomeAssignBatchID Then
     Private Sub BBITransactionBatching_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionBatching.ItemClick
         Try
             Dim _Uc As New UCHomeAssignBatchID
@@ -142,7 +155,9 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOTaxRate Then
     Private Sub BBITaxRate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITaxRate.ItemClick
         Try
             Dim _Uc As New UcHomeCALSAVOTaxRate
@@ -151,4 +166,5 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 End Class

@@ -100,10 +100,12 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(FundSwitchUc, "Fund Switch Screen")
     End Sub
 
+#If SCREEN_UcHomeReversal Then
     Private Sub BBITransactionReversal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionReversal.ItemClick
         Dim ReversalUC As New UcHomeReversal
         FormHome.AddUC(ReversalUC, "Edit and Reversal Screen")
     End Sub
+#End If
 
     Private Sub BBISwitchingProcess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISwitchingProcess.ItemClick
         Dim SwitchingProcessUC As New UcHomeSwitchingProcess
@@ -130,20 +132,26 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoBank, "Bank Account CALSAVO")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOCampaign Then
     Private Sub BBICampaign_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICampaign.ItemClick
         Dim CalsavoCampaign As New UcHomeCALSAVOCampaign
         FormHome.AddUC(CalsavoCampaign, "Campaign CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOChargeCode Then
     Private Sub BBIChargeCode_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIChargeCode.ItemClick
         Dim CalsavoCharge As New UcHomeCALSAVOChargeCode
         FormHome.AddUC(CalsavoCharge, "Charge Code CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOCurrency Then
     Private Sub BBICurrency_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICurrency.ItemClick
         Dim CalsavoCurrency As New UcHomeCALSAVOCurrency
         FormHome.AddUC(CalsavoCurrency, "Currency CALSAVO")
     End Sub
+#End If
 
     Private Sub BBIReportCALSAVO_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIReportCALSAVO.ItemClick
         Dim CalsavoCrystalReport As New UcHomeCALSAVOReport
@@ -155,20 +163,26 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoFund, "Fund CALSAVO")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOFundClass Then
     Private Sub BBIFundClass_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundClass.ItemClick
         Dim CalsavoFundClass As New UcHomeCALSAVOFundClass
         FormHome.AddUC(CalsavoFundClass, "Fund Class CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOFundStructure Then
     Private Sub BBIFundStructure_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundStructure.ItemClick
         Dim CalsavoFundStructure As New UcHomeCALSAVOFundStructure
         FormHome.AddUC(CalsavoFundStructure, "Fund Structure CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOFundType Then
     Private Sub BBIFundType_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundType.ItemClick
         Dim CalsavoFundType As New UcHomeCALSAVOFundType
         FormHome.AddUC(CalsavoFundType, "Fund Type CALSAVO")
     End Sub
+#End If
 
     Private Sub BBIAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccount.ItemClick
         Dim CalsavoAccount As New UcHomeCALSAVOAccount
@@ -200,60 +214,78 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(AgentListing, "Agent Listing")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOClient Then
     Private Sub BBIClient_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClient.ItemClick
         Dim CalsavoClient As New UcHomeCALSAVOClient
         FormHome.AddUC(CalsavoClient, "Client CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOJalraNexype Then
     Private Sub BBIJalraNexype_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIJalraNexype.ItemClick
         Dim CalsavoJalraNexype As New UcHomeCALSAVOJalraNexype
         FormHome.AddUC(CalsavoJalraNexype, "Client Type CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOCommissionChart Then
     Private Sub BBICommission_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICommissionChart.ItemClick
         Dim CalsavoCommission As New UcHomeCALSAVOCommissionChart
         FormHome.AddUC(CalsavoCommission, "Commission CALSAVO")
     End Sub
+#End If
 
     Private Sub BBICompany_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICompany.ItemClick
         Dim CalsavoCompany As New UcHomeCALSAVOCompany
         FormHome.AddUC(CalsavoCompany, "Company CALSAVO")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOCommissionRelationship Then
     Private Sub BBICommissionRelationship_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICommissionRelationship.ItemClick
         Dim CommissionRelationship As New UcHomeCALSAVOCommissionRelationship
         FormHome.AddUC(CommissionRelationship, "Commission Relationship CALSAVO")
     End Sub
+#End If
 
     Private Sub BBIAgentComCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentComCategory.ItemClick
         Dim AgentCommisionCategory As New UcHomeCALSAVOAgentCommisionCategory
         FormHome.AddUC(AgentCommisionCategory, "Agent Commission Category CALSAVO")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOFundCommissionCategory Then
     Private Sub BBIFundComCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundComCategory.ItemClick
         Dim FundCommissionCategory As New UcHomeCALSAVOFundCommissionCategory
         FormHome.AddUC(FundCommissionCategory, "Fund Commission Category CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOBenchMark Then
     Private Sub BBIBenchmark_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIBenchmark.ItemClick
         Dim BenchMark As New UcHomeCALSAVOBenchMark
         FormHome.AddUC(BenchMark, "Benchmark CALSAVO")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOUserManagement Then
     Private Sub BBIUser_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUser.ItemClick
         Dim UserMgmt As New UcHomeCALSAVOUserManagement
         FormHome.AddUC(UserMgmt, "User Management")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVORoleManagement Then
     Private Sub BBIRole_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIRole.ItemClick
         Dim RoleMgmt As New UcHomeCALSAVORoleManagement
         FormHome.AddUC(RoleMgmt, "Role Management")
     End Sub
+#End If
 
+#If SCREEN_UcHomeCALSAVOPermission Then
     Private Sub BBIPermission_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIPermission.ItemClick
         Dim PermissionMgmt As New UcHomeCALSAVOPermission
         FormHome.AddUC(PermissionMgmt, "Permission Management")
     End Sub
+#End If
 
     Private Sub BBICrystalReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICrystalReport.ItemClick
         ' Report screens go to FormReport, the MDI child that takes focus when the Report page is
@@ -301,10 +333,12 @@ Partial Public Class FormUnitRegMain
         FormWizard.ShowDialog()
     End Sub
 
+#If SCREEN_UcHomeCALSAVOFundPrice Then
     Private Sub BBIFundPrice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundPrice.ItemClick
         Dim FundPrice As New UcHomeCALSAVOFundPrice
         FormHome.AddUC(FundPrice, "Fund Price")
     End Sub
+#End If
 
 
     Private Sub BBIAccountCAT_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountCAT.ItemClick
@@ -316,15 +350,19 @@ Partial Public Class FormUnitRegMain
         Dim AgentType As New UCHomeCALSAVOAgentType
         FormHome.AddUC(AgentType, "Agent Type")
     End Sub
+#If SCREEN_UCHomeCALSAVOSubAgentType Then
     Private Sub BBISubAgentType_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISubAgentType.ItemClick
         Dim AgentType As New UCHomeCALSAVOSubAgentType
         FormHome.AddUC(AgentType, "Sub Agent Type")
     End Sub
+#End If
 
+#If SCREEN_UcHomeGlobal Then
     Private Sub BBIGlobalCalsavo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIGlobalCalsavo.ItemClick
         Dim UcGlobal As New UcHomeGlobal
         FormHome.AddUC(UcGlobal, "Global Calsavo")
     End Sub
+#End If
 
     Private Sub BBIGlobalSettingCalsavo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIGlobalSettingCalsavo.ItemClick
         Try
@@ -342,20 +380,24 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(UcExternalUpload, "External Upload Screen")
     End Sub
 
+#If SCREEN_UcClientView Then
     Private Sub BBIAccountHolding_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClientView.ItemClick
         Dim UcAccountHolding As New UcClientView
         FormHome.AddUC(UcAccountHolding, "Client View")
     End Sub
+#End If
 
     Private Sub BBIIDIncDistMethod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDIncDistMethod.ItemClick
         Dim UcIDIncDistMethod As New UcHomeIncomeDistMethod
         FormHome.AddUC(UcIDIncDistMethod, "Income Distribution Method")
     End Sub
 
+#If SCREEN_UCHomeRollProcess Then
     Private Sub BBIRolling_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIRollingProcess.ItemClick
         Dim UcRollProcess As New UCHomeRollProcess
         FormHome.AddUC(UcRollProcess, "Rolling Process")
     End Sub
+#End If
 
     Private Sub BBIAgentGroup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentGroup.ItemClick
         Dim UcAgentGroup As New UcHomeCALSAVOAgentGroup
@@ -511,6 +553,7 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
+#If SCREEN_UcHomeAgentPayment Then
     Private Sub BBIAgentPayment_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentPayment.ItemClick
         Try
             Dim UcAgentPayment As New UcHomeAgentPayment
@@ -519,6 +562,7 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
     Private Sub BBISwitchGroup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISwitchGroup.ItemClick
         Try

@@ -74,7 +74,7 @@ Namespace RS_GeneralService
         ''' The Global prefix resolves dsGeneralCALSAVO from the root namespace, so a type of the same
         ''' name under CalteNia cannot take its place.
         ''' </summary>
-        Public Function GetCounterPartybyCPCode(ByVal V_sCPCode As String) As Global.dsGeneralCALSAVO.CounterPartyCalsavoDataTable
+        Public Function GetCounterPartybyCPCode(ByVal V_sCPCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CounterPartyCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetCounterPartybyCPCodeRequest = New CalteNia.RS_GeneralService.GetCounterPartybyCPCodeRequest()
             inValue.V_sCPCode = V_sCPCode
             ' The call goes through the interface rather than straight to MyBase.Channel, so the
@@ -95,7 +95,7 @@ Namespace RS_GeneralService
         ''' again to see what was stored. The same holds for every other Update method and for the
         ''' Send methods in this class.
         ''' </summary>
-        Public Sub UpdateCounterParty(ByVal v_DT As Global.dsGeneralCALSAVO.CounterPartyCalsavoDataTable)
+        Public Sub UpdateCounterParty(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CounterPartyCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateCounterPartyRequest = New CalteNia.RS_GeneralService.UpdateCounterPartyRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateCounterPartyResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateCounterParty(inValue)
@@ -106,7 +106,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetCurrencyByCode(request)
         End Function
         
-        Public Function GetCurrencyByCode(ByVal v_sCurr As String) As Global.dsGeneralCALSAVO.CurrencyCalsavoDataTable
+        Public Function GetCurrencyByCode(ByVal v_sCurr As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CurrencyCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetCurrencyByCodeRequest = New CalteNia.RS_GeneralService.GetCurrencyByCodeRequest()
             inValue.v_sCurr = v_sCurr
             Dim retVal As CalteNia.RS_GeneralService.GetCurrencyByCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetCurrencyByCode(inValue)
@@ -118,7 +118,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateCurrency(request)
         End Function
         
-        Public Sub UpdateCurrency(ByVal v_DT As Global.dsGeneralCALSAVO.CurrencyCalsavoDataTable)
+        Public Sub UpdateCurrency(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CurrencyCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateCurrencyRequest = New CalteNia.RS_GeneralService.UpdateCurrencyRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateCurrencyResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateCurrency(inValue)
@@ -143,7 +143,7 @@ Namespace RS_GeneralService
         ''' across with its time part and Kind, and a Local value carries the client's UTC offset.
         ''' Pass a value with no time part when only the day should count.
         ''' </summary>
-        Public Function GetCurrRateByDateCommPriceCurr(ByVal v_dtCurrDate As Date, ByVal v_sCommCurr As String, ByVal v_sPriceCurr As String, ByVal v_iFXSource As Integer) As Global.dsGeneralCALSAVO.aaAAACurrencyRateCalsavoDataTable
+        Public Function GetCurrRateByDateCommPriceCurr(ByVal v_dtCurrDate As Date, ByVal v_sCommCurr As String, ByVal v_sPriceCurr As String, ByVal v_iFXSource As Integer) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAACurrencyRateCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetCurrRateByDateCommPriceCurrRequest = New CalteNia.RS_GeneralService.GetCurrRateByDateCommPriceCurrRequest()
             inValue.v_dtCurrDate = v_dtCurrDate
             inValue.v_sCommCurr = v_sCommCurr
@@ -158,10 +158,34 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateCurrencyRate(request)
         End Function
         
-        Public Sub UpdateCurrencyRate(ByVal v_DT As Global.dsGeneralCALSAVO.aaAAACurrencyRateCalsavoDataTable)
+        Public Sub UpdateCurrencyRate(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAACurrencyRateCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateCurrencyRateRequest = New CalteNia.RS_GeneralService.UpdateCurrencyRateRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateCurrencyRateResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateCurrencyRate(inValue)
+        End Sub
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function RS_GeneralService_IGeneralService_GetTaxRateDateByTaxCodeNEffectiveDate(ByVal request As CalteNia.RS_GeneralService.GetTaxRateDateByTaxCodeNEffectiveDateRequest) As CalteNia.RS_GeneralService.GetTaxRateDateByTaxCodeNEffectiveDateResponse Implements CalteNia.RS_GeneralService.IGeneralService.GetTaxRateDateByTaxCodeNEffectiveDate
+            Return MyBase.Channel.GetTaxRateDateByTaxCodeNEffectiveDate(request)
+        End Function
+        
+        Public Function GetTaxRateDateByTaxCodeNEffectiveDate(ByVal v_dtEffectiveDate As Date, ByVal v_sTaxCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAATaxRateCalsavoDataTable
+            Dim inValue As CalteNia.RS_GeneralService.GetTaxRateDateByTaxCodeNEffectiveDateRequest = New CalteNia.RS_GeneralService.GetTaxRateDateByTaxCodeNEffectiveDateRequest()
+            inValue.v_dtEffectiveDate = v_dtEffectiveDate
+            inValue.v_sTaxCode = v_sTaxCode
+            Dim retVal As CalteNia.RS_GeneralService.GetTaxRateDateByTaxCodeNEffectiveDateResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetTaxRateDateByTaxCodeNEffectiveDate(inValue)
+            Return retVal.GetTaxRateDateByTaxCodeNEffectiveDateResult
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function RS_GeneralService_IGeneralService_UpdateTaxRateCalsavo(ByVal request As CalteNia.RS_GeneralService.UpdateTaxRateCalsavoRequest) As CalteNia.RS_GeneralService.UpdateTaxRateCalsavoResponse Implements CalteNia.RS_GeneralService.IGeneralService.UpdateTaxRateCalsavo
+            Return MyBase.Channel.UpdateTaxRateCalsavo(request)
+        End Function
+        
+        Public Sub UpdateTaxRateCalsavo(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAATaxRateCalsavoDataTable)
+            Dim inValue As CalteNia.RS_GeneralService.UpdateTaxRateCalsavoRequest = New CalteNia.RS_GeneralService.UpdateTaxRateCalsavoRequest()
+            inValue.v_DT = v_DT
+            Dim retVal As CalteNia.RS_GeneralService.UpdateTaxRateCalsavoResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateTaxRateCalsavo(inValue)
         End Sub
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -169,7 +193,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetBenchmarkbyBenchmark(request)
         End Function
         
-        Public Function GetBenchmarkbyBenchmark(ByVal v_sBenchmark As String) As Global.dsGeneralCALSAVO.BenchMarkCalsavoDataTable
+        Public Function GetBenchmarkbyBenchmark(ByVal v_sBenchmark As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.BenchMarkCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetBenchmarkbyBenchmarkRequest = New CalteNia.RS_GeneralService.GetBenchmarkbyBenchmarkRequest()
             inValue.v_sBenchmark = v_sBenchmark
             Dim retVal As CalteNia.RS_GeneralService.GetBenchmarkbyBenchmarkResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetBenchmarkbyBenchmark(inValue)
@@ -181,7 +205,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateBenchmark(request)
         End Function
         
-        Public Sub UpdateBenchmark(ByVal v_DT As Global.dsGeneralCALSAVO.BenchMarkCalsavoDataTable)
+        Public Sub UpdateBenchmark(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.BenchMarkCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateBenchmarkRequest = New CalteNia.RS_GeneralService.UpdateBenchmarkRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateBenchmarkResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateBenchmark(inValue)
@@ -192,7 +216,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetCampaignSdfbyCampaignCode(request)
         End Function
         
-        Public Function GetCampaignSdfbyCampaignCode(ByVal v_sCampaignCode As String) As Global.dsGeneralCALSAVO.CampaignCalsavoDataTable
+        Public Function GetCampaignSdfbyCampaignCode(ByVal v_sCampaignCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CampaignCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetCampaignSdfbyCampaignCodeRequest = New CalteNia.RS_GeneralService.GetCampaignSdfbyCampaignCodeRequest()
             inValue.v_sCampaignCode = v_sCampaignCode
             Dim retVal As CalteNia.RS_GeneralService.GetCampaignSdfbyCampaignCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetCampaignSdfbyCampaignCode(inValue)
@@ -204,7 +228,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateCampaignCalsavo(request)
         End Function
         
-        Public Sub UpdateCampaignCalsavo(ByVal v_DT As Global.dsGeneralCALSAVO.CampaignCalsavoDataTable)
+        Public Sub UpdateCampaignCalsavo(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CampaignCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateCampaignCalsavoRequest = New CalteNia.RS_GeneralService.UpdateCampaignCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateCampaignCalsavoResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateCampaignCalsavo(inValue)
@@ -215,7 +239,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetChargeCodeSdfbyChargeCode(request)
         End Function
         
-        Public Function GetChargeCodeSdfbyChargeCode(ByVal v_sChargeCode As String) As Global.dsGeneralCALSAVO.ChargeCodeCalsavoDataTable
+        Public Function GetChargeCodeSdfbyChargeCode(ByVal v_sChargeCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ChargeCodeCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetChargeCodeSdfbyChargeCodeRequest = New CalteNia.RS_GeneralService.GetChargeCodeSdfbyChargeCodeRequest()
             inValue.v_sChargeCode = v_sChargeCode
             Dim retVal As CalteNia.RS_GeneralService.GetChargeCodeSdfbyChargeCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetChargeCodeSdfbyChargeCode(inValue)
@@ -227,7 +251,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateChargeCode(request)
         End Function
         
-        Public Sub UpdateChargeCode(ByVal v_DT As Global.dsGeneralCALSAVO.ChargeCodeCalsavoDataTable)
+        Public Sub UpdateChargeCode(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ChargeCodeCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateChargeCodeRequest = New CalteNia.RS_GeneralService.UpdateChargeCodeRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateChargeCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateChargeCode(inValue)
@@ -238,7 +262,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetPlanSdfbyPlanCode(request)
         End Function
         
-        Public Function GetPlanSdfbyPlanCode(ByVal v_sPlan As String) As Global.dsGeneralCALSAVO.PlanCalsavoDataTable
+        Public Function GetPlanSdfbyPlanCode(ByVal v_sPlan As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.PlanCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetPlanSdfbyPlanCodeRequest = New CalteNia.RS_GeneralService.GetPlanSdfbyPlanCodeRequest()
             inValue.v_sPlan = v_sPlan
             Dim retVal As CalteNia.RS_GeneralService.GetPlanSdfbyPlanCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetPlanSdfbyPlanCode(inValue)
@@ -250,7 +274,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdatePlanCalsavo(request)
         End Function
         
-        Public Sub UpdatePlanCalsavo(ByVal v_DT As Global.dsGeneralCALSAVO.PlanCalsavoDataTable)
+        Public Sub UpdatePlanCalsavo(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.PlanCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdatePlanCalsavoRequest = New CalteNia.RS_GeneralService.UpdatePlanCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdatePlanCalsavoResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdatePlanCalsavo(inValue)
@@ -261,7 +285,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetRunningNoPrefbyPrefix(request)
         End Function
         
-        Public Function GetRunningNoPrefbyPrefix(ByVal v_sPrefix As String) As Global.dsGeneralCALSAVO.aaAAARunningNoPrefCalsavoDataTable
+        Public Function GetRunningNoPrefbyPrefix(ByVal v_sPrefix As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAARunningNoPrefCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetRunningNoPrefbyPrefixRequest = New CalteNia.RS_GeneralService.GetRunningNoPrefbyPrefixRequest()
             inValue.v_sPrefix = v_sPrefix
             Dim retVal As CalteNia.RS_GeneralService.GetRunningNoPrefbyPrefixResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetRunningNoPrefbyPrefix(inValue)
@@ -277,7 +301,7 @@ Namespace RS_GeneralService
         ''' The table is the only argument and no prefix is passed on its own, so the rows sent must
         ''' already hold the prefix values to be written.
         ''' </summary>
-        Public Sub UpdateRunningNoPrefbyPrefix(ByVal v_DT As Global.dsGeneralCALSAVO.aaAAARunningNoPrefCalsavoDataTable)
+        Public Sub UpdateRunningNoPrefbyPrefix(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.aaAAARunningNoPrefCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateRunningNoPrefbyPrefixRequest = New CalteNia.RS_GeneralService.UpdateRunningNoPrefbyPrefixRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateRunningNoPrefbyPrefixResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateRunningNoPrefbyPrefix(inValue)
@@ -296,7 +320,7 @@ Namespace RS_GeneralService
         ''' The result is an untyped DataTable, unlike the other lookups here, so its columns are
         ''' not checked at compile time and must be read by name.
         ''' </summary>
-        Public Function GetUnitOrderChargesDetails(ByVal v_sFund As String, ByVal v_sAgent As String, ByVal v_dGrossProceed As Double, ByVal v_sPlanCode As String, ByVal v_sCampaign As String, ByVal v_sAccountCode As String, ByVal v_sTranType As String, ByVal v_dOvrUpfrontRate As Double, ByVal v_bOvr As Boolean) As System.Data.DataTable
+        Public Function GetUnitOrderChargesDetails(ByVal v_sFund As String, ByVal v_sAgent As String, ByVal v_dGrossProceed As Double, ByVal v_sPlanCode As String, ByVal v_sCampaign As String, ByVal v_sAccountCode As String, ByVal v_sTranType As String, ByVal v_dOvrUpfrontRate As Double, ByVal v_bOvr As Boolean, ByVal v_dtValueDate As Date) As System.Data.DataTable
             Dim inValue As CalteNia.RS_GeneralService.GetUnitOrderChargesDetailsRequest = New CalteNia.RS_GeneralService.GetUnitOrderChargesDetailsRequest()
             inValue.v_sFund = v_sFund
             inValue.v_sAgent = v_sAgent
@@ -307,6 +331,7 @@ Namespace RS_GeneralService
             inValue.v_sTranType = v_sTranType
             inValue.v_dOvrUpfrontRate = v_dOvrUpfrontRate
             inValue.v_bOvr = v_bOvr
+            inValue.v_dtValueDate = v_dtValueDate
             Dim retVal As CalteNia.RS_GeneralService.GetUnitOrderChargesDetailsResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetUnitOrderChargesDetails(inValue)
             Return retVal.GetUnitOrderChargesDetailsResult
         End Function
@@ -321,7 +346,7 @@ Namespace RS_GeneralService
         ''' RoleReportPermission_GetByUser all return ReportWizardCalsavoDataTable, so the same typed
         ''' row accessors work on every result.
         ''' </summary>
-        Public Function GetReportTreeView(ByVal v_sRepGrp As String) As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
+        Public Function GetReportTreeView(ByVal v_sRepGrp As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetReportTreeViewRequest = New CalteNia.RS_GeneralService.GetReportTreeViewRequest()
             inValue.v_sRepGrp = v_sRepGrp
             Dim retVal As CalteNia.RS_GeneralService.GetReportTreeViewResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetReportTreeView(inValue)
@@ -336,7 +361,7 @@ Namespace RS_GeneralService
         ''' <summary>
         ''' Sends an empty request object, but the call is still a full round trip to the service.
         ''' </summary>
-        Public Function GetReportList() As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
+        Public Function GetReportList() As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetReportListRequest = New CalteNia.RS_GeneralService.GetReportListRequest()
             Dim retVal As CalteNia.RS_GeneralService.GetReportListResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetReportList(inValue)
             Return retVal.GetReportListResult
@@ -347,7 +372,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetReportWizardbyRepGrp(request)
         End Function
         
-        Public Function GetReportWizardbyRepGrp(ByVal v_sRepGrp As String) As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
+        Public Function GetReportWizardbyRepGrp(ByVal v_sRepGrp As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetReportWizardbyRepGrpRequest = New CalteNia.RS_GeneralService.GetReportWizardbyRepGrpRequest()
             inValue.v_sRepGrp = v_sRepGrp
             Dim retVal As CalteNia.RS_GeneralService.GetReportWizardbyRepGrpResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetReportWizardbyRepGrp(inValue)
@@ -359,7 +384,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetReportWizardbyRepID(request)
         End Function
         
-        Public Function GetReportWizardbyRepID(ByVal v_sRepID As String) As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
+        Public Function GetReportWizardbyRepID(ByVal v_sRepID As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetReportWizardbyRepIDRequest = New CalteNia.RS_GeneralService.GetReportWizardbyRepIDRequest()
             inValue.v_sRepID = v_sRepID
             Dim retVal As CalteNia.RS_GeneralService.GetReportWizardbyRepIDResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetReportWizardbyRepID(inValue)
@@ -371,7 +396,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateReportWizardCalsavo(request)
         End Function
         
-        Public Sub UpdateReportWizardCalsavo(ByVal dt As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable)
+        Public Sub UpdateReportWizardCalsavo(ByVal dt As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateReportWizardCalsavoRequest = New CalteNia.RS_GeneralService.UpdateReportWizardCalsavoRequest()
             inValue.dt = dt
             Dim retVal As CalteNia.RS_GeneralService.UpdateReportWizardCalsavoResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateReportWizardCalsavo(inValue)
@@ -385,7 +410,7 @@ Namespace RS_GeneralService
         ''' <summary>
         ''' UserId and ReportType are both String; named arguments keep them from being swapped.
         ''' </summary>
-        Public Function RoleReportPermission_GetByUser(ByVal UserId As String, ByVal ReportType As String) As Global.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
+        Public Function RoleReportPermission_GetByUser(ByVal UserId As String, ByVal ReportType As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.RoleReportPermission_GetByUserRequest = New CalteNia.RS_GeneralService.RoleReportPermission_GetByUserRequest()
             inValue.UserId = UserId
             inValue.ReportType = ReportType
@@ -398,7 +423,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetEmailSetting(request)
         End Function
         
-        Public Function GetEmailSetting() As Global.dsGeneralCALSAVO._EmailSettingDataTable
+        Public Function GetEmailSetting() As CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetEmailSettingRequest = New CalteNia.RS_GeneralService.GetEmailSettingRequest()
             Dim retVal As CalteNia.RS_GeneralService.GetEmailSettingResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetEmailSetting(inValue)
             Return retVal.GetEmailSettingResult
@@ -409,7 +434,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetEmailSettingbyID(request)
         End Function
         
-        Public Function GetEmailSettingbyID(ByVal v_sSettID As String) As Global.dsGeneralCALSAVO._EmailSettingDataTable
+        Public Function GetEmailSettingbyID(ByVal v_sSettID As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetEmailSettingbyIDRequest = New CalteNia.RS_GeneralService.GetEmailSettingbyIDRequest()
             inValue.v_sSettID = v_sSettID
             Dim retVal As CalteNia.RS_GeneralService.GetEmailSettingbyIDResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetEmailSettingbyID(inValue)
@@ -421,7 +446,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateEmailSetting(request)
         End Function
         
-        Public Sub UpdateEmailSetting(ByVal v_DT As Global.dsGeneralCALSAVO._EmailSettingDataTable)
+        Public Sub UpdateEmailSetting(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateEmailSettingRequest = New CalteNia.RS_GeneralService.UpdateEmailSettingRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateEmailSettingResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateEmailSetting(inValue)
@@ -532,7 +557,7 @@ Namespace RS_GeneralService
         ''' The attribute code comes before the attribute. Both are String, so a swap compiles
         ''' without complaint.
         ''' </summary>
-        Public Function GetDataByAttriCodeByAttri(ByVal v_sAttributeCode As String, ByVal v_sAttribute As String) As Global.dsGeneralCALSAVO.AttributeCalsavoDataTable
+        Public Function GetDataByAttriCodeByAttri(ByVal v_sAttributeCode As String, ByVal v_sAttribute As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.AttributeCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetDataByAttriCodeByAttriRequest = New CalteNia.RS_GeneralService.GetDataByAttriCodeByAttriRequest()
             inValue.v_sAttributeCode = v_sAttributeCode
             inValue.v_sAttribute = v_sAttribute
@@ -545,7 +570,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateAttribute(request)
         End Function
         
-        Public Sub UpdateAttribute(ByVal v_DT As Global.dsGeneralCALSAVO.AttributeCalsavoDataTable)
+        Public Sub UpdateAttribute(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.AttributeCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateAttributeRequest = New CalteNia.RS_GeneralService.UpdateAttributeRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateAttributeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateAttribute(inValue)
@@ -556,7 +581,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.GetDataByAttributeCode(request)
         End Function
         
-        Public Function GetDataByAttributeCode(ByVal v_sAttributeCode As String) As Global.dsGeneralCALSAVO.AttributeCodeCalsavoDataTable
+        Public Function GetDataByAttributeCode(ByVal v_sAttributeCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.AttributeCodeCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetDataByAttributeCodeRequest = New CalteNia.RS_GeneralService.GetDataByAttributeCodeRequest()
             inValue.v_sAttributeCode = v_sAttributeCode
             Dim retVal As CalteNia.RS_GeneralService.GetDataByAttributeCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).GetDataByAttributeCode(inValue)
@@ -568,7 +593,7 @@ Namespace RS_GeneralService
             Return MyBase.Channel.UpdateAttributeCode(request)
         End Function
         
-        Public Sub UpdateAttributeCode(ByVal v_DT As Global.dsGeneralCALSAVO.AttributeCodeCalsavoDataTable)
+        Public Sub UpdateAttributeCode(ByVal v_DT As CalteNia.RS_GeneralService.dsGeneralCALSAVO.AttributeCodeCalsavoDataTable)
             Dim inValue As CalteNia.RS_GeneralService.UpdateAttributeCodeRequest = New CalteNia.RS_GeneralService.UpdateAttributeCodeRequest()
             inValue.v_DT = v_DT
             Dim retVal As CalteNia.RS_GeneralService.UpdateAttributeCodeResponse = CType(Me,CalteNia.RS_GeneralService.IGeneralService).UpdateAttributeCode(inValue)
@@ -584,7 +609,7 @@ Namespace RS_GeneralService
         ''' and report type first. The dates go across with their time parts, so a midnight EndDate
         ''' and an end-of-day EndDate are different requests.
         ''' </summary>
-        Public Function Email_GetLog(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qAccountCode As String, ByVal ReportType As String, ByVal Status As String) As Global.dsGeneralCALSAVO._EmailNotificationDataTable
+        Public Function Email_GetLog(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qAccountCode As String, ByVal ReportType As String, ByVal Status As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailNotificationDataTable
             Dim inValue As CalteNia.RS_GeneralService.Email_GetLogRequest = New CalteNia.RS_GeneralService.Email_GetLogRequest()
             inValue.StartDate = StartDate
             inValue.EndDate = EndDate

@@ -68,6 +68,16 @@ Namespace RS_GeneralService
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function UpdateCurrencyRate(ByVal request As UpdateCurrencyRateRequest) As UpdateCurrencyRateResponse
         
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IGeneralService/GetTaxRateDateByTaxCodeNEffectiveDate", ReplyAction:="http://tempuri.org/IGeneralService/GetTaxRateDateByTaxCodeNEffectiveDateResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IGeneralService/GetTaxRateDateByTaxCodeNEffectiveDateServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/URServer"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function GetTaxRateDateByTaxCodeNEffectiveDate(ByVal request As GetTaxRateDateByTaxCodeNEffectiveDateRequest) As GetTaxRateDateByTaxCodeNEffectiveDateResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IGeneralService/UpdateTaxRateCalsavo", ReplyAction:="http://tempuri.org/IGeneralService/UpdateTaxRateCalsavoResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IGeneralService/UpdateTaxRateCalsavoServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/URServer"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function UpdateTaxRateCalsavo(ByVal request As UpdateTaxRateCalsavoRequest) As UpdateTaxRateCalsavoResponse
+        
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IGeneralService/GetBenchmarkbyBenchmark", ReplyAction:="http://tempuri.org/IGeneralService/GetBenchmarkbyBenchmarkResponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IGeneralService/GetBenchmarkbyBenchmarkServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/URServer"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _

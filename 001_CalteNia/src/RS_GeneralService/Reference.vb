@@ -54,6 +54,9 @@ Namespace RS_GeneralService
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=8)>  _
         Public v_bOvr As Boolean
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=9)>  _
+        Public v_dtValueDate As Date
+        
         Public Sub New()
             MyBase.New
         End Sub

@@ -240,7 +240,7 @@ Namespace RS_ProcessingService
         ''' <summary>
         ''' The typed table is returned exactly as received from the response, with no check.
         ''' </summary>
-        Public Function GetAccountByFundProcess(ByVal v_sFundCode As String, ByVal v_sAccountCode As String, ByVal v_sAgentCode As String, ByVal v_dtDate As Date) As CalteNia.dsAccount.sp_AccountbyFundProcessDataTable
+        Public Function GetAccountByFundProcess(ByVal v_sFundCode As String, ByVal v_sAccountCode As String, ByVal v_sAgentCode As String, ByVal v_dtDate As Date) As CalteNia.RS_ProcessingService.dsAccount.sp_AccountbyFundProcessDataTable
             Dim inValue As CalteNia.RS_ProcessingService.GetAccountByFundProcessRequest = New CalteNia.RS_ProcessingService.GetAccountByFundProcessRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sAccountCode = v_sAccountCode

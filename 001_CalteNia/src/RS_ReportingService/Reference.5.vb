@@ -61,7 +61,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentbyAgentCode(request)
         End Function
         
-        Public Function GetAgentbyAgentCode(ByVal v_sAgentCode As String) As CalteNia.dsAgent.AgentCalsavoDataTable
+        Public Function GetAgentbyAgentCode(ByVal v_sAgentCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentCalsavoDataTable
             Dim inValue As GetAgentbyAgentCodeRequest = New GetAgentbyAgentCodeRequest()
             inValue.v_sAgentCode = v_sAgentCode
             ' The cast is required because no public member named GetAgentbyAgentCode takes the
@@ -76,7 +76,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentRankingDetails(request)
         End Function
         
-        Public Function GetAgentRankingDetails(ByVal v_sAgent As String) As CalteNia.dsAgent.AgentRankingDetailsDataTable
+        Public Function GetAgentRankingDetails(ByVal v_sAgent As String) As CalteNia.RS_ReportingService.dsAgent.AgentRankingDetailsDataTable
             Dim inValue As GetAgentRankingDetailsRequest = New GetAgentRankingDetailsRequest()
             inValue.v_sAgent = v_sAgent
             Dim retVal As GetAgentRankingDetailsResponse = CType(Me,IAgentService).GetAgentRankingDetails(inValue)
@@ -88,7 +88,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentComCategorybyAgentComCat(request)
         End Function
         
-        Public Function GetAgentComCategorybyAgentComCat(ByVal v_sAgentComCat As String) As CalteNia.dsAgent.AgentComCategoryCalsavoDataTable
+        Public Function GetAgentComCategorybyAgentComCat(ByVal v_sAgentComCat As String) As CalteNia.RS_ReportingService.dsAgent.AgentComCategoryCalsavoDataTable
             Dim inValue As GetAgentComCategorybyAgentComCatRequest = New GetAgentComCategorybyAgentComCatRequest()
             inValue.v_sAgentComCat = v_sAgentComCat
             Dim retVal As GetAgentComCategorybyAgentComCatResponse = CType(Me,IAgentService).GetAgentComCategorybyAgentComCat(inValue)
@@ -100,7 +100,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentTypebyAgentType(request)
         End Function
         
-        Public Function GetAgentTypebyAgentType(ByVal v_sAgentType As String) As CalteNia.dsAgent.AgentTypeCalsavoDataTable
+        Public Function GetAgentTypebyAgentType(ByVal v_sAgentType As String) As CalteNia.RS_ReportingService.dsAgent.AgentTypeCalsavoDataTable
             Dim inValue As GetAgentTypebyAgentTypeRequest = New GetAgentTypebyAgentTypeRequest()
             inValue.v_sAgentType = v_sAgentType
             Dim retVal As GetAgentTypebyAgentTypeResponse = CType(Me,IAgentService).GetAgentTypebyAgentType(inValue)
@@ -121,7 +121,7 @@ Namespace RS_ReportingService
         ''' category and plan still compiles, so check the order at call sites. v_iRank is an
         ''' Integer and is always sent, including 0.
         ''' </summary>
-        Public Function GetCommChartbyComCatRank(ByVal v_sFundCat As String, ByVal v_sAgentCat As String, ByVal v_sPlan As String, ByVal v_iRank As Integer) As CalteNia.dsAgent.CommChartCalsavoDataTable
+        Public Function GetCommChartbyComCatRank(ByVal v_sFundCat As String, ByVal v_sAgentCat As String, ByVal v_sPlan As String, ByVal v_iRank As Integer) As CalteNia.RS_ReportingService.dsAgent.CommChartCalsavoDataTable
             Dim inValue As GetCommChartbyComCatRankRequest = New GetCommChartbyComCatRankRequest()
             inValue.v_sFundCat = v_sFundCat
             inValue.v_sAgentCat = v_sAgentCat
@@ -140,7 +140,7 @@ Namespace RS_ReportingService
         ''' Master rank and sub rank are both Integer. Passing them the wrong way round compiles and
         ''' is sent unchanged.
         ''' </summary>
-        Public Function GetCommRalationshipbyMstSubRankAgentCom(ByVal v_iMstRank As Integer, ByVal v_iSubRank As Integer, ByVal v_sAgentComCat As String) As CalteNia.dsAgent.CommRelationshipCalsavoDataTable
+        Public Function GetCommRalationshipbyMstSubRankAgentCom(ByVal v_iMstRank As Integer, ByVal v_iSubRank As Integer, ByVal v_sAgentComCat As String) As CalteNia.RS_ReportingService.dsAgent.CommRelationshipCalsavoDataTable
             Dim inValue As GetCommRalationshipbyMstSubRankAgentComRequest = New GetCommRalationshipbyMstSubRankAgentComRequest()
             inValue.v_iMstRank = v_iMstRank
             inValue.v_iSubRank = v_iSubRank
@@ -158,7 +158,7 @@ Namespace RS_ReportingService
         ''' Both dates pass through as given. Nothing here checks that v_dtLstCloseDate comes before
         ''' v_dtCloseDate. A Date left unset is sent as 1 January 0001.
         ''' </summary>
-        Public Function GetAgentAccountHist(ByVal v_dtLstCloseDate As Date, ByVal v_dtCloseDate As Date) As CalteNia.dsAgent.v_AgentAccountHstDataTable
+        Public Function GetAgentAccountHist(ByVal v_dtLstCloseDate As Date, ByVal v_dtCloseDate As Date) As CalteNia.RS_ReportingService.dsAgent.v_AgentAccountHstDataTable
             Dim inValue As GetAgentAccountHistRequest = New GetAgentAccountHistRequest()
             inValue.v_dtLstCloseDate = v_dtLstCloseDate
             inValue.v_dtCloseDate = v_dtCloseDate
@@ -174,7 +174,7 @@ Namespace RS_ReportingService
         ''' <summary>
         ''' Same two-date shape as GetAgentAccountHist, with the same absence of ordering checks.
         ''' </summary>
-        Public Function GetAgentOverrideHst(ByVal v_dtLstCloseDate As Date, ByVal v_dtCloseDAte As Date) As CalteNia.dsAgent.v_AgentOverrideHistoryDataTable
+        Public Function GetAgentOverrideHst(ByVal v_dtLstCloseDate As Date, ByVal v_dtCloseDAte As Date) As CalteNia.RS_ReportingService.dsAgent.v_AgentOverrideHistoryDataTable
             Dim inValue As GetAgentOverrideHstRequest = New GetAgentOverrideHstRequest()
             inValue.v_dtLstCloseDate = v_dtLstCloseDate
             inValue.v_dtCloseDAte = v_dtCloseDAte
@@ -193,7 +193,7 @@ Namespace RS_ReportingService
         ''' no exception was thrown. The whole DataTable is serialized into the request, so a large
         ''' table can exceed the binding's message size limits and fail the call.
         ''' </summary>
-        Public Sub UpdateAgentCalsavo(ByVal v_DT As CalteNia.dsAgent.AgentCalsavoDataTable)
+        Public Sub UpdateAgentCalsavo(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentCalsavoDataTable)
             Dim inValue As UpdateAgentCalsavoRequest = New UpdateAgentCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentCalsavo(inValue)
@@ -270,7 +270,7 @@ Namespace RS_ReportingService
         ''' Same fire-and-wait pattern as UpdateAgentCalsavo. The table goes out whole and the empty
         ''' response is discarded.
         ''' </summary>
-        Public Sub UpdateAgentCommCat(ByVal v_DT As CalteNia.dsAgent.AgentComCategoryCalsavoDataTable)
+        Public Sub UpdateAgentCommCat(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentComCategoryCalsavoDataTable)
             Dim inValue As UpdateAgentCommCatRequest = New UpdateAgentCommCatRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentCommCat(inValue)
@@ -281,7 +281,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateAgentTypeCalsavo(request)
         End Function
         
-        Public Sub UpdateAgentTypeCalsavo(ByVal v_DT As CalteNia.dsAgent.AgentTypeCalsavoDataTable)
+        Public Sub UpdateAgentTypeCalsavo(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentTypeCalsavoDataTable)
             Dim inValue As UpdateAgentTypeCalsavoRequest = New UpdateAgentTypeCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentTypeCalsavo(inValue)
@@ -292,7 +292,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateCommChart(request)
         End Function
         
-        Public Sub UpdateCommChart(ByVal v_DT As CalteNia.dsAgent.CommChartCalsavoDataTable)
+        Public Sub UpdateCommChart(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.CommChartCalsavoDataTable)
             Dim inValue As UpdateCommChartRequest = New UpdateCommChartRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateCommChart(inValue)
@@ -303,7 +303,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateCommRelationshiop(request)
         End Function
         
-        Public Sub UpdateCommRelationshiop(ByVal v_DT As CalteNia.dsAgent.CommRelationshipCalsavoDataTable)
+        Public Sub UpdateCommRelationshiop(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.CommRelationshipCalsavoDataTable)
             Dim inValue As UpdateCommRelationshiopRequest = New UpdateCommRelationshiopRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateCommRelationshiop(inValue)
@@ -314,7 +314,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateAgentGroupCalsavo(request)
         End Function
         
-        Public Sub UpdateAgentGroupCalsavo(ByVal v_DT As CalteNia.dsAgent.AgentGroupCalsavoDataTable)
+        Public Sub UpdateAgentGroupCalsavo(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentGroupCalsavoDataTable)
             Dim inValue As UpdateAgentGroupCalsavoRequest = New UpdateAgentGroupCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentGroupCalsavo(inValue)
@@ -325,7 +325,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateAgentFundTrailerCalsavo(request)
         End Function
         
-        Public Sub UpdateAgentFundTrailerCalsavo(ByVal v_DT As CalteNia.dsAgent.AgentFundTrailerCalsavoDataTable)
+        Public Sub UpdateAgentFundTrailerCalsavo(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentFundTrailerCalsavoDataTable)
             Dim inValue As UpdateAgentFundTrailerCalsavoRequest = New UpdateAgentFundTrailerCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentFundTrailerCalsavo(inValue)
@@ -336,7 +336,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.UpdateAgentGroupAssignCalsavo(request)
         End Function
         
-        Public Sub UpdateAgentGroupAssignCalsavo(ByVal v_DT As CalteNia.dsAgent.AgentGroupAssignCalsavoDataTable)
+        Public Sub UpdateAgentGroupAssignCalsavo(ByVal v_DT As CalteNia.RS_ReportingService.dsAgent.AgentGroupAssignCalsavoDataTable)
             Dim inValue As UpdateAgentGroupAssignCalsavoRequest = New UpdateAgentGroupAssignCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,IAgentService).UpdateAgentGroupAssignCalsavo(inValue)
@@ -347,7 +347,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentGroupByAgentGrpCode(request)
         End Function
         
-        Public Function GetAgentGroupByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.dsAgent.AgentGroupCalsavoDataTable
+        Public Function GetAgentGroupByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentGroupCalsavoDataTable
             Dim inValue As GetAgentGroupByAgentGrpCodeRequest = New GetAgentGroupByAgentGrpCodeRequest()
             inValue.v_sAgentGroupCode = v_sAgentGroupCode
             Dim retVal As GetAgentGroupByAgentGrpCodeResponse = CType(Me,IAgentService).GetAgentGroupByAgentGrpCode(inValue)
@@ -363,7 +363,7 @@ Namespace RS_ReportingService
         ''' Group code comes first and fund code second. Both are String, so reversing them
         ''' compiles.
         ''' </summary>
-        Public Function GetFundTrailerByAgentGrpCodeNFundCode(ByVal v_sAgentGroupCode As String, ByVal v_sFundCode As String) As CalteNia.dsAgent.AgentFundTrailerCalsavoDataTable
+        Public Function GetFundTrailerByAgentGrpCodeNFundCode(ByVal v_sAgentGroupCode As String, ByVal v_sFundCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentFundTrailerCalsavoDataTable
             Dim inValue As GetFundTrailerByAgentGrpCodeNFundCodeRequest = New GetFundTrailerByAgentGrpCodeNFundCodeRequest()
             inValue.v_sAgentGroupCode = v_sAgentGroupCode
             inValue.v_sFundCode = v_sFundCode
@@ -376,7 +376,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetFundTrailerByAgentGrpCode(request)
         End Function
         
-        Public Function GetFundTrailerByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.dsAgent.AgentFundTrailerCalsavoDataTable
+        Public Function GetFundTrailerByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentFundTrailerCalsavoDataTable
             Dim inValue As GetFundTrailerByAgentGrpCodeRequest = New GetFundTrailerByAgentGrpCodeRequest()
             inValue.v_sAgentGroupCode = v_sAgentGroupCode
             Dim retVal As GetFundTrailerByAgentGrpCodeResponse = CType(Me,IAgentService).GetFundTrailerByAgentGrpCode(inValue)
@@ -392,7 +392,7 @@ Namespace RS_ReportingService
         ''' Group code comes first and agent code second. Both are String, so reversing them
         ''' compiles.
         ''' </summary>
-        Public Function GetAgentGroupAssignByAgentGrpCodeNAgentCode(ByVal v_sAgentGroupCode As String, ByVal v_sAgentCode As String) As CalteNia.dsAgent.AgentGroupAssignCalsavoDataTable
+        Public Function GetAgentGroupAssignByAgentGrpCodeNAgentCode(ByVal v_sAgentGroupCode As String, ByVal v_sAgentCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentGroupAssignCalsavoDataTable
             Dim inValue As GetAgentGroupAssignByAgentGrpCodeNAgentCodeRequest = New GetAgentGroupAssignByAgentGrpCodeNAgentCodeRequest()
             inValue.v_sAgentGroupCode = v_sAgentGroupCode
             inValue.v_sAgentCode = v_sAgentCode
@@ -405,7 +405,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentGroupAssignByAgentCode(request)
         End Function
         
-        Public Function GetAgentGroupAssignByAgentCode(ByVal v_sAgentCode As String) As CalteNia.dsAgent.AgentGroupAssignCalsavoDataTable
+        Public Function GetAgentGroupAssignByAgentCode(ByVal v_sAgentCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentGroupAssignCalsavoDataTable
             Dim inValue As GetAgentGroupAssignByAgentCodeRequest = New GetAgentGroupAssignByAgentCodeRequest()
             inValue.v_sAgentCode = v_sAgentCode
             Dim retVal As GetAgentGroupAssignByAgentCodeResponse = CType(Me,IAgentService).GetAgentGroupAssignByAgentCode(inValue)
@@ -417,7 +417,7 @@ Namespace RS_ReportingService
             Return MyBase.Channel.GetAgentGroupAssignByAgentGrpCode(request)
         End Function
         
-        Public Function GetAgentGroupAssignByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.dsAgent.AgentGroupAssignCalsavoDataTable
+        Public Function GetAgentGroupAssignByAgentGrpCode(ByVal v_sAgentGroupCode As String) As CalteNia.RS_ReportingService.dsAgent.AgentGroupAssignCalsavoDataTable
             Dim inValue As GetAgentGroupAssignByAgentGrpCodeRequest = New GetAgentGroupAssignByAgentGrpCodeRequest()
             inValue.v_sAgentGroupCode = v_sAgentGroupCode
             Dim retVal As GetAgentGroupAssignByAgentGrpCodeResponse = CType(Me,IAgentService).GetAgentGroupAssignByAgentGrpCode(inValue)

@@ -153,6 +153,9 @@ Namespace RS_SecurityService
         
         '''<remarks/>
         Logout
+        
+        '''<remarks>Recorded when the main window closes the session (FormUnitRegMain).</remarks>
+        SessionClosed
     End Enum
     
 End Namespace

@@ -109,6 +109,10 @@ Namespace RS_SecurityService
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public r_sErrMesg As String
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=4),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sVersion As String
+        
         Public Sub New()
             MyBase.New
         End Sub
@@ -201,6 +205,10 @@ Namespace RS_SecurityService
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=4)>  _
         Public v_UseSSO As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=5),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sVersion As String
         
         Public Sub New()
             MyBase.New

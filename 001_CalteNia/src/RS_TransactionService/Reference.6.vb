@@ -110,6 +110,9 @@ Namespace RS_TransactionService
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=5)>  _
         Public v_dAmount As Decimal
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=6)>  _
+        Public v_dUnits As Decimal
+        
         Public Sub New()
             MyBase.New
         End Sub

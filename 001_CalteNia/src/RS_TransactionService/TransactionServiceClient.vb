@@ -1210,7 +1210,7 @@ Namespace RS_TransactionService
         ''' passed in must be converted by the caller, and under Option Strict that conversion has
         ''' to be written explicitly.
         ''' </summary>
-        Public Function ComplianceCheck(ByVal v_sFundCode As String, ByVal v_sAccountCode As String, ByVal v_sAgentCode As String, ByVal v_sTrnCode As String, ByVal v_dtValDate As Date, ByVal v_dAmount As Decimal) As dsTransaction.spComplianceCheckDataTable
+        Public Function ComplianceCheck(ByVal v_sFundCode As String, ByVal v_sAccountCode As String, ByVal v_sAgentCode As String, ByVal v_sTrnCode As String, ByVal v_dtValDate As Date, ByVal v_dAmount As Decimal, ByVal v_dUnits As Decimal) As dsTransaction.spComplianceCheckDataTable
             Dim inValue As CalteNia.RS_TransactionService.ComplianceCheckRequest = New CalteNia.RS_TransactionService.ComplianceCheckRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sAccountCode = v_sAccountCode
@@ -1218,6 +1218,7 @@ Namespace RS_TransactionService
             inValue.v_sTrnCode = v_sTrnCode
             inValue.v_dtValDate = v_dtValDate
             inValue.v_dAmount = v_dAmount
+            inValue.v_dUnits = v_dUnits
             Dim retVal As CalteNia.RS_TransactionService.ComplianceCheckResponse = CType(Me,CalteNia.RS_TransactionService.ITransactionService).ComplianceCheck(inValue)
             Return retVal.ComplianceCheckResult
         End Function

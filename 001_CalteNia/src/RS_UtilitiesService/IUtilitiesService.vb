@@ -83,7 +83,15 @@ Namespace RS_UtilitiesService
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IUtilitiesService/g_dGSTRate", ReplyAction:="http://tempuri.org/IUtilitiesService/g_dGSTRateResponse"),  _
          System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IUtilitiesService/g_dGSTRateServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/URServer"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-        Function g_dGSTRate() As Double
+        Function g_dGSTRate(ByVal v_sTaxCode As String, ByVal v_dtDate As Date) As Double
+        
+        ''' <summary>
+        ''' The fixed GST amount of a tax code on a date, beside the rate of g_dGSTRate.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IUtilitiesService/g_dGSTFixAmt", ReplyAction:="http://tempuri.org/IUtilitiesService/g_dGSTFixAmtResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IUtilitiesService/g_dGSTFixAmtServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/URServer"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function g_dGSTFixAmt(ByVal v_sTaxCode As String, ByVal v_dtDate As Date) As Double
         
         ''' <summary>
         ''' v_iRange is sent as an element named after the parameter, so a rename on this side means

@@ -73,7 +73,7 @@ Namespace RS_UtilitiesService
         ''' All six strings are copied into the request as they are, with no trimming, null check or
         ''' escaping on this side.
         ''' </summary>
-        Public Function GetLookUpData(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sFilterBy As String, ByVal v_sOrderBy As String) As CalteNia.dsCommonCalsavo.sp_ComponentDefaultLookUpDataTable
+        Public Function GetLookUpData(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sFilterBy As String, ByVal v_sOrderBy As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.sp_ComponentDefaultLookUpDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetLookUpDataRequest = New CalteNia.RS_UtilitiesService.GetLookUpDataRequest()
             inValue.v_sColumnsList = v_sColumnsList
             inValue.v_sTableName = v_sTableName
@@ -98,7 +98,7 @@ Namespace RS_UtilitiesService
         ''' Same six arguments as GetLookUpData, but returns the dynamic lookup table type. The two
         ''' must not be swapped, because the return types differ.
         ''' </summary>
-        Public Function GetALLColDT(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sFilterBy As String, ByVal v_sOrderBy As String) As CalteNia.dsCommonCalsavo.sp_DynamicLoopUpDataTable
+        Public Function GetALLColDT(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sFilterBy As String, ByVal v_sOrderBy As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.sp_DynamicLoopUpDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetALLColDTRequest = New CalteNia.RS_UtilitiesService.GetALLColDTRequest()
             inValue.v_sColumnsList = v_sColumnsList
             inValue.v_sTableName = v_sTableName
@@ -138,7 +138,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Returns the formatted closing-date history for the filter text, which is sent unchanged.
         ''' </summary>
-        Public Function GetClosingDateHstInString(ByVal v_sFilter As String) As CalteNia.dsCommonCalsavo.sp_ClosingDateHstFormatDataTable
+        Public Function GetClosingDateHstInString(ByVal v_sFilter As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.sp_ClosingDateHstFormatDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetClosingDateHstInStringRequest = New CalteNia.RS_UtilitiesService.GetClosingDateHstInStringRequest()
             inValue.v_sFilter = v_sFilter
             ' Under Option Strict On, calling GetClosingDateHstInString(inValue) on Me would not
@@ -157,7 +157,7 @@ Namespace RS_UtilitiesService
         ''' Takes no arguments. An empty request message is still built and sent, because the
         ''' contract expects one.
         ''' </summary>
-        Public Function GlobalData() As CalteNia.dsCommonCalsavo.GlobalCalsavoDataTable
+        Public Function GlobalData() As CalteNia.RS_UtilitiesService.dsCommonCalsavo.GlobalCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GlobalDataRequest = New CalteNia.RS_UtilitiesService.GlobalDataRequest()
             Dim retVal As CalteNia.RS_UtilitiesService.GlobalDataResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GlobalData(inValue)
             Return retVal.GlobalDataResult
@@ -172,7 +172,7 @@ Namespace RS_UtilitiesService
         ''' Returns global settings for the given company ID. This is the same table type GlobalData
         ''' returns, so callers can treat both results alike.
         ''' </summary>
-        Public Function GetGlobalCalsavo(ByVal v_ComID As String) As CalteNia.dsCommonCalsavo.GlobalCalsavoDataTable
+        Public Function GetGlobalCalsavo(ByVal v_ComID As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.GlobalCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetGlobalCalsavoRequest = New CalteNia.RS_UtilitiesService.GetGlobalCalsavoRequest()
             inValue.v_ComID = v_ComID
             ' Reaches the renamed implementation through the interface cast, as in
@@ -189,7 +189,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' No arguments. An empty request is sent and the custom column view table comes back.
         ''' </summary>
-        Public Function GetGlobalCustomColumn() As CalteNia.dsCommonCalsavo.GlobalCalsavoViewDataTable
+        Public Function GetGlobalCustomColumn() As CalteNia.RS_UtilitiesService.dsCommonCalsavo.GlobalCalsavoViewDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetGlobalCustomColumnRequest = New CalteNia.RS_UtilitiesService.GetGlobalCustomColumnRequest()
             Dim retVal As CalteNia.RS_UtilitiesService.GetGlobalCustomColumnResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetGlobalCustomColumn(inValue)
             Return retVal.GetGlobalCustomColumnResult
@@ -203,7 +203,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' No arguments. Returns the global sequence view.
         ''' </summary>
-        Public Function GetGlobalSequenceView() As CalteNia.dsCommonCalsavo.v_GlobalSequenceDataTable
+        Public Function GetGlobalSequenceView() As CalteNia.RS_UtilitiesService.dsCommonCalsavo.v_GlobalSequenceDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetGlobalSequenceViewRequest = New CalteNia.RS_UtilitiesService.GetGlobalSequenceViewRequest()
             Dim retVal As CalteNia.RS_UtilitiesService.GetGlobalSequenceViewResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetGlobalSequenceView(inValue)
             Return retVal.GetGlobalSequenceViewResult
@@ -218,7 +218,7 @@ Namespace RS_UtilitiesService
         ''' Sends the whole typed table in one message, and nothing comes back. The service decides
         ''' which rows count as changes; this method does not filter them.
         ''' </summary>
-        Public Sub UpdateGlobalCalsavo(ByVal v_DT As CalteNia.dsCommonCalsavo.GlobalCalsavoDataTable)
+        Public Sub UpdateGlobalCalsavo(ByVal v_DT As CalteNia.RS_UtilitiesService.dsCommonCalsavo.GlobalCalsavoDataTable)
             Dim inValue As CalteNia.RS_UtilitiesService.UpdateGlobalCalsavoRequest = New CalteNia.RS_UtilitiesService.UpdateGlobalCalsavoRequest()
             inValue.v_DT = v_DT
             ' Response discarded. Failures surface only as exceptions.
@@ -229,8 +229,12 @@ Namespace RS_UtilitiesService
         ''' No message wrapper. The rate is fetched from the service on every call, so code that
         ''' uses it in a loop should read it once.
         ''' </summary>
-        Public Function g_dGSTRate() As Double Implements CalteNia.RS_UtilitiesService.IUtilitiesService.g_dGSTRate
-            Return MyBase.Channel.g_dGSTRate
+        Public Function g_dGSTRate(ByVal v_sTaxCode As String, ByVal v_dtDate As Date) As Double Implements CalteNia.RS_UtilitiesService.IUtilitiesService.g_dGSTRate
+            Return MyBase.Channel.g_dGSTRate(v_sTaxCode, v_dtDate)
+        End Function
+        
+        Public Function g_dGSTFixAmt(ByVal v_sTaxCode As String, ByVal v_dtDate As Date) As Double Implements CalteNia.RS_UtilitiesService.IUtilitiesService.g_dGSTFixAmt
+            Return MyBase.Channel.g_dGSTFixAmt(v_sTaxCode, v_dtDate)
         End Function
         
         ''' <summary>
@@ -354,7 +358,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Returns the closing-date history row set for the given date.
         ''' </summary>
-        Public Function GetClosingDateHst(ByVal v_dtDate As Date) As CalteNia.dsCommonCalsavo.ClosingDateHstDataTable
+        Public Function GetClosingDateHst(ByVal v_dtDate As Date) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.ClosingDateHstDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetClosingDateHstRequest = New CalteNia.RS_UtilitiesService.GetClosingDateHstRequest()
             inValue.v_dtDate = v_dtDate
             Dim retVal As CalteNia.RS_UtilitiesService.GetClosingDateHstResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetClosingDateHst(inValue)
@@ -369,7 +373,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Returns the process sequence rows for the root script.
         ''' </summary>
-        Public Function GetProcessSequecebyRootScript(ByVal v_sRootScript As String) As CalteNia.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
+        Public Function GetProcessSequecebyRootScript(ByVal v_sRootScript As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetProcessSequecebyRootScriptRequest = New CalteNia.RS_UtilitiesService.GetProcessSequecebyRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As CalteNia.RS_UtilitiesService.GetProcessSequecebyRootScriptResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetProcessSequecebyRootScript(inValue)
@@ -385,7 +389,7 @@ Namespace RS_UtilitiesService
         ''' Same request shape as GetProcessSequecebyRootScript, but asks for the scripts not
         ''' selected under the root script.
         ''' </summary>
-        Public Function GetNonSelectedScriptByRootScript(ByVal v_sRootScript As String) As CalteNia.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
+        Public Function GetNonSelectedScriptByRootScript(ByVal v_sRootScript As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetNonSelectedScriptByRootScriptRequest = New CalteNia.RS_UtilitiesService.GetNonSelectedScriptByRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As CalteNia.RS_UtilitiesService.GetNonSelectedScriptByRootScriptResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetNonSelectedScriptByRootScript(inValue)
@@ -400,7 +404,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Same request shape again, asking for all process sequence rows of the root script.
         ''' </summary>
-        Public Function GetAllProcessSequecebyRootScript(ByVal v_sRootScript As String) As CalteNia.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
+        Public Function GetAllProcessSequecebyRootScript(ByVal v_sRootScript As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetAllProcessSequecebyRootScriptRequest = New CalteNia.RS_UtilitiesService.GetAllProcessSequecebyRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As CalteNia.RS_UtilitiesService.GetAllProcessSequecebyRootScriptResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetAllProcessSequecebyRootScript(inValue)
@@ -479,7 +483,7 @@ Namespace RS_UtilitiesService
             Return MyBase.Channel.GetPrevClosingDateHst(request)
         End Function
         
-        Public Function GetPrevClosingDateHst(ByVal v_dtDate As Date) As CalteNia.dsCommonCalsavo.ClosingDateHstDataTable
+        Public Function GetPrevClosingDateHst(ByVal v_dtDate As Date) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.ClosingDateHstDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetPrevClosingDateHstRequest = New CalteNia.RS_UtilitiesService.GetPrevClosingDateHstRequest()
             inValue.v_dtDate = v_dtDate
             Dim retVal As CalteNia.RS_UtilitiesService.GetPrevClosingDateHstResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetPrevClosingDateHst(inValue)
@@ -545,7 +549,7 @@ Namespace RS_UtilitiesService
         ''' Returns the company settings table for the given ID. The returned table can be edited
         ''' and sent back through UpdatecompanyCalsavo.
         ''' </summary>
-        Public Function GetCompanysdfbyCompanyID(ByVal v_sID As String) As CalteNia.dsCommonCalsavo.aaAAACompanyCalsavoDataTable
+        Public Function GetCompanysdfbyCompanyID(ByVal v_sID As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAACompanyCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetCompanysdfbyCompanyIDRequest = New CalteNia.RS_UtilitiesService.GetCompanysdfbyCompanyIDRequest()
             inValue.v_sID = v_sID
             Dim retVal As CalteNia.RS_UtilitiesService.GetCompanysdfbyCompanyIDResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetCompanysdfbyCompanyID(inValue)
@@ -560,7 +564,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Sends the whole company settings table, and no result comes back.
         ''' </summary>
-        Public Sub UpdatecompanyCalsavo(ByVal v_DT As CalteNia.dsCommonCalsavo.aaAAACompanyCalsavoDataTable)
+        Public Sub UpdatecompanyCalsavo(ByVal v_DT As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAACompanyCalsavoDataTable)
             Dim inValue As CalteNia.RS_UtilitiesService.UpdatecompanyCalsavoRequest = New CalteNia.RS_UtilitiesService.UpdatecompanyCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).UpdatecompanyCalsavo(inValue)
@@ -575,7 +579,7 @@ Namespace RS_UtilitiesService
         ''' Returns the common holidays for a country. Common holidays are keyed by country only;
         ''' public holidays below also take a state.
         ''' </summary>
-        Public Function GetCommonHoliday(ByVal v_CountryID As String) As CalteNia.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable
+        Public Function GetCommonHoliday(ByVal v_CountryID As String) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetCommonHolidayRequest = New CalteNia.RS_UtilitiesService.GetCommonHolidayRequest()
             inValue.v_CountryID = v_CountryID
             Dim retVal As CalteNia.RS_UtilitiesService.GetCommonHolidayResponse = CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).GetCommonHoliday(inValue)
@@ -591,7 +595,7 @@ Namespace RS_UtilitiesService
         ''' Returns a table, not a row. A DataTable can be empty, so callers should check the row
         ''' count before reading the first row.
         ''' </summary>
-        Public Function GetSingleCommonHoliday(ByVal v_CountryID As String, ByVal v_Date As Date) As CalteNia.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable
+        Public Function GetSingleCommonHoliday(ByVal v_CountryID As String, ByVal v_Date As Date) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetSingleCommonHolidayRequest = New CalteNia.RS_UtilitiesService.GetSingleCommonHolidayRequest()
             inValue.v_CountryID = v_CountryID
             inValue.v_Date = v_Date
@@ -624,7 +628,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Sends the whole common holiday table in one message, with no result.
         ''' </summary>
-        Public Sub UpdateCommonHolidayCalsavo(ByVal v_DT As CalteNia.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable)
+        Public Sub UpdateCommonHolidayCalsavo(ByVal v_DT As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAACommonHolidayCalsavoDataTable)
             Dim inValue As CalteNia.RS_UtilitiesService.UpdateCommonHolidayCalsavoRequest = New CalteNia.RS_UtilitiesService.UpdateCommonHolidayCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).UpdateCommonHolidayCalsavo(inValue)
@@ -653,7 +657,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Returns public holidays for the country, state and year. All three are sent unchanged.
         ''' </summary>
-        Public Function GetHoliday(ByVal v_CountryID As String, ByVal v_StateID As String, ByVal v_Year As Integer) As CalteNia.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable
+        Public Function GetHoliday(ByVal v_CountryID As String, ByVal v_StateID As String, ByVal v_Year As Integer) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetHolidayRequest = New CalteNia.RS_UtilitiesService.GetHolidayRequest()
             inValue.v_CountryID = v_CountryID
             inValue.v_StateID = v_StateID
@@ -671,7 +675,7 @@ Namespace RS_UtilitiesService
         ''' Same keys as GetHoliday, but for one date. As with GetSingleCommonHoliday, the result is
         ''' a table that may hold no rows.
         ''' </summary>
-        Public Function GetSingleHoliday(ByVal v_CountryID As String, ByVal v_StateID As String, ByVal v_Date As Date) As CalteNia.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable
+        Public Function GetSingleHoliday(ByVal v_CountryID As String, ByVal v_StateID As String, ByVal v_Date As Date) As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable
             Dim inValue As CalteNia.RS_UtilitiesService.GetSingleHolidayRequest = New CalteNia.RS_UtilitiesService.GetSingleHolidayRequest()
             inValue.v_CountryID = v_CountryID
             inValue.v_StateID = v_StateID
@@ -705,7 +709,7 @@ Namespace RS_UtilitiesService
         ''' <summary>
         ''' Sends the whole public holiday table, with no result.
         ''' </summary>
-        Public Sub UpdatePublicHolidayCalsavo(ByVal v_DT As CalteNia.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable)
+        Public Sub UpdatePublicHolidayCalsavo(ByVal v_DT As CalteNia.RS_UtilitiesService.dsCommonCalsavo.aaAAAHolidayCalsavoDataTable)
             Dim inValue As CalteNia.RS_UtilitiesService.UpdatePublicHolidayCalsavoRequest = New CalteNia.RS_UtilitiesService.UpdatePublicHolidayCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,CalteNia.RS_UtilitiesService.IUtilitiesService).UpdatePublicHolidayCalsavo(inValue)

@@ -1,0 +1,117 @@
+' Part of the stand-in for the application server (URServer): UtilitiesService operations with
+' rules of their own: the company's global row, the server clock, settings, and the operations that
+' carry table names, column lists, criteria or SQL, run on the store (SqlText translates them).
+Imports System.Text.RegularExpressions
+
+Public Module UtilitiesOps
+
+    Public Function G_dtSysNow(ByVal c As OpCall) As Object
+        Return Now
+    End Function
+
+    Public Function GetGlobalCalsavo(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qCompanyID = @p0 COLLATE NOCASE", c.Str("v_ComID"))
+    End Function
+
+    Public Function GlobalData(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), Nothing)
+    End Function
+
+    Public Function UseFendarenServerAuthentication(ByVal c As OpCall) As Object
+        Dim v As Boolean
+        Return Boolean.TryParse(SecurityOps.Setting("UseFendarenServerAuthentication"), v) AndAlso v
+    End Function
+
+    Public Function GetCompanySetting(ByVal c As OpCall) As Object
+        Return SecurityOps.Setting(c.Str("v_strSettingName"))
+    End Function
+
+    Public Function GetALLColDT(ByVal c As OpCall) As Object
+        Return Lookup(c)
+    End Function
+
+    Public Function GetLookUpData(ByVal c As OpCall) As Object
+        Return Lookup(c)
+    End Function
+
+    ''' <summary>
+    ''' SELECT columns FROM table: v_sColumnsList ("a|b" or "a, b"; empty = all), v_sTableName (a
+    ''' table or a join), v_sKey searched (LIKE) in the columns v_sFilterBy names (default: the listed
+    ''' columns), v_sCriteria added to the WHERE, v_sOrderBy the order.
+    ''' </summary>
+    Private Function Lookup(ByVal c As OpCall) As DataTable
+        Dim sql As String = "SELECT " & SqlText.ColumnList(c.Str("v_sColumnsList")) & " FROM " & SqlText.Translate(c.Str("v_sTableName"))
+        Dim where As New List(Of String)
+        Dim values As New List(Of Object)
+        If c.Str("v_sKey").Trim() <> "" Then
+            Dim cols As List(Of String) = If(c.Str("v_sFilterBy").Trim() <> "", SqlText.ColumnNames(c.Str("v_sFilterBy")), SqlText.ColumnNames(c.Str("v_sColumnsList")))
+            If cols.Count = 0 Then cols = Store.Columns(c.Str("v_sTableName").Trim())
+            If cols.Count > 0 Then
+                where.Add("(" & String.Join(" OR ", cols.Select(Function(n) "CAST(" & n & " AS TEXT) LIKE '%' || @p0 || '%'")) & ")")
+                values.Add(c.Str("v_sKey").Trim())
+            End If
+        End If
+        If c.Str("v_sCriteria").Trim() <> "" Then where.Add("(" & SqlText.Translate(c.Str("v_sCriteria")) & ")")
+        If where.Count > 0 Then sql &= " WHERE " & String.Join(" AND ", where)
+        If c.Str("v_sOrderBy").Trim() <> "" Then sql &= " ORDER BY " & SqlText.Translate(c.Str("v_sOrderBy"))
+        Return Store.Query(CType(c.NewResult(), DataTable), sql, values.ToArray(), True)
+    End Function
+
+    ''' <summary>DELETE FROM v_sTableName WHERE v_sCol = v_skey [AND v_sCriteria].</summary>
+    Public Function DeleteTableRow(ByVal c As OpCall) As Object
+        Dim table As String = c.Str("v_sTableName").Trim()
+        Dim col As String = c.Str("v_sCol").Trim()
+        If Not Store.HasTable(table) OrElse Not Store.Columns(table).Contains(col, StringComparer.OrdinalIgnoreCase) Then
+            Throw Rule("No column " & col & " in table " & table)
+        End If
+        Dim sql As String = "DELETE FROM " & Store.Q(table) & " WHERE " & Store.Q(col) & " = @p0"
+        If c.Str("v_sCriteria").Trim() <> "" Then sql &= " AND (" & SqlText.Translate(c.Str("v_sCriteria")) & ")"
+        Return Store.Execute(sql, c.Str("v_skey"))
+    End Function
+
+    ''' <summary>The v_Field of the v_Table row whose v_PKey is v_KeyRecord [AND v_ExtraCondition].</summary>
+    Public Function GetDesc(ByVal c As OpCall) As Object
+        Dim sql As String = "SELECT " & SqlText.ColumnList(c.Str("v_Field")) & " FROM " & SqlText.Translate(c.Str("v_Table")) & " WHERE " & c.Str("v_PKey") & " = @p0"
+        If c.Str("v_ExtraCondition").Trim() <> "" Then sql &= " AND (" & SqlText.Translate(c.Str("v_ExtraCondition")) & ")"
+        Dim v As Object = Store.Scalar(sql & " LIMIT 1", c.Str("v_KeyRecord"))
+        Return If(v Is Nothing OrElse IsDBNull(v), "", CStr(v))
+    End Function
+
+    ''' <summary>Runs the client's SQL on the store; a failure comes back in v_sErrMsg.</summary>
+    Public Function RunSQL(ByVal c As OpCall) As Object
+        Dim ds As New DataSet()
+        Try
+            Dim sql As String = SqlText.Translate(c.Str("v_SQL"))
+            If Regex.IsMatch(sql, "^\s*(SELECT|WITH|PRAGMA)\b", RegexOptions.IgnoreCase) Then
+                ds.Tables.Add(Store.Query(New DataTable("Table"), sql))
+            Else
+                Store.Execute(sql)
+            End If
+            c.SetOut("v_sErrMsg", "")
+        Catch ex As Exception
+            c.SetOut("v_sErrMsg", ex.Message)
+        End Try
+        Return ds
+    End Function
+
+    Public Function GetProcessSequecebyRootScript(ByVal c As OpCall) As Object
+        Dim roots As String() = c.Str("v_sRootID").Split("|"c)
+        Return Store.Fill(CType(c.NewResult(), DataTable),
+                          "RootScript IN (" & String.Join(", ", roots.Select(Function(r, i) "@p" & i)) & ") ORDER BY Sequence", roots)
+    End Function
+
+    ''' <summary>
+    ''' The last month-end closing date before v_dtDate: the latest stored ClosingDateHst, else the
+    ''' company's month closing day (MthEndCloseDay) in the month before.
+    ''' </summary>
+    Public Function GetLastMthCloseDate(ByVal c As OpCall) As Object
+        Dim d As Date = CDate(c.Arg("v_dtDate"))
+        Dim v As Object = Store.Scalar("SELECT MAX(ClosingDate) FROM ClosingDateHst WHERE ClosingDate < @p0", d.Date)
+        If v IsNot Nothing AndAlso Not IsDBNull(v) Then Return CDate(v)
+        Dim day As Object = Store.Scalar("SELECT MthEndCloseDay FROM GlobalCalsavo LIMIT 1")
+        Dim prev As Date = d.AddMonths(-1)
+        Dim closeDay As Integer = If(day Is Nothing OrElse IsDBNull(day), Date.DaysInMonth(prev.Year, prev.Month), CInt(day))
+        Return New Date(prev.Year, prev.Month, Math.Min(closeDay, Date.DaysInMonth(prev.Year, prev.Month)))
+    End Function
+
+End Module
