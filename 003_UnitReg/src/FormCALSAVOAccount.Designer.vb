@@ -229,7 +229,7 @@ Partial Class FormCALSAVOAccount
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = Global.UnitReg.My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = Global.UnitReg.My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(31, 2)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"
@@ -1469,7 +1469,7 @@ Partial Class FormCALSAVOAccount
         '
         'BtnSave
         '
-        Me.BtnSave.ImageOptions.Image = Global.UnitReg.My.Resources.Resources.Riskk_Save
+        Me.BtnSave.ImageOptions.Image = Global.UnitReg.My.Resources.Resources.Fendaren_Save
         Me.BtnSave.Location = New System.Drawing.Point(592, 11)
         Me.BtnSave.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.BtnSave.Name = "BtnSave"

@@ -63,7 +63,7 @@ Partial Class FormCALSAVOAgentType
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(31, 2)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"
@@ -132,7 +132,7 @@ Partial Class FormCALSAVOAgentType
         '
         'BtnSave
         '
-        Me.BtnSave.Image = My.Resources.Resources.Riskk_Save
+        Me.BtnSave.Image = My.Resources.Resources.Fendaren_Save
         Me.BtnSave.Location = New System.Drawing.Point(381, 139)
         Me.BtnSave.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.BtnSave.Name = "BtnSave"

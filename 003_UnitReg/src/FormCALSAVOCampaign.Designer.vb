@@ -295,7 +295,7 @@ Partial Class FormCALSAVOCampaign
         '
         'BtnSave
         '
-        Me.BtnSave.ImageOptions.Image = My.Resources.Resources.Riskk_Save
+        Me.BtnSave.ImageOptions.Image = My.Resources.Resources.Fendaren_Save
         Me.BtnSave.Location = New System.Drawing.Point(444, 346)
         Me.BtnSave.Name = "BtnSave"
         Me.BtnSave.Size = New System.Drawing.Size(133, 47)
@@ -324,7 +324,7 @@ Partial Class FormCALSAVOCampaign
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(36, 2)
         Me.PicLogo.Name = "PicLogo"
         Me.PicLogo.Properties.AllowFocused = False

@@ -106,7 +106,7 @@ Partial Class FormCALSAVOPlan
         '
         'BtnSave
         '
-        Me.BtnSave.Image = My.Resources.Resources.Riskk_Save
+        Me.BtnSave.Image = My.Resources.Resources.Fendaren_Save
         Me.BtnSave.Location = New System.Drawing.Point(381, 139)
         Me.BtnSave.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.BtnSave.Name = "BtnSave"
@@ -137,7 +137,7 @@ Partial Class FormCALSAVOPlan
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(31, 2)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"

@@ -185,7 +185,7 @@ Partial Class FormFundGrpAssign
         '
         'BtnSave
         '
-        Me.BtnSave.ImageOptions.Image = My.Resources.Resources.Riskk_Save
+        Me.BtnSave.ImageOptions.Image = My.Resources.Resources.Fendaren_Save
         Me.BtnSave.Location = New System.Drawing.Point(5, 440)
         Me.BtnSave.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.BtnSave.Name = "BtnSave"
@@ -285,7 +285,7 @@ Partial Class FormFundGrpAssign
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1009, 553)
         Me.Controls.Add(Me.grpFund)
-        Me.IconOptions.Image = My.Resources.Resources.Riskk_Background
+        Me.IconOptions.Image = My.Resources.Resources.Fendaren_Background
         Me.Name = "FormFundGrpAssign"
         Me.Text = "Fund Group Assign"
         CType(Me.grpFund, System.ComponentModel.ISupportInitialize).EndInit()

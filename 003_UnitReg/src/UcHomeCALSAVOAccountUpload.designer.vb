@@ -69,7 +69,7 @@ Partial Class UcHomeCALSAVOAccountUpload
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(43, 1)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"
@@ -132,7 +132,7 @@ Partial Class UcHomeCALSAVOAccountUpload
         '
         'btnSave
         '
-        Me.btnSave.ImageOptions.Image = My.Resources.Resources.Riskk_Save
+        Me.btnSave.ImageOptions.Image = My.Resources.Resources.Fendaren_Save
         Me.btnSave.Location = New System.Drawing.Point(15, 197)
         Me.btnSave.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.btnSave.Name = "btnSave"
@@ -149,7 +149,7 @@ Partial Class UcHomeCALSAVOAccountUpload
         'btnUpload
         '
         Me.btnUpload.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnUpload.ImageOptions.Image = My.Resources.Resources.Riskk_Upload
+        Me.btnUpload.ImageOptions.Image = My.Resources.Resources.Fendaren_Upload
         Me.btnUpload.Location = New System.Drawing.Point(15, 124)
         Me.btnUpload.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.btnUpload.Name = "btnUpload"

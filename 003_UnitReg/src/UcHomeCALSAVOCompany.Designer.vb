@@ -70,7 +70,7 @@ Partial Class UcHomeCALSAVOCompany
         'BtnDelete
         '
         Me.BtnDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnDelete.Image = Global.UnitReg.My.Resources.Resources.Riskk_Delete_S
+        Me.BtnDelete.Image = Global.UnitReg.My.Resources.Resources.Fendaren_Delete_S
         Me.BtnDelete.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnDelete.Name = "BtnDelete"
         Me.BtnDelete.Size = New System.Drawing.Size(29, 24)
@@ -79,7 +79,7 @@ Partial Class UcHomeCALSAVOCompany
         'BtnEdit
         '
         Me.BtnEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnEdit.Image = Global.UnitReg.My.Resources.Resources.Riskk_Edit_S
+        Me.BtnEdit.Image = Global.UnitReg.My.Resources.Resources.Fendaren_Edit_S
         Me.BtnEdit.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnEdit.Name = "BtnEdit"
         Me.BtnEdit.Size = New System.Drawing.Size(29, 24)
@@ -93,7 +93,7 @@ Partial Class UcHomeCALSAVOCompany
         'BtnRefresh
         '
         Me.BtnRefresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnRefresh.Image = Global.UnitReg.My.Resources.Resources.Riskk_Refresh_S
+        Me.BtnRefresh.Image = Global.UnitReg.My.Resources.Resources.Fendaren_Refresh_S
         Me.BtnRefresh.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnRefresh.Name = "BtnRefresh"
         Me.BtnRefresh.Size = New System.Drawing.Size(29, 24)
@@ -138,7 +138,7 @@ Partial Class UcHomeCALSAVOCompany
         'BtnExcel
         '
         Me.BtnExcel.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnExcel.Image = Global.UnitReg.My.Resources.Resources.Riskk_Excel_S
+        Me.BtnExcel.Image = Global.UnitReg.My.Resources.Resources.Fendaren_Excel_S
         Me.BtnExcel.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnExcel.Name = "BtnExcel"
         Me.BtnExcel.Size = New System.Drawing.Size(29, 24)
@@ -231,7 +231,7 @@ Partial Class UcHomeCALSAVOCompany
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = Global.UnitReg.My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = Global.UnitReg.My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(50, 1)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"

@@ -54,7 +54,7 @@ Partial Class UcHomeCALSAVOEmailSetting
         'BtnExcel
         '
         Me.BtnExcel.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnExcel.Image = My.Resources.Resources.Riskk_Excel_S
+        Me.BtnExcel.Image = My.Resources.Resources.Fendaren_Excel_S
         Me.BtnExcel.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnExcel.Name = "BtnExcel"
         Me.BtnExcel.Size = New System.Drawing.Size(29, 24)
@@ -63,7 +63,7 @@ Partial Class UcHomeCALSAVOEmailSetting
         'BtnDelete
         '
         Me.BtnDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnDelete.Image = My.Resources.Resources.Riskk_Delete_S
+        Me.BtnDelete.Image = My.Resources.Resources.Fendaren_Delete_S
         Me.BtnDelete.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnDelete.Name = "BtnDelete"
         Me.BtnDelete.Size = New System.Drawing.Size(29, 24)
@@ -72,7 +72,7 @@ Partial Class UcHomeCALSAVOEmailSetting
         'BtnEdit
         '
         Me.BtnEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnEdit.Image = My.Resources.Resources.Riskk_Edit_S
+        Me.BtnEdit.Image = My.Resources.Resources.Fendaren_Edit_S
         Me.BtnEdit.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnEdit.Name = "BtnEdit"
         Me.BtnEdit.Size = New System.Drawing.Size(29, 24)
@@ -86,7 +86,7 @@ Partial Class UcHomeCALSAVOEmailSetting
         'BtnRefresh
         '
         Me.BtnRefresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnRefresh.Image = My.Resources.Resources.Riskk_Refresh_S
+        Me.BtnRefresh.Image = My.Resources.Resources.Fendaren_Refresh_S
         Me.BtnRefresh.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnRefresh.Name = "BtnRefresh"
         Me.BtnRefresh.Size = New System.Drawing.Size(29, 24)
@@ -237,7 +237,7 @@ Partial Class UcHomeCALSAVOEmailSetting
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(50, 1)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"

@@ -227,7 +227,7 @@ Partial Class UcHomeCALSAVORunNo
         'BtnRefresh
         '
         Me.BtnRefresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnRefresh.Image = My.Resources.Resources.Riskk_Refresh_S
+        Me.BtnRefresh.Image = My.Resources.Resources.Fendaren_Refresh_S
         Me.BtnRefresh.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnRefresh.Name = "BtnRefresh"
         Me.BtnRefresh.Size = New System.Drawing.Size(29, 24)
@@ -241,7 +241,7 @@ Partial Class UcHomeCALSAVORunNo
         'BtnEdit
         '
         Me.BtnEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnEdit.Image = My.Resources.Resources.Riskk_Edit_S
+        Me.BtnEdit.Image = My.Resources.Resources.Fendaren_Edit_S
         Me.BtnEdit.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnEdit.Name = "BtnEdit"
         Me.BtnEdit.Size = New System.Drawing.Size(29, 24)
@@ -250,7 +250,7 @@ Partial Class UcHomeCALSAVORunNo
         'BtnDelete
         '
         Me.BtnDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnDelete.Image = My.Resources.Resources.Riskk_Delete_S
+        Me.BtnDelete.Image = My.Resources.Resources.Fendaren_Delete_S
         Me.BtnDelete.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnDelete.Name = "BtnDelete"
         Me.BtnDelete.Size = New System.Drawing.Size(29, 24)
@@ -264,7 +264,7 @@ Partial Class UcHomeCALSAVORunNo
         'BtnExcel
         '
         Me.BtnExcel.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BtnExcel.Image = My.Resources.Resources.Riskk_Excel_S
+        Me.BtnExcel.Image = My.Resources.Resources.Fendaren_Excel_S
         Me.BtnExcel.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.BtnExcel.Name = "BtnExcel"
         Me.BtnExcel.Size = New System.Drawing.Size(29, 24)
@@ -284,7 +284,7 @@ Partial Class UcHomeCALSAVORunNo
         '
         'PicLogo
         '
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(50, 1)
         Me.PicLogo.Name = "PicLogo"
         Me.PicLogo.Properties.AllowFocused = False

@@ -476,7 +476,7 @@ Partial Class UcHomeOrderScreen
         'PicLogo
         '
         Me.PicLogo.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PicLogo.EditValue = My.Resources.Resources.Riskk_UnitReg
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
         Me.PicLogo.Location = New System.Drawing.Point(50, 1)
         Me.PicLogo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PicLogo.Name = "PicLogo"

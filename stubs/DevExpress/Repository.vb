@@ -106,24 +106,14 @@ Namespace DevExpress.XtraEditors.Controls
         End Property
     End Class
 
-    Public Class EditorButtonCollection : Inherits Collections.ObjectModel.Collection(Of EditorButton)
-        Public Event CollectionChanged As EventHandler
-        Public Sub AddRange(buttons As EditorButton())
-            For Each b In buttons : Add(b) : Next
-        End Sub
+    Public Class EditorButtonCollection : Inherits DevExpress.Utils.NotifyingCollection(Of EditorButton)
         Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
-            MyBase.InsertItem(index, item) : Changed()
-            AddHandler item.Changed, Sub() Changed()
+            AddHandler item.Changed, Sub() OnCollectionChanged()
+            MyBase.InsertItem(index, item)
         End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : Changed()
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : Changed()
-        End Sub
-        Private Sub Changed()
+        Protected Overrides Sub OnCollectionChanged()
             For i = 0 To Count - 1 : Me(i).Index = i : Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+            MyBase.OnCollectionChanged()
         End Sub
     End Class
 
@@ -171,23 +161,7 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
     End Class
 
-    Public Class ComboBoxItemCollection : Inherits Collections.ObjectModel.Collection(Of Object)
-        Public Event CollectionChanged As EventHandler
-        Public Sub AddRange(items As Object())
-            For Each i In items : Add(i) : Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As Object)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub SetItem(index As Integer, item As Object)
-            MyBase.SetItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+    Public Class ComboBoxItemCollection : Inherits DevExpress.Utils.NotifyingCollection(Of Object)
     End Class
 
     Public Class LookUpColumnInfo
@@ -208,25 +182,12 @@ Namespace DevExpress.XtraEditors.Controls
             Me.New(fieldName, caption) : Me.Width = width
         End Sub
     End Class
-    Public Class LookUpColumnInfoCollection : Inherits Collections.ObjectModel.Collection(Of LookUpColumnInfo)
-        Public Event CollectionChanged As EventHandler
-        Public Sub AddRange(cols As LookUpColumnInfo())
-            For Each c In cols : Add(c) : Next
-        End Sub
+    Public Class LookUpColumnInfoCollection : Inherits DevExpress.Utils.NotifyingCollection(Of LookUpColumnInfo)
         Default Public Overloads ReadOnly Property Item(fieldName As String) As LookUpColumnInfo
             Get
                 Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
-        Protected Overrides Sub InsertItem(index As Integer, item As LookUpColumnInfo)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 End Namespace
 
@@ -640,20 +601,7 @@ Namespace DevExpress.XtraEditors.Repository
             AddHandler Items.CollectionChanged, Sub() OnPropertiesChanged()
         End Sub
     End Class
-    Public Class RadioGroupItemCollection : Inherits Collections.ObjectModel.Collection(Of RadioGroupItem)
-        Public Event CollectionChanged As EventHandler
-        Public Sub AddRange(items As RadioGroupItem())
-            For Each i In items : Add(i) : Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+    Public Class RadioGroupItemCollection : Inherits DevExpress.Utils.NotifyingCollection(Of RadioGroupItem)
     End Class
 
     Public Class RepositoryItemColorEdit : Inherits RepositoryItemPopupBase

@@ -12,6 +12,29 @@ Namespace DevExpress.Utils
     Public Enum ToolTipAnchor : [Default] : Cursor : [Object] : End Enum
     Public Enum GroupStyle : [Default] : Title : Card : Light : End Enum
 
+    ''' <summary>A collection that raises CollectionChanged when items are added, removed or replaced.</summary>
+    Public Class NotifyingCollection(Of T) : Inherits Collections.ObjectModel.Collection(Of T)
+        Public Event CollectionChanged As EventHandler
+        Public Sub AddRange(items As T())
+            For Each i In items : Add(i) : Next
+        End Sub
+        Protected Overridable Sub OnCollectionChanged()
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item) : OnCollectionChanged()
+        End Sub
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index) : OnCollectionChanged()
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems() : OnCollectionChanged()
+        End Sub
+        Protected Overrides Sub SetItem(index As Integer, item As T)
+            MyBase.SetItem(index, item) : OnCollectionChanged()
+        End Sub
+    End Class
+
     Public Class AppearanceOptions
         Public Property UseBackColor As Boolean
         Public Property UseFont As Boolean

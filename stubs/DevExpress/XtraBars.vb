@@ -228,8 +228,7 @@ Namespace DevExpress.XtraBars
         End Property
     End Class
 
-    Public Class BarItemLinkCollection : Inherits Collections.ObjectModel.Collection(Of BarItemLink)
-        Friend Event CollectionChanged As EventHandler
+    Public Class BarItemLinkCollection : Inherits DevExpress.Utils.NotifyingCollection(Of BarItemLink)
         Public Overloads Function Add(item As BarItem) As BarItemLink
             Dim l As New BarItemLink(item)
             MyBase.Add(l)
@@ -240,17 +239,8 @@ Namespace DevExpress.XtraBars
             l.BeginGroup = beginGroup
             Return l
         End Function
-        Public Sub AddRange(items As BarItem())
+        Public Overloads Sub AddRange(items As BarItem())
             For Each i In items : Add(i) : Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -349,42 +339,15 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
     End Class
 
-    Public Class RibbonPageGroupCollection : Inherits Collections.ObjectModel.Collection(Of RibbonPageGroup)
-        Friend Event CollectionChanged As EventHandler
-        Friend Owner As RibbonPage
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each g In groups : Add(g) : Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageGroup)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+    Public Class RibbonPageGroupCollection : Inherits DevExpress.Utils.NotifyingCollection(Of RibbonPageGroup)
     End Class
 
-    Public Class RibbonPageCollection : Inherits Collections.ObjectModel.Collection(Of RibbonPage)
-        Friend Event CollectionChanged As EventHandler
-        Public Sub AddRange(pages As RibbonPage())
-            For Each p In pages : Add(p) : Next
-        End Sub
+    Public Class RibbonPageCollection : Inherits DevExpress.Utils.NotifyingCollection(Of RibbonPage)
         Default Public Overloads ReadOnly Property Item(text As String) As RibbonPage
             Get
                 Return Me.FirstOrDefault(Function(p) p.Text = text OrElse p.Name = text)
             End Get
         End Property
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPage)
-            MyBase.InsertItem(index, item) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     ''' <summary>

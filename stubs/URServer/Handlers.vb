@@ -11,7 +11,8 @@ Public Module Handlers
     Private ReadOnly _modules As New Dictionary(Of String, Type) From {
         {"SecurityService", GetType(SecurityOps)},
         {"SettingService", GetType(SettingOps)},
-        {"UtilitiesService", GetType(UtilitiesOps)}}
+        {"UtilitiesService", GetType(UtilitiesOps)},
+        {"GeneralService", GetType(GeneralOps)}}
 
     Public Function Run(ByVal c As OpCall) As Object
         Dim holder As Type = Nothing
@@ -89,7 +90,11 @@ Public Module Handlers
         For Each n As String In c.ArgNames
             Dim v As Object = c.Arg(n)
             If v IsNot Nothing AndAlso Not (TypeOf v Is String OrElse v.GetType().IsPrimitive OrElse TypeOf v Is Date OrElse TypeOf v Is Decimal) Then Return False
-            Dim col As String = ColumnFor(table, n)
+            Dim col As String = Nothing
+            ' One value: the operation's name says first what it is (GetBankAccountsdfbyBankAcc: qBankAccount).
+            Dim byName As Match = Regex.Match(c.Op, "[Bb]y([A-Za-z_]{3,})$")
+            If c.ArgNames.Count = 1 AndAlso byName.Success Then col = KeyColumnFor(table, byName.Groups(1).Value)
+            If col Is Nothing Then col = ColumnFor(table, n)
             If col Is Nothing Then Return False
             If v Is Nothing Then
                 parts.Add(Store.Q(col) & " IS NULL")
@@ -130,9 +135,16 @@ Public Module Handlers
         Return If(hits.Count = 1, hits(0), Nothing)
     End Function
 
+    Private Function KeyColumnFor(ByVal table As String, ByVal name As String) As String
+        Dim col As String = Store.Columns(table).FirstOrDefault(Function(k) k.Equals(name, StringComparison.OrdinalIgnoreCase) OrElse k.Equals("q" & name, StringComparison.OrdinalIgnoreCase))
+        If col IsNot Nothing Then Return col
+        Dim keyHits As List(Of String) = Store.Keys(table).Where(Function(k) Abbreviates(name, k.TrimStart("q"c))).ToList()
+        Return If(keyHits.Count = 1, keyHits(0), Nothing)
+    End Function
+
     ''' <summary>True when the letters of abbr stand in order in full (AccCat in AccountCAT).</summary>
     Private Function Abbreviates(ByVal abbr As String, ByVal full As String) As Boolean
-        If Char.ToLowerInvariant(abbr(0)) <> Char.ToLowerInvariant(full(0)) Then Return False
+        If abbr.Length < 5 AndAlso Char.ToLowerInvariant(abbr(0)) <> Char.ToLowerInvariant(full(0)) Then Return False
         Dim j As Integer = 0
         For Each ch As Char In full
             If j < abbr.Length AndAlso Char.ToLowerInvariant(ch) = Char.ToLowerInvariant(abbr(j)) Then j += 1

@@ -135,6 +135,21 @@ Public Module SettingOps
             "SELECT S.* FROM [_Setting] S INNER JOIN [_SettingCategory] C ON C.SC_ID = S.S_SC_ID WHERE C.SC_Type = @p0 COLLATE NOCASE", c.Str("sType"))
     End Function
 
+    ''' <summary>The permissions given to a role (the request's id is the role).</summary>
+    Public Function GetRolePermissionbyID(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qRole = @p0 COLLATE NOCASE", c.Str("v_sID"))
+    End Function
+
+    ''' <summary>
+    ''' Gives each role a RoleReportPermission row (not allowed) for every report it has none for, so
+    ''' the role screen lists them all.
+    ''' </summary>
+    Public Function RoleReportPermission_RefreshPermission(ByVal c As OpCall) As Object
+        Store.Execute("INSERT INTO RoleReportPermission (qRole, qRepId, IsAllowed) SELECT R.qRole, W.qRepID, 0 FROM Role R, ReportWizardCalsavo W " &
+                      "WHERE (@p0 = '' OR R.qRole = @p0) AND NOT EXISTS (SELECT 1 FROM RoleReportPermission P WHERE P.qRole = R.qRole AND P.qRepId = W.qRepID)", c.Str("qRole"))
+        Return Nothing
+    End Function
+
     ''' <summary>The restricted passwords equal to Pass (any case).</summary>
     Public Function GetRSTPasswordByName(ByVal c As OpCall) As Object
         Dim dt As DataTable = CType(c.NewResult(), DataTable)

@@ -94,8 +94,47 @@ Public Module UtilitiesOps
         Return ds
     End Function
 
+    ''' <summary>An empty table with the stored table's columns.</summary>
+    Public Function CreateDataTableByTableName(ByVal c As OpCall) As Object
+        Dim table As String = c.Str("tableName").Trim()
+        If Not Store.HasTable(table) Then Throw Rule("No table " & table)
+        Return Store.Query(New DataTable(table), "SELECT * FROM " & Store.Q(table) & " WHERE 1 = 0")
+    End Function
+
+    ''' <summary>
+    ''' The next number of the running-number prefix ModCode (aaAAARunningNoPrefCalsavo): CurRunNo + 1,
+    ''' restarting at 1 in a new year (ResetByYear) or month (ResetByMth) of the business date;
+    ''' written as prefix, separator, the year's last NoOfYear digits, the month when it resets
+    ''' monthly, and the number padded to RunNoLength.
+    ''' </summary>
+    Public Function FendarenRunningNo(ByVal c As OpCall) As Object
+        Dim prefix As String = c.Str("ModCode")
+        Dim rows As DataTable = Store.Query(New DataTable(), "SELECT * FROM aaAAARunningNoPrefCalsavo WHERE qPrefix = @p0 COLLATE NOCASE", prefix)
+        If rows.Rows.Count = 0 Then Throw Rule("No running number is set up for " & prefix)
+        Dim r As DataRow = rows.Rows(0)
+        Dim biz As Object = Store.Scalar("SELECT BizDate FROM GlobalCalsavo LIMIT 1")
+        Dim d As Date = If(biz Is Nothing OrElse IsDBNull(biz), Today, CDate(biz))
+        Dim num As Integer = CInt(Val(r("CurRunNo").ToString())) + 1
+        If (Flag(r, "ResetByYear") AndAlso CInt(Val(r("FinYear").ToString())) <> d.Year) OrElse
+           (Flag(r, "ResetByMth") AndAlso CInt(Val(r("FinMth").ToString())) <> d.Month) Then num = 1
+        Store.Execute("UPDATE aaAAARunningNoPrefCalsavo SET CurRunNo = @p0, FinYear = @p1, FinMth = @p2 WHERE qPrefix = @p3", num, d.Year, d.Month, r("qPrefix"))
+        Dim years As Integer = CInt(Val(r("NoOfYear").ToString()))
+        Return CStr(r("qPrefix")) & r("PrefixSep").ToString() & If(years > 0, Right(d.Year.ToString(), years), "") &
+               If(Flag(r, "ResetByMth"), d.Month.ToString("00"), "") & num.ToString(New String("0"c, Math.Max(1, CInt(Val(r("RunNoLength").ToString())))))
+    End Function
+
+    Private Function Flag(ByVal r As DataRow, ByVal column As String) As Boolean
+        Dim b As Boolean
+        Return r.Table.Columns.Contains(column) AndAlso Not IsDBNull(r(column)) AndAlso (Val(r(column).ToString()) <> 0 OrElse (Boolean.TryParse(r(column).ToString(), b) AndAlso b))
+    End Function
+
+    ''' <summary>The stored closing dates up to v_dtDate, latest first.</summary>
+    Public Function GetPrevClosingDateHst(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "ClosingDate <= @p0 ORDER BY ClosingDate DESC", CDate(c.Arg("v_dtDate")))
+    End Function
+
     Public Function GetProcessSequecebyRootScript(ByVal c As OpCall) As Object
-        Dim roots As String() = c.Str("v_sRootID").Split("|"c)
+        Dim roots As String() = c.Str("v_sRootScript").Split("|"c)
         Return Store.Fill(CType(c.NewResult(), DataTable),
                           "RootScript IN (" & String.Join(", ", roots.Select(Function(r, i) "@p" & i)) & ") ORDER BY Sequence", roots)
     End Function
@@ -112,6 +151,29 @@ Public Module UtilitiesOps
         Dim prev As Date = d.AddMonths(-1)
         Dim closeDay As Integer = If(day Is Nothing OrElse IsDBNull(day), Date.DaysInMonth(prev.Year, prev.Month), CInt(day))
         Return New Date(prev.Year, prev.Month, Math.Min(closeDay, Date.DaysInMonth(prev.Year, prev.Month)))
+    End Function
+
+End Module
+
+Public Module GeneralOps
+
+    ''' <summary>The report definitions of a group; "AllReports" gives every one.</summary>
+    Public Function GetReportTreeView(ByVal c As OpCall) As Object
+        Dim grp As String = c.Str("v_sRepGrp")
+        If grp.Equals("AllReports", StringComparison.OrdinalIgnoreCase) Then Return Store.Fill(CType(c.NewResult(), DataTable), "1 = 1 ORDER BY qRepGrp, qRepID")
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qRepGrp = @p0 COLLATE NOCASE ORDER BY qRepID", grp)
+    End Function
+
+    ''' <summary>The report definitions of a kind (qRepGrp) that the user's roles allow (RoleReportPermission).</summary>
+    Public Function RoleReportPermission_GetByUser(ByVal c As OpCall) As Object
+        Return Store.Query(CType(c.NewResult(), DataTable),
+            "SELECT W.* FROM ReportWizardCalsavo W WHERE W.qRepGrp = @p1 COLLATE NOCASE AND W.qRepID IN (SELECT P.qRepId FROM RoleReportPermission P " &
+            "INNER JOIN UserRole UR ON UR.qRole = P.qRole WHERE UR.qUserID = @p0 COLLATE NOCASE AND P.IsAllowed = 1) ORDER BY W.qRepID",
+            c.Str("UserId"), c.Str("ReportType"))
+    End Function
+
+    Public Function GetLastMonthCloseDate(ByVal c As OpCall) As Object
+        Return UtilitiesOps.GetLastMthCloseDate(c)
     End Function
 
 End Module

@@ -619,7 +619,7 @@ Namespace RS_AgentService
                 Me.columnFMUTM = MyBase.Columns.Add("FMUTM", GetType(String))
                 Me.columnStartDate = MyBase.Columns.Add("StartDate", GetType(Date))
                 Me.columnStatus = MyBase.Columns.Add("Status", GetType(String))
-                Me.columnIncorporationNo = MyBase.Columns.Add("IncorporationNo", GetType(Integer))
+                Me.columnIncorporationNo = MyBase.Columns.Add("IncorporationNo", GetType(String))
                 Me.columnContactPerson = MyBase.Columns.Add("ContactPerson", GetType(String))
                 Me.columnDesignation = MyBase.Columns.Add("Designation", GetType(String))
                 Me.columnICNumber = MyBase.Columns.Add("ICNumber", GetType(String))

@@ -1908,7 +1908,7 @@ Namespace RS_ProcessingService
             End Sub
 
             Private Sub InitClass()
-                Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(Integer))
+                Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
             End Sub
 
