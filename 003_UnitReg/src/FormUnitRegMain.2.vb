@@ -35,6 +35,7 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
+#If SCREEN_UcHomeMasterAgentHst Then
     Private Sub BBIAgentPair_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentPair.ItemClick
         Try
             Dim _Uc As New UcHomeMasterAgentHst
@@ -43,6 +44,7 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
     Private Sub BBIAccountUpload_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountUpload.ItemClick
         Try
@@ -86,10 +88,12 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(_Uc, "Attribute CALSAVO")
     End Sub
 
+#If SCREEN_UCHomeEnquiry Then
     Private Sub BBIEnquiry_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIEnquiry.ItemClick
         Dim _Uc As New UCHomeEnquiry
         FormHome.AddUC(_Uc, "Enquiry Screen")
     End Sub
+#End If
 
 #If SCREEN_FormCALSAVOProcessSequence Then
     Private Sub BBIProcessSequence_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIProcessSequence.ItemClick

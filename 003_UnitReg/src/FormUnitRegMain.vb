@@ -81,6 +81,7 @@ Partial Public Class FormUnitRegMain
         Application.Exit()
     End Sub
 
+#If SCREEN_UcHomeOrderScreen Then
     Private Sub BBIOrderScreen_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIOrderScreen.ItemClick
         ' Every click builds a new control instance and passes it with its caption to
         ' FormHome.AddUC. Screens from the Home ribbon go to FormHome. Only the Crystal and Excel
@@ -88,17 +89,22 @@ Partial Public Class FormUnitRegMain
         Dim OrderUc As New UcHomeOrderScreen
         FormHome.AddUC(OrderUc, "Order Screen")
     End Sub
+#End If
 
+#If SCREEN_UcHomeMultiApproval Then
     Private Sub BBIMultiApproval_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIMultiApproval.ItemClick
         Dim MultiAppUc As New UcHomeMultiApproval
         FormHome.AddUC(MultiAppUc, "Multi Approval Screen")
     End Sub
+#End If
 
 
+#If SCREEN_UcHomeFundSwitch Then
     Private Sub BBIFundSwitch_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundSwitch.ItemClick
         Dim FundSwitchUc As New UcHomeFundSwitch
         FormHome.AddUC(FundSwitchUc, "Fund Switch Screen")
     End Sub
+#End If
 
 #If SCREEN_UcHomeReversal Then
     Private Sub BBITransactionReversal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionReversal.ItemClick
@@ -122,10 +128,12 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(BatchProcessUc, "Batch Process Screen")
     End Sub
 
+#If SCREEN_UcHomeIncomeDistributionEvent Then
     Private Sub BBIIDEvent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDEvent.ItemClick
         Dim IDEventUC As New UcHomeIncomeDistributionEvent
         FormHome.AddUC(IDEventUC, "Income Distribution Event")
     End Sub
+#End If
 
     Private Sub BBIBankAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIBankAccount.ItemClick
         Dim CalsavoBank As New UcHomeCALSAVOBankAccount
@@ -158,10 +166,12 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoCrystalReport, "Report CALSAVO")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOFund Then
     Private Sub BBIFund_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFund.ItemClick
         Dim CalsavoFund As New UcHomeCALSAVOFund
         FormHome.AddUC(CalsavoFund, "Fund CALSAVO")
     End Sub
+#End If
 
 #If SCREEN_UcHomeCALSAVOFundClass Then
     Private Sub BBIFundClass_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundClass.ItemClick
@@ -184,20 +194,24 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
+#If SCREEN_UcHomeCALSAVOAccount Then
     Private Sub BBIAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccount.ItemClick
         Dim CalsavoAccount As New UcHomeCALSAVOAccount
         FormHome.AddUC(CalsavoAccount, "Account CALSAVO")
     End Sub
+#End If
 
     Private Sub BBIAccountListing_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountListing.ItemClick
         Dim AccountListing As New UcHomeAccountListing
         FormHome.AddUC(AccountListing, "Account Listing Screen")
     End Sub
 
+#If SCREEN_UcHomeCALSAVOAgent Then
     Private Sub BBIAgent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgent.ItemClick
         Dim CalsavoAgent As New UcHomeCALSAVOAgent
         FormHome.AddUC(CalsavoAgent, "Agent CALSAVO")
     End Sub
+#End If
 
     Private Sub BBIAgency_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgency.ItemClick
         Dim CalsavoAgency As New UCHomeCALSAVOAgency
@@ -287,12 +301,14 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
+#If SCREEN_UcReportCrystalReport Then
     Private Sub BBICrystalReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICrystalReport.ItemClick
         ' Report screens go to FormReport, the MDI child that takes focus when the Report page is
         ' selected.
         Dim CrystalReport As New UcReportCrystalReport
         FormReport.AddUC(CrystalReport, "Crystal Report")
     End Sub
+#End If
 
     Private Sub BBIExcelReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIExcelReport.ItemClick
         Dim ExcelReport As New UcReportExcelReport
@@ -375,10 +391,12 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
+#If SCREEN_UcHomeExternalUploadTrn Then
     Private Sub BBIExternalUploadTrn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIExternalUploadTrn.ItemClick
         Dim UcExternalUpload As New UcHomeExternalUploadTrn
         FormHome.AddUC(UcExternalUpload, "External Upload Screen")
     End Sub
+#End If
 
 #If SCREEN_UcClientView Then
     Private Sub BBIAccountHolding_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClientView.ItemClick
@@ -387,10 +405,12 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
+#If SCREEN_UcHomeIncomeDistMethod Then
     Private Sub BBIIDIncDistMethod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDIncDistMethod.ItemClick
         Dim UcIDIncDistMethod As New UcHomeIncomeDistMethod
         FormHome.AddUC(UcIDIncDistMethod, "Income Distribution Method")
     End Sub
+#End If
 
 #If SCREEN_UCHomeRollProcess Then
     Private Sub BBIRolling_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIRollingProcess.ItemClick
@@ -411,14 +431,18 @@ Partial Public Class FormUnitRegMain
         formAgentGroupAssign.ShowDialog()
     End Sub
 
+#If SCREEN_UcHomeCALSAVOAgentFundTrailer Then
     Private Sub BBIAgentFundTrailer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentFundTrailer.ItemClick
         Dim UcAgentFundTrailer As New UcHomeCALSAVOAgentFundTrailer
         FormHome.AddUC(UcAgentFundTrailer, "Agent Fund Trailer")
     End Sub
+#End If
+#If SCREEN_UcHomeCALSAVOHoliday Then
     Private Sub BBIHoliday_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIHoliday.ItemClick
         Dim UcCALSAVOHoliday As New UcHomeCALSAVOHoliday
         FormHome.AddUC(UcCALSAVOHoliday, "Holiday")
     End Sub
+#End If
 
     Private Sub BBISettlementTrn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISettlementTrn.ItemClick
         Dim UcSimpleSettlement As New UcRPSimpleSettlement
@@ -507,6 +531,7 @@ Partial Public Class FormUnitRegMain
         Return exit_result
     End Function
 
+#If SCREEN_FormUserSessionManagement Then
     Private Sub BBIUserSessionManagement_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUserSessionManagement.ItemClick
         Try
             Dim childform As New FormUserSessionManagement
@@ -515,12 +540,14 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
     ''' <summary>
     ''' This handler and the ones below it catch construction errors and report them through
     ''' ModExceptionHandler. The earlier screen handlers have no Try, so an exception there
     ''' propagates out of the click event.
     ''' </summary>
+#If SCREEN_UcHomeCALSAVOTrailerComm Then
     Private Sub BBITrailerComm_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITrailerComm.ItemClick
         Try
             Dim UcCALSAVOTrailerCom As New UcHomeCALSAVOTrailerComm
@@ -529,6 +556,7 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
+#End If
 
     Private Sub BtnChangePassword_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIChangePassword.ItemClick
         Try

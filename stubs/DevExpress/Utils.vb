@@ -99,7 +99,7 @@ Namespace DevExpress.Utils
         End Property
         ''' <summary>Applies the colours and font that were set to a control.</summary>
         Friend Sub ApplyTo(c As Control)
-            If Options.UseBackColor AndAlso Not _back.IsEmpty Then c.BackColor = _back
+            If Options.UseBackColor AndAlso Not _back.IsEmpty AndAlso (_back.A = 255 OrElse TypeOf c Is Label OrElse TypeOf c Is Panel OrElse TypeOf c Is UserControl) Then c.BackColor = _back
             If Options.UseForeColor AndAlso Not _fore.IsEmpty Then c.ForeColor = _fore
             If Options.UseFont AndAlso _font IsNot Nothing Then c.Font = _font
         End Sub

@@ -191,7 +191,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
-            Inner.BackColor = BackColor
+            If BackColor.A = 255 Then Inner.BackColor = BackColor
         End Sub
         Protected Overrides Sub OnForeColorChanged(e As EventArgs)
             MyBase.OnForeColorChanged(e)
@@ -215,7 +215,10 @@ Namespace DevExpress.XtraEditors
         Protected Sub New(inner As Control, props As RepositoryItemTextEdit)
             MyBase.New(inner, props)
             AddHandler inner.TextChanged, Sub() If Updating = 0 AndAlso TextSetsValue Then SetEditValue(ParseText(inner.Text), False)
-            AddHandler inner.Leave, Sub() If Updating = 0 Then LeaveEditor()
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If Updating = 0 Then LeaveEditor()
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemTextEdit
             Get
@@ -356,8 +359,10 @@ Namespace DevExpress.XtraEditors
             _buttons.Clear()
             For Each b In shown
                 Dim eb = b
-                Dim btn As New Button With {.Text = b.GlyphText, .Width = If(b.Width > 0, b.Width, Math.Max(20, TextRenderer.MeasureText(b.GlyphText, Font).Width + 8)),
-                    .Dock = If(b.IsLeft, DockStyle.Left, DockStyle.Right), .Enabled = b.Enabled, .TabStop = False, .Tag = b, .FlatStyle = FlatStyle.System}
+                Dim btn As New Button With {.AccessibleName = b.GlyphText, .Width = If(b.Width > 0, b.Width, Math.Max(20, TextRenderer.MeasureText(b.GlyphText, Font).Width + 8)),
+                    .Dock = If(b.IsLeft, DockStyle.Left, DockStyle.Right), .Enabled = b.Enabled, .TabStop = False, .Tag = b}
+                ' The glyph is drawn over the whole face: a small button's own text area may be too low to show it.
+                AddHandler btn.Paint, Sub(s, pe) TextRenderer.DrawText(pe.Graphics, eb.GlyphText, btn.Font, btn.ClientRectangle, If(btn.Enabled, btn.ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)
                 AddHandler btn.Click, Sub() PerformButtonClick(eb)
                 _buttons.Add(btn) : Controls.Add(btn)
             Next
@@ -515,7 +520,10 @@ Namespace DevExpress.XtraEditors
         Protected Sub New(props As RepositoryItemLookUpEditBase)
             MyBase.New(props)
             AddHandler Combo.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then CheckNewValue()
-            AddHandler Combo.Validating, Sub() CheckNewValue()
+        End Sub
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            CheckNewValue()
+            MyBase.OnValidating(e)
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEditBase
             Get
@@ -551,7 +559,10 @@ Namespace DevExpress.XtraEditors
                 Next
                 Combo.EndUpdate()
                 ShowValue(EditValue)
-                If Combo.SelectedIndex < 0 AndAlso EditValue Is Nothing AndAlso typed IsNot Nothing Then Combo.Text = typed
+                ' A text being typed (the search a ProcessNewValue handler reloads the list for) stays.
+                If typed IsNot Nothing AndAlso typed <> "" AndAlso Combo.Text <> typed AndAlso (Combo.Focused OrElse EditValue Is Nothing) Then
+                    Combo.Text = typed : Combo.SelectionStart = typed.Length
+                End If
             Finally
                 Updating -= 1
             End Try

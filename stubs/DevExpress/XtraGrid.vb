@@ -74,6 +74,7 @@ Namespace DevExpress.XtraGrid
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             If _view Is Nothing Then MainView = New GridView()
+            _view.ShowColumnHeaders()
             RaiseEvent Load(Me, EventArgs.Empty)
         End Sub
         Public Sub ForceInitialize()
@@ -743,6 +744,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Makes the DataGridView's columns from Columns (visible ones, by VisibleIndex).</summary>
         Friend Sub ColumnsChanged()
             If _grid IsNot Nothing AndAlso _bound Then BuildColumns() : AfterBinding()
+        End Sub
+        ''' <summary>Before any data: the columns' headers are shown (on an empty grid).</summary>
+        Friend Sub ShowColumnHeaders()
+            If Not _bound AndAlso Dgv IsNot Nothing AndAlso Dgv.DataSource Is Nothing AndAlso Dgv.Columns.Count = 0 Then BuildColumns()
         End Sub
         Friend Sub CaptionChanged(c As GridColumn)
             Dim dc = Dgv?.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(x) x.Tag Is c)

@@ -12,7 +12,8 @@ Public Module Handlers
         {"SecurityService", GetType(SecurityOps)},
         {"SettingService", GetType(SettingOps)},
         {"UtilitiesService", GetType(UtilitiesOps)},
-        {"GeneralService", GetType(GeneralOps)}}
+        {"GeneralService", GetType(GeneralOps)},
+        {"AgentService", GetType(AgentOps)}}
 
     Public Function Run(ByVal c As OpCall) As Object
         Dim holder As Type = Nothing

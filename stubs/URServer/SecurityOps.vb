@@ -135,6 +135,30 @@ Public Module SettingOps
             "SELECT S.* FROM [_Setting] S INNER JOIN [_SettingCategory] C ON C.SC_ID = S.S_SC_ID WHERE C.SC_Type = @p0 COLLATE NOCASE", c.Str("sType"))
     End Function
 
+    ''' <summary>
+    ''' The open sessions: each user and address whose latest sign-in log entry is a successful
+    ''' sign-in (not followed by a sign-out, a closed session or a removal).
+    ''' </summary>
+    Public Function Get_UserSessions(ByVal c As OpCall) As Object
+        Dim open As DataTable = Store.Query(New DataTable("Sessions"),
+            "SELECT L.UserID, L.IPAddress, L.LogDate FROM UserAuthenticationLog L WHERE L.qLogID = (SELECT MAX(M.qLogID) FROM UserAuthenticationLog M " &
+            "WHERE M.UserID = L.UserID AND M.IPAddress IS L.IPAddress) AND L.Result IN (@p0, @p1) ORDER BY L.UserID",
+            ClassSecurityAuthenticationResult.Authorized.ToString(), ClassSecurityAuthenticationResult.PasswordExpired.ToString())
+        Return open.Rows.Cast(Of DataRow)().Select(Function(r) New CalteNia.RS_SettingService.UserSecurityInfo With {
+            .U_ID = CStr(r("UserID")), .clientIPAddress = If(IsDBNull(r("IPAddress")), "", CStr(r("IPAddress"))),
+            .LastAuthenticationTime = CDate(r("LogDate")), .LastAuthenticationTimeSpecified = True,
+            .LastAccess = CDate(r("LogDate")), .LastAccessSpecified = True}).ToArray()
+    End Function
+
+    ''' <summary>Ends a user's session at an address (logged as Logout); False when none was open.</summary>
+    Public Function RemoveUserSession(ByVal c As OpCall) As Object
+        Dim sessions = CType(Get_UserSessions(c), CalteNia.RS_SettingService.UserSecurityInfo())
+        If Not sessions.Any(Function(s) s.U_ID.Equals(c.Str("UserId"), StringComparison.OrdinalIgnoreCase) AndAlso s.clientIPAddress = c.Str("clientIpAddress")) Then Return False
+        Store.Execute("INSERT INTO UserAuthenticationLog (UserID, Result, IPAddress, MachineName, LogDate) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                      c.Str("UserId"), ClassSecurityAuthenticationResult.Logout.ToString(), c.Str("clientIpAddress"), "", Now)
+        Return True
+    End Function
+
     ''' <summary>The permissions given to a role (the request's id is the role).</summary>
     Public Function GetRolePermissionbyID(ByVal c As OpCall) As Object
         Return Store.Fill(CType(c.NewResult(), DataTable), "qRole = @p0 COLLATE NOCASE", c.Str("v_sID"))

@@ -94,6 +94,72 @@ Public Module UtilitiesOps
         Return ds
     End Function
 
+    ''' <summary>The rate (g_dGSTRate) or fixed amount (g_dGSTFixAmt) of a tax code in force on a date.</summary>
+    Public Function g_dGSTRate(ByVal c As OpCall) As Object
+        Return TaxValue(c, "Rate")
+    End Function
+
+    Public Function g_dGSTFixAmt(ByVal c As OpCall) As Object
+        Return TaxValue(c, "Fix")
+    End Function
+
+    Private Function TaxValue(ByVal c As OpCall, ByVal column As String) As Double
+        Dim v As Object = Store.Scalar("SELECT " & column & " FROM aaAAATaxRateCalsavo WHERE qTaxCode = @p0 COLLATE NOCASE AND EffectiveDate <= @p1 ORDER BY EffectiveDate DESC LIMIT 1",
+                                      c.Str("v_sTaxCode"), CDate(c.Arg("v_dtDate")))
+        Return If(v Is Nothing OrElse IsDBNull(v), 0, CDbl(v))
+    End Function
+
+    ''' <summary>The business date moved by v_iRange working days.</summary>
+    Public Function GetBizDate(ByVal c As OpCall) As Object
+        Dim biz As Object = Store.Scalar("SELECT BizDate FROM GlobalCalsavo LIMIT 1")
+        Return MoveWorkingDays(If(biz Is Nothing OrElse IsDBNull(biz), Today, CDate(biz)), CInt(c.Arg("v_iRange")), False)
+    End Function
+
+    ''' <summary>v_dtDate moved by v_iInterval working days (0: the date, or the next working day).</summary>
+    Public Function GetWeekDay(ByVal c As OpCall) As Object
+        Dim include As Boolean
+        Boolean.TryParse(c.Str("v_bIncludeHoliday"), include)
+        Return MoveWorkingDays(CDate(c.Arg("v_dtDate")), CInt(c.Arg("v_iInterval")), include)
+    End Function
+
+    ''' <summary>
+    ''' Working days skip weekends when the company's SkipWeekendHoliday is set, and the stored
+    ''' holidays unless includeHoliday.
+    ''' </summary>
+    Private Function MoveWorkingDays(ByVal d As Date, ByVal days As Integer, ByVal includeHoliday As Boolean) As Date
+        Dim skip As Object = Store.Scalar("SELECT SkipWeekendHoliday FROM GlobalCalsavo LIMIT 1")
+        Dim skipWeekend As Boolean = skip IsNot Nothing AndAlso Not IsDBNull(skip) AndAlso CBool(skip)
+        Dim isWorking As Func(Of Date, Boolean) =
+            Function(x)
+                If skipWeekend AndAlso (x.DayOfWeek = DayOfWeek.Saturday OrElse x.DayOfWeek = DayOfWeek.Sunday) Then Return False
+                If includeHoliday Then Return True
+                Return CLng(Store.Scalar("SELECT (SELECT COUNT(*) FROM aaAAAHolidayCalsavo WHERE HolidayDate = @p0) + (SELECT COUNT(*) FROM aaAAACommonHolidayCalsavo WHERE ComHolidayDate = @p0)", x.Date)) = 0
+            End Function
+        d = d.Date
+        If days = 0 Then
+            While Not isWorking(d)
+                d = d.AddDays(1)
+            End While
+            Return d
+        End If
+        Dim stepDays As Integer = Math.Sign(days)
+        For i As Integer = 1 To Math.Abs(days)
+            d = d.AddDays(stepDays)
+            While Not isWorking(d)
+                d = d.AddDays(stepDays)
+            End While
+        Next
+        Return d
+    End Function
+
+    ''' <summary>Month end: records the closing date (ClosingDateHst) and the company's CloseDate and sequence.</summary>
+    Public Function UpdateEOMGloablData(ByVal c As OpCall) As Object
+        Dim d As Date = CDate(c.Arg("v_dtCloseDate")).Date
+        Store.Execute("UPDATE GlobalCalsavo SET CloseDate = @p0, CurrCloseSequence = @p1", d, CInt(c.Arg("v_iSeq")))
+        Store.Execute("INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES (@p0)", d)
+        Return Nothing
+    End Function
+
     ''' <summary>An empty table with the stored table's columns.</summary>
     Public Function CreateDataTableByTableName(ByVal c As OpCall) As Object
         Dim table As String = c.Str("tableName").Trim()
@@ -174,6 +240,14 @@ Public Module GeneralOps
 
     Public Function GetLastMonthCloseDate(ByVal c As OpCall) As Object
         Return UtilitiesOps.GetLastMthCloseDate(c)
+    End Function
+
+End Module
+
+Public Module AgentOps
+
+    Public Function DeleteAgentCommCategory(ByVal c As OpCall) As Object
+        Return Store.Execute("DELETE FROM AgentComCategoryCalsavo WHERE qAgentComCategory = @p0", c.Str("v_sAgentComm"))
     End Function
 
 End Module

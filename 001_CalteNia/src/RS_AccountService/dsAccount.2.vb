@@ -146,6 +146,10 @@ Namespace RS_AccountService
                 MyBase.Columns.Add(Me.columnPerfFeeRate)
                 Me.columnHurdleRate = New Global.System.Data.DataColumn("HurdleRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnHurdleRate)
+                Me.columnMinRedeemAmt = New Global.System.Data.DataColumn("MinRedeemAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMinRedeemAmt)
+                Me.columnMinSwitchUnit = New Global.System.Data.DataColumn("MinSwitchUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMinSwitchUnit)
                 ' The True argument makes qFundCode the table's primary key. Adding a second row
                 ' with the same code throws a ConstraintException while constraints are enforced.
                 Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqFundCode}, true))

@@ -45,66 +45,11 @@ Namespace RS_AccountService
         Public Sub New()
             MyBase.New
             Me.BeginInit
-            Me.InitTables
             Me.InitClass
             Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
             AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
             AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
             Me.EndInit
-        End Sub
-
-        ''' Creates the tables the dataset's InitClass relates but does not create itself.
-        Private Sub InitTables()
-            Me.tableClientCalsavo = New ClientCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableClientCalsavo)
-            Me.tablev_AccountbyFundHstbyHistoryDate = New v_AccountbyFundHstbyHistoryDateDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountbyFundHstbyHistoryDate)
-            Me.tableFundCalsavo = New FundCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavo)
-            Me.tableAccountCalsavo_Attachments = New AccountCalsavo_AttachmentsDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo_Attachments)
-            Me.tableAccountCalsavo = New AccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo)
-            Me.tableAccountCalsavoHst = New AccountCalsavoHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavoHst)
-            Me.tableFundCalsavoAltFundCode = New FundCalsavoAltFundCodeDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavoAltFundCode)
-            Me.tableClientView = New ClientViewDataTable()
-            MyBase.Tables.Add(Me.tableClientView)
-            Me.tableAccountCATCalsavo = New AccountCATCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCATCalsavo)
-            Me.tableJalraNexype = New JalraNexypeDataTable()
-            MyBase.Tables.Add(Me.tableJalraNexype)
-            Me.tableFundStructureCalsavo = New FundStructureCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundStructureCalsavo)
-            Me.tableFundTypeCalsavo = New FundTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundTypeCalsavo)
-            Me.tableTrailerComTypeCalsavo = New TrailerComTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableTrailerComTypeCalsavo)
-            Me.tableSwitchGroupCalsavo = New SwitchGroupCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableSwitchGroupCalsavo)
-            Me.tableBankAccountCalsavo = New BankAccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableBankAccountCalsavo)
-            Me.tableAccountBeneficialCalsavo = New AccountBeneficialCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountBeneficialCalsavo)
-            Me.tablesp_AccountbyFundProcess = New sp_AccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_AccountbyFundProcess)
-            Me.tablev_AccountClient = New v_AccountClientDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountClient)
-            Me.tableFundClassCalsavo = New FundClassCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundClassCalsavo)
-            Me.tablesp_UpdateAccountDormantStatus = New sp_UpdateAccountDormantStatusDataTable()
-            MyBase.Tables.Add(Me.tablesp_UpdateAccountDormantStatus)
-            Me.tableFundComCategoryCalsavo = New FundComCategoryCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundComCategoryCalsavo)
-            Me.tablesp_EOMAccountbyFundProcess = New sp_EOMAccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_EOMAccountbyFundProcess)
-            Me.tableAccountByFundHst = New AccountByFundHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountByFundHst)
-            Me.tableFundGrpCalsavo = New FundGrpCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpCalsavo)
-            Me.tableFundGrpAssignCalsavo = New FundGrpAssignCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpAssignCalsavo)
         End Sub
 
         <Global.System.ComponentModel.Browsable(false),  _
@@ -417,6 +362,10 @@ Namespace RS_AccountService
                 Me.columnCloseDate = MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
 
+            Public Function Newv_AccountbyFundHstbyHistoryDateRow() As v_AccountbyFundHstbyHistoryDateRow
+                Return CType(Me.NewRow,v_AccountbyFundHstbyHistoryDateRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountbyFundHstbyHistoryDateRow(builder)
             End Function
@@ -557,11 +506,8 @@ Namespace RS_AccountService
             Private columnLastKeyInDate As DataColumn
             Private columnPerfFeeRate As DataColumn
             Private columnHurdleRate As DataColumn
-            Private columnManagerFee As DataColumn
-            Private columnqTrailerComType As DataColumn
-            Private columnMinInvestment As DataColumn
-            Private columnTrailerRate1 As DataColumn
-            Private columnTrailerRate2 As DataColumn
+            Private columnMinRedeemAmt As DataColumn
+            Private columnMinSwitchUnit As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -917,6 +863,18 @@ Namespace RS_AccountService
                 End Get
             End Property
 
+            Public ReadOnly Property MinRedeemAmtColumn() As DataColumn
+                Get
+                    Return Me.columnMinRedeemAmt
+                End Get
+            End Property
+
+            Public ReadOnly Property MinSwitchUnitColumn() As DataColumn
+                Get
+                    Return Me.columnMinSwitchUnit
+                End Get
+            End Property
+
             Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoRow
                 Get
                     Return CType(Me.Rows(index),FundCalsavoRow)
@@ -998,11 +956,8 @@ Namespace RS_AccountService
                 Me.columnLastKeyInDate = MyBase.Columns("LastKeyInDate")
                 Me.columnPerfFeeRate = MyBase.Columns("PerfFeeRate")
                 Me.columnHurdleRate = MyBase.Columns("HurdleRate")
-                Me.columnManagerFee = MyBase.Columns("ManagerFee")
-                Me.columnqTrailerComType = MyBase.Columns("qTrailerComType")
-                Me.columnMinInvestment = MyBase.Columns("MinInvestment")
-                Me.columnTrailerRate1 = MyBase.Columns("TrailerRate1")
-                Me.columnTrailerRate2 = MyBase.Columns("TrailerRate2")
+                Me.columnMinRedeemAmt = MyBase.Columns("MinRedeemAmt")
+                Me.columnMinSwitchUnit = MyBase.Columns("MinSwitchUnit")
             End Sub
         End Class
 
@@ -1519,6 +1474,24 @@ Namespace RS_AccountService
                     Me(Me.tableFundCalsavo.HurdleRateColumn) = value
                 End Set
             End Property
+
+            Public Property MinRedeemAmt() As Decimal
+                Get
+                    Return CType(Me(Me.tableFundCalsavo.MinRedeemAmtColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tableFundCalsavo.MinRedeemAmtColumn) = value
+                End Set
+            End Property
+
+            Public Property MinSwitchUnit() As Decimal
+                Get
+                    Return CType(Me(Me.tableFundCalsavo.MinSwitchUnitColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tableFundCalsavo.MinSwitchUnitColumn) = value
+                End Set
+            End Property
         End Class
 
         Public Class FundCalsavoRowChangeEvent
@@ -1579,6 +1552,10 @@ Namespace RS_AccountService
                 Me.columnLastKeyInDate = MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 Me.columnLastKeyInBy = MyBase.Columns.Add("LastKeyInBy", GetType(String))
             End Sub
+
+            Public Function NewAccountCalsavo_AttachmentsRow() As AccountCalsavo_AttachmentsRow
+                Return CType(Me.NewRow,AccountCalsavo_AttachmentsRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountCalsavo_AttachmentsRow(builder)
@@ -1688,6 +1665,12 @@ Namespace RS_AccountService
                     Return Me.columnqClientAddressCode
                 End Get
             End Property
+
+            Public ReadOnly Property OriAccCodeColumn() As DataColumn
+                Get
+                    Return Me.columnOriAccCode
+                End Get
+            End Property
         End Class
 
         Partial Public Class AccountCalsavoRow
@@ -1699,6 +1682,24 @@ Namespace RS_AccountService
                 MyBase.New(rb)
                 Me.tableAccountCalsavo = CType(Me.Table,AccountCalsavoDataTable)
             End Sub
+
+            Public Property qClientCode() As String
+                Get
+                    Return CType(Me(Me.tableAccountCalsavo.qClientCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tableAccountCalsavo.qClientCodeColumn) = value
+                End Set
+            End Property
+
+            Public Property OriAccCode() As String
+                Get
+                    Return CType(Me(Me.tableAccountCalsavo.OriAccCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tableAccountCalsavo.OriAccCodeColumn) = value
+                End Set
+            End Property
         End Class
 
         Public Class AccountCalsavoRowChangeEvent
@@ -1782,6 +1783,12 @@ Namespace RS_AccountService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCalsavoHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountCalsavoHstRow)
+                End Get
+            End Property
+
             Public Event AccountCalsavoHstRowChanging As AccountCalsavoHstRowChangeEventHandler
 
             Public Event AccountCalsavoHstRowChanged As AccountCalsavoHstRowChangeEventHandler
@@ -1863,6 +1870,12 @@ Namespace RS_AccountService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoAltFundCodeRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoAltFundCodeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundCalsavoAltFundCodeDataTable = CType(MyBase.Clone,FundCalsavoAltFundCodeDataTable)
                 cln.InitVars
@@ -1880,6 +1893,10 @@ Namespace RS_AccountService
             Private Sub InitClass()
                 Me.columnAltFundCode = MyBase.Columns.Add("AltFundCode", GetType(String))
             End Sub
+
+            Public Function NewFundCalsavoAltFundCodeRow() As FundCalsavoAltFundCodeRow
+                Return CType(Me.NewRow,FundCalsavoAltFundCodeRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundCalsavoAltFundCodeRow(builder)
@@ -2018,6 +2035,12 @@ Namespace RS_AccountService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As ClientViewRow
+                Get
+                    Return CType(Me.Rows(index),ClientViewRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As ClientViewDataTable = CType(MyBase.Clone,ClientViewDataTable)
                 cln.InitVars
@@ -2047,6 +2070,10 @@ Namespace RS_AccountService
                 Me.columnActionRequired = MyBase.Columns.Add("ActionRequired", GetType(Boolean))
                 Me.columnRemarks = MyBase.Columns.Add("Remarks", GetType(String))
             End Sub
+
+            Public Function NewClientViewRow() As ClientViewRow
+                Return CType(Me.NewRow,ClientViewRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ClientViewRow(builder)
@@ -2767,14 +2794,6 @@ Namespace RS_AccountService
                 Me.Rows.Add(row)
             End Sub
 
-            Public Overloads Function AddSwitchGroupCalsavoRow(ByVal qSwitchGroup As String, ByVal SwitchFee As Decimal, ByVal MaxSwitchCount As Integer, ByVal LastKeyInDate As Date, ByVal LastKeyInBy As String) As SwitchGroupCalsavoRow
-                Dim rowSwitchGroupCalsavoRow As SwitchGroupCalsavoRow = CType(Me.NewRow,SwitchGroupCalsavoRow)
-                Dim columnValuesArray() As Object = New Object() {qSwitchGroup, SwitchFee, MaxSwitchCount, LastKeyInDate, LastKeyInBy}
-                rowSwitchGroupCalsavoRow.ItemArray = columnValuesArray
-                Me.Rows.Add(rowSwitchGroupCalsavoRow)
-                Return rowSwitchGroupCalsavoRow
-            End Function
-
             Public Overrides Function Clone() As DataTable
                 Dim cln As SwitchGroupCalsavoDataTable = CType(MyBase.Clone,SwitchGroupCalsavoDataTable)
                 cln.InitVars
@@ -2802,6 +2821,10 @@ Namespace RS_AccountService
                 Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqSwitchGroup}, true))
                 Me.columnqSwitchGroup.AllowDBNull = false
             End Sub
+
+            Public Function NewSwitchGroupCalsavoRow() As SwitchGroupCalsavoRow
+                Return CType(Me.NewRow,SwitchGroupCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New SwitchGroupCalsavoRow(builder)
@@ -3249,6 +3272,10 @@ Namespace RS_AccountService
                 Me.columnRelationship = MyBase.Columns.Add("Relationship", GetType(String))
             End Sub
 
+            Public Function NewAccountBeneficialCalsavoRow() As AccountBeneficialCalsavoRow
+                Return CType(Me.NewRow,AccountBeneficialCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountBeneficialCalsavoRow(builder)
             End Function
@@ -3300,6 +3327,12 @@ Namespace RS_AccountService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_AccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_AccountbyFundProcessRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3348,6 +3381,12 @@ Namespace RS_AccountService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AccountClientRow
+                Get
+                    Return CType(Me.Rows(index),v_AccountClientRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AccountClientDataTable = CType(MyBase.Clone,v_AccountClientDataTable)
                 cln.InitVars
@@ -3367,6 +3406,10 @@ Namespace RS_AccountService
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
             End Sub
+
+            Public Function Newv_AccountClientRow() As v_AccountClientRow
+                Return CType(Me.NewRow,v_AccountClientRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountClientRow(builder)
@@ -3537,6 +3580,12 @@ Namespace RS_AccountService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_UpdateAccountDormantStatusRow
+                Get
+                    Return CType(Me.Rows(index),sp_UpdateAccountDormantStatusRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3711,6 +3760,12 @@ Namespace RS_AccountService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_EOMAccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_EOMAccountbyFundProcessRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3758,6 +3813,12 @@ Namespace RS_AccountService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountByFundHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountByFundHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountByFundHstDataTable = CType(MyBase.Clone,AccountByFundHstDataTable)
                 cln.InitVars
@@ -3775,6 +3836,10 @@ Namespace RS_AccountService
             Private Sub InitClass()
                 Me.columnqFundCode = MyBase.Columns.Add("qFundCode", GetType(String))
             End Sub
+
+            Public Function NewAccountByFundHstRow() As AccountByFundHstRow
+                Return CType(Me.NewRow,AccountByFundHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountByFundHstRow(builder)
@@ -3808,6 +3873,12 @@ Namespace RS_AccountService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundGrpCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundGrpCalsavoRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3909,6 +3980,10 @@ Namespace RS_AccountService
                 Me.columnqFundGrpCode.AllowDBNull = false
                 Me.columnqFundCode.AllowDBNull = false
             End Sub
+
+            Public Function NewFundGrpAssignCalsavoRow() As FundGrpAssignCalsavoRow
+                Return CType(Me.NewRow,FundGrpAssignCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundGrpAssignCalsavoRow(builder)

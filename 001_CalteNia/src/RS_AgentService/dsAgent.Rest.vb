@@ -555,6 +555,12 @@ Namespace RS_AgentService
 
         Partial Public Class AgentCalsavoDataTable
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentCalsavoDataTable = CType(MyBase.Clone,AgentCalsavoDataTable)
                 cln.InitVars
@@ -652,6 +658,10 @@ Namespace RS_AgentService
                 Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqAgentCode}, true))
                 Me.columnqAgentCode.AllowDBNull = false
             End Sub
+
+            Public Function NewAgentCalsavoRow() As AgentCalsavoRow
+                Return CType(Me.NewRow,AgentCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentCalsavoRow(builder)
@@ -774,6 +784,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentUplineRow
+                Get
+                    Return CType(Me.Rows(index),AgentUplineRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentUplineDataTable = CType(MyBase.Clone,AgentUplineDataTable)
                 cln.InitVars
@@ -793,6 +809,10 @@ Namespace RS_AgentService
                 Me.columnqAgentCode = MyBase.Columns.Add("qAgentCode", GetType(String))
                 Me.columnqAgentComCategory = MyBase.Columns.Add("qAgentComCategory", GetType(String))
             End Sub
+
+            Public Function NewAgentUplineRow() As AgentUplineRow
+                Return CType(Me.NewRow,AgentUplineRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentUplineRow(builder)
@@ -966,6 +986,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentRankingDetailsRow
+                Get
+                    Return CType(Me.Rows(index),AgentRankingDetailsRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1001,6 +1027,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As MasterAgentOvrrateRow
+                Get
+                    Return CType(Me.Rows(index),MasterAgentOvrrateRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1359,6 +1391,10 @@ Namespace RS_AgentService
                 Me.columnqFundCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAgentFundTrailerCalsavoRow() As AgentFundTrailerCalsavoRow
+                Return CType(Me.NewRow,AgentFundTrailerCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentFundTrailerCalsavoRow(builder)
             End Function
@@ -1510,6 +1546,10 @@ Namespace RS_AgentService
                 Me.columnqAgentGroupCode.AllowDBNull = false
                 Me.columnqAgentCode.AllowDBNull = false
             End Sub
+
+            Public Function NewAgentGroupAssignCalsavoRow() As AgentGroupAssignCalsavoRow
+                Return CType(Me.NewRow,AgentGroupAssignCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentGroupAssignCalsavoRow(builder)
@@ -1717,6 +1757,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AttributeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AttributeCalsavoRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1752,6 +1798,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetAgentAccountHistoryRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetAgentAccountHistoryRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1789,6 +1841,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenAgentAccountHistRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenAgentAccountHistRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1824,6 +1882,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenerateAgentOverridingHstRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenerateAgentOverridingHstRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1861,6 +1925,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_RollAgentCommRow
+                Get
+                    Return CType(Me.Rows(index),sp_RollAgentCommRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1897,6 +1967,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenAgentAUMListingRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenAgentAUMListingRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1932,6 +2008,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenerateAgentTrailerHistRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenerateAgentTrailerHistRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1974,6 +2056,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AgentTrailerHstRow
+                Get
+                    Return CType(Me.Rows(index),v_AgentTrailerHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AgentTrailerHstDataTable = CType(MyBase.Clone,v_AgentTrailerHstDataTable)
                 cln.InitVars
@@ -1991,6 +2079,10 @@ Namespace RS_AgentService
             Private Sub InitClass()
                 Me.columnAgentcode = MyBase.Columns.Add("Agentcode", GetType(String))
             End Sub
+
+            Public Function Newv_AgentTrailerHstRow() As v_AgentTrailerHstRow
+                Return CType(Me.NewRow,v_AgentTrailerHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AgentTrailerHstRow(builder)
@@ -2030,6 +2122,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As CommChartCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),CommChartCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As CommChartCalsavoDataTable = CType(MyBase.Clone,CommChartCalsavoDataTable)
                 cln.InitVars
@@ -2047,6 +2145,10 @@ Namespace RS_AgentService
             Private Sub InitClass()
                 Me.columnqAgentComCategory = MyBase.Columns.Add("qAgentComCategory", GetType(String))
             End Sub
+
+            Public Function NewCommChartCalsavoRow() As CommChartCalsavoRow
+                Return CType(Me.NewRow,CommChartCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New CommChartCalsavoRow(builder)
@@ -2336,6 +2438,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spBulkCreateCommChartRow
+                Get
+                    Return CType(Me.Rows(index),spBulkCreateCommChartRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2508,6 +2616,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentPaymentTrnRow
+                Get
+                    Return CType(Me.Rows(index),AgentPaymentTrnRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2682,6 +2796,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spGetAgentAccountCommSumRow
+                Get
+                    Return CType(Me.Rows(index),spGetAgentAccountCommSumRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2717,6 +2837,12 @@ Namespace RS_AgentService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spGetAgentAccountCommDetailsRow
+                Get
+                    Return CType(Me.Rows(index),spGetAgentAccountCommDetailsRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2759,6 +2885,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AgentAccountHstRow
+                Get
+                    Return CType(Me.Rows(index),v_AgentAccountHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AgentAccountHstDataTable = CType(MyBase.Clone,v_AgentAccountHstDataTable)
                 cln.InitVars
@@ -2776,6 +2908,10 @@ Namespace RS_AgentService
             Private Sub InitClass()
                 Me.columnAgentCode = MyBase.Columns.Add("AgentCode", GetType(String))
             End Sub
+
+            Public Function Newv_AgentAccountHstRow() As v_AgentAccountHstRow
+                Return CType(Me.NewRow,v_AgentAccountHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AgentAccountHstRow(builder)
@@ -2815,6 +2951,12 @@ Namespace RS_AgentService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AgentOverrideHistoryRow
+                Get
+                    Return CType(Me.Rows(index),v_AgentOverrideHistoryRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AgentOverrideHistoryDataTable = CType(MyBase.Clone,v_AgentOverrideHistoryDataTable)
                 cln.InitVars
@@ -2832,6 +2974,10 @@ Namespace RS_AgentService
             Private Sub InitClass()
                 Me.columnAgentcode = MyBase.Columns.Add("Agentcode", GetType(String))
             End Sub
+
+            Public Function Newv_AgentOverrideHistoryRow() As v_AgentOverrideHistoryRow
+                Return CType(Me.NewRow,v_AgentOverrideHistoryRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AgentOverrideHistoryRow(builder)

@@ -156,6 +156,10 @@ Namespace RS_GeneralService
                 MyBase.Columns.Add("AttributeCodeType", GetType(String))
             End Sub
 
+            Public Function NewAttributeCodeCalsavoRow() As AttributeCodeCalsavoRow
+                Return CType(Me.NewRow,AttributeCodeCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AttributeCodeCalsavoRow(builder)
             End Function
@@ -1092,6 +1096,12 @@ Namespace RS_GeneralService
                 Me.TableName = "_EmailNotification"
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As _EmailNotificationRow
+                Get
+                    Return CType(Me.Rows(index),_EmailNotificationRow)
+                End Get
+            End Property
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New _EmailNotificationRow(builder)
             End Function
@@ -1129,14 +1139,6 @@ Namespace RS_GeneralService
             Public Overloads Sub Add_EmailSettingRow(ByVal row As _EmailSettingRow)
                 Me.Rows.Add(row)
             End Sub
-
-            Public Overloads Function Add_EmailSettingRow(ByVal qEmailSettingID As String, ByVal EmailFilePath As String, ByVal EmailLine1 As String, ByVal EmailLine2 As String, ByVal EmailLine3 As String, ByVal EmailLine4 As String, ByVal EmailLine5 As String, ByVal EmailCc As String, ByVal AttachmentPassword As String, ByVal EmailSubject As String, ByVal EmailUser As String, ByVal EmailAddress As String, ByVal EmailPassword As String, ByVal EmailHost As String, ByVal EmailPort As Integer) As _EmailSettingRow
-                Dim row_EmailSettingRow As _EmailSettingRow = CType(Me.NewRow,_EmailSettingRow)
-                Dim columnValuesArray() As Object = New Object() {qEmailSettingID, EmailFilePath, EmailLine1, EmailLine2, EmailLine3, EmailLine4, EmailLine5, EmailCc, AttachmentPassword, EmailSubject, EmailUser, EmailAddress, EmailPassword, EmailHost, EmailPort}
-                row_EmailSettingRow.ItemArray = columnValuesArray
-                Me.Rows.Add(row_EmailSettingRow)
-                Return row_EmailSettingRow
-            End Function
 
             Private Sub InitClass()
                 MyBase.Columns.Add("qEmailSettingID", GetType(String))

@@ -45,66 +45,11 @@ Namespace RS_ProcessingService
         Public Sub New()
             MyBase.New
             Me.BeginInit
-            Me.InitTables
             Me.InitClass
             Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
             AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
             AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
             Me.EndInit
-        End Sub
-
-        ''' Creates the tables the dataset's InitClass relates but does not create itself.
-        Private Sub InitTables()
-            Me.tableAccountCalsavoHst = New AccountCalsavoHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavoHst)
-            Me.tableClientCalsavo = New ClientCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableClientCalsavo)
-            Me.tablev_AccountbyFundHstbyHistoryDate = New v_AccountbyFundHstbyHistoryDateDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountbyFundHstbyHistoryDate)
-            Me.tableFundCalsavo = New FundCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavo)
-            Me.tableAccountCalsavo_Attachments = New AccountCalsavo_AttachmentsDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo_Attachments)
-            Me.tableFundCalsavoAltFundCode = New FundCalsavoAltFundCodeDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavoAltFundCode)
-            Me.tableClientView = New ClientViewDataTable()
-            MyBase.Tables.Add(Me.tableClientView)
-            Me.tableAccountCATCalsavo = New AccountCATCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCATCalsavo)
-            Me.tableJalraNexype = New JalraNexypeDataTable()
-            MyBase.Tables.Add(Me.tableJalraNexype)
-            Me.tableFundStructureCalsavo = New FundStructureCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundStructureCalsavo)
-            Me.tableFundTypeCalsavo = New FundTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundTypeCalsavo)
-            Me.tableTrailerComTypeCalsavo = New TrailerComTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableTrailerComTypeCalsavo)
-            Me.tableSwitchGroupCalsavo = New SwitchGroupCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableSwitchGroupCalsavo)
-            Me.tableBankAccountCalsavo = New BankAccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableBankAccountCalsavo)
-            Me.tableAccountBeneficialCalsavo = New AccountBeneficialCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountBeneficialCalsavo)
-            Me.tablesp_AccountbyFundProcess = New sp_AccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_AccountbyFundProcess)
-            Me.tablev_AccountClient = New v_AccountClientDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountClient)
-            Me.tableFundClassCalsavo = New FundClassCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundClassCalsavo)
-            Me.tablesp_UpdateAccountDormantStatus = New sp_UpdateAccountDormantStatusDataTable()
-            MyBase.Tables.Add(Me.tablesp_UpdateAccountDormantStatus)
-            Me.tableFundComCategoryCalsavo = New FundComCategoryCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundComCategoryCalsavo)
-            Me.tablesp_EOMAccountbyFundProcess = New sp_EOMAccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_EOMAccountbyFundProcess)
-            Me.tableAccountByFundHst = New AccountByFundHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountByFundHst)
-            Me.tableAccountCalsavo = New AccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo)
-            Me.tableFundGrpCalsavo = New FundGrpCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpCalsavo)
-            Me.tableFundGrpAssignCalsavo = New FundGrpAssignCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpAssignCalsavo)
         End Sub
 
         <Global.System.ComponentModel.Browsable(false),  _
@@ -350,7 +295,6 @@ Namespace RS_ProcessingService
             Private columnWholesaleFlag As DataColumn
             Private columnJointFlag As DataColumn
             Private columnStatus As DataColumn
-            Private columnDormantAlert As DataColumn
             Private columnEPFInvestmentCode As DataColumn
             Private columnNetWorthMillion As DataColumn
             Private columnTimeHorizon As DataColumn
@@ -519,6 +463,10 @@ Namespace RS_ProcessingService
                 Me.columnCloseDate = MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
 
+            Public Function Newv_AccountbyFundHstbyHistoryDateRow() As v_AccountbyFundHstbyHistoryDateRow
+                Return CType(Me.NewRow,v_AccountbyFundHstbyHistoryDateRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountbyFundHstbyHistoryDateRow(builder)
             End Function
@@ -657,13 +605,6 @@ Namespace RS_ProcessingService
             Private columnMaxSettLag As DataColumn
             Private columnLastKeyInBy As DataColumn
             Private columnLastKeyInDate As DataColumn
-            Private columnPerfFeeRate As DataColumn
-            Private columnHurdleRate As DataColumn
-            Private columnManagerFee As DataColumn
-            Private columnqTrailerComType As DataColumn
-            Private columnMinInvestment As DataColumn
-            Private columnTrailerRate1 As DataColumn
-            Private columnTrailerRate2 As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -687,6 +628,12 @@ Namespace RS_ProcessingService
             Public ReadOnly Property qFundComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqFundComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoRow)
                 End Get
             End Property
 
@@ -763,13 +710,6 @@ Namespace RS_ProcessingService
                 Me.columnMaxSettLag = MyBase.Columns("MaxSettLag")
                 Me.columnLastKeyInBy = MyBase.Columns("LastKeyInBy")
                 Me.columnLastKeyInDate = MyBase.Columns("LastKeyInDate")
-                Me.columnPerfFeeRate = MyBase.Columns("PerfFeeRate")
-                Me.columnHurdleRate = MyBase.Columns("HurdleRate")
-                Me.columnManagerFee = MyBase.Columns("ManagerFee")
-                Me.columnqTrailerComType = MyBase.Columns("qTrailerComType")
-                Me.columnMinInvestment = MyBase.Columns("MinInvestment")
-                Me.columnTrailerRate1 = MyBase.Columns("TrailerRate1")
-                Me.columnTrailerRate2 = MyBase.Columns("TrailerRate2")
             End Sub
         End Class
 
@@ -842,6 +782,10 @@ Namespace RS_ProcessingService
                 Me.columnLastKeyInDate = MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 Me.columnLastKeyInBy = MyBase.Columns.Add("LastKeyInBy", GetType(String))
             End Sub
+
+            Public Function NewAccountCalsavo_AttachmentsRow() As AccountCalsavo_AttachmentsRow
+                Return CType(Me.NewRow,AccountCalsavo_AttachmentsRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountCalsavo_AttachmentsRow(builder)
@@ -951,6 +895,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoAltFundCodeRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoAltFundCodeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundCalsavoAltFundCodeDataTable = CType(MyBase.Clone,FundCalsavoAltFundCodeDataTable)
                 cln.InitVars
@@ -968,6 +918,10 @@ Namespace RS_ProcessingService
             Private Sub InitClass()
                 Me.columnAltFundCode = MyBase.Columns.Add("AltFundCode", GetType(String))
             End Sub
+
+            Public Function NewFundCalsavoAltFundCodeRow() As FundCalsavoAltFundCodeRow
+                Return CType(Me.NewRow,FundCalsavoAltFundCodeRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundCalsavoAltFundCodeRow(builder)
@@ -1117,6 +1071,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As ClientViewRow
+                Get
+                    Return CType(Me.Rows(index),ClientViewRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As ClientViewDataTable = CType(MyBase.Clone,ClientViewDataTable)
                 cln.InitVars
@@ -1146,6 +1106,10 @@ Namespace RS_ProcessingService
                 Me.columnActionRequired = MyBase.Columns.Add("ActionRequired", GetType(Boolean))
                 Me.columnRemarks = MyBase.Columns.Add("Remarks", GetType(String))
             End Sub
+
+            Public Function NewClientViewRow() As ClientViewRow
+                Return CType(Me.NewRow,ClientViewRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ClientViewRow(builder)
@@ -1223,6 +1187,12 @@ Namespace RS_ProcessingService
             Public ReadOnly Property DistWTHTaxFlagColumn() As DataColumn
                 Get
                     Return Me.columnDistWTHTaxFlag
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCATCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountCATCalsavoRow)
                 End Get
             End Property
 
@@ -1307,6 +1277,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As JalraNexypeRow
+                Get
+                    Return CType(Me.Rows(index),JalraNexypeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As JalraNexypeDataTable = CType(MyBase.Clone,JalraNexypeDataTable)
                 cln.InitVars
@@ -1377,6 +1353,12 @@ Namespace RS_ProcessingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundStructureCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundStructureCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundStructureCalsavoDataTable = CType(MyBase.Clone,FundStructureCalsavoDataTable)
@@ -1449,6 +1431,12 @@ Namespace RS_ProcessingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundTypeCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundTypeCalsavoDataTable = CType(MyBase.Clone,FundTypeCalsavoDataTable)
                 cln.InitVars
@@ -1519,6 +1507,12 @@ Namespace RS_ProcessingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As TrailerComTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),TrailerComTypeCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As TrailerComTypeCalsavoDataTable = CType(MyBase.Clone,TrailerComTypeCalsavoDataTable)
@@ -1602,14 +1596,6 @@ Namespace RS_ProcessingService
                 Me.Rows.Add(row)
             End Sub
 
-            Public Overloads Function AddSwitchGroupCalsavoRow(ByVal qSwitchGroup As String, ByVal SwitchFee As Decimal, ByVal MaxSwitchCount As Integer, ByVal LastKeyInDate As Date, ByVal LastKeyInBy As String) As SwitchGroupCalsavoRow
-                Dim rowSwitchGroupCalsavoRow As SwitchGroupCalsavoRow = CType(Me.NewRow,SwitchGroupCalsavoRow)
-                Dim columnValuesArray() As Object = New Object() {qSwitchGroup, SwitchFee, MaxSwitchCount, LastKeyInDate, LastKeyInBy}
-                rowSwitchGroupCalsavoRow.ItemArray = columnValuesArray
-                Me.Rows.Add(rowSwitchGroupCalsavoRow)
-                Return rowSwitchGroupCalsavoRow
-            End Function
-
             Public Overrides Function Clone() As DataTable
                 Dim cln As SwitchGroupCalsavoDataTable = CType(MyBase.Clone,SwitchGroupCalsavoDataTable)
                 cln.InitVars
@@ -1637,6 +1623,10 @@ Namespace RS_ProcessingService
                 Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqSwitchGroup}, true))
                 Me.columnqSwitchGroup.AllowDBNull = false
             End Sub
+
+            Public Function NewSwitchGroupCalsavoRow() As SwitchGroupCalsavoRow
+                Return CType(Me.NewRow,SwitchGroupCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New SwitchGroupCalsavoRow(builder)
@@ -1692,6 +1682,12 @@ Namespace RS_ProcessingService
             Public ReadOnly Property qBankAccountColumn() As DataColumn
                 Get
                     Return Me.columnqBankAccount
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As BankAccountCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),BankAccountCalsavoRow)
                 End Get
             End Property
 
@@ -1791,6 +1787,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountBeneficialCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountBeneficialCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountBeneficialCalsavoDataTable = CType(MyBase.Clone,AccountBeneficialCalsavoDataTable)
                 cln.InitVars
@@ -1810,6 +1812,10 @@ Namespace RS_ProcessingService
                 Me.columnqClientCode = MyBase.Columns.Add("qClientCode", GetType(String))
                 Me.columnRelationship = MyBase.Columns.Add("Relationship", GetType(String))
             End Sub
+
+            Public Function NewAccountBeneficialCalsavoRow() As AccountBeneficialCalsavoRow
+                Return CType(Me.NewRow,AccountBeneficialCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountBeneficialCalsavoRow(builder)
@@ -1843,6 +1849,12 @@ Namespace RS_ProcessingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_AccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_AccountbyFundProcessRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1892,6 +1904,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AccountClientRow
+                Get
+                    Return CType(Me.Rows(index),v_AccountClientRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AccountClientDataTable = CType(MyBase.Clone,v_AccountClientDataTable)
                 cln.InitVars
@@ -1911,6 +1929,10 @@ Namespace RS_ProcessingService
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
             End Sub
+
+            Public Function Newv_AccountClientRow() As v_AccountClientRow
+                Return CType(Me.NewRow,v_AccountClientRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountClientRow(builder)
@@ -1952,6 +1974,12 @@ Namespace RS_ProcessingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundClassCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundClassCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundClassCalsavoDataTable = CType(MyBase.Clone,FundClassCalsavoDataTable)
@@ -2016,6 +2044,12 @@ Namespace RS_ProcessingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_UpdateAccountDormantStatusRow
+                Get
+                    Return CType(Me.Rows(index),sp_UpdateAccountDormantStatusRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2063,6 +2097,12 @@ Namespace RS_ProcessingService
             Public ReadOnly Property qFundComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqFundComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundComCategoryCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundComCategoryCalsavoRow)
                 End Get
             End Property
 
@@ -2129,6 +2169,12 @@ Namespace RS_ProcessingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_EOMAccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_EOMAccountbyFundProcessRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2176,6 +2222,12 @@ Namespace RS_ProcessingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountByFundHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountByFundHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountByFundHstDataTable = CType(MyBase.Clone,AccountByFundHstDataTable)
                 cln.InitVars
@@ -2193,6 +2245,10 @@ Namespace RS_ProcessingService
             Private Sub InitClass()
                 Me.columnqFundCode = MyBase.Columns.Add("qFundCode", GetType(String))
             End Sub
+
+            Public Function NewAccountByFundHstRow() As AccountByFundHstRow
+                Return CType(Me.NewRow,AccountByFundHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountByFundHstRow(builder)
@@ -2278,6 +2334,12 @@ Namespace RS_ProcessingService
             Public ReadOnly Property qClientAddressCodeColumn() As DataColumn
                 Get
                     Return Me.columnqClientAddressCode
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountCalsavoRow)
                 End Get
             End Property
 
@@ -2375,6 +2437,10 @@ Namespace RS_ProcessingService
                 Me.columnqAccountCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAccountCalsavoRow() As AccountCalsavoRow
+                Return CType(Me.NewRow,AccountCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountCalsavoRow(builder)
             End Function
@@ -2407,6 +2473,12 @@ Namespace RS_ProcessingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundGrpCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundGrpCalsavoRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2484,6 +2556,10 @@ Namespace RS_ProcessingService
                 Me.columnqFundGrpCode.AllowDBNull = false
                 Me.columnqFundCode.AllowDBNull = false
             End Sub
+
+            Public Function NewFundGrpAssignCalsavoRow() As FundGrpAssignCalsavoRow
+                Return CType(Me.NewRow,FundGrpAssignCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundGrpAssignCalsavoRow(builder)

@@ -86,20 +86,17 @@ Namespace RS_ReportingService
             Private columnFundName As DataColumn
             Private columnFundCurrency As DataColumn
             Private columnAltFundCode As DataColumn
-            Private columnqCompanyID As DataColumn
             Private columnStartDate As DataColumn
             Private columnStatus As DataColumn
             Private columnMaxUnits As DataColumn
-            Private columnqSwitchGroup As DataColumn
+            Private columnManagerFee As DataColumn
             Private columnSwitchFlag As DataColumn
             Private columnqFundComCategory As DataColumn
+            Private columnqTrailerComType As DataColumn
             Private columnPriceRounding As DataColumn
-            Private columnUnitRounding As DataColumn
             Private columnFeederManager As DataColumn
             Private columnFeederCom As DataColumn
             Private columnFeederTrailerRate As DataColumn
-            Private columnMngFeeRate As DataColumn
-            Private columnRedeemMethod As DataColumn
             Private columnqFundClassCode As DataColumn
             Private columnqFundType As DataColumn
             Private columnqFundStructure As DataColumn
@@ -115,34 +112,17 @@ Namespace RS_ReportingService
             Private columnSettlementLag As DataColumn
             Private columnLaunchDate As DataColumn
             Private columnMinFundSize As DataColumn
+            Private columnMinInvestment As DataColumn
             Private columnMinAccBalance As DataColumn
-            Private columnMinInitInvAmt As DataColumn
-            Private columnMinAddInvAmt As DataColumn
             Private columnInitialOfferPeriod As DataColumn
-            Private columnEndofIOP As DataColumn
             Private columnMaturityDate As DataColumn
             Private columnFinancialYearEnd As DataColumn
             Private columnDistributionPolicy As DataColumn
             Private columnInvestmentPolicy As DataColumn
-            Private columnTrailerFlag As DataColumn
-            Private columnEPFApproved As DataColumn
-            Private columnEPFSchemeFlag As DataColumn
-            Private columnUpFrontCalcMethod As DataColumn
-            Private columnFundClearBasis As DataColumn
-            Private columnUpfrontInCost As DataColumn
-            Private columnReInvWithCost As DataColumn
-            Private columnFXSource As DataColumn
-            Private columnMaxSettLagType As DataColumn
-            Private columnMaxSettLag As DataColumn
-            Private columnLastKeyInBy As DataColumn
-            Private columnLastKeyInDate As DataColumn
-            Private columnPerfFeeRate As DataColumn
-            Private columnHurdleRate As DataColumn
-            Private columnManagerFee As DataColumn
-            Private columnqTrailerComType As DataColumn
-            Private columnMinInvestment As DataColumn
             Private columnTrailerRate1 As DataColumn
             Private columnTrailerRate2 As DataColumn
+            Private columnLastKeyInBy As DataColumn
+            Private columnLastKeyInDate As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -288,22 +268,6 @@ Namespace RS_ReportingService
             Private columnLastKeyInDate As DataColumn
             Private columnLastApprovedBy As DataColumn
             Private columnLastApprovedDate As DataColumn
-            Private columnEPFIslamic As DataColumn
-            Private columnEPFIslamicEffectiveDate As DataColumn
-            Private columnRelatedOrNot As DataColumn
-            Private columnTContactPerson As DataColumn
-            Private columnTICNumber As DataColumn
-            Private columnTTel As DataColumn
-            Private columnTDesignation As DataColumn
-            Private columnTMobile As DataColumn
-            Private columnTEmail As DataColumn
-            Private columnTSecContactPerson As DataColumn
-            Private columnTSecDesignation As DataColumn
-            Private columnTSecICNumber As DataColumn
-            Private columnTSecTel As DataColumn
-            Private columnTSecMobile As DataColumn
-            Private columnTSecEmail As DataColumn
-            Private columnqCompanyID As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -393,6 +357,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_AccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_AccountbyFundProcessRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -440,6 +410,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoAltFundCodeRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoAltFundCodeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundCalsavoAltFundCodeDataTable = CType(MyBase.Clone,FundCalsavoAltFundCodeDataTable)
                 cln.InitVars
@@ -457,6 +433,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnAltFundCode = MyBase.Columns.Add("AltFundCode", GetType(String))
             End Sub
+
+            Public Function NewFundCalsavoAltFundCodeRow() As FundCalsavoAltFundCodeRow
+                Return CType(Me.NewRow,FundCalsavoAltFundCodeRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundCalsavoAltFundCodeRow(builder)
@@ -544,6 +524,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As ClientViewRow
+                Get
+                    Return CType(Me.Rows(index),ClientViewRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As ClientViewDataTable = CType(MyBase.Clone,ClientViewDataTable)
                 cln.InitVars
@@ -573,6 +559,10 @@ Namespace RS_ReportingService
                 Me.columnActionRequired = MyBase.Columns.Add("ActionRequired", GetType(Boolean))
                 Me.columnRemarks = MyBase.Columns.Add("Remarks", GetType(String))
             End Sub
+
+            Public Function NewClientViewRow() As ClientViewRow
+                Return CType(Me.NewRow,ClientViewRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ClientViewRow(builder)
@@ -618,6 +608,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AccountbyFundHstbyHistoryDateRow
+                Get
+                    Return CType(Me.Rows(index),v_AccountbyFundHstbyHistoryDateRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AccountbyFundHstbyHistoryDateDataTable = CType(MyBase.Clone,v_AccountbyFundHstbyHistoryDateDataTable)
                 cln.InitVars
@@ -647,6 +643,10 @@ Namespace RS_ReportingService
                 Me.columnValue = MyBase.Columns.Add("Value", GetType(Decimal))
                 Me.columnCloseDate = MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
+
+            Public Function Newv_AccountbyFundHstbyHistoryDateRow() As v_AccountbyFundHstbyHistoryDateRow
+                Return CType(Me.NewRow,v_AccountbyFundHstbyHistoryDateRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountbyFundHstbyHistoryDateRow(builder)
@@ -687,6 +687,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AccountClientRow
+                Get
+                    Return CType(Me.Rows(index),v_AccountClientRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AccountClientDataTable = CType(MyBase.Clone,v_AccountClientDataTable)
                 cln.InitVars
@@ -706,6 +712,10 @@ Namespace RS_ReportingService
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
             End Sub
+
+            Public Function Newv_AccountClientRow() As v_AccountClientRow
+                Return CType(Me.NewRow,v_AccountClientRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountClientRow(builder)
@@ -753,6 +763,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountBeneficialCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountBeneficialCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountBeneficialCalsavoDataTable = CType(MyBase.Clone,AccountBeneficialCalsavoDataTable)
                 cln.InitVars
@@ -772,6 +788,10 @@ Namespace RS_ReportingService
                 Me.columnqClientCode = MyBase.Columns.Add("qClientCode", GetType(String))
                 Me.columnRelationship = MyBase.Columns.Add("Relationship", GetType(String))
             End Sub
+
+            Public Function NewAccountBeneficialCalsavoRow() As AccountBeneficialCalsavoRow
+                Return CType(Me.NewRow,AccountBeneficialCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountBeneficialCalsavoRow(builder)
@@ -849,6 +869,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property DistWTHTaxFlagColumn() As DataColumn
                 Get
                     Return Me.columnDistWTHTaxFlag
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCATCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountCATCalsavoRow)
                 End Get
             End Property
 
@@ -961,6 +987,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountCalsavoDataTable = CType(MyBase.Clone,AccountCalsavoDataTable)
                 cln.InitVars
@@ -1055,6 +1087,10 @@ Namespace RS_ReportingService
                 Me.columnqAccountCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAccountCalsavoRow() As AccountCalsavoRow
+                Return CType(Me.NewRow,AccountCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountCalsavoRow(builder)
             End Function
@@ -1105,6 +1141,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As BankAccountCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),BankAccountCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As BankAccountCalsavoDataTable = CType(MyBase.Clone,BankAccountCalsavoDataTable)
@@ -1197,6 +1239,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As JalraNexypeRow
+                Get
+                    Return CType(Me.Rows(index),JalraNexypeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As JalraNexypeDataTable = CType(MyBase.Clone,JalraNexypeDataTable)
                 cln.InitVars
@@ -1267,6 +1315,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundClassCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundClassCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundClassCalsavoDataTable = CType(MyBase.Clone,FundClassCalsavoDataTable)
@@ -1339,6 +1393,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundComCategoryCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundComCategoryCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundComCategoryCalsavoDataTable = CType(MyBase.Clone,FundComCategoryCalsavoDataTable)
                 cln.InitVars
@@ -1409,6 +1469,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundStructureCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundStructureCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundStructureCalsavoDataTable = CType(MyBase.Clone,FundStructureCalsavoDataTable)
@@ -1481,6 +1547,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundTypeCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundTypeCalsavoDataTable = CType(MyBase.Clone,FundTypeCalsavoDataTable)
                 cln.InitVars
@@ -1552,6 +1624,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As TrailerComTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),TrailerComTypeCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As TrailerComTypeCalsavoDataTable = CType(MyBase.Clone,TrailerComTypeCalsavoDataTable)
                 cln.InitVars
@@ -1620,6 +1698,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountByFundHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountByFundHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountByFundHstDataTable = CType(MyBase.Clone,AccountByFundHstDataTable)
                 cln.InitVars
@@ -1637,6 +1721,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnqFundCode = MyBase.Columns.Add("qFundCode", GetType(String))
             End Sub
+
+            Public Function NewAccountByFundHstRow() As AccountByFundHstRow
+                Return CType(Me.NewRow,AccountByFundHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountByFundHstRow(builder)

@@ -300,6 +300,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As MasterAgentCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),MasterAgentCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As MasterAgentCalsavoDataTable = CType(MyBase.Clone,MasterAgentCalsavoDataTable)
                 cln.InitVars
@@ -319,6 +325,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentCode = MyBase.Columns.Add("qAgentCode", GetType(String))
                 Me.columnqSubAgentCode = MyBase.Columns.Add("qSubAgentCode", GetType(String))
             End Sub
+
+            Public Function NewMasterAgentCalsavoRow() As MasterAgentCalsavoRow
+                Return CType(Me.NewRow,MasterAgentCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New MasterAgentCalsavoRow(builder)
@@ -403,6 +413,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qSubAgentCodeColumn() As DataColumn
                 Get
                     Return Me.columnqSubAgentCode
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As MasterAgentHstRow
+                Get
+                    Return CType(Me.Rows(index),MasterAgentHstRow)
                 End Get
             End Property
 
@@ -560,6 +576,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentOverrideHistoryRow
+                Get
+                    Return CType(Me.Rows(index),AgentOverrideHistoryRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentOverrideHistoryDataTable = CType(MyBase.Clone,AgentOverrideHistoryDataTable)
                 cln.InitVars
@@ -577,6 +599,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnqAgentcode = MyBase.Columns.Add("qAgentcode", GetType(String))
             End Sub
+
+            Public Function NewAgentOverrideHistoryRow() As AgentOverrideHistoryRow
+                Return CType(Me.NewRow,AgentOverrideHistoryRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentOverrideHistoryRow(builder)
@@ -610,6 +636,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetAgentAccountHistoryRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetAgentAccountHistoryRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -665,6 +697,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentUplineRow
+                Get
+                    Return CType(Me.Rows(index),AgentUplineRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentUplineDataTable = CType(MyBase.Clone,AgentUplineDataTable)
                 cln.InitVars
@@ -684,6 +722,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentCode = MyBase.Columns.Add("qAgentCode", GetType(String))
                 Me.columnqAgentComCategory = MyBase.Columns.Add("qAgentComCategory", GetType(String))
             End Sub
+
+            Public Function NewAgentUplineRow() As AgentUplineRow
+                Return CType(Me.NewRow,AgentUplineRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentUplineRow(builder)
@@ -729,6 +771,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qAgentComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqAgentComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As CommRelationshipCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),CommRelationshipCalsavoRow)
                 End Get
             End Property
 
@@ -797,6 +845,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentRankingDetailsRow
+                Get
+                    Return CType(Me.Rows(index),AgentRankingDetailsRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -832,6 +886,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As MasterAgentOvrrateRow
+                Get
+                    Return CType(Me.Rows(index),MasterAgentOvrrateRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -880,6 +940,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As CommChartCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),CommChartCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As CommChartCalsavoDataTable = CType(MyBase.Clone,CommChartCalsavoDataTable)
                 cln.InitVars
@@ -897,6 +963,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnqAgentComCategory = MyBase.Columns.Add("qAgentComCategory", GetType(String))
             End Sub
+
+            Public Function NewCommChartCalsavoRow() As CommChartCalsavoRow
+                Return CType(Me.NewRow,CommChartCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New CommChartCalsavoRow(builder)
@@ -936,6 +1006,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AgentAccountHstRow
+                Get
+                    Return CType(Me.Rows(index),v_AgentAccountHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AgentAccountHstDataTable = CType(MyBase.Clone,v_AgentAccountHstDataTable)
                 cln.InitVars
@@ -953,6 +1029,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnAgentCode = MyBase.Columns.Add("AgentCode", GetType(String))
             End Sub
+
+            Public Function Newv_AgentAccountHstRow() As v_AgentAccountHstRow
+                Return CType(Me.NewRow,v_AgentAccountHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AgentAccountHstRow(builder)
@@ -992,6 +1072,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AgentOverrideHistoryRow
+                Get
+                    Return CType(Me.Rows(index),v_AgentOverrideHistoryRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AgentOverrideHistoryDataTable = CType(MyBase.Clone,v_AgentOverrideHistoryDataTable)
                 cln.InitVars
@@ -1009,6 +1095,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnAgentcode = MyBase.Columns.Add("Agentcode", GetType(String))
             End Sub
+
+            Public Function Newv_AgentOverrideHistoryRow() As v_AgentOverrideHistoryRow
+                Return CType(Me.NewRow,v_AgentOverrideHistoryRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AgentOverrideHistoryRow(builder)
@@ -1042,6 +1132,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenerateAgentOverridingHstRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenerateAgentOverridingHstRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1079,6 +1175,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenerateAgentTrailerHistRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenerateAgentTrailerHistRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1115,6 +1217,12 @@ Namespace RS_ReportingService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetAgentCommissionsRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetAgentCommissionsRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1150,6 +1258,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GenerateAgentAUMRow
+                Get
+                    Return CType(Me.Rows(index),sp_GenerateAgentAUMRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1196,6 +1310,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qAgentGroupCodeColumn() As DataColumn
                 Get
                     Return Me.columnqAgentGroupCode
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentGroupCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentGroupCalsavoRow)
                 End Get
             End Property
 
@@ -1291,6 +1411,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentAccountHstRow
+                Get
+                    Return CType(Me.Rows(index),AgentAccountHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentAccountHstDataTable = CType(MyBase.Clone,AgentAccountHstDataTable)
                 cln.InitVars
@@ -1356,6 +1482,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAgentAccountHstRow() As AgentAccountHstRow
+                Return CType(Me.NewRow,AgentAccountHstRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentAccountHstRow(builder)
             End Function
@@ -1400,6 +1530,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qAgentComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqAgentComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentComCategoryCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentComCategoryCalsavoRow)
                 End Get
             End Property
 
@@ -1482,6 +1618,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentFundTrailerCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentFundTrailerCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentFundTrailerCalsavoDataTable = CType(MyBase.Clone,AgentFundTrailerCalsavoDataTable)
                 cln.InitVars
@@ -1512,6 +1654,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentGroupCode.AllowDBNull = false
                 Me.columnqFundCode.AllowDBNull = false
             End Sub
+
+            Public Function NewAgentFundTrailerCalsavoRow() As AgentFundTrailerCalsavoRow
+                Return CType(Me.NewRow,AgentFundTrailerCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentFundTrailerCalsavoRow(builder)
@@ -1593,6 +1739,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAgentGroupAssignCalsavoRow() As AgentGroupAssignCalsavoRow
+                Return CType(Me.NewRow,AgentGroupAssignCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentGroupAssignCalsavoRow(builder)
             End Function
@@ -1637,6 +1787,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qAgentTypeColumn() As DataColumn
                 Get
                     Return Me.columnqAgentType
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentTypeCalsavoRow)
                 End Get
             End Property
 
@@ -1702,6 +1858,12 @@ Namespace RS_ReportingService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AttributeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AttributeCalsavoRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1798,6 +1960,12 @@ Namespace RS_ReportingService
             Public ReadOnly Property qAgentTypeColumn() As DataColumn
                 Get
                     Return Me.columnqAgentType
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AgentCalsavoRow)
                 End Get
             End Property
 
@@ -1899,6 +2067,10 @@ Namespace RS_ReportingService
                 Me.columnqAgentCode.AllowDBNull = false
             End Sub
 
+            Public Function NewAgentCalsavoRow() As AgentCalsavoRow
+                Return CType(Me.NewRow,AgentCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentCalsavoRow(builder)
             End Function
@@ -1943,6 +2115,12 @@ Namespace RS_ReportingService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentTrailerHstRow
+                Get
+                    Return CType(Me.Rows(index),AgentTrailerHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AgentTrailerHstDataTable = CType(MyBase.Clone,AgentTrailerHstDataTable)
                 cln.InitVars
@@ -1960,6 +2138,10 @@ Namespace RS_ReportingService
             Private Sub InitClass()
                 Me.columnqAgentCode = MyBase.Columns.Add("qAgentCode", GetType(String))
             End Sub
+
+            Public Function NewAgentTrailerHstRow() As AgentTrailerHstRow
+                Return CType(Me.NewRow,AgentTrailerHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AgentTrailerHstRow(builder)

@@ -308,12 +308,22 @@ Namespace RS_SettingService
                 Me.EndInit
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As RoleReportPermissionRow
+                Get
+                    Return CType(Me.Rows(index),RoleReportPermissionRow)
+                End Get
+            End Property
+
             Private Sub InitClass()
                 MyBase.Columns.Add("qRole", GetType(String))
                 MyBase.Columns.Add("qRepID", GetType(String))
                 MyBase.Columns.Add("IsAllowed", GetType(Boolean))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qRole"), MyBase.Columns("qRepID")}
             End Sub
+
+            Public Function NewRoleReportPermissionRow() As RoleReportPermissionRow
+                Return CType(Me.NewRow,RoleReportPermissionRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New RoleReportPermissionRow(builder)
@@ -422,6 +432,10 @@ Namespace RS_SettingService
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("S_Name")}
             End Sub
 
+            Public Function New_SettingRow() As _SettingRow
+                Return CType(Me.NewRow,_SettingRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New _SettingRow(builder)
             End Function
@@ -513,12 +527,22 @@ Namespace RS_SettingService
                 Me.EndInit
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As _SettingCategoryRow
+                Get
+                    Return CType(Me.Rows(index),_SettingCategoryRow)
+                End Get
+            End Property
+
             Private Sub InitClass()
                 MyBase.Columns.Add("SC_ID", GetType(Integer))
                 MyBase.Columns.Add("SC_Title", GetType(String))
                 MyBase.Columns.Add("SC_Type", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("SC_ID")}
             End Sub
+
+            Public Function New_SettingCategoryRow() As _SettingCategoryRow
+                Return CType(Me.NewRow,_SettingCategoryRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New _SettingCategoryRow(builder)
@@ -615,6 +639,12 @@ Namespace RS_SettingService
                 MyBase.New
                 Me.TableName = "_UserRestrictedPassword"
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As _UserRestrictedPasswordRow
+                Get
+                    Return CType(Me.Rows(index),_UserRestrictedPasswordRow)
+                End Get
+            End Property
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New _UserRestrictedPasswordRow(builder)
@@ -934,6 +964,10 @@ Namespace RS_SettingService
                 MyBase.Columns.Add("ControlDescription", GetType(String))
             End Sub
 
+            Public Function Newv_RolePermissionRow() As v_RolePermissionRow
+                Return CType(Me.NewRow,v_RolePermissionRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_RolePermissionRow(builder)
             End Function
@@ -980,9 +1014,19 @@ Namespace RS_SettingService
                 Me.EndInit
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_UserRoleRow
+                Get
+                    Return CType(Me.Rows(index),v_UserRoleRow)
+                End Get
+            End Property
+
             Private Sub InitClass()
                 MyBase.Columns.Add("Title", GetType(String))
             End Sub
+
+            Public Function Newv_UserRoleRow() As v_UserRoleRow
+                Return CType(Me.NewRow,v_UserRoleRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_UserRoleRow(builder)
@@ -999,6 +1043,15 @@ Namespace RS_SettingService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property Title() As String
+                Get
+                    Return CType(Me("Title"),String)
+                End Get
+                Set
+                    Me("Title") = value
+                End Set
+            End Property
         End Class
     End Class
 End Namespace

@@ -45,66 +45,11 @@ Namespace RS_TransactionService
         Public Sub New()
             MyBase.New
             Me.BeginInit
-            Me.InitTables
             Me.InitClass
             Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
             AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
             AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
             Me.EndInit
-        End Sub
-
-        ''' Creates the tables the dataset's InitClass relates but does not create itself.
-        Private Sub InitTables()
-            Me.tableClientCalsavo = New ClientCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableClientCalsavo)
-            Me.tablev_AccountbyFundHstbyHistoryDate = New v_AccountbyFundHstbyHistoryDateDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountbyFundHstbyHistoryDate)
-            Me.tableFundCalsavo = New FundCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavo)
-            Me.tableAccountCalsavo_Attachments = New AccountCalsavo_AttachmentsDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo_Attachments)
-            Me.tableAccountCalsavo = New AccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavo)
-            Me.tableAccountCalsavoHst = New AccountCalsavoHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountCalsavoHst)
-            Me.tableFundCalsavoAltFundCode = New FundCalsavoAltFundCodeDataTable()
-            MyBase.Tables.Add(Me.tableFundCalsavoAltFundCode)
-            Me.tableClientView = New ClientViewDataTable()
-            MyBase.Tables.Add(Me.tableClientView)
-            Me.tableAccountCATCalsavo = New AccountCATCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountCATCalsavo)
-            Me.tableJalraNexype = New JalraNexypeDataTable()
-            MyBase.Tables.Add(Me.tableJalraNexype)
-            Me.tableFundStructureCalsavo = New FundStructureCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundStructureCalsavo)
-            Me.tableFundTypeCalsavo = New FundTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundTypeCalsavo)
-            Me.tableTrailerComTypeCalsavo = New TrailerComTypeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableTrailerComTypeCalsavo)
-            Me.tableSwitchGroupCalsavo = New SwitchGroupCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableSwitchGroupCalsavo)
-            Me.tableBankAccountCalsavo = New BankAccountCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableBankAccountCalsavo)
-            Me.tableAccountBeneficialCalsavo = New AccountBeneficialCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableAccountBeneficialCalsavo)
-            Me.tablesp_AccountbyFundProcess = New sp_AccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_AccountbyFundProcess)
-            Me.tablev_AccountClient = New v_AccountClientDataTable()
-            MyBase.Tables.Add(Me.tablev_AccountClient)
-            Me.tableFundClassCalsavo = New FundClassCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundClassCalsavo)
-            Me.tablesp_UpdateAccountDormantStatus = New sp_UpdateAccountDormantStatusDataTable()
-            MyBase.Tables.Add(Me.tablesp_UpdateAccountDormantStatus)
-            Me.tableFundComCategoryCalsavo = New FundComCategoryCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundComCategoryCalsavo)
-            Me.tablesp_EOMAccountbyFundProcess = New sp_EOMAccountbyFundProcessDataTable()
-            MyBase.Tables.Add(Me.tablesp_EOMAccountbyFundProcess)
-            Me.tableAccountByFundHst = New AccountByFundHstDataTable()
-            MyBase.Tables.Add(Me.tableAccountByFundHst)
-            Me.tableFundGrpCalsavo = New FundGrpCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpCalsavo)
-            Me.tableFundGrpAssignCalsavo = New FundGrpAssignCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableFundGrpAssignCalsavo)
         End Sub
 
         <Global.System.ComponentModel.Browsable(false),  _
@@ -417,6 +362,10 @@ Namespace RS_TransactionService
                 Me.columnCloseDate = MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
 
+            Public Function Newv_AccountbyFundHstbyHistoryDateRow() As v_AccountbyFundHstbyHistoryDateRow
+                Return CType(Me.NewRow,v_AccountbyFundHstbyHistoryDateRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountbyFundHstbyHistoryDateRow(builder)
             End Function
@@ -557,11 +506,6 @@ Namespace RS_TransactionService
             Private columnLastKeyInDate As DataColumn
             Private columnPerfFeeRate As DataColumn
             Private columnHurdleRate As DataColumn
-            Private columnManagerFee As DataColumn
-            Private columnqTrailerComType As DataColumn
-            Private columnMinInvestment As DataColumn
-            Private columnTrailerRate1 As DataColumn
-            Private columnTrailerRate2 As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -585,6 +529,12 @@ Namespace RS_TransactionService
             Public ReadOnly Property qFundComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqFundComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoRow)
                 End Get
             End Property
 
@@ -663,11 +613,6 @@ Namespace RS_TransactionService
                 Me.columnLastKeyInDate = MyBase.Columns("LastKeyInDate")
                 Me.columnPerfFeeRate = MyBase.Columns("PerfFeeRate")
                 Me.columnHurdleRate = MyBase.Columns("HurdleRate")
-                Me.columnManagerFee = MyBase.Columns("ManagerFee")
-                Me.columnqTrailerComType = MyBase.Columns("qTrailerComType")
-                Me.columnMinInvestment = MyBase.Columns("MinInvestment")
-                Me.columnTrailerRate1 = MyBase.Columns("TrailerRate1")
-                Me.columnTrailerRate2 = MyBase.Columns("TrailerRate2")
             End Sub
         End Class
 
@@ -740,6 +685,10 @@ Namespace RS_TransactionService
                 Me.columnLastKeyInDate = MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 Me.columnLastKeyInBy = MyBase.Columns.Add("LastKeyInBy", GetType(String))
             End Sub
+
+            Public Function NewAccountCalsavo_AttachmentsRow() As AccountCalsavo_AttachmentsRow
+                Return CType(Me.NewRow,AccountCalsavo_AttachmentsRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountCalsavo_AttachmentsRow(builder)
@@ -943,6 +892,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCalsavoHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountCalsavoHstRow)
+                End Get
+            End Property
+
             Public Event AccountCalsavoHstRowChanging As AccountCalsavoHstRowChangeEventHandler
 
             Public Event AccountCalsavoHstRowChanged As AccountCalsavoHstRowChangeEventHandler
@@ -1024,6 +979,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundCalsavoAltFundCodeRow
+                Get
+                    Return CType(Me.Rows(index),FundCalsavoAltFundCodeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundCalsavoAltFundCodeDataTable = CType(MyBase.Clone,FundCalsavoAltFundCodeDataTable)
                 cln.InitVars
@@ -1041,6 +1002,10 @@ Namespace RS_TransactionService
             Private Sub InitClass()
                 Me.columnAltFundCode = MyBase.Columns.Add("AltFundCode", GetType(String))
             End Sub
+
+            Public Function NewFundCalsavoAltFundCodeRow() As FundCalsavoAltFundCodeRow
+                Return CType(Me.NewRow,FundCalsavoAltFundCodeRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundCalsavoAltFundCodeRow(builder)
@@ -1179,6 +1144,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As ClientViewRow
+                Get
+                    Return CType(Me.Rows(index),ClientViewRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As ClientViewDataTable = CType(MyBase.Clone,ClientViewDataTable)
                 cln.InitVars
@@ -1208,6 +1179,10 @@ Namespace RS_TransactionService
                 Me.columnActionRequired = MyBase.Columns.Add("ActionRequired", GetType(Boolean))
                 Me.columnRemarks = MyBase.Columns.Add("Remarks", GetType(String))
             End Sub
+
+            Public Function NewClientViewRow() As ClientViewRow
+                Return CType(Me.NewRow,ClientViewRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ClientViewRow(builder)
@@ -1274,6 +1249,12 @@ Namespace RS_TransactionService
             Public ReadOnly Property DistWTHTaxFlagColumn() As DataColumn
                 Get
                     Return Me.columnDistWTHTaxFlag
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountCATCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountCATCalsavoRow)
                 End Get
             End Property
 
@@ -1347,6 +1328,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As JalraNexypeRow
+                Get
+                    Return CType(Me.Rows(index),JalraNexypeRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As JalraNexypeDataTable = CType(MyBase.Clone,JalraNexypeDataTable)
                 cln.InitVars
@@ -1406,6 +1393,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundStructureCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundStructureCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundStructureCalsavoDataTable = CType(MyBase.Clone,FundStructureCalsavoDataTable)
@@ -1478,6 +1471,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundTypeCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundTypeCalsavoDataTable = CType(MyBase.Clone,FundTypeCalsavoDataTable)
                 cln.InitVars
@@ -1548,6 +1547,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As TrailerComTypeCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),TrailerComTypeCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As TrailerComTypeCalsavoDataTable = CType(MyBase.Clone,TrailerComTypeCalsavoDataTable)
@@ -1631,14 +1636,6 @@ Namespace RS_TransactionService
                 Me.Rows.Add(row)
             End Sub
 
-            Public Overloads Function AddSwitchGroupCalsavoRow(ByVal qSwitchGroup As String, ByVal SwitchFee As Decimal, ByVal MaxSwitchCount As Integer, ByVal LastKeyInDate As Date, ByVal LastKeyInBy As String) As SwitchGroupCalsavoRow
-                Dim rowSwitchGroupCalsavoRow As SwitchGroupCalsavoRow = CType(Me.NewRow,SwitchGroupCalsavoRow)
-                Dim columnValuesArray() As Object = New Object() {qSwitchGroup, SwitchFee, MaxSwitchCount, LastKeyInDate, LastKeyInBy}
-                rowSwitchGroupCalsavoRow.ItemArray = columnValuesArray
-                Me.Rows.Add(rowSwitchGroupCalsavoRow)
-                Return rowSwitchGroupCalsavoRow
-            End Function
-
             Public Overrides Function Clone() As DataTable
                 Dim cln As SwitchGroupCalsavoDataTable = CType(MyBase.Clone,SwitchGroupCalsavoDataTable)
                 cln.InitVars
@@ -1666,6 +1663,10 @@ Namespace RS_TransactionService
                 Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqSwitchGroup}, true))
                 Me.columnqSwitchGroup.AllowDBNull = false
             End Sub
+
+            Public Function NewSwitchGroupCalsavoRow() As SwitchGroupCalsavoRow
+                Return CType(Me.NewRow,SwitchGroupCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New SwitchGroupCalsavoRow(builder)
@@ -1721,6 +1722,12 @@ Namespace RS_TransactionService
             Public ReadOnly Property qBankAccountColumn() As DataColumn
                 Get
                     Return Me.columnqBankAccount
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As BankAccountCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),BankAccountCalsavoRow)
                 End Get
             End Property
 
@@ -1820,6 +1827,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountBeneficialCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),AccountBeneficialCalsavoRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountBeneficialCalsavoDataTable = CType(MyBase.Clone,AccountBeneficialCalsavoDataTable)
                 cln.InitVars
@@ -1839,6 +1852,10 @@ Namespace RS_TransactionService
                 Me.columnqClientCode = MyBase.Columns.Add("qClientCode", GetType(String))
                 Me.columnRelationship = MyBase.Columns.Add("Relationship", GetType(String))
             End Sub
+
+            Public Function NewAccountBeneficialCalsavoRow() As AccountBeneficialCalsavoRow
+                Return CType(Me.NewRow,AccountBeneficialCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountBeneficialCalsavoRow(builder)
@@ -1872,6 +1889,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_AccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_AccountbyFundProcessRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -1921,6 +1944,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As v_AccountClientRow
+                Get
+                    Return CType(Me.Rows(index),v_AccountClientRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As v_AccountClientDataTable = CType(MyBase.Clone,v_AccountClientDataTable)
                 cln.InitVars
@@ -1940,6 +1969,10 @@ Namespace RS_TransactionService
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
             End Sub
+
+            Public Function Newv_AccountClientRow() As v_AccountClientRow
+                Return CType(Me.NewRow,v_AccountClientRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_AccountClientRow(builder)
@@ -1981,6 +2014,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundClassCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundClassCalsavoRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As FundClassCalsavoDataTable = CType(MyBase.Clone,FundClassCalsavoDataTable)
@@ -2045,6 +2084,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_UpdateAccountDormantStatusRow
+                Get
+                    Return CType(Me.Rows(index),sp_UpdateAccountDormantStatusRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2092,6 +2137,12 @@ Namespace RS_TransactionService
             Public ReadOnly Property qFundComCategoryColumn() As DataColumn
                 Get
                     Return Me.columnqFundComCategory
+                End Get
+            End Property
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundComCategoryCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundComCategoryCalsavoRow)
                 End Get
             End Property
 
@@ -2158,6 +2209,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_EOMAccountbyFundProcessRow
+                Get
+                    Return CType(Me.Rows(index),sp_EOMAccountbyFundProcessRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2205,6 +2262,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AccountByFundHstRow
+                Get
+                    Return CType(Me.Rows(index),AccountByFundHstRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As AccountByFundHstDataTable = CType(MyBase.Clone,AccountByFundHstDataTable)
                 cln.InitVars
@@ -2222,6 +2285,10 @@ Namespace RS_TransactionService
             Private Sub InitClass()
                 Me.columnqFundCode = MyBase.Columns.Add("qFundCode", GetType(String))
             End Sub
+
+            Public Function NewAccountByFundHstRow() As AccountByFundHstRow
+                Return CType(Me.NewRow,AccountByFundHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New AccountByFundHstRow(builder)
@@ -2255,6 +2322,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As FundGrpCalsavoRow
+                Get
+                    Return CType(Me.Rows(index),FundGrpCalsavoRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2332,6 +2405,10 @@ Namespace RS_TransactionService
                 Me.columnqFundGrpCode.AllowDBNull = false
                 Me.columnqFundCode.AllowDBNull = false
             End Sub
+
+            Public Function NewFundGrpAssignCalsavoRow() As FundGrpAssignCalsavoRow
+                Return CType(Me.NewRow,FundGrpAssignCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New FundGrpAssignCalsavoRow(builder)

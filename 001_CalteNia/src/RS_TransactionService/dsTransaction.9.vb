@@ -239,6 +239,7 @@ Namespace RS_TransactionService
                 Me.columnLastKeyInDate = MyBase.Columns("LastKeyInDate")
                 Me.columnLastApprovedBy = MyBase.Columns("LastApprovedBy")
                 Me.columnLastApprovedDate = MyBase.Columns("LastApprovedDate")
+                Me.columnFundCoID = MyBase.Columns("FundCoID")
             End Sub
             
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -322,6 +323,8 @@ Namespace RS_TransactionService
                 MyBase.Columns.Add(Me.columnLastApprovedBy)
                 Me.columnLastApprovedDate = New DataColumn("LastApprovedDate", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnLastApprovedDate)
+                Me.columnFundCoID = New DataColumn("FundCoID", GetType(System.String), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundCoID)
                 ' The last argument makes qEventID the table's primary key. FindByqEventID depends
                 ' on this, because Rows.Find needs a primary key.
                 Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqEventID}, true))

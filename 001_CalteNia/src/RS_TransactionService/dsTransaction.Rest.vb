@@ -46,95 +46,8 @@ Namespace RS_TransactionService
         Public Sub New()
             MyBase.New
             Me.BeginInit
-            Me.InitTables
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        ''' Creates the tables the dataset's InitClass relates but does not create itself.
-        Private Sub InitTables()
-            Me.tableAgentTransbyCloseDate = New AgentTransbyCloseDateDataTable()
-            MyBase.Tables.Add(Me.tableAgentTransbyCloseDate)
-            Me.tablesp_GetAveragePrice = New sp_GetAveragePriceDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetAveragePrice)
-            Me.tableUnitTrnReversalView = New UnitTrnReversalViewDataTable()
-            MyBase.Tables.Add(Me.tableUnitTrnReversalView)
-            Me.tableIncomeDistMethodCalsavo = New IncomeDistMethodCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableIncomeDistMethodCalsavo)
-            Me.tableUnitTrn = New UnitTrnDataTable()
-            MyBase.Tables.Add(Me.tableUnitTrn)
-            Me.tableTransferPadView = New TransferPadViewDataTable()
-            MyBase.Tables.Add(Me.tableTransferPadView)
-            Me.tableUnitOrder = New UnitOrderDataTable()
-            MyBase.Tables.Add(Me.tableUnitOrder)
-            Me.tablesp_ClientView = New sp_ClientViewDataTable()
-            MyBase.Tables.Add(Me.tablesp_ClientView)
-            Me.tableUnsettleUnitTran = New UnsettleUnitTranDataTable()
-            MyBase.Tables.Add(Me.tableUnsettleUnitTran)
-            Me.tablepUnitOrderView = New pUnitOrderViewDataTable()
-            MyBase.Tables.Add(Me.tablepUnitOrderView)
-            Me.tablepvPerfFeeEqualisationTrn = New pvPerfFeeEqualisationTrnDataTable()
-            MyBase.Tables.Add(Me.tablepvPerfFeeEqualisationTrn)
-            Me.tableTransactionCodeCalsavo = New TransactionCodeCalsavoDataTable()
-            MyBase.Tables.Add(Me.tableTransactionCodeCalsavo)
-            Me.tablespAutoCreateMaturedFundUROrder = New spAutoCreateMaturedFundUROrderDataTable()
-            MyBase.Tables.Add(Me.tablespAutoCreateMaturedFundUROrder)
-            Me.tablepvUnitOrderDetails = New pvUnitOrderDetailsDataTable()
-            MyBase.Tables.Add(Me.tablepvUnitOrderDetails)
-            Me.tablePerfFeeEqualisationTrn = New PerfFeeEqualisationTrnDataTable()
-            MyBase.Tables.Add(Me.tablePerfFeeEqualisationTrn)
-            Me.tablespGenPerfFeeEqualisation = New spGenPerfFeeEqualisationDataTable()
-            MyBase.Tables.Add(Me.tablespGenPerfFeeEqualisation)
-            Me.tableIncomeDistributionEvent = New IncomeDistributionEventDataTable()
-            MyBase.Tables.Add(Me.tableIncomeDistributionEvent)
-            Me.tablesp_GetFundPrice = New sp_GetFundPriceDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetFundPrice)
-            Me.tablespGenIncomeDistribution = New spGenIncomeDistributionDataTable()
-            MyBase.Tables.Add(Me.tablespGenIncomeDistribution)
-            Me.tablespResetIncomeDistribution = New spResetIncomeDistributionDataTable()
-            MyBase.Tables.Add(Me.tablespResetIncomeDistribution)
-            Me.tableIncomeDistributionUnits = New IncomeDistributionUnitsDataTable()
-            MyBase.Tables.Add(Me.tableIncomeDistributionUnits)
-            Me.tableSettlementTrn = New SettlementTrnDataTable()
-            MyBase.Tables.Add(Me.tableSettlementTrn)
-            Me.tableUnitPricesTrn = New UnitPricesTrnDataTable()
-            MyBase.Tables.Add(Me.tableUnitPricesTrn)
-            Me.tablesp_GetCurrentUnitnValueForRedeemption = New sp_GetCurrentUnitnValueForRedeemptionDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetCurrentUnitnValueForRedeemption)
-            Me.tableSwitchPadWrk = New SwitchPadWrkDataTable()
-            MyBase.Tables.Add(Me.tableSwitchPadWrk)
-            Me.tableSwitchPadWrkView = New SwitchPadWrkViewDataTable()
-            MyBase.Tables.Add(Me.tableSwitchPadWrkView)
-            Me.tablesp_GetSwitchCount = New sp_GetSwitchCountDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetSwitchCount)
-            Me.tableTransferPad = New TransferPadDataTable()
-            MyBase.Tables.Add(Me.tableTransferPad)
-            Me.tableEPF_LoadTransaction = New EPF_LoadTransactionDataTable()
-            MyBase.Tables.Add(Me.tableEPF_LoadTransaction)
-            Me.tableGetEPFTrnCode = New GetEPFTrnCodeDataTable()
-            MyBase.Tables.Add(Me.tableGetEPFTrnCode)
-            Me.tablesp_RollFIFOMethod = New sp_RollFIFOMethodDataTable()
-            MyBase.Tables.Add(Me.tablesp_RollFIFOMethod)
-            Me.tablesp_RollUnitTrnCost = New sp_RollUnitTrnCostDataTable()
-            MyBase.Tables.Add(Me.tablesp_RollUnitTrnCost)
-            Me.tablespComplianceCheck = New spComplianceCheckDataTable()
-            MyBase.Tables.Add(Me.tablespComplianceCheck)
-            Me.tablespEODUpdateReInvUnit = New spEODUpdateReInvUnitDataTable()
-            MyBase.Tables.Add(Me.tablespEODUpdateReInvUnit)
-            Me.tablespIncomeDistAccUnitsDetails = New spIncomeDistAccUnitsDetailsDataTable()
-            MyBase.Tables.Add(Me.tablespIncomeDistAccUnitsDetails)
-            Me.tablespUpAccByFundHistByTranID = New spUpAccByFundHistByTranIDDataTable()
-            MyBase.Tables.Add(Me.tablespUpAccByFundHistByTranID)
-            Me.tablespGetReUnitisationTranID = New spGetReUnitisationTranIDDataTable()
-            MyBase.Tables.Add(Me.tablespGetReUnitisationTranID)
-            Me.tablesp_GetApprovalScreenView = New sp_GetApprovalScreenViewDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetApprovalScreenView)
-            Me.tablespUpPerfFeeEqualisation = New spUpPerfFeeEqualisationDataTable()
-            MyBase.Tables.Add(Me.tablespUpPerfFeeEqualisation)
-            Me.tablesp_GetAccHWM = New sp_GetAccHWMDataTable()
-            MyBase.Tables.Add(Me.tablesp_GetAccHWM)
-            Me.tablepGetCrCnSumbyValueDate = New pGetCrCnSumbyValueDateDataTable()
-            MyBase.Tables.Add(Me.tablepGetCrCnSumbyValueDate)
         End Sub
 
         <Global.System.ComponentModel.Browsable(false),  _
@@ -415,6 +328,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As AgentTransbyCloseDateRow
+                Get
+                    Return CType(Me.Rows(index),AgentTransbyCloseDateRow)
+                End Get
+            End Property
         End Class
 
         Partial Public Class AgentTransbyCloseDateRow
@@ -486,6 +405,10 @@ Namespace RS_TransactionService
                 Me.columnTTLUnits = MyBase.Columns.Add("TTLUnits", GetType(Decimal))
                 Me.columnTTLCost = MyBase.Columns.Add("TTLCost", GetType(Decimal))
             End Sub
+
+            Public Function Newsp_GetAveragePriceRow() As sp_GetAveragePriceRow
+                Return CType(Me.NewRow,sp_GetAveragePriceRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New sp_GetAveragePriceRow(builder)
@@ -584,6 +507,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As UnitTrnReversalViewRow
+                Get
+                    Return CType(Me.Rows(index),UnitTrnReversalViewRow)
+                End Get
+            End Property
+
             Public Event UnitTrnReversalViewRowChanging As UnitTrnReversalViewRowChangeEventHandler
 
             Public Event UnitTrnReversalViewRowChanged As UnitTrnReversalViewRowChangeEventHandler
@@ -666,6 +595,10 @@ Namespace RS_TransactionService
                 Me.columnKeyInDate = MyBase.Columns.Add("KeyInDate", GetType(Date))
                 Me.columnKeyInBy = MyBase.Columns.Add("KeyInBy", GetType(String))
             End Sub
+
+            Public Function NewIncomeDistMethodCalsavoRow() As IncomeDistMethodCalsavoRow
+                Return CType(Me.NewRow,IncomeDistMethodCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New IncomeDistMethodCalsavoRow(builder)
@@ -861,6 +794,10 @@ Namespace RS_TransactionService
                 Me.columnFullTransfer = MyBase.Columns.Add("FullTransfer", GetType(String))
             End Sub
 
+            Public Function NewTransferPadViewRow() As TransferPadViewRow
+                Return CType(Me.NewRow,TransferPadViewRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New TransferPadViewRow(builder)
             End Function
@@ -1004,6 +941,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As UnitOrderRow
+                Get
+                    Return CType(Me.Rows(index),UnitOrderRow)
+                End Get
+            End Property
+
             Public Event UnitOrderRowChanging As UnitOrderRowChangeEventHandler
 
             Public Event UnitOrderRowChanged As UnitOrderRowChangeEventHandler
@@ -1060,6 +1003,12 @@ Namespace RS_TransactionService
         End Class
 
         Partial Public Class sp_ClientViewDataTable
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_ClientViewRow
+                Get
+                    Return CType(Me.Rows(index),sp_ClientViewRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As sp_ClientViewDataTable = CType(MyBase.Clone,sp_ClientViewDataTable)
@@ -1229,6 +1178,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As UnsettleUnitTranRow
+                Get
+                    Return CType(Me.Rows(index),UnsettleUnitTranRow)
+                End Get
+            End Property
+
             Public Event UnsettleUnitTranRowChanging As UnsettleUnitTranRowChangeEventHandler
 
             Public Event UnsettleUnitTranRowChanged As UnsettleUnitTranRowChangeEventHandler
@@ -1333,6 +1288,12 @@ Namespace RS_TransactionService
         End Class
 
         Partial Public Class pUnitOrderViewDataTable
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As pUnitOrderViewRow
+                Get
+                    Return CType(Me.Rows(index),pUnitOrderViewRow)
+                End Get
+            End Property
 
             Public Overrides Function Clone() As DataTable
                 Dim cln As pUnitOrderViewDataTable = CType(MyBase.Clone,pUnitOrderViewDataTable)
@@ -1696,6 +1657,10 @@ Namespace RS_TransactionService
                 Me.columnMsg = MyBase.Columns.Add("Msg", GetType(String))
             End Sub
 
+            Public Function NewspAutoCreateMaturedFundUROrderRow() As spAutoCreateMaturedFundUROrderRow
+                Return CType(Me.NewRow,spAutoCreateMaturedFundUROrderRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New spAutoCreateMaturedFundUROrderRow(builder)
             End Function
@@ -1967,6 +1932,12 @@ Namespace RS_TransactionService
                 Me.InitVars
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spGenPerfFeeEqualisationRow
+                Get
+                    Return CType(Me.Rows(index),spGenPerfFeeEqualisationRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -1999,6 +1970,8 @@ Namespace RS_TransactionService
         End Class
 
         Partial Public Class IncomeDistributionEventDataTable
+
+            Private columnFundCoID As DataColumn
 
             Public Sub New()
                 MyBase.New
@@ -2226,6 +2199,12 @@ Namespace RS_TransactionService
             Public ReadOnly Property LastApprovedDateColumn() As DataColumn
                 Get
                     Return Me.columnLastApprovedDate
+                End Get
+            End Property
+
+            Public ReadOnly Property FundCoIDColumn() As DataColumn
+                Get
+                    Return Me.columnFundCoID
                 End Get
             End Property
         End Class
@@ -2563,6 +2542,15 @@ Namespace RS_TransactionService
                     Me(Me.tableIncomeDistributionEvent.LastApprovedDateColumn) = value
                 End Set
             End Property
+
+            Public Property FundCoID() As String
+                Get
+                    Return CType(Me(Me.tableIncomeDistributionEvent.FundCoIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tableIncomeDistributionEvent.FundCoIDColumn) = value
+                End Set
+            End Property
         End Class
 
         Public Class IncomeDistributionEventRowChangeEvent
@@ -2603,6 +2591,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetFundPriceRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetFundPriceRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2638,6 +2632,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spGenIncomeDistributionRow
+                Get
+                    Return CType(Me.Rows(index),spGenIncomeDistributionRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2675,6 +2675,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spResetIncomeDistributionRow
+                Get
+                    Return CType(Me.Rows(index),spResetIncomeDistributionRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2710,6 +2716,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As IncomeDistributionUnitsRow
+                Get
+                    Return CType(Me.Rows(index),IncomeDistributionUnitsRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2758,6 +2770,12 @@ Namespace RS_TransactionService
                 End Get
             End Property
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As SettlementTrnRow
+                Get
+                    Return CType(Me.Rows(index),SettlementTrnRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As SettlementTrnDataTable = CType(MyBase.Clone,SettlementTrnDataTable)
                 cln.InitVars
@@ -2775,6 +2793,10 @@ Namespace RS_TransactionService
             Private Sub InitClass()
                 Me.columnqTranID = MyBase.Columns.Add("qTranID", GetType(String))
             End Sub
+
+            Public Function NewSettlementTrnRow() As SettlementTrnRow
+                Return CType(Me.NewRow,SettlementTrnRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New SettlementTrnRow(builder)
@@ -2808,6 +2830,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As UnitPricesTrnRow
+                Get
+                    Return CType(Me.Rows(index),UnitPricesTrnRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -2889,6 +2917,10 @@ Namespace RS_TransactionService
                 Me.columnTotalValues = MyBase.Columns.Add("TotalValues", GetType(Decimal))
             End Sub
 
+            Public Function Newsp_GetCurrentUnitnValueForRedeemptionRow() As sp_GetCurrentUnitnValueForRedeemptionRow
+                Return CType(Me.NewRow,sp_GetCurrentUnitnValueForRedeemptionRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New sp_GetCurrentUnitnValueForRedeemptionRow(builder)
             End Function
@@ -2940,6 +2972,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As SwitchPadWrkRow
+                Get
+                    Return CType(Me.Rows(index),SwitchPadWrkRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -2975,6 +3013,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As SwitchPadWrkViewRow
+                Get
+                    Return CType(Me.Rows(index),SwitchPadWrkViewRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3012,6 +3056,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetSwitchCountRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetSwitchCountRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3047,6 +3097,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As TransferPadRow
+                Get
+                    Return CType(Me.Rows(index),TransferPadRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3084,6 +3140,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As EPF_LoadTransactionRow
+                Get
+                    Return CType(Me.Rows(index),EPF_LoadTransactionRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3119,6 +3181,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As GetEPFTrnCodeRow
+                Get
+                    Return CType(Me.Rows(index),GetEPFTrnCodeRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3156,6 +3224,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_RollFIFOMethodRow
+                Get
+                    Return CType(Me.Rows(index),sp_RollFIFOMethodRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3191,6 +3265,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_RollUnitTrnCostRow
+                Get
+                    Return CType(Me.Rows(index),sp_RollUnitTrnCostRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3272,6 +3352,10 @@ Namespace RS_TransactionService
                 Me.columnBreachDesc = MyBase.Columns.Add("BreachDesc", GetType(String))
             End Sub
 
+            Public Function NewspComplianceCheckRow() As spComplianceCheckRow
+                Return CType(Me.NewRow,spComplianceCheckRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New spComplianceCheckRow(builder)
             End Function
@@ -3323,6 +3407,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spEODUpdateReInvUnitRow
+                Get
+                    Return CType(Me.Rows(index),spEODUpdateReInvUnitRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3364,6 +3454,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spIncomeDistAccUnitsDetailsRow
+                Get
+                    Return CType(Me.Rows(index),spIncomeDistAccUnitsDetailsRow)
+                End Get
+            End Property
+
             Public Overrides Function Clone() As DataTable
                 Dim cln As spIncomeDistAccUnitsDetailsDataTable = CType(MyBase.Clone,spIncomeDistAccUnitsDetailsDataTable)
                 cln.InitVars
@@ -3381,6 +3477,10 @@ Namespace RS_TransactionService
             Private Sub InitClass()
                 Me.columnDistWTHTaxFlag = MyBase.Columns.Add("DistWTHTaxFlag", GetType(Boolean))
             End Sub
+
+            Public Function NewspIncomeDistAccUnitsDetailsRow() As spIncomeDistAccUnitsDetailsRow
+                Return CType(Me.NewRow,spIncomeDistAccUnitsDetailsRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New spIncomeDistAccUnitsDetailsRow(builder)
@@ -3414,6 +3514,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spUpAccByFundHistByTranIDRow
+                Get
+                    Return CType(Me.Rows(index),spUpAccByFundHistByTranIDRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3451,6 +3557,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spGetReUnitisationTranIDRow
+                Get
+                    Return CType(Me.Rows(index),spGetReUnitisationTranIDRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3486,6 +3598,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetApprovalScreenViewRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetApprovalScreenViewRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub
@@ -3523,6 +3641,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As spUpPerfFeeEqualisationRow
+                Get
+                    Return CType(Me.Rows(index),spUpPerfFeeEqualisationRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3559,6 +3683,12 @@ Namespace RS_TransactionService
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_GetAccHWMRow
+                Get
+                    Return CType(Me.Rows(index),sp_GetAccHWMRow)
+                End Get
+            End Property
+
             Friend Sub InitVars()
             End Sub
 
@@ -3594,6 +3724,12 @@ Namespace RS_TransactionService
                 MyBase.New
                 TypedDataSetSupport.CopyTableSettings(Me, table)
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As pGetCrCnSumbyValueDateRow
+                Get
+                    Return CType(Me.Rows(index),pGetCrCnSumbyValueDateRow)
+                End Get
+            End Property
 
             Friend Sub InitVars()
             End Sub

@@ -51,10 +51,20 @@ Namespace RS_UtilitiesService
                 Me.EndInit
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As ClosingDateHstRow
+                Get
+                    Return CType(Me.Rows(index),ClosingDateHstRow)
+                End Get
+            End Property
+
             Private Sub InitClass()
                 MyBase.Columns.Add("ClosingDate", GetType(Date))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("ClosingDate")}
             End Sub
+
+            Public Function NewClosingDateHstRow() As ClosingDateHstRow
+                Return CType(Me.NewRow,ClosingDateHstRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ClosingDateHstRow(builder)
@@ -393,6 +403,12 @@ Namespace RS_UtilitiesService
                 Me.TableName = "GlobalCalsavoView"
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As GlobalCalsavoViewRow
+                Get
+                    Return CType(Me.Rows(index),GlobalCalsavoViewRow)
+                End Get
+            End Property
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New GlobalCalsavoViewRow(builder)
             End Function
@@ -433,6 +449,10 @@ Namespace RS_UtilitiesService
                 MyBase.Columns.Add("Sequence", GetType(Integer))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qScriptID")}
             End Sub
+
+            Public Function NewProcessSequenceCalsavoRow() As ProcessSequenceCalsavoRow
+                Return CType(Me.NewRow,ProcessSequenceCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New ProcessSequenceCalsavoRow(builder)
@@ -479,9 +499,13 @@ Namespace RS_UtilitiesService
                 MyBase.Columns.Add("ComHolidayDesc", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
-                MyBase.Columns.Add("ComHolidayDate", GetType(Date))
+                MyBase.Columns.Add("ComHolidayDate", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("ComHolidayDate")}
             End Sub
+
+            Public Function NewaaAAACommonHolidayCalsavoRow() As aaAAACommonHolidayCalsavoRow
+                Return CType(Me.NewRow,aaAAACommonHolidayCalsavoRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New aaAAACommonHolidayCalsavoRow(builder)
@@ -526,9 +550,9 @@ Namespace RS_UtilitiesService
                 End Set
             End Property
 
-            Public Property ComHolidayDate() As Date
+            Public Property ComHolidayDate() As String
                 Get
-                    Return CType(Me("ComHolidayDate"),Date)
+                    Return CType(Me("ComHolidayDate"),String)
                 End Get
                 Set
                     Me("ComHolidayDate") = value
@@ -790,6 +814,10 @@ Namespace RS_UtilitiesService
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("HolidayDate")}
             End Sub
 
+            Public Function NewaaAAAHolidayCalsavoRow() As aaAAAHolidayCalsavoRow
+                Return CType(Me.NewRow,aaAAAHolidayCalsavoRow)
+            End Function
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New aaAAAHolidayCalsavoRow(builder)
             End Function
@@ -854,9 +882,19 @@ Namespace RS_UtilitiesService
                 Me.EndInit
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_ClosingDateHstFormatRow
+                Get
+                    Return CType(Me.Rows(index),sp_ClosingDateHstFormatRow)
+                End Get
+            End Property
+
             Private Sub InitClass()
                 MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
+
+            Public Function Newsp_ClosingDateHstFormatRow() As sp_ClosingDateHstFormatRow
+                Return CType(Me.NewRow,sp_ClosingDateHstFormatRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New sp_ClosingDateHstFormatRow(builder)
@@ -883,6 +921,12 @@ Namespace RS_UtilitiesService
                 Me.TableName = "sp_ComponentDefaultLookUp"
             End Sub
 
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_ComponentDefaultLookUpRow
+                Get
+                    Return CType(Me.Rows(index),sp_ComponentDefaultLookUpRow)
+                End Get
+            End Property
+
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New sp_ComponentDefaultLookUpRow(builder)
             End Function
@@ -907,6 +951,12 @@ Namespace RS_UtilitiesService
                 MyBase.New
                 Me.TableName = "sp_DynamicLoopUp"
             End Sub
+
+            Default Public ReadOnly Property Item(ByVal index As Integer) As sp_DynamicLoopUpRow
+                Get
+                    Return CType(Me.Rows(index),sp_DynamicLoopUpRow)
+                End Get
+            End Property
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New sp_DynamicLoopUpRow(builder)
@@ -949,6 +999,10 @@ Namespace RS_UtilitiesService
                 MyBase.Columns.Add("Description1", GetType(String))
                 MyBase.Columns.Add("CurrSequence", GetType(Integer))
             End Sub
+
+            Public Function Newv_GlobalSequenceRow() As v_GlobalSequenceRow
+                Return CType(Me.NewRow,v_GlobalSequenceRow)
+            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
                 Return New v_GlobalSequenceRow(builder)
