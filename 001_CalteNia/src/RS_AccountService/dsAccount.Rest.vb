@@ -1,5 +1,6 @@
-' Rest of the generated typed dataset dsAccount (namespace RS_AccountService): the tables, rows and members that
-' its other pieces refer to but no piece declares. Columns as the pieces and their callers use them.
+' Rest of the generated typed dataset dsAccount (namespace RS_AccountService): the tables, rows and
+' members that its other pieces refer to but no piece declares. Columns as the pieces and their
+' callers use them.
 Option Strict Off
 Option Explicit On
 

@@ -1,18 +1,17 @@
-' Typed dataset dsGeneralCALSAVO (namespace RS_GeneralService), written from its callers in CalteNia and UnitReg: only the
-' tables, columns and members they use. Tables that the callers only pass along have no columns
-' of their own; a table read from the server takes the columns its data carries.
+' Typed dataset dsGeneralCALSAVO (namespace RS_GeneralService), written from its callers in CalteNia and
+' UnitReg: only the tables, columns and members they use. Tables that the callers only pass
+' along have no columns of their own; a table read from the server takes the columns its data
+' carries.
 Option Strict Off
 Option Explicit On
 
 Imports System.Data
-Imports System.Xml.Schema
 
 Namespace RS_GeneralService
 
     <Global.System.Serializable()>  _
     Partial Public Class dsGeneralCALSAVO
         Inherits DataSet
-
 
         Public Sub New()
             MyBase.New
@@ -651,12 +650,12 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qCPCode", GetType(String))
                 MyBase.Columns.Add("CPName", GetType(String))
                 MyBase.Columns.Add("CPType", GetType(Integer))
                 MyBase.Columns.Add("Address", GetType(String))
                 MyBase.Columns.Add("Tel", GetType(String))
                 MyBase.Columns.Add("Mobile", GetType(String))
-                MyBase.Columns.Add("qCPCode", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qCPCode")}
@@ -681,6 +680,15 @@ Namespace RS_GeneralService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property qCPCode() As String
+                Get
+                    Return CType(Me("qCPCode"),String)
+                End Get
+                Set
+                    Me("qCPCode") = value
+                End Set
+            End Property
 
             Public Property CPName() As String
                 Get
@@ -727,15 +735,6 @@ Namespace RS_GeneralService
                 End Set
             End Property
 
-            Public Property qCPCode() As String
-                Get
-                    Return CType(Me("qCPCode"),String)
-                End Get
-                Set
-                    Me("qCPCode") = value
-                End Set
-            End Property
-
             Public Property KeyInDate() As Date
                 Get
                     Return CType(Me("KeyInDate"),Date)
@@ -773,8 +772,8 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
-                MyBase.Columns.Add("CurrencyDesc", GetType(String))
                 MyBase.Columns.Add("qCurrCode", GetType(String))
+                MyBase.Columns.Add("CurrencyDesc", GetType(String))
                 MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 MyBase.Columns.Add("LastKeyInBy", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qCurrCode")}
@@ -800,21 +799,21 @@ Namespace RS_GeneralService
                 MyBase.New(rb)
             End Sub
 
-            Public Property CurrencyDesc() As String
-                Get
-                    Return CType(Me("CurrencyDesc"),String)
-                End Get
-                Set
-                    Me("CurrencyDesc") = value
-                End Set
-            End Property
-
             Public Property qCurrCode() As String
                 Get
                     Return CType(Me("qCurrCode"),String)
                 End Get
                 Set
                     Me("qCurrCode") = value
+                End Set
+            End Property
+
+            Public Property CurrencyDesc() As String
+                Get
+                    Return CType(Me("CurrencyDesc"),String)
+                End Get
+                Set
+                    Me("CurrencyDesc") = value
                 End Set
             End Property
 
@@ -1333,12 +1332,12 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
-                MyBase.Columns.Add("BuyRate", GetType(Decimal))
-                MyBase.Columns.Add("SellRate", GetType(Decimal))
                 MyBase.Columns.Add("CurrencyDate", GetType(Date))
                 MyBase.Columns.Add("qCommodityCurrID", GetType(String))
                 MyBase.Columns.Add("qPriceCurrID", GetType(String))
                 MyBase.Columns.Add("FXSource", GetType(String))
+                MyBase.Columns.Add("BuyRate", GetType(Decimal))
+                MyBase.Columns.Add("SellRate", GetType(Decimal))
                 MyBase.Columns.Add("CalcType", GetType(Integer))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
@@ -1364,24 +1363,6 @@ Namespace RS_GeneralService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
-
-            Public Property BuyRate() As Decimal
-                Get
-                    Return CType(Me("BuyRate"),Decimal)
-                End Get
-                Set
-                    Me("BuyRate") = value
-                End Set
-            End Property
-
-            Public Property SellRate() As Decimal
-                Get
-                    Return CType(Me("SellRate"),Decimal)
-                End Get
-                Set
-                    Me("SellRate") = value
-                End Set
-            End Property
 
             Public Property CurrencyDate() As Date
                 Get
@@ -1416,6 +1397,24 @@ Namespace RS_GeneralService
                 End Get
                 Set
                     Me("FXSource") = value
+                End Set
+            End Property
+
+            Public Property BuyRate() As Decimal
+                Get
+                    Return CType(Me("BuyRate"),Decimal)
+                End Get
+                Set
+                    Me("BuyRate") = value
+                End Set
+            End Property
+
+            Public Property SellRate() As Decimal
+                Get
+                    Return CType(Me("SellRate"),Decimal)
+                End Get
+                Set
+                    Me("SellRate") = value
                 End Set
             End Property
 
@@ -1465,6 +1464,7 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qPrefix", GetType(String))
                 MyBase.Columns.Add("PrcModDesc", GetType(String))
                 MyBase.Columns.Add("PrefixSep", GetType(String))
                 MyBase.Columns.Add("FinYear", GetType(Integer))
@@ -1474,7 +1474,6 @@ Namespace RS_GeneralService
                 MyBase.Columns.Add("NoOfYear", GetType(Integer))
                 MyBase.Columns.Add("ResetByYear", GetType(Boolean))
                 MyBase.Columns.Add("ResetByMth", GetType(Boolean))
-                MyBase.Columns.Add("qPrefix", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qPrefix")}
@@ -1499,6 +1498,15 @@ Namespace RS_GeneralService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property qPrefix() As String
+                Get
+                    Return CType(Me("qPrefix"),String)
+                End Get
+                Set
+                    Me("qPrefix") = value
+                End Set
+            End Property
 
             Public Property PrcModDesc() As String
                 Get
@@ -1581,15 +1589,6 @@ Namespace RS_GeneralService
                 End Set
             End Property
 
-            Public Property qPrefix() As String
-                Get
-                    Return CType(Me("qPrefix"),String)
-                End Get
-                Set
-                    Me("qPrefix") = value
-                End Set
-            End Property
-
             Public Property KeyInDate() As Date
                 Get
                     Return CType(Me("KeyInDate"),Date)
@@ -1627,8 +1626,8 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
-                MyBase.Columns.Add("EffectiveDate", GetType(Date))
                 MyBase.Columns.Add("qTaxCode", GetType(String))
+                MyBase.Columns.Add("EffectiveDate", GetType(Date))
                 MyBase.Columns.Add("Rate", GetType(Decimal))
                 MyBase.Columns.Add("Fix", GetType(Decimal))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
@@ -1656,21 +1655,21 @@ Namespace RS_GeneralService
                 MyBase.New(rb)
             End Sub
 
-            Public Property EffectiveDate() As Date
-                Get
-                    Return CType(Me("EffectiveDate"),Date)
-                End Get
-                Set
-                    Me("EffectiveDate") = value
-                End Set
-            End Property
-
             Public Property qTaxCode() As String
                 Get
                     Return CType(Me("qTaxCode"),String)
                 End Get
                 Set
                     Me("qTaxCode") = value
+                End Set
+            End Property
+
+            Public Property EffectiveDate() As Date
+                Get
+                    Return CType(Me("EffectiveDate"),Date)
+                End Get
+                Set
+                    Me("EffectiveDate") = value
                 End Set
             End Property
 

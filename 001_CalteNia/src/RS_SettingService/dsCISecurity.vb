@@ -1,18 +1,17 @@
-' Typed dataset dsCISecurity (namespace RS_SettingService), written from its callers in CalteNia and UnitReg: only the
-' tables, columns and members they use. Tables that the callers only pass along have no columns
-' of their own; a table read from the server takes the columns its data carries.
+' Typed dataset dsCISecurity (namespace RS_SettingService), written from its callers in CalteNia and
+' UnitReg: only the tables, columns and members they use. Tables that the callers only pass
+' along have no columns of their own; a table read from the server takes the columns its data
+' carries.
 Option Strict Off
 Option Explicit On
 
 Imports System.Data
-Imports System.Xml.Schema
 
 Namespace RS_SettingService
 
     <Global.System.Serializable()>  _
     Partial Public Class dsCISecurity
         Inherits DataSet
-
 
         Public Sub New()
             MyBase.New
@@ -422,12 +421,12 @@ Namespace RS_SettingService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("S_Name", GetType(String))
                 MyBase.Columns.Add("S_Value", GetType(String))
                 MyBase.Columns.Add("S_Title", GetType(String))
                 MyBase.Columns.Add("S_CaptionLine", GetType(String))
                 MyBase.Columns.Add("S_SC_ID", GetType(Integer))
                 MyBase.Columns.Add("S_ST_ID", GetType(Integer))
-                MyBase.Columns.Add("S_Name", GetType(String))
                 MyBase.Columns.Add("S_PutLineAfter", GetType(Integer))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("S_Name")}
             End Sub
@@ -451,6 +450,15 @@ Namespace RS_SettingService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property S_Name() As String
+                Get
+                    Return CType(Me("S_Name"),String)
+                End Get
+                Set
+                    Me("S_Name") = value
+                End Set
+            End Property
 
             Public Property S_Value() As String
                 Get
@@ -494,15 +502,6 @@ Namespace RS_SettingService
                 End Get
                 Set
                     Me("S_ST_ID") = value
-                End Set
-            End Property
-
-            Public Property S_Name() As String
-                Get
-                    Return CType(Me("S_Name"),String)
-                End Get
-                Set
-                    Me("S_Name") = value
                 End Set
             End Property
 

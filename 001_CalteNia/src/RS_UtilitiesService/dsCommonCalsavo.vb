@@ -1,18 +1,17 @@
-' Typed dataset dsCommonCalsavo (namespace RS_UtilitiesService), written from its callers in CalteNia and UnitReg: only the
-' tables, columns and members they use. Tables that the callers only pass along have no columns
-' of their own; a table read from the server takes the columns its data carries.
+' Typed dataset dsCommonCalsavo (namespace RS_UtilitiesService), written from its callers in CalteNia and
+' UnitReg: only the tables, columns and members they use. Tables that the callers only pass
+' along have no columns of their own; a table read from the server takes the columns its data
+' carries.
 Option Strict Off
 Option Explicit On
 
 Imports System.Data
-Imports System.Xml.Schema
 
 Namespace RS_UtilitiesService
 
     <Global.System.Serializable()>  _
     Partial Public Class dsCommonCalsavo
         Inherits DataSet
-
 
         Public Sub New()
             MyBase.New
@@ -101,9 +100,9 @@ Namespace RS_UtilitiesService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qCompanyID", GetType(String))
                 MyBase.Columns.Add("CurrSequence", GetType(Integer))
                 MyBase.Columns.Add("EODLock", GetType(Boolean))
-                MyBase.Columns.Add("qCompanyID", GetType(String))
                 MyBase.Columns.Add("Description", GetType(String))
                 MyBase.Columns.Add("Address", GetType(String))
                 MyBase.Columns.Add("PostCode", GetType(String))
@@ -151,6 +150,15 @@ Namespace RS_UtilitiesService
                 MyBase.New(rb)
             End Sub
 
+            Public Property qCompanyID() As String
+                Get
+                    Return CType(Me("qCompanyID"),String)
+                End Get
+                Set
+                    Me("qCompanyID") = value
+                End Set
+            End Property
+
             Public Property CurrSequence() As Integer
                 Get
                     Return CType(Me("CurrSequence"),Integer)
@@ -166,15 +174,6 @@ Namespace RS_UtilitiesService
                 End Get
                 Set
                     Me("EODLock") = value
-                End Set
-            End Property
-
-            Public Property qCompanyID() As String
-                Get
-                    Return CType(Me("qCompanyID"),String)
-                End Get
-                Set
-                    Me("qCompanyID") = value
                 End Set
             End Property
 
@@ -496,10 +495,10 @@ Namespace RS_UtilitiesService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("ComHolidayDate", GetType(String))
                 MyBase.Columns.Add("ComHolidayDesc", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
-                MyBase.Columns.Add("ComHolidayDate", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("ComHolidayDate")}
             End Sub
 
@@ -522,6 +521,15 @@ Namespace RS_UtilitiesService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property ComHolidayDate() As String
+                Get
+                    Return CType(Me("ComHolidayDate"),String)
+                End Get
+                Set
+                    Me("ComHolidayDate") = value
+                End Set
+            End Property
 
             Public Property ComHolidayDesc() As String
                 Get
@@ -547,15 +555,6 @@ Namespace RS_UtilitiesService
                 End Get
                 Set
                     Me("KeyInBy") = value
-                End Set
-            End Property
-
-            Public Property ComHolidayDate() As String
-                Get
-                    Return CType(Me("ComHolidayDate"),String)
-                End Get
-                Set
-                    Me("ComHolidayDate") = value
                 End Set
             End Property
         End Class
@@ -807,10 +806,10 @@ Namespace RS_UtilitiesService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("HolidayDate", GetType(Date))
                 MyBase.Columns.Add("HolidayDesc", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
-                MyBase.Columns.Add("HolidayDate", GetType(Date))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("HolidayDate")}
             End Sub
 
@@ -833,6 +832,15 @@ Namespace RS_UtilitiesService
             Friend Sub New(ByVal rb As DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property HolidayDate() As Date
+                Get
+                    Return CType(Me("HolidayDate"),Date)
+                End Get
+                Set
+                    Me("HolidayDate") = value
+                End Set
+            End Property
 
             Public Property HolidayDesc() As String
                 Get
@@ -858,15 +866,6 @@ Namespace RS_UtilitiesService
                 End Get
                 Set
                     Me("KeyInBy") = value
-                End Set
-            End Property
-
-            Public Property HolidayDate() As Date
-                Get
-                    Return CType(Me("HolidayDate"),Date)
-                End Get
-                Set
-                    Me("HolidayDate") = value
                 End Set
             End Property
         End Class
