@@ -55,7 +55,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://appserver.example:8733/URServer")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8733/URServer")>  _
         Public Property BaseWebServiceAddress() As String
             Get
                 Return CType(Me("BaseWebServiceAddress"),String)
