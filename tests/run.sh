@@ -12,7 +12,7 @@ if [ -f "$server" ]; then
     mono "$server" http://127.0.0.1:8733/URServer "$data" < <(sleep infinity) > "$data/server.log" 2>&1 &
     pid=$!
     trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
-    for i in $(seq 1 60); do grep -q "ready" "$data/server.log" 2>/dev/null && break; sleep 1; done
+    for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
     export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_DATA="$data"
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)

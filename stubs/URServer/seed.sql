@@ -45,3 +45,7 @@ CREATE VIEW IF NOT EXISTS v_UserRole AS
 CREATE VIEW IF NOT EXISTS v_RolePermission AS
     SELECT RP.qRole, RP.qControlName, R.Title, P.ControlDescription
     FROM RolePermission RP INNER JOIN Role R ON R.qRole = RP.qRole INNER JOIN Permission P ON P.qControlName = RP.qControlName;
+
+-- The typed _UserRestrictedPassword table names no column; SettingService.GetRSTPasswordByName
+-- matches the restricted password here.
+CREATE TABLE IF NOT EXISTS _UserRestrictedPassword (Password TEXT PRIMARY KEY);

@@ -1,0 +1,99 @@
+' Test harness: runs the program's windows on one UI thread, as the program does, and answers the
+' modal windows it opens (message boxes and dialogs) in the order the test queued the answers.
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+
+Public Module Ui
+    Private ReadOnly answers As New Queue(Of Action(Of Form))
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private host As Control
+    ''' <summary>The texts of the message boxes shown since the last Reset, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    Sub New()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                host = New Control()
+                                host.CreateControl()
+                                Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+                                AddHandler timer.Tick, AddressOf Poll
+                                timer.Start()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits for it; its exception is rethrown.</summary>
+    Public Sub Run(ByVal action As Action)
+        Dim err As Exception = Nothing
+        host.Invoke(New MethodInvoker(Sub()
+                                          Try
+                                              action()
+                                          Catch ex As Exception
+                                              err = ex
+                                          End Try
+                                      End Sub))
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>The next modal window is handed to the handler (fill it, click its buttons).</summary>
+    Public Sub WhenModal(ByVal handler As Action(Of Form))
+        answers.Enqueue(handler)
+    End Sub
+
+    ''' <summary>The next modal window (a message box) is closed with this answer.</summary>
+    Public Sub Answer(ByVal result As DialogResult)
+        answers.Enqueue(Sub(f) f.DialogResult = result)
+    End Sub
+
+    Public Sub Reset()
+        answers.Clear()
+        Messages.Clear()
+    End Sub
+
+    ''' <summary>Lets the UI thread handle pending events (timers, BeginInvoke) for a while.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        While Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Sub Poll(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Not f.Visible OrElse Not seen.Add(f) Then Continue For
+            Dim text As String = MessageText(f)
+            If text IsNot Nothing Then Messages.Add(text)
+            If answers.Count > 0 Then
+                answers.Dequeue()(f)
+            Else
+                ' Nothing queued for this window: a message is acknowledged, a dialog cancelled.
+                If text Is Nothing Then Messages.Add("unexpected dialog " & f.GetType().Name)
+                f.DialogResult = If(text Is Nothing, DialogResult.Cancel, DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    Private Function MessageText(ByVal f As Form) As String
+        Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        If fi IsNot Nothing Then Return CStr(fi.GetValue(f))
+        If f.GetType().Name.Contains("MessageBox") Then Return String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+        Return Nothing
+    End Function
+
+    ''' <summary>The first control of type T below the parent (the tab page a screen opened on, ...).</summary>
+    Public Function Find(Of T As Control)(ByVal parent As Control) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T Then Return CType(c, T)
+            Dim inner As T = Find(Of T)(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+End Module
