@@ -11,7 +11,9 @@ Public Module Ui
     ''' <summary>The texts of the message boxes shown since the last Reset, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
 
-    Sub New()
+    ''' <summary>Starts the UI thread (not from a type initializer: its thread reads this module).</summary>
+    Private Sub EnsureStarted()
+        If host IsNot Nothing Then Return
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
                                 host = New Control()
@@ -30,6 +32,7 @@ Public Module Ui
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is rethrown.</summary>
     Public Sub Run(ByVal action As Action)
+        EnsureStarted()
         Dim err As Exception = Nothing
         host.Invoke(New MethodInvoker(Sub()
                                           Try
@@ -66,6 +69,7 @@ Public Module Ui
     End Sub
 
     Private Sub Poll(ByVal sender As Object, ByVal e As EventArgs)
+        If Environment.GetEnvironmentVariable("UI_TRACE") IsNot Nothing Then Console.Error.WriteLine("poll " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Modal & ":" & x.Visible)))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Not seen.Add(f) Then Continue For
             Dim text As String = MessageText(f)
