@@ -17,7 +17,7 @@ if [ -f "$server" ]; then
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-xvfb-run -a mono "$runner" tests/UnitReg.Tests/bin/Debug/UnitReg.Tests.dll -parallel none > tests/last-run.txt 2>&1
+timeout 2400 xvfb-run -a mono "$runner" tests/UnitReg.Tests/bin/Debug/UnitReg.Tests.dll -parallel none > tests/last-run.txt 2>&1
 rc=$?
 set -e
 cat tests/last-run.txt

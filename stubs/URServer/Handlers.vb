@@ -13,7 +13,11 @@ Public Module Handlers
         {"SettingService", GetType(SettingOps)},
         {"UtilitiesService", GetType(UtilitiesOps)},
         {"GeneralService", GetType(GeneralOps)},
-        {"AgentService", GetType(AgentOps)}}
+        {"AgentService", GetType(AgentOps)},
+        {"AccountService", GetType(AccountOps)},
+        {"TransactionService", GetType(TransactionOps)},
+        {"ProcessingService", GetType(ProcessingOps)},
+        {"ReportingService", GetType(ReportingOps)}}
 
     Public Function Run(ByVal c As OpCall) As Object
         Dim holder As Type = Nothing

@@ -4,7 +4,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 Imports CalteNia.RS_SecurityService
 
-Public Module SecurityOps
+Partial Public Module SecurityOps
 
     Public Function GetServerTime(ByVal c As OpCall) As Object
         Return Now
@@ -113,7 +113,7 @@ Public Module SecurityOps
 
 End Module
 
-Public Module SettingOps
+Partial Public Module SettingOps
 
     Public Function HashPassword(ByVal c As OpCall) As Object
         Return SecurityOps.HashPassword(c.Str("passwordToHash"), c.Str("key"))

@@ -3,7 +3,7 @@
 ' carry table names, column lists, criteria or SQL, run on the store (SqlText translates them).
 Imports System.Text.RegularExpressions
 
-Public Module UtilitiesOps
+Partial Public Module UtilitiesOps
 
     Public Function G_dtSysNow(ByVal c As OpCall) As Object
         Return Now
@@ -221,7 +221,7 @@ Public Module UtilitiesOps
 
 End Module
 
-Public Module GeneralOps
+Partial Public Module GeneralOps
 
     ''' <summary>The report definitions of a group; "AllReports" gives every one.</summary>
     Public Function GetReportTreeView(ByVal c As OpCall) As Object
@@ -244,7 +244,7 @@ Public Module GeneralOps
 
 End Module
 
-Public Module AgentOps
+Partial Public Module AgentOps
 
     Public Function DeleteAgentCommCategory(ByVal c As OpCall) As Object
         Return Store.Execute("DELETE FROM AgentComCategoryCalsavo WHERE qAgentComCategory = @p0", c.Str("v_sAgentComm"))

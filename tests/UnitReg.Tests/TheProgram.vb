@@ -2,6 +2,7 @@
 ' FormLogin, then the main window), against the server stand-in that tests/run.sh starts.
 Imports System.Collections.ObjectModel
 Imports System.Reflection
+Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.ApplicationServices
 
 Public Module TheProgram
@@ -40,5 +41,15 @@ Public Module TheProgram
     Public Function Main() As UnitReg.FormUnitRegMain
         If mainWindow Is Nothing OrElse mainWindow.IsDisposed Then mainWindow = Start(AdminUser, AdminPassword)
         Return mainWindow
+    End Function
+
+    ''' <summary>Clicks a ribbon item of the main window and returns the screen that it opened.</summary>
+    Public Function Open(Of T As Control)(ByVal item As DevExpress.XtraBars.BarItem) As T
+        item.PerformClick()
+        For Each child As Form In Main().MdiChildren
+            Dim screen As T = Ui.Find(Of T)(child)
+            If screen IsNot Nothing Then Return screen
+        Next
+        Throw New InvalidOperationException(item.Caption & " opened no " & GetType(T).Name)
     End Function
 End Module

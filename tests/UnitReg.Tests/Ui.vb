@@ -34,13 +34,14 @@ Public Module Ui
     Public Sub Run(ByVal action As Action)
         EnsureStarted()
         Dim err As Exception = Nothing
-        host.Invoke(New MethodInvoker(Sub()
-                                          Try
-                                              action()
-                                          Catch ex As Exception
-                                              err = ex
-                                          End Try
-                                      End Sub))
+        Dim done As IAsyncResult = host.BeginInvoke(New MethodInvoker(Sub()
+                                                                          Try
+                                                                              action()
+                                                                          Catch ex As Exception
+                                                                              err = ex
+                                                                          End Try
+                                                                      End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish within 3 minutes")
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
