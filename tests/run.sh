@@ -9,11 +9,11 @@ server=stubs/URServer/bin/Debug/URServer.exe
 pid=""
 if [ -f "$server" ]; then
     data=$(mktemp -d)
-    mono "$server" http://127.0.0.1:8733/URServer "$data" < <(sleep infinity) > "$data/server.log" 2>&1 &
+    mono "$server" http://127.0.0.1:8733/URServer "$data" < /dev/null > "$data/server.log" 2>&1 &
     pid=$!
     trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
-    export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_DATA="$data"
+    export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_EXE="$PWD/$server"
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e

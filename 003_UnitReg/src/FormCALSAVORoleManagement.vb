@@ -359,7 +359,7 @@ Public Class FormCALSAVORoleManagement
                             dtReportPermission.Rows.Add(oDr)
                         Else
                             'Update only
-                            dtReportPermission.Select("qRole = '" & m_Code & "' AND qRepId = '" & oreportNode("qItemId") & "'")(0).IsAllowed = oreportNode.Checked
+                            dtReportPermission.Select("qRole = '" & m_Code & "' AND qRepId = '" & oreportNode("qItemId") & "'")(0)("IsAllowed") = oreportNode.Checked
                         End If
                     Next
                 Else
@@ -372,7 +372,7 @@ Public Class FormCALSAVORoleManagement
                         dtReportPermission.Rows.Add(oDr)
                     Else
                         'Update only
-                        dtReportPermission.Select("qRole = '" & m_Code & "' AND qRepId = '" & osubFolder("qItemId") & "'")(0).IsAllowed = osubFolder.Checked
+                        dtReportPermission.Select("qRole = '" & m_Code & "' AND qRepId = '" & osubFolder("qItemId") & "'")(0)("IsAllowed") = osubFolder.Checked
                     End If
                 End If
             Next

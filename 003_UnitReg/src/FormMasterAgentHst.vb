@@ -214,7 +214,7 @@ Public Class FormMasterAgentHst
             If m_AgentCode = "" Then
                 Dim Rank As Integer = 0
 
-                Rank = URServices.UtilitiesService.GetDesc("Rank", "AgentCalsavo", "qAgentCode", sender.editvalue)
+                Rank = URServices.UtilitiesService.GetDesc("Rank", "AgentCalsavo", "qAgentCode", sender.editvalue, "")
 
                 Select Case UCase(sender.name)
                     Case "CMBAGENTCODE"

@@ -35,7 +35,6 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UcHomeMasterAgentHst Then
     Private Sub BBIAgentPair_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentPair.ItemClick
         Try
             Dim _Uc As New UcHomeMasterAgentHst
@@ -44,7 +43,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBIAccountUpload_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountUpload.ItemClick
         Try
@@ -95,14 +93,12 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_FormCALSAVOProcessSequence Then
     Private Sub BBIProcessSequence_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIProcessSequence.ItemClick
         ' This screen opens modally through ShowDialog rather than as a tab. The ribbon window
         ' stays blocked until the dialog closes.
         Dim _FrmProcessSeq As New FormCALSAVOProcessSequence
         _FrmProcessSeq.ShowDialog()
     End Sub
-#End If
 
 #If SCREEN_UcHomeIntegration Then
     Private Sub BBIIntegration_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIntegration.ItemClick
@@ -115,7 +111,6 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcHomeCALSAVOFundGrp Then
     Private Sub BBIFundGrp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundGrp.ItemClick
         Try
             Dim _Uc As New UcHomeCALSAVOFundGrp
@@ -124,7 +119,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
 #If SCREEN_UcHomePerfFeeEqualisation Then
     Private Sub BBIPerfFeeEqualisation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIPerfFeeEqualisation.ItemClick
@@ -161,7 +155,6 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcHomeCALSAVOTaxRate Then
     Private Sub BBITaxRate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITaxRate.ItemClick
         Try
             Dim _Uc As New UcHomeCALSAVOTaxRate
@@ -170,5 +163,4 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 End Class

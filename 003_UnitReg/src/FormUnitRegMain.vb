@@ -81,7 +81,6 @@ Partial Public Class FormUnitRegMain
         Application.Exit()
     End Sub
 
-#If SCREEN_UcHomeOrderScreen Then
     Private Sub BBIOrderScreen_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIOrderScreen.ItemClick
         ' Every click builds a new control instance and passes it with its caption to
         ' FormHome.AddUC. Screens from the Home ribbon go to FormHome. Only the Crystal and Excel
@@ -89,7 +88,6 @@ Partial Public Class FormUnitRegMain
         Dim OrderUc As New UcHomeOrderScreen
         FormHome.AddUC(OrderUc, "Order Screen")
     End Sub
-#End If
 
 #If SCREEN_UcHomeMultiApproval Then
     Private Sub BBIMultiApproval_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIMultiApproval.ItemClick
@@ -140,26 +138,20 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoBank, "Bank Account CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOCampaign Then
     Private Sub BBICampaign_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICampaign.ItemClick
         Dim CalsavoCampaign As New UcHomeCALSAVOCampaign
         FormHome.AddUC(CalsavoCampaign, "Campaign CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOChargeCode Then
     Private Sub BBIChargeCode_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIChargeCode.ItemClick
         Dim CalsavoCharge As New UcHomeCALSAVOChargeCode
         FormHome.AddUC(CalsavoCharge, "Charge Code CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOCurrency Then
     Private Sub BBICurrency_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICurrency.ItemClick
         Dim CalsavoCurrency As New UcHomeCALSAVOCurrency
         FormHome.AddUC(CalsavoCurrency, "Currency CALSAVO")
     End Sub
-#End If
 
     Private Sub BBIReportCALSAVO_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIReportCALSAVO.ItemClick
         Dim CalsavoCrystalReport As New UcHomeCALSAVOReport
@@ -173,26 +165,20 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcHomeCALSAVOFundClass Then
     Private Sub BBIFundClass_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundClass.ItemClick
         Dim CalsavoFundClass As New UcHomeCALSAVOFundClass
         FormHome.AddUC(CalsavoFundClass, "Fund Class CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOFundStructure Then
     Private Sub BBIFundStructure_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundStructure.ItemClick
         Dim CalsavoFundStructure As New UcHomeCALSAVOFundStructure
         FormHome.AddUC(CalsavoFundStructure, "Fund Structure CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOFundType Then
     Private Sub BBIFundType_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundType.ItemClick
         Dim CalsavoFundType As New UcHomeCALSAVOFundType
         FormHome.AddUC(CalsavoFundType, "Fund Type CALSAVO")
     End Sub
-#End If
 
 #If SCREEN_UcHomeCALSAVOAccount Then
     Private Sub BBIAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccount.ItemClick
@@ -206,12 +192,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(AccountListing, "Account Listing Screen")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOAgent Then
     Private Sub BBIAgent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgent.ItemClick
         Dim CalsavoAgent As New UcHomeCALSAVOAgent
         FormHome.AddUC(CalsavoAgent, "Agent CALSAVO")
     End Sub
-#End If
 
     Private Sub BBIAgency_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgency.ItemClick
         Dim CalsavoAgency As New UCHomeCALSAVOAgency
@@ -228,19 +212,15 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(AgentListing, "Agent Listing")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOClient Then
     Private Sub BBIClient_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClient.ItemClick
         Dim CalsavoClient As New UcHomeCALSAVOClient
         FormHome.AddUC(CalsavoClient, "Client CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOJalraNexype Then
     Private Sub BBIJalraNexype_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIJalraNexype.ItemClick
         Dim CalsavoJalraNexype As New UcHomeCALSAVOJalraNexype
         FormHome.AddUC(CalsavoJalraNexype, "Client Type CALSAVO")
     End Sub
-#End If
 
 #If SCREEN_UcHomeCALSAVOCommissionChart Then
     Private Sub BBICommission_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICommissionChart.ItemClick
@@ -254,52 +234,40 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoCompany, "Company CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOCommissionRelationship Then
     Private Sub BBICommissionRelationship_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICommissionRelationship.ItemClick
         Dim CommissionRelationship As New UcHomeCALSAVOCommissionRelationship
         FormHome.AddUC(CommissionRelationship, "Commission Relationship CALSAVO")
     End Sub
-#End If
 
     Private Sub BBIAgentComCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentComCategory.ItemClick
         Dim AgentCommisionCategory As New UcHomeCALSAVOAgentCommisionCategory
         FormHome.AddUC(AgentCommisionCategory, "Agent Commission Category CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOFundCommissionCategory Then
     Private Sub BBIFundComCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundComCategory.ItemClick
         Dim FundCommissionCategory As New UcHomeCALSAVOFundCommissionCategory
         FormHome.AddUC(FundCommissionCategory, "Fund Commission Category CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOBenchMark Then
     Private Sub BBIBenchmark_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIBenchmark.ItemClick
         Dim BenchMark As New UcHomeCALSAVOBenchMark
         FormHome.AddUC(BenchMark, "Benchmark CALSAVO")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOUserManagement Then
     Private Sub BBIUser_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUser.ItemClick
         Dim UserMgmt As New UcHomeCALSAVOUserManagement
         FormHome.AddUC(UserMgmt, "User Management")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVORoleManagement Then
     Private Sub BBIRole_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIRole.ItemClick
         Dim RoleMgmt As New UcHomeCALSAVORoleManagement
         FormHome.AddUC(RoleMgmt, "Role Management")
     End Sub
-#End If
 
-#If SCREEN_UcHomeCALSAVOPermission Then
     Private Sub BBIPermission_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIPermission.ItemClick
         Dim PermissionMgmt As New UcHomeCALSAVOPermission
         FormHome.AddUC(PermissionMgmt, "Permission Management")
     End Sub
-#End If
 
 #If SCREEN_UcReportCrystalReport Then
     Private Sub BBICrystalReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICrystalReport.ItemClick
@@ -366,19 +334,15 @@ Partial Public Class FormUnitRegMain
         Dim AgentType As New UCHomeCALSAVOAgentType
         FormHome.AddUC(AgentType, "Agent Type")
     End Sub
-#If SCREEN_UCHomeCALSAVOSubAgentType Then
     Private Sub BBISubAgentType_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISubAgentType.ItemClick
         Dim AgentType As New UCHomeCALSAVOSubAgentType
         FormHome.AddUC(AgentType, "Sub Agent Type")
     End Sub
-#End If
 
-#If SCREEN_UcHomeGlobal Then
     Private Sub BBIGlobalCalsavo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIGlobalCalsavo.ItemClick
         Dim UcGlobal As New UcHomeGlobal
         FormHome.AddUC(UcGlobal, "Global Calsavo")
     End Sub
-#End If
 
     Private Sub BBIGlobalSettingCalsavo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIGlobalSettingCalsavo.ItemClick
         Try
@@ -437,12 +401,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(UcAgentFundTrailer, "Agent Fund Trailer")
     End Sub
 #End If
-#If SCREEN_UcHomeCALSAVOHoliday Then
     Private Sub BBIHoliday_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIHoliday.ItemClick
         Dim UcCALSAVOHoliday As New UcHomeCALSAVOHoliday
         FormHome.AddUC(UcCALSAVOHoliday, "Holiday")
     End Sub
-#End If
 
     Private Sub BBISettlementTrn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISettlementTrn.ItemClick
         Dim UcSimpleSettlement As New UcRPSimpleSettlement
@@ -531,7 +493,6 @@ Partial Public Class FormUnitRegMain
         Return exit_result
     End Function
 
-#If SCREEN_FormUserSessionManagement Then
     Private Sub BBIUserSessionManagement_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUserSessionManagement.ItemClick
         Try
             Dim childform As New FormUserSessionManagement
@@ -540,7 +501,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     ''' <summary>
     ''' This handler and the ones below it catch construction errors and report them through

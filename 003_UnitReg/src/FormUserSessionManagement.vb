@@ -68,6 +68,18 @@ Public Class FormUserSessionManagement
         UpdateGrid()
     End Sub
 
+    ''' <summary>
+    ''' Runs on the lookup's thread once a machine name has come back: the grid is refreshed on the
+    ''' form's thread, so the unbound column reads the cached name.
+    ''' </summary>
+    Private Sub UpdateGrid()
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(AddressOf UpdateGrid))
+            Exit Sub
+        End If
+        GridUserSession.RefreshData()
+    End Sub
+
     Private Function resolveHostName(ipaddress As String) As String
         Dim name As String
         Try

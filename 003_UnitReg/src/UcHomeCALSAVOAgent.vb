@@ -53,7 +53,13 @@ Public Class UcHomeCALSAVOAgent
     Private Sub BtnDelete_Click(sender As Object, e As EventArgs) Handles BtnDelete.Click
         Try
             Dim aFocusIndex As Integer = GridView1.FocusedRowHandle
-
+            If aFocusIndex > -1 Then
+                Dim aCode As String = CStr(GridView1.GetDataRow(aFocusIndex).Item("qAgentCode"))
+                If MessageBox.Show("Confirm Delete " & aCode & "?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                    URServices.AgentService.DeleteAgentSdfbyAgentCode(aCode)
+                    LoadGrid()
+                End If
+            End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try

@@ -413,7 +413,7 @@ Public Class UcHomeCALSAVOHoliday
                             insertCount += 1
                         Else
                             existing(0).HolidayDesc = T_HolidayDesc
-                            existing(0).KeyInBy = SecurityManager.CurrentUser.qUserID
+                            existing(0).KeyInBy = CalteNia.SecurityManager.CurrentUser.qUserID
                             existing(0).KeyInDate = URServices.UtilitiesService.G_dtSysNow
                             URServices.UtilitiesService.UpdatePublicHolidayCalsavo(existing)
                             updateCount += 1

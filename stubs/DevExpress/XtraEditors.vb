@@ -1141,6 +1141,12 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Checked list over Items or a DataSource; a row of a bound list is its DataRowView.</summary>
     Public Class CheckedListBoxControl : Inherits CheckedListBox
         Implements ISupportInitialize
+        ''' <summary>The items as DevExpress gives them: Items.Add(value, state), Items(i).Value and .CheckState.</summary>
+        Public Shadows ReadOnly Property Items As CheckedListBoxItemCollection
+            Get
+                Return New CheckedListBoxItemCollection(Me)
+            End Get
+        End Property
         Public ReadOnly Property Appearance As New AppearanceObject
         Private _ttc As ToolTipController
         Public Sub New()
@@ -1157,10 +1163,10 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Function GetItem(index As Integer) As Object
-            Return Items(index)
+            Return MyBase.Items(index)
         End Function
         Public Function GetItemValue(index As Integer) As Object
-            Dim it = Items(index)
+            Dim it = MyBase.Items(index)
             Return If(String.IsNullOrEmpty(ValueMember), it, RepositoryItemLookUpEditBase.GetFieldValue(it, ValueMember))
         End Function
         Public Property ToolTipController As ToolTipController
@@ -1175,6 +1181,54 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+    End Class
+
+    Public Class CheckedListBoxItemCollection
+        Private ReadOnly _owner As CheckedListBox
+        Public Sub New(owner As CheckedListBox)
+            _owner = owner
+        End Sub
+        Default Public ReadOnly Property Item(index As Integer) As CheckedListBoxItem
+            Get
+                Return New CheckedListBoxItem(_owner, index)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _owner.Items.Count
+            End Get
+        End Property
+        Public Function Add(value As Object, state As CheckState) As Integer
+            Return _owner.Items.Add(value, state)
+        End Function
+        Public Function Add(value As Object) As Integer
+            Return _owner.Items.Add(value)
+        End Function
+        Public Sub Clear()
+            _owner.Items.Clear()
+        End Sub
+    End Class
+
+    ''' <summary>One item of a CheckedListBoxControl: its value and its check state in the list.</summary>
+    Public Class CheckedListBoxItem
+        Private ReadOnly _owner As CheckedListBox
+        Private ReadOnly _index As Integer
+        Public Sub New(owner As CheckedListBox, index As Integer)
+            _owner = owner : _index = index
+        End Sub
+        Public ReadOnly Property Value As Object
+            Get
+                Return _owner.Items(_index)
+            End Get
+        End Property
+        Public Property CheckState As CheckState
+            Get
+                Return _owner.GetItemCheckState(_index)
+            End Get
+            Set(v As CheckState)
+                _owner.SetItemCheckState(_index, v)
+            End Set
+        End Property
     End Class
 
     Public Class SplitGroupPanel : Inherits Panel

@@ -132,7 +132,7 @@ Partial Public Module SettingOps
     ''' <summary>The settings whose category has SC_Type = sType (GLOBAL, SECURITY, OTHER ...).</summary>
     Public Function GetSettingBySettingType(ByVal c As OpCall) As Object
         Return Store.Query(CType(c.NewResult(), DataTable),
-            "SELECT S.* FROM [_Setting] S INNER JOIN [_SettingCategory] C ON C.SC_ID = S.S_SC_ID WHERE C.SC_Type = @p0 COLLATE NOCASE", c.Str("sType"))
+            "SELECT S.* FROM [_Setting] S INNER JOIN [_SettingCategory] C ON C.SC_ID = S.S_SC_ID WHERE C.SC_Type = @p0 COLLATE NOCASE OR (@p0 = 'OTHER' AND C.SC_Type = 'GLOBAL')", c.Str("sType"))
     End Function
 
     ''' <summary>

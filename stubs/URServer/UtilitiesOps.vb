@@ -27,7 +27,7 @@ Partial Public Module UtilitiesOps
     End Function
 
     Public Function GetALLColDT(ByVal c As OpCall) As Object
-        Return Lookup(c)
+        Return Lookup(c, True)
     End Function
 
     Public Function GetLookUpData(ByVal c As OpCall) As Object
@@ -35,12 +35,13 @@ Partial Public Module UtilitiesOps
     End Function
 
     ''' <summary>
-    ''' SELECT columns FROM table: v_sColumnsList ("a|b" or "a, b"; empty = all), v_sTableName (a
-    ''' table or a join), v_sKey searched (LIKE) in the columns v_sFilterBy names (default: the listed
-    ''' columns), v_sCriteria added to the WHERE, v_sOrderBy the order.
+    ''' SELECT columns FROM table: v_sColumnsList ("a|b" or "a, b"; empty = all; GetALLColDT gives
+    ''' all columns and searches the listed ones), v_sTableName (a table or a join), v_sKey searched
+    ''' (LIKE) in the columns v_sFilterBy names (default: the listed columns), v_sCriteria added to
+    ''' the WHERE, v_sOrderBy the order.
     ''' </summary>
-    Private Function Lookup(ByVal c As OpCall) As DataTable
-        Dim sql As String = "SELECT " & SqlText.ColumnList(c.Str("v_sColumnsList")) & " FROM " & SqlText.Translate(c.Str("v_sTableName"))
+    Private Function Lookup(ByVal c As OpCall, Optional ByVal allColumns As Boolean = False) As DataTable
+        Dim sql As String = "SELECT " & If(allColumns, "*", SqlText.ColumnList(c.Str("v_sColumnsList"))) & " FROM " & SqlText.Translate(c.Str("v_sTableName"))
         Dim where As New List(Of String)
         Dim values As New List(Of Object)
         If c.Str("v_sKey").Trim() <> "" Then
@@ -202,7 +203,7 @@ Partial Public Module UtilitiesOps
     Public Function GetProcessSequecebyRootScript(ByVal c As OpCall) As Object
         Dim roots As String() = c.Str("v_sRootScript").Split("|"c)
         Return Store.Fill(CType(c.NewResult(), DataTable),
-                          "RootScript IN (" & String.Join(", ", roots.Select(Function(r, i) "@p" & i)) & ") ORDER BY Sequence", roots)
+                          "RootScript IN (" & String.Join(", ", roots.Select(Function(r, i) "@p" & i)) & ") AND Sequence > 0 ORDER BY Sequence", roots)
     End Function
 
     ''' <summary>

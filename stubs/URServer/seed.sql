@@ -36,7 +36,7 @@ CREATE TABLE IF NOT EXISTS UserAuthenticationLog (qLogID INTEGER PRIMARY KEY AUT
 
 -- Views the client reads as tables.
 CREATE VIEW IF NOT EXISTS v_GlobalSequence AS
-    SELECT G.qCompanyID, G.Description, G.BizDate, G.EODLock, P.qScriptID AS Description1, G.CurrSequence
+    SELECT G.qCompanyID, G.Description, G.BizDate, G.EODLock, COALESCE(P.qScriptID, '') AS Description1, G.CurrSequence
     FROM GlobalCalsavo G LEFT JOIN ProcessSequenceCalsavo P ON P.Sequence = G.CurrSequence;
 
 CREATE VIEW IF NOT EXISTS v_UserRole AS
@@ -49,3 +49,78 @@ CREATE VIEW IF NOT EXISTS v_RolePermission AS
 -- The typed _UserRestrictedPassword table names no column; SettingService.GetRSTPasswordByName
 -- matches the restricted password here.
 CREATE TABLE IF NOT EXISTS _UserRestrictedPassword (Password TEXT PRIMARY KEY);
+
+-- Processes (Ops Process): the typed UnitPricesTrn, SwitchPadWrk and TransferPad tables name no
+-- column; their columns are those the screens' grids show (UcHomeSwitchingProcess,
+-- UCHomeTransferringProcess) and the enquiry's SQL reads (UCHomeEnquiry).
+CREATE TABLE IF NOT EXISTS UnitPricesTrn (qFundCode TEXT, ValueDate DATETIME, UnitPrice REAL, LastKeyInBy TEXT,
+    LastKeyInDate DATETIME, PRIMARY KEY (qFundCode, ValueDate));
+CREATE TABLE IF NOT EXISTS SwitchPadWrk (qSwitchID TEXT PRIMARY KEY, qAccountCode TEXT, qAgentCode TEXT, AccDate DATETIME,
+    ValueDate DATETIME, SettleDate DATETIME, qFundFrom TEXT, UnitFrom NUMERIC, ValueFrom NUMERIC, AccDateTo DATETIME,
+    ValueDateTo DATETIME, SettleDateTo DATETIME, qFundTo TEXT, UnitTo NUMERIC, UPFrCharRate REAL, UPFrCharAmt NUMERIC,
+    SwitchFee NUMERIC, SwitchFeeGST NUMERIC, status TEXT, statusTo TEXT, FullSwitch BOOLEAN, TransMode TEXT,
+    BreachFlag SMALLINT, BreachDesc TEXT, LastKeyInBy TEXT, LastKeyInDate DATETIME, LastApprovedBy TEXT, LastApprovedDate DATETIME);
+CREATE TABLE IF NOT EXISTS TransferPad (qTranID TEXT PRIMARY KEY, qFundCode TEXT, AccountFrom TEXT, AgentFrom TEXT,
+    AccountTo TEXT, AgentTo TEXT, AccDate DATETIME, ValueDate DATETIME, Units NUMERIC, Value NUMERIC, TransferFee NUMERIC,
+    TransferFeeGST NUMERIC, status TEXT, ExcludeCost BOOLEAN, FullTransfer BOOLEAN, LastKeyInBy TEXT, LastKeyInDate DATETIME,
+    LastApprovedBy TEXT, LastApprovedDate DATETIME);
+
+-- Company, codes and settings (Ops Company): the batch scripts in their global order (the home
+-- tab names the one of CurrSequence; FormCALSAVOProcessSequence reorders them, Sequence 0 = not
+-- run), the attribute codes the screens look up, and the countries and states of the company and
+-- holiday screens (CountryCalsavo/StateCalsavo have no typed table).
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('SodStart', 'SOD', 1);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('SodComplete', 'SOD', 2);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EodStart', 'EOD', 3);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EodComplete', 'EOD', 4);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EomStart', 'EOM', 5);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EomComplete', 'EOM', 6);
+INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('AGCommCalcBasis', 's20');
+INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('DistType', 's20');
+INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('FXSource', 's20');
+INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('MaxSettLagType', 's20');
+CREATE TABLE IF NOT EXISTS CountryCalsavo (qCountryID TEXT PRIMARY KEY, CountryName TEXT);
+CREATE TABLE IF NOT EXISTS StateCalsavo (qCountryID TEXT, qStateID TEXT, StateName TEXT, PRIMARY KEY (qCountryID, qStateID));
+INSERT OR IGNORE INTO CountryCalsavo (qCountryID, CountryName) VALUES ('MY', 'Malaysia');
+INSERT OR IGNORE INTO StateCalsavo (qCountryID, qStateID, StateName) VALUES ('MY', 'KUL', 'Kuala Lumpur');
+INSERT OR IGNORE INTO StateCalsavo (qCountryID, qStateID, StateName) VALUES ('MY', 'SGR', 'Selangor');
+
+-- Reports and e-mail (Ops Report): the running number of e-mail settings (FormEmailSetting, "STT");
+-- the administrator's role may run every report defined (RoleReportPermission); the typed
+-- _EmailNotification table names no column: the e-mail log the server keeps of the mail it sends
+-- (GeneralService.SendMailListWithGenerateCrystalReport, Email_GetLog, Email_RefreshEmailStatus).
+INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
+    ResetByYear, ResetByMth, KeyInDate, KeyInBy)
+VALUES ('STT', 'Email Setting', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
+CREATE TRIGGER IF NOT EXISTS ReportWizardAdminRight AFTER INSERT ON ReportWizardCalsavo
+    WHEN NOT EXISTS (SELECT 1 FROM RoleReportPermission WHERE qRole = 'ADMIN' AND qRepId = NEW.qRepID)
+    BEGIN INSERT INTO RoleReportPermission (qRole, qRepId, IsAllowed) VALUES ('ADMIN', NEW.qRepID, 1); END;
+CREATE TABLE IF NOT EXISTS _EmailNotification (qEmailID INTEGER PRIMARY KEY AUTOINCREMENT, qAccountCode TEXT,
+    qClientCode TEXT, ReportType TEXT, EmailTo TEXT, EmailCc TEXT, EmailSubject TEXT, EmailBody TEXT, Attachment TEXT,
+    EmailHost TEXT, EmailPort INT, Status TEXT, StatusRemark TEXT, SentDate DATETIME, KeyInBy TEXT);
+
+-- Fund and money static data (OpsFund): the typed FundGrpCalsavo table names no column; its
+-- columns are those UcHomeCALSAVOFundGrp lists and FormCALSAVOFundGrp saves.
+CREATE TABLE IF NOT EXISTS FundGrpCalsavo (qFundGrpCode TEXT PRIMARY KEY, Description TEXT, LastKeyInDate DATETIME,
+    LastKeyInBy TEXT);
+
+-- The company's global row as FormGlobal reads it back (its typed row takes no empty values).
+UPDATE GlobalCalsavo SET Address = '', PostCode = '', City = '', State = '', Country = 'MY', Tel = '', Fax = '',
+    RptPathStr = '', RollCheckDate = '2026-01-02 00:00:00', GSTRegDate = '2026-01-02 00:00:00', GSTRegNo = '',
+    CompanyLogo = X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082' WHERE qCompanyID = 'C001' AND Address IS NULL;
+
+-- Agents and commissions (OpsAgent): two agents of an agency with their month-end accounts, which
+-- only the month-end process writes; the Agent Listing enquiry shows them.
+INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10SAG', 'A10 Seed Agency', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgencyCode, Rank, Status, qCompanyID, LastKeyInDate, LastKeyInBy)
+VALUES ('A10S1', 'A10 Seed Agent One', 'A10SAG', 1, 'Active', 'C001', '2026-01-02 00:00:00', 'admin'),
+       ('A10S2', 'A10 Seed Agent Two', 'A10SAG', 2, 'Active', 'C001', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
+VALUES ('2026-11-30 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
+       ('2026-11-30 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
+
+-- FormGlobalSetting shows the "OTHER" settings on the tabs of the GLOBAL categories.
+UPDATE _SettingCategory SET SC_Type = 'GLOBAL' WHERE SC_ID = 3 AND SC_Type = 'OTHER';
+INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('ExcelCopyFromShareFolder', 'Copy Excel reports from the shared folder', 1, 3, 'False');
+INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('WebUrlCrystalReportWebViewer', 'Crystal report web viewer address', 1, 1, '');
+INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SCAT', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');

@@ -6,15 +6,17 @@ Imports System.Windows.Forms
 
 Public Module Ui
     Private ReadOnly answers As New Queue(Of Action(Of Form))
-    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly seen As New Dictionary(Of Form, Date)
     Private host As Control
+    Private uiThread As Threading.Thread
     ''' <summary>The texts of the message boxes shown since the last Reset, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
 
     ''' <summary>Starts the UI thread (not from a type initializer: its thread reads this module).</summary>
     Private Sub EnsureStarted()
-        If host IsNot Nothing Then Return
+        If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
         Dim ready As New ManualResetEvent(False)
+        seen.Clear()
         Dim t As New Thread(Sub()
                                 host = New Control()
                                 host.CreateControl()
@@ -28,6 +30,7 @@ Public Module Ui
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        uiThread = t
     End Sub
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is rethrown.</summary>
@@ -43,6 +46,18 @@ Public Module Ui
                                                                       End Sub))
         If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish within 3 minutes")
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>True when the program ended its UI thread (Application.Exit) within the time.</summary>
+    Public Function ProgramEnded(ByVal milliseconds As Integer) As Boolean
+        Return uiThread.Join(milliseconds)
+    End Function
+
+    ''' <summary>Clicks the close button of a tab page, as the mouse does.</summary>
+    Public Sub ClickCloseButton(ByVal tabs As TabControl, ByVal index As Integer)
+        Dim r As Drawing.Rectangle = tabs.GetTabRect(index)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, r.Right - 9, r.Top + r.Height \ 2, 0)
+        tabs.GetType().GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tabs, New Object() {click})
     End Sub
 
     ''' <summary>The next modal window is handed to the handler (fill it, click its buttons).</summary>
@@ -72,11 +87,25 @@ Public Module Ui
     Private Sub Poll(ByVal sender As Object, ByVal e As EventArgs)
         If Environment.GetEnvironmentVariable("UI_TRACE") IsNot Nothing Then Console.Error.WriteLine("poll " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Modal & ":" & x.Visible)))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse Not seen.Add(f) Then Continue For
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If seen.ContainsKey(f) Then
+                ' A modal window its handler left open is cancelled after a while, so a failing
+                ' test does not hold the UI thread.
+                If Now > seen(f).AddSeconds(20) Then
+                    Messages.Add("left open " & f.GetType().Name)
+                    seen(f) = Date.MaxValue.AddDays(-1)
+                    f.DialogResult = DialogResult.Cancel
+                End If
+                Continue For
+            End If
+            seen(f) = Now
             Dim text As String = MessageText(f)
             If text IsNot Nothing Then Messages.Add(text)
             If answers.Count > 0 Then
-                answers.Dequeue()(f)
+                ' Run after this tick: Mono does not raise the timer again while a tick runs, and
+                ' the handler may open further modal windows.
+                Dim handler As Action(Of Form) = answers.Dequeue()
+                host.BeginInvoke(New MethodInvoker(Sub() handler(f)))
             Else
                 ' Nothing queued for this window: a message is acknowledged, a dialog cancelled.
                 If text Is Nothing Then Messages.Add("unexpected dialog " & f.GetType().Name)

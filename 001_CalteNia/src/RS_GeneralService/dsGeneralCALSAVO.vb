@@ -152,7 +152,9 @@ Namespace RS_GeneralService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("AttributeCode", GetType(String))
                 MyBase.Columns.Add("AttributeCodeType", GetType(String))
+                Me.PrimaryKey = New DataColumn() {MyBase.Columns("AttributeCode")}
             End Sub
 
             Public Function NewAttributeCodeCalsavoRow() As AttributeCodeCalsavoRow

@@ -495,11 +495,12 @@ Namespace RS_UtilitiesService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qCountryID", GetType(String))
                 MyBase.Columns.Add("ComHolidayDate", GetType(String))
                 MyBase.Columns.Add("ComHolidayDesc", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
-                Me.PrimaryKey = New DataColumn() {MyBase.Columns("ComHolidayDate")}
+                Me.PrimaryKey = New DataColumn() {MyBase.Columns("qCountryID"), MyBase.Columns("ComHolidayDate")}
             End Sub
 
             Public Function NewaaAAACommonHolidayCalsavoRow() As aaAAACommonHolidayCalsavoRow
@@ -806,11 +807,13 @@ Namespace RS_UtilitiesService
             End Property
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qCountryID", GetType(String))
+                MyBase.Columns.Add("qStateID", GetType(String))
                 MyBase.Columns.Add("HolidayDate", GetType(Date))
                 MyBase.Columns.Add("HolidayDesc", GetType(String))
                 MyBase.Columns.Add("KeyInDate", GetType(Date))
                 MyBase.Columns.Add("KeyInBy", GetType(String))
-                Me.PrimaryKey = New DataColumn() {MyBase.Columns("HolidayDate")}
+                Me.PrimaryKey = New DataColumn() {MyBase.Columns("qCountryID"), MyBase.Columns("qStateID"), MyBase.Columns("HolidayDate")}
             End Sub
 
             Public Function NewaaAAAHolidayCalsavoRow() As aaAAAHolidayCalsavoRow

@@ -1,0 +1,285 @@
+' Part of the stand-in for the application server (URServer): the processes (booking of orders,
+' switching, transferring, SOD/EOD batch, month end, rolling of costs) and the reads of their
+' screens. Each applies the state change its name and the screens' later reads imply, computed
+' from the stored orders, pads, prices (UnitPricesTrn) and holdings (UnitTrn).
+
+Partial Public Module TransactionOps
+
+    ''' <summary>The orders of a value date and fund ("%%": all) whose status is none of v_sStatus ("X|N|C").</summary>
+    Public Function GetUnitOrderByValueDateNFilterOutStatus(ByVal c As OpCall) As Object
+        Dim out As String() = c.Str("v_sStatus").Split("|"c)
+        Dim values As New List(Of Object) From {CDate(c.Arg("v_dtValueDate")).Date, c.Str("v_sFundCode")}
+        values.AddRange(out)
+        Return Store.Query(CType(c.NewResult(), DataTable),
+            "SELECT O.*, A.AccountName, A.OriAccCode FROM UnitOrder O LEFT JOIN AccountCalsavo A ON A.qAccountCode = O.qAccountCode " &
+            "WHERE date(O.ValueDate) = date(@p0) AND O.qFundCode LIKE @p1 AND IFNULL(O.Status, '') NOT IN (" &
+            String.Join(", ", out.Select(Function(s, i) "@p" & (i + 2))) & ") ORDER BY O.qOrderID", values.ToArray())
+    End Function
+
+    ''' <summary>The switch pads whose switch-out (status, AccDate) or switch-in (statusTo, AccDateTo) is of v_sStatus and due by v_sAccDate.</summary>
+    Public Function GetSwitchpadby2AccDaten2Status(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable),
+            "(status = @p0 AND date(AccDate) <= date(@p1)) OR (statusTo = @p0 AND date(AccDateTo) <= date(@p1)) ORDER BY qSwitchID",
+            c.Str("v_sStatus"), CDate(c.Arg("v_sAccDate")))
+    End Function
+
+End Module
+
+Partial Public Module ProcessingOps
+
+    Private Function BizDate() As Date
+        Dim v As Object = Store.Scalar("SELECT BizDate FROM GlobalCalsavo LIMIT 1")
+        Return If(v Is Nothing OrElse IsDBNull(v), Today, CDate(v).Date)
+    End Function
+
+    ''' <summary>The stored unit price of a fund on a value date, or Nothing.</summary>
+    Private Function Price(ByVal fund As String, ByVal valueDate As Date) As Double?
+        Dim v As Object = Store.Scalar("SELECT UnitPrice FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1)", fund, valueDate.Date)
+        If v Is Nothing OrElse IsDBNull(v) OrElse CDbl(v) <= 0 Then Return Nothing
+        Return CDbl(v)
+    End Function
+
+    Private Function Rounding(ByVal fund As String, ByVal column As String, ByVal fallback As Integer) As Integer
+        Dim v As Object = Store.Scalar("SELECT " & column & " FROM FundCalsavo WHERE qFundCode = @p0 COLLATE NOCASE", fund)
+        Return If(v Is Nothing OrElse IsDBNull(v), fallback, CInt(v))
+    End Function
+
+    ''' <summary>Units and cost an account holds in a fund: the sum of its unreversed unit transactions.</summary>
+    Private Function Holding(ByVal account As String, ByVal fund As String, ByRef cost As Double) As Double
+        Dim t As DataTable = Store.Query(New DataTable(), "SELECT IFNULL(SUM(TranUnits), 0) AS U, IFNULL(SUM(TransCost), 0) AS C FROM UnitTrn " &
+            "WHERE qAccountCode = @p0 COLLATE NOCASE AND qFundCode = @p1 COLLATE NOCASE AND IFNULL(ReversalFlag, 0) = 0", account, fund)
+        cost = CDbl(t.Rows(0)("C"))
+        Return CDbl(t.Rows(0)("U"))
+    End Function
+
+    ''' <summary>
+    ''' Stores one unit transaction; CumUnits is the holding after it. Fields not given stay empty.
+    ''' </summary>
+    Private Sub AddUnitTrn(ByVal fields As Dictionary(Of String, Object))
+        Dim dt As DataTable = Store.Query(New DataTable("UnitTrn"), "SELECT * FROM UnitTrn WHERE 1 = 0")
+        Dim r As DataRow = dt.NewRow()
+        Dim cost As Double
+        fields("CumUnits") = Holding(CStr(fields("qAccountCode")), CStr(fields("qFundCode")), cost) + CDbl(fields("TranUnits"))
+        fields("ReversalFlag") = 0
+        fields("LastKeyInBy") = "SYSTEM"
+        fields("LastKeyInDate") = Now
+        For Each kv As KeyValuePair(Of String, Object) In fields
+            r(kv.Key) = If(kv.Value, DBNull.Value)
+        Next
+        dt.Rows.Add(r)
+        Store.Apply(dt)
+    End Sub
+
+    ''' <summary>
+    ''' Books the approved orders (status A) of a value date and fund ("%%": all) into unit
+    ''' transactions at that date's unit price: a purchase (UP) buys its net proceeds' worth of units,
+    ''' a redemption (UR) sells its units (all held units when FullRedemption). The order takes
+    ''' status U, the price and the units. An order without a price or without the units held stays
+    ''' as it is and is named in r_sWarningMsg.
+    ''' </summary>
+    Public Function UnitOrderProcessing(ByVal c As OpCall) As Object
+        Dim warnings As New List(Of String)
+        Dim accDate As Date = BizDate()
+        Dim orders As DataTable = Store.Query(New DataTable("UnitOrder"),
+            "SELECT * FROM UnitOrder WHERE date(ValueDate) = date(@p0) AND qFundCode LIKE @p1 AND Status = 'A' ORDER BY qOrderID",
+            CDate(c.Arg("v_dtValueDate")).Date, c.Str("v_sFundCode"))
+        For Each o As DataRow In orders.Rows
+            Dim fund As String = CStr(o("qFundCode")), acc As String = CStr(o("qAccountCode"))
+            Dim p As Double? = Price(fund, CDate(o("ValueDate")))
+            If p Is Nothing Then
+                warnings.Add("Order " & CStr(o("qOrderID")) & ": no unit price of fund " & fund & " on " & CDate(o("ValueDate")).ToString("dd-MMM-yyyy"))
+                Continue For
+            End If
+            Dim unitDec As Integer = Rounding(fund, "UnitRounding", 4)
+            Dim cost As Double, held As Double = Holding(acc, fund, cost)
+            Dim units As Double, gross As Double, net As Double, transCost As Double
+            Dim charges As Double = Num(o("UPFrCharAmt")) + Num(o("GSTAmount")) + Num(o("BankChargesAmt"))
+            If UCase(CStr(o("qTrnCode"))) = "UR" Then
+                units = If(Flag(o("FullRedemption")), held, Num(o("OrderUnits")))
+                If units <= 0 OrElse units > held + 0.00001 Then
+                    warnings.Add("Order " & CStr(o("qOrderID")) & ": account " & acc & " holds " & held & " units of fund " & fund & ", " & units & " asked")
+                    Continue For
+                End If
+                gross = Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero)
+                net = gross - charges
+                transCost = -Math.Round(If(held = 0, 0, cost / held) * units, 2, MidpointRounding.AwayFromZero)
+                units = -units
+            Else
+                gross = If(Num(o("GrossProceed")) > 0, Num(o("GrossProceed")), Num(o("NetProceed")))
+                net = If(Num(o("NetProceed")) > 0, Num(o("NetProceed")), gross - charges)
+                units = Math.Round(net / p.Value, unitDec, MidpointRounding.AwayFromZero)
+                transCost = net
+            End If
+            AddUnitTrn(New Dictionary(Of String, Object) From {
+                {"qTranID", o("qOrderID")}, {"qOrderID", o("qOrderID")}, {"qChargeCode", o("qChargecode")}, {"qCampaignCode", o("qCampaignCode")},
+                {"qPlanCode", o("qPlanCode")}, {"AccDate", accDate}, {"ValueDate", o("ValueDate")}, {"PayDate", o("ExpSettleDate")},
+                {"qTrnCode", o("qTrnCode")}, {"qFundCode", fund}, {"qAccountCode", acc}, {"qAgentCode", o("qAgentCode")},
+                {"TransCost", transCost}, {"TranUnits", units}, {"TranrPrice", p.Value}, {"GrossProceed", gross},
+                {"UPFrCharRate", o("UPFrCharRate")}, {"UPFrCharAmt", o("UPFrCharAmt")}, {"GSTAmount", o("GSTAmount")},
+                {"BaseCommRate", o("BaseCommRate")}, {"BaseCommAmt", o("BaseCommAmt")}, {"BankChargesAmt", o("BankChargesAmt")},
+                {"CpgUpFrAmt", o("CpgUpFrAmt")}, {"CpgCommAmt", o("CpgCommAmt")}, {"UpfrontRebate", o("UpfrontRebate")},
+                {"CommAdj", o("CommAdj")}, {"NetProceed", net}, {"SettleFlag", o("SettleFlag")}, {"SettleReconKey", o("SettleReconKey")},
+                {"ThirdPartyRefId", o("ThirdPartyRefId")}, {"EPFTransactionCode", o("EPFTransactionCode")},
+                {"ReleaseControl", o("ReleaseControl")}, {"BankAccountNo", o("BankAccountNo")}, {"Remarks", o("Remarks")}})
+            Store.Execute("UPDATE UnitOrder SET Status = 'U', OrderPrice = @p0, OrderUnits = @p1, GrossProceed = @p2, NetProceed = @p3 WHERE qOrderID = @p4",
+                          p.Value, Math.Abs(units), gross, net, o("qOrderID"))
+        Next
+        c.SetOut("r_sWarningMsg", String.Join(";", warnings))
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Processes the approved switch pads due by the business date: the switch-out (status A)
+    ''' sells UnitFrom units of qFundFrom at its value date's price (SO); the switch-in (statusTo A,
+    ''' after its switch-out) buys qFundTo with those proceeds less the switch fee and its GST (SI).
+    ''' Each side done takes status U; a side without a price or units stays and is named in v_sErrMsg.
+    ''' </summary>
+    Public Function FundSwitchProcess(ByVal c As OpCall) As Object
+        Dim warnings As New List(Of String)
+        Dim accDate As Date = BizDate()
+        Dim pads As DataTable = Store.Query(New DataTable(), "SELECT * FROM SwitchPadWrk WHERE (status = 'A' AND date(AccDate) <= date(@p0)) " &
+            "OR (statusTo = 'A' AND date(AccDateTo) <= date(@p0)) ORDER BY qSwitchID", accDate)
+        For Each s As DataRow In pads.Rows
+            Dim id As String = CStr(s("qSwitchID")), acc As String = CStr(s("qAccountCode"))
+            Dim fundFrom As String = CStr(s("qFundFrom")), fundTo As String = CStr(s("qFundTo"))
+            Dim outStatus As String = s("status").ToString()
+            If outStatus = "A" AndAlso CDate(s("AccDate")).Date <= accDate Then
+                Dim p As Double? = Price(fundFrom, CDate(s("ValueDate")))
+                Dim cost As Double, held As Double = Holding(acc, fundFrom, cost)
+                Dim units As Double = If(Flag(s("FullSwitch")), held, Num(s("UnitFrom")))
+                If p IsNot Nothing AndAlso units = 0 AndAlso Num(s("ValueFrom")) > 0 Then units = Math.Round(Num(s("ValueFrom")) / p.Value, Rounding(fundFrom, "UnitRounding", 4), MidpointRounding.AwayFromZero)
+                If p Is Nothing Then
+                    warnings.Add("Switch " & id & ": no unit price of fund " & fundFrom & " on " & CDate(s("ValueDate")).ToString("dd-MMM-yyyy"))
+                ElseIf units <= 0 OrElse units > held + 0.00001 Then
+                    warnings.Add("Switch " & id & ": account " & acc & " holds " & held & " units of fund " & fundFrom & ", " & units & " asked")
+                Else
+                    Dim value As Double = Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero)
+                    AddUnitTrn(New Dictionary(Of String, Object) From {
+                        {"qTranID", id & "-SO"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", s("ValueDate")}, {"PayDate", s("SettleDate")},
+                        {"qTrnCode", "SO"}, {"qFundCode", fundFrom}, {"qAccountCode", acc}, {"qAgentCode", s("qAgentCode")},
+                        {"TransCost", -Math.Round(If(held = 0, 0, cost / held) * units, 2, MidpointRounding.AwayFromZero)},
+                        {"TranUnits", -units}, {"TranrPrice", p.Value}, {"GrossProceed", value}, {"NetProceed", value}})
+                    Store.Execute("UPDATE SwitchPadWrk SET status = 'U', UnitFrom = @p0, ValueFrom = @p1 WHERE qSwitchID = @p2", units, value, id)
+                    outStatus = "U"
+                End If
+            End If
+            If s("statusTo").ToString() = "A" AndAlso outStatus = "U" AndAlso Not IsDBNull(s("AccDateTo")) AndAlso CDate(s("AccDateTo")).Date <= accDate Then
+                Dim p As Double? = Price(fundTo, CDate(s("ValueDateTo")))
+                If p Is Nothing Then
+                    warnings.Add("Switch " & id & ": no unit price of fund " & fundTo & " on " & CDate(s("ValueDateTo")).ToString("dd-MMM-yyyy"))
+                    Continue For
+                End If
+                Dim gross As Double = CDbl(Store.Scalar("SELECT ValueFrom FROM SwitchPadWrk WHERE qSwitchID = @p0", id))
+                Dim net As Double = gross - Num(s("SwitchFee")) - Num(s("SwitchFeeGST")) - Num(s("UPFrCharAmt"))
+                Dim units As Double = Math.Round(net / p.Value, Rounding(fundTo, "UnitRounding", 4), MidpointRounding.AwayFromZero)
+                AddUnitTrn(New Dictionary(Of String, Object) From {
+                    {"qTranID", id & "-SI"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", s("ValueDateTo")}, {"PayDate", s("SettleDateTo")},
+                    {"qTrnCode", "SI"}, {"qFundCode", fundTo}, {"qAccountCode", acc}, {"qAgentCode", s("qAgentCode")},
+                    {"TransCost", net}, {"TranUnits", units}, {"TranrPrice", p.Value}, {"GrossProceed", gross},
+                    {"UPFrCharRate", s("UPFrCharRate")}, {"UPFrCharAmt", s("UPFrCharAmt")}, {"NetProceed", net}})
+                Store.Execute("UPDATE SwitchPadWrk SET statusTo = 'U', UnitTo = @p0 WHERE qSwitchID = @p1", units, id)
+            End If
+        Next
+        c.SetOut("v_sErrMsg", String.Join(";", warnings))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Processes the approved transfer pads (status A) due by the business date: Units of the fund
+    ''' leave AccountFrom (TO) and enter AccountTo (TI) with their cost (none when ExcludeCost); the
+    ''' pad takes status U. A pad whose units are not held stays and is named in r_sErrMsg.
+    ''' </summary>
+    Public Function UnitTransferProcess(ByVal c As OpCall) As Object
+        Dim warnings As New List(Of String)
+        Dim accDate As Date = BizDate()
+        Dim pads As DataTable = Store.Query(New DataTable(), "SELECT * FROM TransferPad WHERE status = 'A' AND date(AccDate) <= date(@p0) ORDER BY qTranID", accDate)
+        For Each t As DataRow In pads.Rows
+            Dim id As String = CStr(t("qTranID")), fund As String = CStr(t("qFundCode"))
+            Dim accFrom As String = CStr(t("AccountFrom")), accTo As String = CStr(t("AccountTo"))
+            Dim cost As Double, held As Double = Holding(accFrom, fund, cost)
+            Dim units As Double = If(Flag(t("FullTransfer")), held, Num(t("Units")))
+            If units <= 0 OrElse units > held + 0.00001 Then
+                warnings.Add("Transfer " & id & ": account " & accFrom & " holds " & held & " units of fund " & fund & ", " & units & " asked")
+                Continue For
+            End If
+            Dim p As Double? = Price(fund, CDate(t("ValueDate")))
+            Dim value As Double = If(p Is Nothing, Num(t("Value")), Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero))
+            Dim unitCost As Double = If(Flag(t("ExcludeCost")), 0, Math.Round(If(held = 0, 0, cost / held) * units, 2, MidpointRounding.AwayFromZero))
+            Dim rowPrice As Object = If(p Is Nothing, CObj(DBNull.Value), p.Value)
+            AddUnitTrn(New Dictionary(Of String, Object) From {
+                {"qTranID", id & "-TO"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", t("ValueDate")}, {"qTrnCode", "TO"},
+                {"qFundCode", fund}, {"qAccountCode", accFrom}, {"qAgentCode", t("AgentFrom")}, {"TransCost", -unitCost},
+                {"TranUnits", -units}, {"TranrPrice", rowPrice}, {"GrossProceed", value}, {"NetProceed", value - Num(t("TransferFee")) - Num(t("TransferFeeGST"))}})
+            AddUnitTrn(New Dictionary(Of String, Object) From {
+                {"qTranID", id & "-TI"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", t("ValueDate")}, {"qTrnCode", "TI"},
+                {"qFundCode", fund}, {"qAccountCode", accTo}, {"qAgentCode", t("AgentTo")}, {"TransCost", unitCost},
+                {"TranUnits", units}, {"TranrPrice", rowPrice}, {"GrossProceed", value}, {"NetProceed", value}})
+            Store.Execute("UPDATE TransferPad SET status = 'U', Units = @p0, Value = @p1 WHERE qTranID = @p2", units, value, id)
+        Next
+        c.SetOut("r_sErrMsg", String.Join(";", warnings))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Runs one script of the SOD/EOD batch (ProcessSequenceCalsavo): a script not yet run (its
+    ''' Sequence at or after CurrSequence) moves CurrSequence past it. After the last EOD script the
+    ''' day is locked (EODLock), the business date rolls to the next working day and the sequence
+    ''' starts again at the first SOD script; after the last SOD script the lock is lifted.
+    ''' </summary>
+    Public Function SODEODProcess(ByVal c As OpCall) As Object
+        Dim script As String = c.Str("v_sScriptID")
+        Dim seqObj As Object = Store.Scalar("SELECT Sequence FROM ProcessSequenceCalsavo WHERE qScriptID = @p0 COLLATE NOCASE", script)
+        If seqObj Is Nothing OrElse IsDBNull(seqObj) Then Throw Rule("No batch script " & script)
+        Dim seq As Integer = CInt(seqObj)
+        Dim g As DataRow = Store.Query(New DataTable(), "SELECT CurrSequence, EODLock, BizDate FROM GlobalCalsavo LIMIT 1").Rows(0)
+        Dim curr As Integer = If(IsDBNull(g("CurrSequence")), 1, CInt(g("CurrSequence")))
+        If seq < curr Then
+            c.SetOut("r_sWarningMsg", "Script " & script & " has already run")
+            Return Nothing
+        End If
+        Dim lastSOD As Object = Store.Scalar("SELECT MAX(Sequence) FROM ProcessSequenceCalsavo WHERE RootScript = 'SOD'")
+        Dim lastEOD As Object = Store.Scalar("SELECT MAX(Sequence) FROM ProcessSequenceCalsavo WHERE RootScript = 'EOD'")
+        Dim firstSOD As Object = Store.Scalar("SELECT MIN(Sequence) FROM ProcessSequenceCalsavo WHERE RootScript = 'SOD'")
+        If Not IsDBNull(lastEOD) AndAlso seq = CInt(lastEOD) Then
+            Dim biz As Date = CDate(g("BizDate")).Date
+            Dim c2 As New OpCall("UtilitiesService", GetType(CalteNia.RS_UtilitiesService.IUtilitiesService).GetMethod("GetWeekDay"),
+                                 {New CalteNia.RS_UtilitiesService.GetWeekDayRequest With {.v_dtDate = biz, .v_iInterval = 1, .v_bIncludeHoliday = "False"}})
+            Dim nextDay As Date = CDate(UtilitiesOps.GetWeekDay(c2))
+            Store.Execute("UPDATE GlobalCalsavo SET CurrSequence = @p0, EODLock = 1, LstBizDate = @p1, BizDate = @p2, ProcessType = 'EOD'",
+                          If(IsDBNull(firstSOD), 1, CInt(firstSOD)), biz, nextDay)
+        ElseIf Not IsDBNull(lastSOD) AndAlso seq = CInt(lastSOD) Then
+            Store.Execute("UPDATE GlobalCalsavo SET CurrSequence = @p0, EODLock = 0, ProcessType = 'SOD'", seq + 1)
+        Else
+            Store.Execute("UPDATE GlobalCalsavo SET CurrSequence = @p0, ProcessType = @p1", seq + 1, c.Str("v_sRootID"))
+        End If
+        c.SetOut("r_sWarningMsg", "")
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Runs one month-end script: the closing date becomes v_dtCloseDate and CurrCloseSequence
+    ''' moves past the script; once it reaches EomComplete the closing is recorded (ClosingDateHst).
+    ''' </summary>
+    Public Function MonthEndExecution(ByVal c As OpCall) As Object
+        Dim seq As Integer = CInt(c.Arg("v_iSeq"))
+        Dim close As Date = CDate(c.Arg("v_dtCloseDate")).Date
+        Store.Execute("UPDATE GlobalCalsavo SET CurrCloseSequence = @p0, CloseDate = @p1", seq + 1, close)
+        Dim endSeq As Object = Store.Scalar("SELECT Sequence FROM ProcessSequenceCalsavo WHERE qScriptID = 'EomComplete'")
+        If endSeq IsNot Nothing AndAlso Not IsDBNull(endSeq) AndAlso seq + 1 >= CInt(endSeq) Then
+            Store.Execute("INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES (@p0)", close)
+        End If
+        c.SetOut("r_sWarningMsg", "")
+        Return Nothing
+    End Function
+
+    Private Function Num(ByVal v As Object) As Double
+        Return If(v Is Nothing OrElse IsDBNull(v), 0, CDbl(v))
+    End Function
+
+    Private Function Flag(ByVal v As Object) As Boolean
+        If v Is Nothing OrElse IsDBNull(v) Then Return False
+        Dim b As Boolean
+        Return Val(v.ToString()) <> 0 OrElse (Boolean.TryParse(v.ToString(), b) AndAlso b)
+    End Function
+
+End Module

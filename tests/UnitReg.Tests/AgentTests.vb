@@ -1,0 +1,198 @@
+' Jobs of issue 10 (agents and commissions), each through its own screen from the ribbon.
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class AgentTests
+
+    ''' <summary>The next dialog is filled by fill once its ShowDialog runs (so its own message boxes get answered).</summary>
+    Private Shared Sub OnModal(Of T As Form)(ByVal fill As Action(Of T))
+        Ui.WhenModal(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() fill(CType(f, T)))))
+    End Sub
+
+    Private Shared Function Rows(ByVal grid As DevExpress.XtraGrid.GridControl) As List(Of DataRow)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+    End Function
+
+    Private Shared Function Has(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal col As String, ByVal value As Object) As Boolean
+        Return Rows(grid).Any(Function(r) r(col).ToString() = value.ToString())
+    End Function
+
+    <Fact>
+    Public Sub AgencyIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UCHomeCALSAVOAgency = TheProgram.Open(Of UnitReg.UCHomeCALSAVOAgency)(TheProgram.Main().BBIAgency)
+                   For Each code As String In {"A10AG1", "A10AG2"}
+                       OnModal(Of UnitReg.FormCALSAVOAgency)(Sub(d)
+                                        d.TxtType.Text = code
+                                        d.TxtDesc.Text = "Agency " & code
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   uc.TxtSearch.Text = "A10AG"
+                   uc.BtnSearch.PerformClick()
+                   Assert.True(Has(uc.Grid_Data, "qAgencyCode", "A10AG1") AndAlso Has(uc.Grid_Data, "AgencyName", "Agency A10AG2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentTypeIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UCHomeCALSAVOAgentType = TheProgram.Open(Of UnitReg.UCHomeCALSAVOAgentType)(TheProgram.Main().BBIAgentType)
+                   For Each code As String In {"A10T1", "A10T2"}
+                       OnModal(Of UnitReg.FormCALSAVOAgentType)(Sub(d)
+                                        d.TxtType.Text = code
+                                        d.TxtDesc.Text = "Type " & code
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   uc.TxtSearch.Text = "A10T"
+                   uc.BtnSearch.PerformClick()
+                   Assert.True(Has(uc.Grid_Data, "qAgentType", "A10T1") AndAlso Has(uc.Grid_Data, "Description", "Type A10T2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentGroupIsEnteredListedAndADuplicateRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOAgentGroup = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgentGroup)(TheProgram.Main().BBIAgentGroup)
+                   For Each code As String In {"A10G1", "A10G2", "A10G1"}
+                       OnModal(Of UnitReg.FormCALSAVOAgentGroup)(Sub(d)
+                                        d.TxtAgentGroupCode.Text = code
+                                        d.TxtDesc.Text = "Group " & code
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Agent Group Code already exists"))
+                   uc.TxtSearch.Text = "A10G"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.GridControl1).Count)
+                   Assert.True(Has(uc.GridControl1, "Description", "Group A10G1"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentCommissionCategoryIsEnteredListedAndAnEmptyCodeRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOAgentCommisionCategory = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgentCommisionCategory)(TheProgram.Main().BBIAgentComCategory)
+                   Dim refused As String = Nothing
+                   For Each code As String In {"", "A10C1", "A10C2"}
+                       OnModal(Of UnitReg.FormCALSAVOAgentCommissionCategory)(Sub(d)
+                                        d.TxtCode.Text = code
+                                        d.TxtDesc.Text = "Category " & code
+                                        d.BtnSave.PerformClick()
+                                        If code = "" Then
+                                            refused = d.TxtCode.ErrorText
+                                            d.Close()
+                                        End If
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Equal("This value is not valid", refused)
+                   uc.TxtSearch.Text = "A10C"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "Description", "Category A10C2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SubAgentTypeIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UCHomeCALSAVOSubAgentType = TheProgram.Open(Of UnitReg.UCHomeCALSAVOSubAgentType)(TheProgram.Main().BBISubAgentType)
+                   For Each code As String In {"1001", "1002"}
+                       OnModal(Of UnitReg.FormCALSAVOSubAgentType)(Sub(d)
+                                        d.TxtType.Text = code
+                                        d.TxtDesc.Text = "A10 Sub Type " & code
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   uc.TxtSearch.Text = "A10 Sub Type"
+                   uc.BtnSearch.PerformClick()
+                   Assert.True(Has(uc.Grid_Data, "SubAgentType", 1001) AndAlso Has(uc.Grid_Data, "Description", "A10 Sub Type 1002"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CommissionRelationshipIsEnteredListedAndADuplicateRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOCommissionRelationship = TheProgram.Open(Of UnitReg.UcHomeCALSAVOCommissionRelationship)(TheProgram.Main().BBICommissionRelationship)
+                   For Each ranks As Integer() In {New Integer() {1, 2}, New Integer() {1, 3}, New Integer() {1, 3}}
+                       OnModal(Of UnitReg.FormCALSAVOCommissionRelationship)(Sub(d)
+                                        d.LoadCmb(d.CmbAgentCom)
+                                        d.CmbAgentCom.EditValue = "A10SCAT"
+                                        d.CmbMasterRank.SelectedIndex = ranks(0)
+                                        d.CmbSubRank.SelectedIndex = ranks(1)
+                                        d.TxtRate.Text = CStr(ranks(1) / 2)
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("already exist in the system"))
+                   uc.TxtSearch.Text = "A10SCAT"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "OvrRate", 1.5))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentIsEnteredListedDeletedAndAnEmptyCodeRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOAgent = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgent)(TheProgram.Main().BBIAgent)
+                   Dim refused As String = Nothing
+                   For Each code As String In {"", "A10AGT1", "A10AGT2"}
+                       OnModal(Of UnitReg.FormCALSAVOAgent)(Sub(d)
+                                        d.TxtCode.Text = code
+                                        d.TxtAgentName.Text = "Agent " & code
+                                        d.LoadCmb(d.CmbAgentCom)
+                                        d.CmbAgentCom.EditValue = "A10SCAT"
+                                        d.CmbRank.SelectedIndex = 2
+                                        d.dtStartDate.EditValue = New Date(2026, 1, 2)
+                                        d.TxtEmail.Text = code & "@example.com"
+                                        d.BtnSave.PerformClick()
+                                        If code = "" Then
+                                            refused = d.TxtCode.ErrorText
+                                            d.Close()
+                                        End If
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Equal("This value is not valid", refused)
+                   uc.TxtSearch.Text = "A10AGT"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "AgentName", "Agent A10AGT2"))
+                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qAgentCode").ToString() = "A10AGT2")
+                   Ui.Answer(DialogResult.Yes)
+                   uc.BtnDelete.PerformClick()
+                   Assert.False(Has(uc.Grid_Data, "qAgentCode", "A10AGT2"))
+                   Assert.True(Has(uc.Grid_Data, "qAgentCode", "A10AGT1"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentListingShowsTheAgentsWithTheirAccounts()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeAgentListing = TheProgram.Open(Of UnitReg.UcHomeAgentListing)(TheProgram.Main().BBIAgentListing)
+                   Dim agents As DataTable = CType(uc.GCAgentListing.DataSource, DataTable)
+                   Dim seed As DataRow = agents.Rows.Cast(Of DataRow)().First(Function(r) r("qAgentCode").ToString() = "A10S1")
+                   Assert.Equal("A10 Seed Agency", seed("AgencyName"))
+                   Dim hst As DataRow() = seed.GetChildRows("AgentAccHst")
+                   Assert.Equal(10000D, CDec(hst.Single()("SaleVolume")))
+               End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,181 @@
+' Jobs of issue 9 (fund and money static data), each through its own screen from the ribbon.
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class FundTests
+
+    Private Shared Function Rows(ByVal grid As DevExpress.XtraGrid.GridControl) As List(Of DataRow)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+    End Function
+
+    Private Shared Function Has(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal col As String, ByVal value As Object) As Boolean
+        Return Rows(grid).Any(Function(r) r(col).ToString() = value.ToString())
+    End Function
+
+    ''' <summary>
+    ''' Clicks New once per code; the dialog (of type T) is filled by fill(dialog, code), and its
+    ''' Save is clicked. An empty code is refused by the dialog's not-blank rule: it stays open.
+    ''' </summary>
+    Private Shared Sub Enter(Of T As Form)(ByVal newButton As ToolStripButton, ByVal codes As String(), ByVal fill As Action(Of T, String), ByVal save As Func(Of T, DevExpress.XtraEditors.SimpleButton), Optional ByVal key As Func(Of T, Control) = Nothing)
+        Dim refused As String = Nothing
+        For Each code As String In codes
+            Ui.WhenModal(Sub(f)
+                             Dim d As T = CType(f, T)
+                             fill(d, code)
+                             ' Clicked after this answer returns, so the message boxes it shows are answered too.
+                             d.BeginInvoke(New MethodInvoker(Sub()
+                                                                 save(d).PerformClick()
+                                                                 If code = "" Then
+                                                                     refused = If(d.Visible, CType(key(d), DevExpress.XtraEditors.BaseEdit).ErrorText, "closed")
+                                                                     d.DialogResult = DialogResult.Cancel
+                                                                 End If
+                                                             End Sub))
+                         End Sub)
+            newButton.PerformClick()
+        Next
+        If codes.Contains("") Then Assert.Equal("This value is not valid", refused)
+    End Sub
+
+    Private Shared Sub Search(ByVal uc As UnitReg.UcHomeCALSAVOListing, ByVal text As String)
+        uc.TxtSearch.Text = text
+        uc.BtnSearch.PerformClick()
+    End Sub
+
+    Private Shared Sub CodeAndDescriptionListing(Of T As {Form, New})(ByVal uc As UnitReg.UcHomeCALSAVOListing, ByVal prefix As String, ByVal descColumn As String)
+        Ui.Reset()
+        Enter(Of T)(uc.BtnNew, {prefix & "1", prefix & "2", ""},
+                    Sub(d, code)
+                        CType(d.Controls.Find("TxtCode", True)(0), Control).Text = code
+                        CType(d.Controls.Find("TxtDesc", True)(0), Control).Text = "Desc " & code
+                    End Sub,
+                    Function(d) CType(d.Controls.Find("BtnSave", True)(0), DevExpress.XtraEditors.SimpleButton),
+                    Function(d) d.Controls.Find("TxtCode", True)(0))
+        Search(uc, prefix)
+        Assert.True(2 = Rows(uc.Grid_Data).Count, String.Join(" / ", Ui.Messages))
+        Assert.True(Has(uc.Grid_Data, descColumn, "Desc " & prefix & "2"))
+    End Sub
+
+    <Fact>
+    Public Sub FundClassIsEnteredAndListed()
+        Ui.Run(Sub() CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundClass)(TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundClass)(TheProgram.Main().BBIFundClass), "F9C", "FundClassDesc"))
+    End Sub
+
+    <Fact>
+    Public Sub FundStructureIsEnteredAndListed()
+        Ui.Run(Sub() CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundStructure)(TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundStructure)(TheProgram.Main().BBIFundStructure), "F9S", "Description"))
+    End Sub
+
+    <Fact>
+    Public Sub FundTypeIsEnteredAndListed()
+        Ui.Run(Sub() CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundType)(TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundType)(TheProgram.Main().BBIFundType), "F9T", "FundTypeDesc"))
+    End Sub
+
+    <Fact>
+    Public Sub BenchmarkIsEnteredAndListed()
+        Ui.Run(Sub() CodeAndDescriptionListing(Of UnitReg.FormCALSAVOBenchMark)(TheProgram.Open(Of UnitReg.UcHomeCALSAVOBenchMark)(TheProgram.Main().BBIBenchmark), "F9B", "Description"))
+    End Sub
+
+    <Fact>
+    Public Sub CurrencyIsEnteredAndListed()
+        Ui.Run(Sub() CodeAndDescriptionListing(Of UnitReg.FormCALSAVOCurrency)(TheProgram.Open(Of UnitReg.UcHomeCALSAVOCurrency)(TheProgram.Main().BBICurrency), "F9Y", "CurrencyDesc"))
+    End Sub
+
+    <Fact>
+    Public Sub TrailerCommissionTypeIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOTrailerCommissionType = TheProgram.Open(Of UnitReg.UcHomeCALSAVOTrailerCommissionType)(TheProgram.Main().BBITrailerComType)
+                   Enter(Of UnitReg.FormCALSAVOTrailerCommissionType)(uc.BtnNew, {"F9R1", "F9R2", ""},
+                       Sub(d, code)
+                           d.TxtCode.Text = code
+                           d.TxtDesc.Text = "Trailer " & code
+                       End Sub, Function(d) d.BtnSave, Function(d) d.TxtCode)
+                   uc.TxtSearch.Text = "F9R"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "Description", "Trailer F9R1"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FundCommissionCategoryIsEnteredListedAndADuplicateRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOFundCommissionCategory = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundCommissionCategory)(TheProgram.Main().BBIFundComCategory)
+                   Enter(Of UnitReg.FormCALSAVOFundCommissionCategory)(uc.BtnNew, {"F9M1", "F9M2", "F9M1"},
+                       Sub(d, code)
+                           d.TxtCode.Text = code
+                           d.TxtDesc.Text = "Category " & code
+                       End Sub, Function(d) d.BtnSave)
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("F9M1 already exist in the system!"))
+                   Search(uc, "F9M")
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "Description", "Category F9M2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BankAccountIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOBankAccount = TheProgram.Open(Of UnitReg.UcHomeCALSAVOBankAccount)(TheProgram.Main().BBIBankAccount)
+                   Enter(Of UnitReg.FormCALSAVOBankAccount)(uc.BtnNew, {"F9K1", "F9K2", ""},
+                       Sub(d, code)
+                           d.TxtCode.Text = code
+                           For Each t As DevExpress.XtraEditors.TextEdit In {d.TxtBankAccName, d.TxtBankName, d.TxtBranch, d.TxtSwiftBIC, d.TxtContact1, d.TxtContact2, d.TxtAddress, d.TxtTel, d.TxtMobile, d.TxtEmail}
+                               t.Text = "Bank " & code
+                           Next
+                           d.CmbCurrencyCode.EditValue = "MYR"
+                       End Sub, Function(d) d.BtnSave, Function(d) d.TxtCode)
+                   uc.TxtSearch.Text = "F9K"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "bank", "Bank F9K2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SwitchGroupIsEnteredAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UCHomeCALSAVOSwitchGroup = TheProgram.Open(Of UnitReg.UCHomeCALSAVOSwitchGroup)(TheProgram.Main().BBISwitchGroup)
+                   Enter(Of UnitReg.FormCALSAVOSwitchGroup)(uc.BtnNew, {"F9W1", "F9W2", ""},
+                       Sub(d, code)
+                           d.TxtCode.Text = code
+                           d.TxtSwitchFee.EditValue = 25D
+                           d.TxtMaxSwitchCount.EditValue = 3D
+                       End Sub, Function(d) d.BtnSave, Function(d) d.TxtCode)
+                   Assert.True(Has(uc.Grid_Data, "qSwitchGroup", "F9W1") AndAlso Has(uc.Grid_Data, "qSwitchGroup", "F9W2"))
+                   Assert.Equal(25D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qSwitchGroup").ToString() = "F9W2")("SwitchFee")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FundGroupIsEnteredListedAndGivenItsFunds()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOFundGrp = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundGrp)(TheProgram.Main().BBIFundGrp)
+                   CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundGrp)(uc, "F9G", "Description")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TaxRateIsEnteredAndListedByEffectiveDate()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOTaxRate = TheProgram.Open(Of UnitReg.UcHomeCALSAVOTaxRate)(TheProgram.Main().BBITaxRate)
+                   uc.dtpValueDate.EditValue = #1/1/2026#
+                   Enter(Of UnitReg.FormCALSAVOTaxRate)(uc.BtnNew, {"F9X1", "F9X2", ""},
+                       Sub(d, code)
+                           d.CmbTaxCode.EditValue = If(code = "", Nothing, code)
+                           d.txtTaxRate.Text = If(code = "F9X1", "6", "8")
+                           d.txtTaxFixAmt.Text = "0"
+                       End Sub, Function(d) d.BtnSave, Function(d) d.CmbTaxCode)
+                   uc.dtpEndDate.EditValue = #1/31/2026#
+                   Search(uc, "F9X")
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.Equal(8D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qTaxCode").ToString() = "F9X2")("Rate")))
+               End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,99 @@
+Imports System.Windows.Forms
+Imports CalteNia
+Imports Xunit
+
+' The orders and transactions (issue 13) through their screens: order screen, multi approval.
+' Funds, accounts and agents are made through the program's services (keys O13...).
+Public Class OrderTests
+
+    ''' <summary>Fund O13F1, agent O13G, accounts O13A1..O13A3 (agent O13G).</summary>
+    Private Shared Sub StaticData()
+        If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "O13F1", "") <> "" Then Return
+        Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
+        Dim f As DataRow = funds.NewRow()
+        f("qFundCode") = "O13F1" : f("FundName") = "Order Fund" : f("qCompanyID") = "C001" : f("UnitRounding") = 4 : f("SettlementLag") = 3
+        funds.Rows.Add(Required(f))
+        URServices.AccountingService.UpdateFundCalsavo(funds)
+        Dim agents As New RS_AgentService.dsAgent.AgentCalsavoDataTable
+        Dim g As DataRow = agents.NewRow()
+        g("qAgentCode") = "O13G" : g("AgentName") = "Order Agent" : g("qCompanyID") = "C001"
+        agents.Rows.Add(Required(g))
+        URServices.AgentService.UpdateAgentCalsavo(agents)
+        Dim accs As New RS_AccountService.dsAccount.AccountCalsavoDataTable
+        For i As Integer = 1 To 3
+            Dim r As DataRow = accs.NewRow()
+            r("qAccountCode") = "O13A" & i : r("AccountName") = "Order Holder " & i : r("qCompanyID") = "C001" : r("qAgentCode") = "O13G"
+            accs.Rows.Add(Required(r))
+        Next
+        URServices.AccountingService.UpdateAccountCalsavo(accs)
+    End Sub
+
+    ''' <summary>Gives the columns the typed row requires and the test leaves empty a blank value.</summary>
+    Private Shared Function Required(ByVal r As DataRow) As DataRow
+        For Each col As DataColumn In r.Table.Columns
+            If Not col.AllowDBNull AndAlso IsDBNull(r(col)) Then
+                r(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(UnitReg.g_dtBizDate), Convert.ChangeType(0, col.DataType)))
+            End If
+        Next
+        Return r
+    End Function
+
+    Private Shared Function GridRows(ByVal grid As DevExpress.XtraGrid.GridControl) As DataRow()
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    ''' <summary>Keys one order on the order screen and adds it to the grid.</summary>
+    Private Shared Sub KeyOrder(ByVal scr As UnitReg.UcHomeOrderScreen, ByVal acc As String, ByVal price As Decimal, ByVal gross As Decimal, ByVal cheque As String)
+        scr.cmbTrnCode.SelectedIndex = 0
+        scr.cmbFundCode.EditValue = "O13F1"
+        scr.cmbAccountCode.EditValue = acc
+        scr.cmbAgentCode.EditValue = "O13G"
+        scr.calcOrderPrice.EditValue = price
+        scr.calcGrossProceed.EditValue = gross
+        scr.txtChequeNo.Text = cheque
+        scr.btnAddToGrid.PerformClick()
+    End Sub
+
+    ''' <summary>Saves orders O13A1 (1000 at 2.00) and O13A2 (500 at 2.00) through the order screen.</summary>
+    Private Shared Function SaveTwoOrders(ByVal cheque As String) As UnitReg.UcHomeOrderScreen
+        StaticData()
+        Dim scr As UnitReg.UcHomeOrderScreen = TheProgram.Open(Of UnitReg.UcHomeOrderScreen)(TheProgram.Main().BBIOrderScreen)
+        KeyOrder(scr, "O13A1", 2D, 1000D, cheque)
+        KeyOrder(scr, "O13A2", 2D, 500D, cheque)
+        scr.btnSave.PerformClick()
+        Return scr
+    End Function
+
+    <Fact>
+    Public Sub OrderScreenKeysAndSavesOrders()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim scr As UnitReg.UcHomeOrderScreen = TheProgram.Open(Of UnitReg.UcHomeOrderScreen)(TheProgram.Main().BBIOrderScreen)
+                   Ui.Reset()
+                   ' No fund, account or agent: refused.
+                   scr.btnAddToGrid.PerformClick()
+                   Assert.Contains("Please select the fund, account and agent.", Ui.Messages)
+                   KeyOrder(scr, "O13A1", 2D, 1000D, "O13CHQ1")
+                   KeyOrder(scr, "O13A2", 2D, 500D, "O13CHQ1")
+                   ' Units follow the amount at the price.
+                   Assert.Equal(2, GridRows(scr.gcOrderList).Length)
+                   Assert.Equal(500D, CDec(GridRows(scr.gcOrderList)(0)("OrderUnits")))
+                   scr.btnSave.PerformClick()
+                   Assert.Contains("Orders saved.", Ui.Messages)
+                   ' Read back: the listing of the business date shows them, waiting for approval.
+                   Dim mine As DataRow() = GridRows(scr.gcOrderList).Where(Function(r) CStr(r("qAccountCode")).StartsWith("O13A") AndAlso CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
+                   Assert.Equal(2, mine.Length)
+                   Assert.Equal(1000D, CDec(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A1")("GrossProceed")))
+                   Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
+                   Assert.Equal("Order Holder 2", CStr(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A2")("AccountName")))
+                   ' The cheque search totals the orders paid with it.
+                   scr.txtEChequeNo.Text = "O13CHQ1"
+                   scr.btnSearch.PerformClick()
+                   Console.WriteLine("MSG: " & String.Join(" / ", Ui.Messages))
+                   Assert.Equal(1500D, scr.calcETotalAmount.Value)
+                   Assert.Equal(750D, scr.calcETotalUnits.Value)
+               End Sub)
+    End Sub
+
+End Class

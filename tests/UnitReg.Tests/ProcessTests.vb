@@ -1,0 +1,210 @@
+Imports System.Windows.Forms
+Imports CalteNia
+Imports CalteNia.RS_TransactionService
+Imports Xunit
+
+' The processes (issue 14) through their screens: booking, switching, transferring, batch, month end.
+' Funds, accounts, prices, holdings, orders and pads are made through the program's services.
+Public Class ProcessTests
+
+    Private Shared ReadOnly ValDate As New Date(2025, 11, 14)
+
+    ''' <summary>Funds P14F1, P14F2 (P14F2 has no price), accounts P14A1..P14A4, P14F1's price on ValDate.</summary>
+    Private Shared Sub StaticData()
+        If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "P14F1", "") <> "" Then Return
+        Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
+        For Each f As String In {"P14F1", "P14F2", "P14F3"}
+            Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4)
+        Next
+        URServices.AccountingService.UpdateFundCalsavo(funds)
+        Dim accs As New RS_AccountService.dsAccount.AccountCalsavoDataTable
+        For i As Integer = 1 To 4
+            Row(accs, "qAccountCode", "P14A" & i, "AccountName", "Holder " & i, "qCompanyID", "C001", "qAgentCode", "P14G")
+        Next
+        URServices.AccountingService.UpdateAccountCalsavo(accs)
+        Dim prices As New dsTransaction.UnitPricesTrnDataTable
+        Row(prices, "qFundCode", "P14F1", "ValueDate", ValDate, "UnitPrice", 0.5)
+        Row(prices, "qFundCode", "P14F3", "ValueDate", ValDate, "UnitPrice", 2.0)
+        URServices.TransactionService.UpdateUnitPrices(prices)
+    End Sub
+
+    ''' <summary>Adds a row of name/value pairs (columns the typed table lacks are added).</summary>
+    Private Shared Sub Row(ByVal dt As DataTable, ByVal ParamArray pairs() As Object)
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            If Not dt.Columns.Contains(CStr(pairs(i))) Then dt.Columns.Add(CStr(pairs(i)), pairs(i + 1).GetType())
+        Next
+        Dim r As DataRow = dt.NewRow()
+        ' Columns that take no null and are not given get their type's plain value.
+        For Each col As DataColumn In dt.Columns
+            If Not col.AllowDBNull AndAlso IsDBNull(r(col)) Then r(col) = If(col.DataType Is GetType(String), CObj(""), If(col.DataType Is GetType(Date), CObj(ValDate), Activator.CreateInstance(col.DataType)))
+        Next
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            r(CStr(pairs(i))) = pairs(i + 1)
+        Next
+        dt.Rows.Add(r)
+    End Sub
+
+    ''' <summary>A holding: a purchase already booked (a unit transaction).</summary>
+    Private Shared Sub Holding(ByVal id As String, ByVal acc As String, ByVal fund As String, ByVal units As Double, ByVal cost As Double)
+        Dim trn As New dsTransaction.UnitTrnDataTable
+        Row(trn, "qTranID", id, "qTrnCode", "UP", "qAccountCode", acc, "qFundCode", fund, "qAgentCode", "P14G", "AccDate", ValDate.AddDays(-10),
+            "ValueDate", ValDate.AddDays(-10), "TranUnits", CDec(units), "CumUnits", CDec(units), "TransCost", CDec(cost), "ReversalFlag", 0)
+        URServices.TransactionService.UpdateUnitTrn(trn)
+    End Sub
+
+    Private Shared Function GridRows(ByVal grid As DevExpress.XtraGrid.GridControl) As DataRow()
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    <Fact>
+    Public Sub BookingBooksTheOrdersOfAValueDateAtThatDatesPrice()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim orders As New dsTransaction.UnitOrderDataTable
+                   Row(orders, "qOrderID", "P14O1", "qTrnCode", "UP", "qFundCode", "P14F1", "qAccountCode", "P14A1", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 1000D, "NetProceed", 1000D, "Status", "A")
+                   Row(orders, "qOrderID", "P14O2", "qTrnCode", "UP", "qFundCode", "P14F1", "qAccountCode", "P14A2", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 250D, "NetProceed", 250D, "Status", "A")
+                   Row(orders, "qOrderID", "P14O3", "qTrnCode", "UP", "qFundCode", "P14F2", "qAccountCode", "P14A1", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 100D, "NetProceed", 100D, "Status", "A")
+                   URServices.TransactionService.UpdateUnitOrder(orders)
+
+                   Dim scr As UnitReg.UcHomeBookingProcess = TheProgram.Open(Of UnitReg.UcHomeBookingProcess)(TheProgram.Main().BBIBookingProcess)
+                   scr.cmbFundCode.EditValue = "ALL"
+                   scr.dtpValueDate.EditValue = ValDate
+                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qOrderID")).StartsWith("P14O")))
+                   Ui.Reset()
+                   scr.BtnProcess.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
+                   ' The fund without a price is named and its order stays pending.
+                   Assert.Contains(scr.ListWarning.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14O3") AndAlso i.ToString().Contains("no unit price"))
+                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Assert.Equal("U", rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("Status"))
+                   Assert.Equal(2000D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("OrderUnits")))
+                   Assert.Equal(500D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O2")("OrderUnits")))
+                   Assert.Equal("A", rows.First(Function(r) CStr(r("qOrderID")) = "P14O3")("Status"))
+                   Assert.Contains("1 record(s) pending", scr.LblUnprocessed.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingProcessesTheApprovedSwitchPads()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Holding("P14H1", "P14A3", "P14F1", 1000, 500)
+                   Dim pads As New dsTransaction.SwitchPadWrkDataTable
+                   For Each p As Object() In {New Object() {"P14S1", "P14A3", 400D, 0D}, New Object() {"P14S2", "P14A3", 200D, 10D}, New Object() {"P14S3", "P14A4", 100D, 0D}}
+                       Row(pads, "qSwitchID", p(0), "qAccountCode", p(1), "qAgentCode", "P14G", "qFundFrom", "P14F1", "qFundTo", "P14F3", "UnitFrom", p(2), "SwitchFee", p(3),
+                           "AccDate", ValDate, "ValueDate", ValDate, "AccDateTo", ValDate, "ValueDateTo", ValDate, "status", "A", "statusTo", "A")
+                   Next
+                   URServices.TransactionService.UpdateSwitchPadwrk(pads)
+
+                   Dim scr As UnitReg.UcHomeSwitchingProcess = TheProgram.Open(Of UnitReg.UcHomeSwitchingProcess)(TheProgram.Main().BBISwitchingProcess)
+                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
+                   Ui.Reset()
+                   scr.BtnProcess.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
+                   ' The account that holds no units is named; its pad stays listed.
+                   Assert.Contains(scr.ListWarning.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14S3") AndAlso i.ToString().Contains("holds 0 units"))
+                   Assert.Equal({"P14S3"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("qSwitchID"))).Where(Function(id) id.StartsWith("P14S")).ToArray())
+                   ' 400 units at 0.50 buy 100 units at 2.00; 200 units less a fee of 10 buy 45.
+                   Assert.Equal(100D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S1").Rows(0)("UnitTo")))
+                   Assert.Equal(45D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S2").Rows(0)("UnitTo")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TransferringProcessesTheApprovedTransferPads()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Holding("P14H2", "P14A1", "P14F3", 500, 1000)
+                   Dim pads As New dsTransaction.TransferPadDataTable
+                   For Each p As Object() In {New Object() {"P14T1", "P14A1", "P14A2", 100D}, New Object() {"P14T2", "P14A1", "P14A4", 150D}, New Object() {"P14T3", "P14A4", "P14A2", 50D}}
+                       Row(pads, "qTranID", p(0), "qFundCode", If(CStr(p(0)) = "P14T3", "P14F2", "P14F3"), "AccountFrom", p(1), "AgentFrom", "P14G", "AccountTo", p(2), "AgentTo", "P14G",
+                           "Units", p(3), "AccDate", ValDate, "ValueDate", ValDate, "status", "A")
+                   Next
+                   URServices.TransactionService.UpdateTransferPad(pads)
+
+                   Dim scr As UnitReg.UCHomeTransferringProcess = TheProgram.Open(Of UnitReg.UCHomeTransferringProcess)(TheProgram.Main().BBITransferringProcess)
+                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qTranID")).StartsWith("P14T")))
+                   Ui.Reset()
+                   scr.BtnProcess.PerformClick()
+                   ' The account that holds none of the fund is named; its pad stays listed.
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("P14T3") AndAlso m.Contains("holds 0 units"))
+                   Assert.Equal({"P14T3"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("P14T")).ToArray())
+                   Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T1").Rows(0)("status"))
+                   Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T2").Rows(0)("status"))
+               End Sub)
+    End Sub
+
+    ''' <summary>Batch scripts, as the process sequence screen saves them, when the root has none.</summary>
+    Private Shared Sub Scripts(ByVal root As String, ByVal ParamArray ids() As String)
+        Dim known = URServices.UtilitiesService.GetProcessSequecebyRootScript("SOD|EOD|EOM")
+        If known.Rows.Cast(Of DataRow)().Any(Function(r) CStr(r("RootScript")) = root) Then Return
+        Dim seq As Integer = If(root = "EOM", 0, known.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("RootScript")) <> "EOM").Select(Function(r) CInt(r("Sequence"))).DefaultIfEmpty(0).Max())
+        Dim dt As New RS_UtilitiesService.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
+        For Each id As String In ids
+            seq += 1
+            Row(dt, "qScriptID", id, "RootScript", root, "Sequence", seq)
+        Next
+        URServices.UtilitiesService.UpdateProcessSequenceCalsavo(dt, root)
+    End Sub
+
+    <Fact>
+    Public Sub BatchEndOfDayLocksAndRollsTheDateAndStartOfDayOpensIt()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   Scripts("SOD", "P14SOD1")
+                   Scripts("EOD", "P14EOD1", "P14EOD2")
+                   Dim biz As Date = URServices.UtilitiesService.GlobalData()(0).BizDate
+                   Dim scr As UnitReg.UcHomeBatchProcess = TheProgram.Open(Of UnitReg.UcHomeBatchProcess)(TheProgram.Main().BBIBatchProcess)
+                   Ui.Reset()
+                   ' Start of day before the end of day is refused.
+                   scr.CmbProcessType.SelectedIndex = 0
+                   scr.BtnStart.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("SOD not allowed"))
+                   scr.CmbProcessType.SelectedIndex = 1
+                   Ui.Answer(DialogResult.OK)
+                   scr.BtnStart.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("End Of Day Completed"))
+                   Assert.Equal("True", scr.LabelEODFlag.Text)
+                   Dim nextDay As Date = URServices.UtilitiesService.GetWeekDay(biz, 1, "False")
+                   Assert.Equal(nextDay, CDate(scr.LblBizDate.Text))
+                   Assert.True(GridRows(scr.Grid_Data).Where(Function(r) CStr(r("RootScript")) = "EOD").All(Function(r) CStr(r("col_Message")) = "100% Completed"))
+                   scr.CmbProcessType.SelectedIndex = 0
+                   scr.BtnStart.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Start Of Day Completed"))
+                   Assert.Equal("False", scr.LabelEODFlag.Text)
+                   Assert.Equal(nextDay, CDate(scr.LblBizDate.Text))
+                   Assert.True(GridRows(scr.Grid_Data).All(Function(r) CStr(r("col_Message")) = "100% Completed"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MonthEndRunsTheEndOfMonthStepsAndRecordsTheClosing()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   If URServices.UtilitiesService.GetDesc("Sequence", "ProcessSequenceCalsavo", "qScriptID", "EomComplete", "") = "" Then Scripts("EOM", "P14EOM1", "P14EOM2", "EomComplete")
+                   ' The last closing is complete: its sequence is EomComplete's (the globals screen keeps it).
+                   Dim g = URServices.UtilitiesService.GlobalData()
+                   g(0).CurrCloseSequence = CInt(URServices.UtilitiesService.GetDesc("Sequence", "ProcessSequenceCalsavo", "qScriptID", "EomComplete", ""))
+                   URServices.UtilitiesService.UpdateGlobalCalsavo(g)
+                   Dim scr As UnitReg.UcHomeMonthEndBatchProcess = TheProgram.Open(Of UnitReg.UcHomeMonthEndBatchProcess)(TheProgram.Main().BBIMonthEndProcess)
+                   Ui.Reset()
+                   ' Closing on the business date before its end of day is refused.
+                   scr.dtEndOfMonth.EditValue = UnitReg.g_dtBizDate
+                   If Not UnitReg.g_EODLock Then
+                       scr.BtnStart.PerformClick()
+                       Assert.Contains(Ui.Messages, Function(m) m.Contains("End of Day not Complete!"))
+                   End If
+                   Dim close As Date = scr.dtEndOfMonth.Properties.MinValue
+                   scr.dtEndOfMonth.EditValue = close
+                   Assert.NotEmpty(GridRows(scr.Grid_Data))
+                   scr.BtnStart.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Month End Batch Process Completed"))
+                   ' The screen reads the closing back as the last month close.
+                   Assert.Equal(close, CDate(scr.LblCloseDate.Text))
+               End Sub)
+    End Sub
+
+End Class
