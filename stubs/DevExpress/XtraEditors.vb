@@ -1103,6 +1103,14 @@ Namespace DevExpress.XtraEditors
             If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
             MyBase.OnLoad(e)
         End Sub
+        ''' <summary>Focusing an MDI child brings it to the front, as the ribbon pages expect.</summary>
+        Public Shadows Function Focus() As Boolean
+            If IsMdiChild Then
+                BringToFront()
+                Activate()
+            End If
+            Return MyBase.Focus()
+        End Function
     End Class
 
     Public Class XtraUserControl : Inherits UserControl

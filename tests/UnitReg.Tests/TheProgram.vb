@@ -10,6 +10,7 @@ Public Module TheProgram
     Public Const AdminUser As String = "admin"
     Public Const AdminPassword As String = "admin123"
     Private mainWindow As UnitReg.FormUnitRegMain
+    Private mainGeneration As Integer
 
     ''' <summary>Types the user and password into FormLogin, as a user would, and clicks Login.</summary>
     Public Sub TypeLogin(ByVal f As UnitReg.FormLogin, ByVal user As String, ByVal password As String)
@@ -39,7 +40,10 @@ Public Module TheProgram
 
     ''' <summary>The main window of the administrator's session, started once for all tests.</summary>
     Public Function Main() As UnitReg.FormUnitRegMain
-        If mainWindow Is Nothing OrElse mainWindow.IsDisposed Then mainWindow = Start(AdminUser, AdminPassword)
+        If mainWindow Is Nothing OrElse mainWindow.IsDisposed OrElse mainGeneration <> Ui.Generation Then
+            mainWindow = Start(AdminUser, AdminPassword)
+            mainGeneration = Ui.Generation
+        End If
         Return mainWindow
     End Function
 

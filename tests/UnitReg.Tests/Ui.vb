@@ -9,6 +9,8 @@ Public Module Ui
     Private ReadOnly seen As New Dictionary(Of Form, Date)
     Private host As Control
     Private uiThread As Threading.Thread
+    ''' <summary>Counts the UI threads started; windows of an earlier one are not used again.</summary>
+    Public Generation As Integer
     ''' <summary>The texts of the message boxes shown since the last Reset, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
 
@@ -17,6 +19,7 @@ Public Module Ui
         If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
         Dim ready As New ManualResetEvent(False)
         seen.Clear()
+        answers.Clear()
         Dim t As New Thread(Sub()
                                 host = New Control()
                                 host.CreateControl()
@@ -31,6 +34,7 @@ Public Module Ui
         t.Start()
         ready.WaitOne()
         uiThread = t
+        Generation += 1
     End Sub
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is rethrown.</summary>
@@ -44,7 +48,11 @@ Public Module Ui
                                                                               err = ex
                                                                           End Try
                                                                       End Sub))
-        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish within 3 minutes")
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(90)) Then
+            ' The stuck thread is left behind; the next test starts a UI thread (and program) anew.
+            uiThread = Nothing
+            Throw New TimeoutException("The UI thread did not finish within 90 seconds")
+        End If
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 

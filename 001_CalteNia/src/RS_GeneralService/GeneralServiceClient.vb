@@ -71,8 +71,8 @@ Namespace RS_GeneralService
         End Function
         
         ''' <summary>
-        ''' The Global prefix resolves dsGeneralCALSAVO from the root namespace, so a type of the same
-        ''' name under CalteNia cannot take its place.
+        ''' The tables are those of CalteNia.RS_GeneralService.dsGeneralCALSAVO, the dataset the
+        ''' program's screens name.
         ''' </summary>
         Public Function GetCounterPartybyCPCode(ByVal V_sCPCode As String) As CalteNia.RS_GeneralService.dsGeneralCALSAVO.CounterPartyCalsavoDataTable
             Dim inValue As CalteNia.RS_GeneralService.GetCounterPartybyCPCodeRequest = New CalteNia.RS_GeneralService.GetCounterPartybyCPCodeRequest()
