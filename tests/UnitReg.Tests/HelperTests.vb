@@ -12,6 +12,9 @@ Public Class HelperTests
                        Dim r = funds.NewFundCalsavoRow()
                        r.qFundCode = code
                        r.FundName = "Helper fund " & code
+                       For Each col As DataColumn In funds.Columns
+                           If Not col.AllowDBNull AndAlso r.IsNull(col) Then r(col) = If(col.DataType Is GetType(String), CObj("X"), If(col.DataType Is GetType(Date), CObj(Today), Convert.ChangeType(0, col.DataType)))
+                       Next
                        funds.Rows.Add(r)
                    Next
                    URServices.AccountingService.UpdateFundCalsavo(funds)

@@ -36,18 +36,18 @@ Public Class ShellTests
     <Fact>
     Public Sub ChangedPasswordIsTheOneTheNextSignInNeeds()
         Const NewPassword As String = "Changed789"
-        Ui.Run(Sub()
-                   Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
-                   Ui.Reset()
-                   Ui.WhenModal(Sub(f)
-                                    Dim cp As UnitReg.FormHomeChangePassword = CType(f, UnitReg.FormHomeChangePassword)
-                                    cp.TxtOldPw.Text = TheProgram.AdminPassword
-                                    cp.TxtNewPw1.Text = NewPassword
-                                    cp.TxtNewPw2.Text = NewPassword
-                                    cp.BtnSave.PerformClick()
-                                End Sub)
-                   main.BBIChangePassword.PerformClick()
-                   Try
+        Try
+            Ui.Run(Sub()
+                       Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
+                       Ui.Reset()
+                       Ui.WhenModal(Sub(f)
+                                        Dim cp As UnitReg.FormHomeChangePassword = CType(f, UnitReg.FormHomeChangePassword)
+                                        cp.TxtOldPw.Text = TheProgram.AdminPassword
+                                        cp.TxtNewPw1.Text = NewPassword
+                                        cp.TxtNewPw2.Text = NewPassword
+                                        cp.BtnSave.PerformClick()
+                                    End Sub)
+                       main.BBIChangePassword.PerformClick()
                        Assert.Contains("Password changed successfully!", Ui.Messages)
                        Dim login As New UnitReg.FormLogin
                        login.Show()
@@ -55,10 +55,10 @@ Public Class ShellTests
                        Assert.True(login.Visible)
                        TheProgram.TypeLogin(login, TheProgram.AdminUser, NewPassword)
                        Assert.Equal(ValmeLor._Enum.AuthenticationResult.Success, CType(login.Result, ValmeLor._Enum.AuthenticationResult))
-                   Finally
-                       CalteNia.URServices.SettingService.User_ChangePassword(TheProgram.AdminUser, NewPassword, TheProgram.AdminPassword)
-                   End Try
-               End Sub)
+                   End Sub)
+        Finally
+            CalteNia.URServices.SettingService.User_ChangePassword(TheProgram.AdminUser, NewPassword, TheProgram.AdminPassword)
+        End Try
     End Sub
 
     <Fact>
