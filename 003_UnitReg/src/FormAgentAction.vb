@@ -81,6 +81,19 @@ Public Class FormAgentAction
     End Sub
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
-
+        Try
+            ' The agent's stored rank becomes the chosen one (items "1" to "10").
+            Dim dt As CalteNia.RS_AgentService.dsAgent.AgentCalsavoDataTable = AgentService.GetAgentbyAgentCode(sAgent)
+            For Each dr As DataRow In dt.Rows
+                dr("Rank") = ComboBoxEditRank.SelectedIndex + 1
+                dr("LastKeyInBy") = CalteNia.SecurityManager.CurrentUser.qUserID
+                dr("LastKeyInDate") = UtilitiesService.G_dtSysNow
+            Next
+            AgentService.UpdateAgentCalsavo(dt)
+            MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
     End Sub
 End Class

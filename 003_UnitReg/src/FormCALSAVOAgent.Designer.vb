@@ -821,7 +821,7 @@ Partial Class FormCALSAVOAgent
         '
         'CmbStatus, CmbRank, cmbCrSettType
         '
-        Me.CmbStatus.Properties.Items.AddRange(New Object() {"Active", "Inactive", "Terminated"})
+        Me.CmbStatus.Properties.Items.AddRange(New Object() {"A", "I", "T"})
         Me.CmbRank.Properties.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10"})
         Me.cmbCrSettType.Properties.Items.AddRange(New Object() {"Business Day", "Calendar Day"})
         Me.TxtCrSettLag.Size = New System.Drawing.Size(100, 20)

@@ -187,17 +187,7 @@ Partial Public Class FormCALSAVOAgent
                 dr("LastKeyInDate") = CalteNia.URServices.UtilitiesService.G_dtSysNow
                 dr("LastKeyInBy") = CalteNia.SecurityManager.CurrentUser.qUserID
 
-                ' The history keeps every saved state of the agent.
-                Dim dtHst As New CalteNia.RS_AgentService.dsAgent.AgentCalsavoHstDataTable
-                Dim drHst As DataRow = dtHst.NewRow
-                For Each col As DataColumn In dt.Columns
-                    If dtHst.Columns.Contains(col.ColumnName) Then drHst(col.ColumnName) = dr(col)
-                Next
-                drHst("ActionDate") = dr("LastKeyInDate")
-                dtHst.Rows.Add(drHst)
-
                 CalteNia.URServices.AgentService.UpdateAgentCalsavo(dt)
-                CalteNia.URServices.AgentService.UpdateAgentCalsavoHst(dtHst)
                 MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If

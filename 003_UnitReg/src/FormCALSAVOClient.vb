@@ -81,8 +81,9 @@ Public Class FormCALSAVOClient
                     dr("qCompanyID") = g_CurrentCompanyID
                     ' Every column of the client table is required: the ones this form does not
                     ' show start empty.
+                    Dim dtNow As Date = URServices.UtilitiesService.G_dtSysNow
                     For Each col As DataColumn In dtClient.Columns
-                        If IsDBNull(dr(col)) Then dr(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(URServices.UtilitiesService.G_dtSysNow), Convert.ChangeType(0, col.DataType)))
+                        If IsDBNull(dr(col)) Then dr(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(dtNow), If(col.DataType Is GetType(Byte()), CObj(New Byte() {}), Convert.ChangeType(0, col.DataType))))
                     Next
                     dtClient.Rows.Add(dr)
                 End If

@@ -84,6 +84,5 @@ Partial Public Class FormCALSAVOFund
     Friend WithEvents txtMinRedeemAmt As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl52 As DevExpress.XtraEditors.LabelControl
 
-    Private m_Mode As String
 
 End Class

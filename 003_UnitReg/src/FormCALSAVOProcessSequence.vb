@@ -44,9 +44,10 @@ Public Class FormCALSAVOProcessSequence
         Dim i As Integer = GridViewSequence.FocusedRowHandle
         Dim j As Integer = If(sender Is BtnUp, i - 1, i + 1)
         If i < 0 OrElse j < 0 OrElse j >= DTSequence.Rows.Count Then Exit Sub
-        Dim values() As Object = DTSequence.Rows(i).ItemArray
-        DTSequence.Rows(i).ItemArray = DTSequence.Rows(j).ItemArray
-        DTSequence.Rows(j).ItemArray = values
+        Dim dr As DataRow = DTSequence.NewRow
+        dr.ItemArray = DTSequence.Rows(i).ItemArray
+        DTSequence.Rows.RemoveAt(i)
+        DTSequence.Rows.InsertAt(dr, j)
         GridViewSequence.FocusedRowHandle = j
     End Sub
 

@@ -149,7 +149,7 @@ Public Class FormParameter
         End Try
     End Sub
 
-    Public Sub GetParamCrystalReport(v_sRepID As String, Optional ByVal ov_ObjRep As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing)
+    Public Function GetParamCrystalReport(v_sRepID As String, Optional ByVal ov_ObjRep As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing) As Boolean
         Try
             Dim UCRRRep As New UCRRReportPreview
             Dim dtRepParam As RS_GeneralService.dsGeneralCALSAVO.ReportWizardCalsavoDataTable
@@ -313,8 +313,9 @@ Public Class FormParameter
 
         Catch ex As Exception
             HandledException(ex, "")
+            GetParamCrystalReport = True
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' The decimal count affects only "CUST"; an unknown type returns an empty string.

@@ -28,6 +28,7 @@ Partial Public Class FormReportEmailDetails
     ''' Password template with {ICNumber} and {DateOfBirth}, used only for the tooltip.
     ''' </summary>
     Private emailAttachmentPassworPrefix As String
+    Private _reportDocument As ReportDocument
 
     ''' <summary>
     ''' Only FilePath of reportDocument is used. Each run loads a fresh document from that path or

@@ -131,7 +131,6 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcEmailLog Then
     Private Sub BBIEmailActivityLog_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIEmailActivityLog.ItemClick
         Try
             Dim _Uc As New UcEmailLog
@@ -142,7 +141,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
 #If SCREEN_UCHomeAssignBatchID Then
     Private Sub BBITransactionBatching_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionBatching.ItemClick

@@ -89,12 +89,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(OrderUc, "Order Screen")
     End Sub
 
-#If SCREEN_UcHomeMultiApproval Then
     Private Sub BBIMultiApproval_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIMultiApproval.ItemClick
         Dim MultiAppUc As New UcHomeMultiApproval
         FormHome.AddUC(MultiAppUc, "Multi Approval Screen")
     End Sub
-#End If
 
 
 #If SCREEN_UcHomeFundSwitch Then
@@ -158,12 +156,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoCrystalReport, "Report CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOFund Then
     Private Sub BBIFund_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFund.ItemClick
         Dim CalsavoFund As New UcHomeCALSAVOFund
         FormHome.AddUC(CalsavoFund, "Fund CALSAVO")
     End Sub
-#End If
 
     Private Sub BBIFundClass_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundClass.ItemClick
         Dim CalsavoFundClass As New UcHomeCALSAVOFundClass
@@ -180,12 +176,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoFundType, "Fund Type CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOAccount Then
     Private Sub BBIAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccount.ItemClick
         Dim CalsavoAccount As New UcHomeCALSAVOAccount
         FormHome.AddUC(CalsavoAccount, "Account CALSAVO")
     End Sub
-#End If
 
     Private Sub BBIAccountListing_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountListing.ItemClick
         Dim AccountListing As New UcHomeAccountListing
@@ -269,14 +263,12 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(PermissionMgmt, "Permission Management")
     End Sub
 
-#If SCREEN_UcReportCrystalReport Then
     Private Sub BBICrystalReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICrystalReport.ItemClick
         ' Report screens go to FormReport, the MDI child that takes focus when the Report page is
         ' selected.
         Dim CrystalReport As New UcReportCrystalReport
         FormReport.AddUC(CrystalReport, "Crystal Report")
     End Sub
-#End If
 
     Private Sub BBIExcelReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIExcelReport.ItemClick
         Dim ExcelReport As New UcReportExcelReport
@@ -317,12 +309,10 @@ Partial Public Class FormUnitRegMain
         FormWizard.ShowDialog()
     End Sub
 
-#If SCREEN_UcHomeCALSAVOFundPrice Then
     Private Sub BBIFundPrice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundPrice.ItemClick
         Dim FundPrice As New UcHomeCALSAVOFundPrice
         FormHome.AddUC(FundPrice, "Fund Price")
     End Sub
-#End If
 
 
     Private Sub BBIAccountCAT_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAccountCAT.ItemClick
@@ -369,19 +359,15 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcHomeIncomeDistMethod Then
     Private Sub BBIIDIncDistMethod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDIncDistMethod.ItemClick
         Dim UcIDIncDistMethod As New UcHomeIncomeDistMethod
         FormHome.AddUC(UcIDIncDistMethod, "Income Distribution Method")
     End Sub
-#End If
 
-#If SCREEN_UCHomeRollProcess Then
     Private Sub BBIRolling_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIRollingProcess.ItemClick
         Dim UcRollProcess As New UCHomeRollProcess
         FormHome.AddUC(UcRollProcess, "Rolling Process")
     End Sub
-#End If
 
     Private Sub BBIAgentGroup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentGroup.ItemClick
         Dim UcAgentGroup As New UcHomeCALSAVOAgentGroup
@@ -507,7 +493,6 @@ Partial Public Class FormUnitRegMain
     ''' ModExceptionHandler. The earlier screen handlers have no Try, so an exception there
     ''' propagates out of the click event.
     ''' </summary>
-#If SCREEN_UcHomeCALSAVOTrailerComm Then
     Private Sub BBITrailerComm_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITrailerComm.ItemClick
         Try
             Dim UcCALSAVOTrailerCom As New UcHomeCALSAVOTrailerComm
@@ -516,7 +501,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BtnChangePassword_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIChangePassword.ItemClick
         Try

@@ -23,6 +23,11 @@ Partial Class UcHomeAgentAction
         Me.LblHeaderDesc = New DevExpress.XtraEditors.LabelControl()
         Me.LblHeader = New DevExpress.XtraEditors.LabelControl()
         Me.PicLogo = New DevExpress.XtraEditors.PictureEdit()
+        Me.LblAgentCode = New DevExpress.XtraEditors.LabelControl()
+        Me.CmbAgentCode = New FendarenControls.FendarenLookUpEdit()
+        Me.BtnAction = New DevExpress.XtraEditors.SimpleButton()
+        Me.Grid_Data = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.pHeader.SuspendLayout()
         CType(Me.PicLogo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -74,8 +79,59 @@ Partial Class UcHomeAgentAction
         '
         'UcHomeAgentAction
         '
+        '
+        'LblAgentCode
+        '
+        Me.LblAgentCode.Location = New System.Drawing.Point(20, 82)
+        Me.LblAgentCode.Name = "LblAgentCode"
+        Me.LblAgentCode.Size = New System.Drawing.Size(80, 16)
+        Me.LblAgentCode.TabIndex = 14
+        Me.LblAgentCode.Text = "Agent Code:"
+        '
+        'CmbAgentCode
+        '
+        Me.CmbAgentCode.Location = New System.Drawing.Point(110, 79)
+        Me.CmbAgentCode.Name = "CmbAgentCode"
+        Me.CmbAgentCode.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbAgentCode.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbAgentCode.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)})
+        Me.CmbAgentCode.Properties.NullText = ""
+        Me.CmbAgentCode.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        Me.CmbAgentCode.Size = New System.Drawing.Size(180, 22)
+        Me.CmbAgentCode.TabIndex = 15
+        '
+        'BtnAction
+        '
+        Me.BtnAction.Location = New System.Drawing.Point(300, 77)
+        Me.BtnAction.Name = "BtnAction"
+        Me.BtnAction.Size = New System.Drawing.Size(140, 26)
+        Me.BtnAction.TabIndex = 16
+        Me.BtnAction.Text = "Promote | Demote"
+        '
+        'Grid_Data
+        '
+        Me.Grid_Data.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Grid_Data.Location = New System.Drawing.Point(20, 115)
+        Me.Grid_Data.MainView = Me.GridView1
+        Me.Grid_Data.Name = "Grid_Data"
+        Me.Grid_Data.Size = New System.Drawing.Size(1060, 470)
+        Me.Grid_Data.TabIndex = 17
+        Me.Grid_Data.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.GridControl = Me.Grid_Data
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        '
+        'UcHomeAgentAction
+        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.Grid_Data)
+        Me.Controls.Add(Me.BtnAction)
+        Me.Controls.Add(Me.CmbAgentCode)
+        Me.Controls.Add(Me.LblAgentCode)
         Me.Controls.Add(Me.pHeader)
         Me.Name = "UcHomeAgentAction"
         Me.Size = New System.Drawing.Size(1100, 600)
@@ -90,4 +146,9 @@ Partial Class UcHomeAgentAction
     Friend WithEvents LblHeaderDesc As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LblHeader As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PicLogo As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LblAgentCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbAgentCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents BtnAction As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Grid_Data As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -117,3 +117,27 @@ Public Class UcHomeCALSAVOFundGrp
         End Try
     End Sub
 End Class
+
+''' <summary>Unit prices by fund and value date (From/To), edited through FormCALSAVOFundPrice.</summary>
+Public Class UcHomeCALSAVOFundPrice
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Fund Price", "UnitPricesTrn", "qFundCode|ValueDate|UnitPrice|LastKeyInDate|LastKeyInBy", "Fund Code|Value Date|Unit Price|Last Key In Date|Last Key In By", "ValueDate")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dim frm As New FormCALSAVOFundPrice
+        If v_Row Is Nothing Then
+            frm.setCode(CDate(dtpValueDate.EditValue), "")
+        Else
+            frm.setCode(CDate(v_Row("ValueDate")), CStr(v_Row(m_Key)))
+        End If
+        Return frm
+    End Function
+    Protected Overrides Sub DeleteRow(ByVal v_Row As DataRow)
+        Dim dt As RS_TransactionService.dsTransaction.UnitPricesTrnDataTable = URServices.TransactionService.GetUnitPricesTrnbyFundValuedate(CStr(v_Row(m_Key)), CDate(v_Row("ValueDate")))
+        For Each dr As DataRow In dt.Rows
+            dr.Delete()
+        Next
+        URServices.TransactionService.UpdateUnitPrices(dt)
+    End Sub
+End Class

@@ -333,12 +333,10 @@ Partial Public Class UcHomeOrderScreen
         r_dAcctBal = 0
         r_dAmtTotal = 0
         If v_sChequeNo.Trim = "" Then Exit Sub
-        Dim dt As DataTable = URServices.UtilitiesService.GetLookUpData("SettleReconKey|OrderUnits|GrossProceed|Status", "UnitOrder", v_sChequeNo.Trim, Nothing, "SettleReconKey", Nothing)
-        For Each dr As DataRow In dt.Rows
-            If dr("SettleReconKey").ToString = v_sChequeNo.Trim And dr("Status").ToString <> "X" And dr("Status").ToString <> "C" Then
-                r_dAcctBal += Val(dr("OrderUnits").ToString)
-                r_dAmtTotal += Val(dr("GrossProceed").ToString)
-            End If
+        Dim dt As DataTable = URServices.TransactionService.GetUnitOrderforOrderScreen("ALL", "ALL", "ALL", g_dtBizDate.AddYears(-10), g_dtBizDate.AddYears(10))
+        For Each dr As DataRow In dt.Select("SettleReconKey = '" & v_sChequeNo.Trim.Replace("'", "''") & "' AND Status NOT IN ('X', 'C')")
+            r_dAcctBal += CDbl(dr("OrderUnits"))
+            r_dAmtTotal += CDbl(dr("GrossProceed"))
         Next
     End Sub
 

@@ -7,6 +7,7 @@ Public Class UcReportCrystalReportViewer
     Public arrObj() As Object
     Dim sRptID As String
     Private m_RepID As String = ""
+    Dim reportDocument As ReportDocument
     ''' <summary>
     ''' Call this before setParameter, which looks up parameters by m_RepID.
     ''' </summary>

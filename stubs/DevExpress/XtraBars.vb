@@ -551,7 +551,11 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
+        ''' <summary>A root panel the designer left outside the form (a floating or tabbed-document panel) fills the rest of it.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each p As DockPanel In RootPanels
+                If p.Parent Is Nothing AndAlso Form IsNot Nothing Then Form.Controls.Add(p) : p.BringToFront()
+            Next
         End Sub
     End Class
 End Namespace

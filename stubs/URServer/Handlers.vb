@@ -35,7 +35,7 @@ Public Module Handlers
             Return ResultOf(c, n, sent)
         End If
         Dim resultType As Type = c.ResultType()
-        If c.Op.StartsWith("Get", StringComparison.OrdinalIgnoreCase) AndAlso Not Regex.IsMatch(c.Op, "Prev|Last|Latest|Between|Before|After|Top|Range|Active|Sum|Count|Total|FilterOut|Not|Exclud", RegexOptions.IgnoreCase) AndAlso resultType IsNot Nothing AndAlso GetType(DataTable).IsAssignableFrom(resultType) Then
+        If c.Op.StartsWith("Get", StringComparison.OrdinalIgnoreCase) AndAlso Not Regex.IsMatch(c.Op, "Prev|Last|Latest|Between|Before|After|Top|Range|Active|Sum|(?<!Ac)Count|Total|FilterOut|Not|Exclud", RegexOptions.IgnoreCase) AndAlso resultType IsNot Nothing AndAlso GetType(DataTable).IsAssignableFrom(resultType) Then
             Dim dt As DataTable = CType(c.NewResult(), DataTable)
             If Store.HasTable(dt.TableName) Then
                 Dim where As String = Nothing

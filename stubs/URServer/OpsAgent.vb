@@ -9,20 +9,20 @@ Partial Public Module AgentOps
         Return Store.Execute("DELETE FROM AgentCalsavo WHERE qAgentCode = @p0", c.Str("v_sAgent"))
     End Function
 
-    ''' <summary>History rows: the store numbers them (the client's Id is a placeholder).</summary>
-    Public Function UpdateAgentCalsavoHst(ByVal c As OpCall) As Object
-        Dim dt As DataTable = c.Table()
-        dt.Constraints.Clear()
-        dt.PrimaryKey = Nothing
-        If dt.Columns.Contains("Id") Then dt.Columns.Remove("Id")
-        Return Handlers.ApplyRows(dt)
-    End Function
-
-    ''' <summary>The agents whose code is like v_sAgentCode, with their agency's name.</summary>
+    ''' <summary>
+    ''' The agents whose code is like v_sAgentCode, with their agency's name; as the listing's
+    ''' procedure gives them, every value set (empty text, 0, 1900-01-01 where none is stored).
+    ''' </summary>
     Public Function GetAgentListing(ByVal c As OpCall) As Object
-        Return Store.Query(CType(c.NewResult(), DataTable),
-            "SELECT A.*, G.AgencyName FROM AgentCalsavo A LEFT JOIN AgencyCalsavo G ON G.qAgencyCode = A.qAgencyCode WHERE A.qAgentCode LIKE @p0 ORDER BY A.qAgentCode",
-            c.Str("v_sAgentCode"))
+        Dim dt As DataTable = CType(c.NewResult(), DataTable)
+        Dim cols As New List(Of String)
+        For Each col As DataColumn In dt.Columns
+            Dim source As String = If(col.ColumnName = "AgencyName", "G.AgencyName", "A." & Store.Q(col.ColumnName))
+            Dim empty As String = If(col.DataType Is GetType(String), "''", If(col.DataType Is GetType(Date), "'1900-01-01 00:00:00'", "0"))
+            cols.Add("IFNULL(" & source & ", " & empty & ") AS " & Store.Q(col.ColumnName))
+        Next
+        Return Store.Query(dt, "SELECT " & String.Join(", ", cols) & " FROM AgentCalsavo A LEFT JOIN AgencyCalsavo G ON G.qAgencyCode = A.qAgencyCode " &
+                           "WHERE A.qAgentCode LIKE @p0 ORDER BY A.qAgentCode", c.Str("v_sAgentCode"))
     End Function
 
     ''' <summary>
@@ -59,6 +59,43 @@ Partial Public Module AgentOps
             "FROM AgentAccountHst H INNER JOIN AgentCalsavo A ON A.qAgentCode = H.qAgentCode " &
             "WHERE IFNULL(H.TrailerComm, 0) <> 0 AND H.closeDate > @p0 AND H.closeDate <= @p1",
             New Object() {CDate(c.Arg("v_dtLstCloseDate")), CDate(c.Arg("v_dtCloseDAte"))}, True)
+    End Function
+
+    ''' <summary>The trailer commission row of a fund and agent category, rank and effective date.</summary>
+    Public Function GetTrailerCommByFundNAgentCommCat(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qFundComCategory = @p0 COLLATE NOCASE AND qAgentComCategory = @p1 COLLATE NOCASE AND Rank = @p2 AND EffectiveDate = @p3",
+                          c.Str("v_sFundCommCat"), c.Str("v_sAgentCommCat"), CInt(Val(c.Str("v_sRank"))), CDate(c.Arg("v_dtEffectiveDdate")).Date)
+    End Function
+
+    ''' <summary>The agent's place in the ranking: its upline above it and its sub agents below it.</summary>
+    Public Function GetAgentRankingDetails(ByVal c As OpCall) As Object
+        Return Store.Query(CType(c.NewResult(), DataTable),
+            "SELECT IFNULL(M.qAgentCode, '') AS AgentCode, IFNULL(M.AgentName, '') AS AgentName, IFNULL(M.Rank, 0) AS AgentRank, " &
+            "S.qAgentCode AS SubAgentCode, S.AgentName AS SubAgentName, IFNULL(S.Rank, 0) AS SubAgentRank " &
+            "FROM AgentCalsavo S LEFT JOIN AgentCalsavo M ON M.qAgentCode = S.Upline WHERE S.qAgentCode = @p0 COLLATE NOCASE OR S.Upline = @p0 COLLATE NOCASE " &
+            "ORDER BY AgentRank, SubAgentRank", New Object() {c.Str("v_sAgent")}, True)
+    End Function
+
+    Public Function GetMasterAgentHst(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "HistoryDate = @p0 AND qAgentCode = @p1 COLLATE NOCASE AND qSubAgentCode = @p2 COLLATE NOCASE",
+                          CDate(c.Arg("v_dtCloseDate")).Date, c.Str("v_sAgentCode"), c.Str("v_sSubAgentCode"))
+    End Function
+
+    ''' <summary>
+    ''' Regenerates the agent pairs of a close date for the agents whose commission category is like
+    ''' v_sAgentComCat: each agent with an upline is paired under it, with both ranks and the
+    ''' override rate of their category's commission relationship (master rank, sub rank).
+    ''' </summary>
+    Public Function CreateAgentPair(ByVal c As OpCall) As Object
+        Dim d As Date = CDate(c.Arg("v_stDate")).Date
+        Dim cat As String = c.Str("v_sAgentComCat")
+        Store.Execute("DELETE FROM MasterAgentHst WHERE HistoryDate = @p0 AND qSubAgentCode IN (SELECT qAgentCode FROM AgentCalsavo WHERE IFNULL(qAgentComCategory, '') LIKE @p1)", d, cat)
+        Return Store.Execute(
+            "INSERT INTO MasterAgentHst (HistoryDate, qAgentCode, qSubAgentCode, qLstLinkAgentCode, AgentRank, SubAgentRank, LstLinkAgentRank, OverrideRate, Status, startDate, LastKeyInBy, lastKeyInDate) " &
+            "SELECT @p0, M.qAgentCode, S.qAgentCode, M.qAgentCode, M.Rank, S.Rank, M.Rank, IFNULL(R.OvrRate, 0), 'A', S.StartDate, 'system', datetime('now','localtime') " &
+            "FROM AgentCalsavo S INNER JOIN AgentCalsavo M ON M.qAgentCode = S.Upline " &
+            "LEFT JOIN CommRelationshipCalsavo R ON R.qAgentComCategory = S.qAgentComCategory AND R.MasterRank = M.Rank AND R.SubRank = S.Rank " &
+            "WHERE IFNULL(S.qAgentComCategory, '') LIKE @p1", d, cat)
     End Function
 
 End Module

@@ -9,13 +9,32 @@ Partial Public Module TransactionOps
         Return If(v Is Nothing OrElse IsDBNull(v), 0, CDbl(v))
     End Function
 
+    ''' <summary>
+    ''' Fills the result's typed table from a query; the fields its typed columns require and the
+    ''' stored row leaves empty (audit fields never set) take a blank value ("", 0, False, 1-Jan-1900).
+    ''' </summary>
+    Private Function QueryFull(ByVal c As OpCall, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim dt As DataTable = CType(c.NewResult(), DataTable)
+        Dim required As List(Of DataColumn) = dt.Columns.Cast(Of DataColumn)().Where(Function(col) Not col.AllowDBNull).ToList()
+        required.ForEach(Sub(col) col.AllowDBNull = True)
+        Store.Query(dt, sql, values)
+        For Each r As DataRow In dt.Rows
+            For Each col As DataColumn In required
+                If IsDBNull(r(col)) Then r(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(New Date(1900, 1, 1)), Convert.ChangeType(0, col.DataType)))
+            Next
+        Next
+        required.ForEach(Sub(col) col.AllowDBNull = False)
+        dt.AcceptChanges()
+        Return dt
+    End Function
+
     Private Function LikeAll(ByVal v As String) As String
         Return If(v = "" OrElse UCase(v) = "ALL", "%%", v)
     End Function
 
     ''' <summary>The orders of a fund/account/agent ("ALL"/"%%": any) traded between two dates, with the account's name.</summary>
     Public Function GetUnitOrderforOrderScreen(ByVal c As OpCall) As Object
-        Return Store.Query(CType(c.NewResult(), DataTable),
+        Return QueryFull(c,
             "SELECT O.*, A.AccountName, A.OriAccCode FROM UnitOrder O LEFT JOIN AccountCalsavo A ON A.qAccountCode = O.qAccountCode " &
             "WHERE O.qFundCode LIKE @p0 AND O.qAccountCode LIKE @p1 AND O.qAgentCode LIKE @p2 AND date(O.TradeDate) BETWEEN date(@p3) AND date(@p4) ORDER BY O.qOrderID",
             LikeAll(c.Str("v_sFund")), LikeAll(c.Str("v_sAccount")), LikeAll(c.Str("v_sAgent")), CDate(c.Arg("v_dtStartDate")), CDate(c.Arg("v_dtEndDate")))
@@ -113,7 +132,7 @@ Partial Public Module TransactionOps
     ''' of status v_sStatus ("%": any), only those with a breach when v_sBreachFlag; "Select" unticked.
     ''' </summary>
     Public Function GetApprovalScreenView(ByVal c As OpCall) As Object
-        Dim dt As New DataTable("sp_GetApprovalScreenView")
+        Dim dt As DataTable = CType(c.NewResult(), DataTable)
         Dim sql As String = "SELECT 0 AS [Select], O.Status AS Pending, O.Status, O.qTrnCode AS TrnCode, O.qFundCode AS FundFrom, O.qAccountCode AS AccountFrom, " &
             "A.OriAccCode AS OriFrom, A.AccountName AS NameFrom, O.qAgentCode AS AgentFrom, A.qCompanyID, O.TradeDate, O.ExpSettleDate AS SettleDate, " &
             "O.OrderUnits AS Units, O.OrderPrice AS Prices, O.GrossProceed, O.NetProceed AS Amount, O.BankChargesAmt, O.UPFrCharAmt AS Charges, " &

@@ -23,6 +23,12 @@ Partial Public Module TransactionOps
             c.Str("v_sStatus"), CDate(c.Arg("v_sAccDate")))
     End Function
 
+    ''' <summary>The unit transactions of an account, fund and agent ("%%": all), in the order they were booked.</summary>
+    Public Function GetTrnsByFundAccountAgent(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qAccountCode LIKE @p0 AND qFundCode LIKE @p1 AND IFNULL(qAgentCode, '') LIKE @p2 ORDER BY qAccountCode, qFundCode, AccDate, ValueDate, qTranID",
+                          c.Str("v_sAccount"), c.Str("v_sFund"), c.Str("v_sAgent"))
+    End Function
+
 End Module
 
 Partial Public Module ProcessingOps
@@ -269,6 +275,33 @@ Partial Public Module ProcessingOps
             Store.Execute("INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES (@p0)", close)
         End If
         c.SetOut("r_sWarningMsg", "")
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Rolls the cost of the unit transactions of each account and fund matching the fund, account and
+    ''' agent ("%%": all) booked up to v_dtDate, in booking order: CumUnits becomes the running holding,
+    ''' and a transaction that takes units out carries their average cost (TransCost); RollCost is set.
+    ''' </summary>
+    Public Function RollTransactionCost(ByVal c As OpCall) As Object
+        Dim trns As DataTable = Store.Query(New DataTable("UnitTrn"), "SELECT * FROM UnitTrn WHERE qFundCode LIKE @p0 AND qAccountCode LIKE @p1 AND IFNULL(qAgentCode, '') LIKE @p2 " &
+            "AND date(AccDate) <= date(@p3) AND IFNULL(ReversalFlag, 0) = 0 ORDER BY qAccountCode, qFundCode, AccDate, ValueDate, qTranID",
+            c.Str("v_sFundCode"), c.Str("v_sAccountCode"), c.Str("v_sAgentCode"), CDate(c.Arg("v_dtDate")))
+        Dim key As String = Nothing
+        Dim units As Double, cost As Double
+        For Each r As DataRow In trns.Rows
+            If key <> CStr(r("qAccountCode")) & "|" & CStr(r("qFundCode")) Then
+                key = CStr(r("qAccountCode")) & "|" & CStr(r("qFundCode"))
+                units = 0 : cost = 0
+            End If
+            Dim u As Double = Num(r("TranUnits"))
+            If u < 0 Then r("TransCost") = -Math.Round(If(units = 0, 0, cost / units) * -u, 2, MidpointRounding.AwayFromZero)
+            units += u
+            cost += Num(r("TransCost"))
+            r("CumUnits") = units
+            r("RollCost") = True
+        Next
+        Store.Apply(trns)
         Return Nothing
     End Function
 

@@ -112,15 +112,23 @@ UPDATE GlobalCalsavo SET Address = '', PostCode = '', City = '', State = '', Cou
 -- Agents and commissions (OpsAgent): two agents of an agency with their month-end accounts, which
 -- only the month-end process writes; the Agent Listing enquiry shows them.
 INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10SAG', 'A10 Seed Agency', '2026-01-02 00:00:00', 'admin');
-INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgencyCode, Rank, Status, qCompanyID, LastKeyInDate, LastKeyInBy)
-VALUES ('A10S1', 'A10 Seed Agent One', 'A10SAG', 1, 'Active', 'C001', '2026-01-02 00:00:00', 'admin'),
-       ('A10S2', 'A10 Seed Agent Two', 'A10SAG', 2, 'Active', 'C001', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgencyCode, qAgentComCategory, Rank, Upline, Status, qCompanyID, LastKeyInDate, LastKeyInBy)
+VALUES ('A10S1', 'A10 Seed Agent One', 'A10SAG', 'A10SC', 1, NULL, 'A', 'C001', '2026-01-02 00:00:00', 'admin'),
+       ('A10S2', 'A10 Seed Agent Two', 'A10SAG', 'A10SC', 2, 'A10S1', 'A', 'C001', '2026-01-02 00:00:00', 'admin'),
+       ('A10S3', 'A10 Seed Agent Three', 'A10SAG', 'A10SC', 3, 'A10S2', 'A', 'C001', '2026-01-02 00:00:00', 'admin');
+INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES ('2025-12-31 00:00:00');
 INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
-VALUES ('2026-11-30 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
-       ('2026-11-30 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
+VALUES ('2025-12-31 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
+       ('2025-12-31 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
 
 -- FormGlobalSetting shows the "OTHER" settings on the tabs of the GLOBAL categories.
 UPDATE _SettingCategory SET SC_Type = 'GLOBAL' WHERE SC_ID = 3 AND SC_Type = 'OTHER';
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('ExcelCopyFromShareFolder', 'Copy Excel reports from the shared folder', 1, 3, 'False');
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('WebUrlCrystalReportWebViewer', 'Crystal report web viewer address', 1, 1, '');
-INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SCAT', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SC', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');
+-- Commission categories for the trailer commission and commission chart (fund categories and
+-- trailer types take three letters).
+INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('A0F', 'A10 Seed Fund Category');
+INSERT INTO TrailerComTypeCalsavo (qTrailerComType, Description) VALUES ('A0T', 'A10 Seed Trailer Type');
+-- Security (#58 Security Policy): the policy screen reads each setting's caption line and line flag.
+UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_SC_ID = 2 AND S_CaptionLine IS NULL;

@@ -16,7 +16,14 @@ Public Class AccountTests
     ' Runs the clicks of a dialog after its modal handler returns, so the message boxes they open
     ' are answered (the harness does not look at windows while a handler runs).
     Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
-        f.BeginInvoke(action)
+        f.BeginInvoke(Sub()
+                          Try
+                              action()
+                          Catch ex As Exception
+                              Ui.Messages.Add("error " & ex.ToString())
+                              f.Close()
+                          End Try
+                      End Sub)
     End Sub
 
     ' #44 Account CAT
@@ -76,16 +83,28 @@ Public Class AccountTests
                End Sub)
     End Sub
 
-    ''' <summary>Keys a new client into the client dialog and saves it.</summary>
-    Private Shared Sub TypeClient(ByVal f As Form, ByVal code As String, ByVal surname As String)
+    ''' <summary>
+    ''' Keys a new client into the client dialog and saves it; with a new client type, the type is
+    ''' first added through the lookup's "+" button.
+    ''' </summary>
+    Friend Shared Sub TypeClient(ByVal f As Form, ByVal code As String, ByVal surname As String, ByVal newType As String)
         Dim d As FormCALSAVOClient = CType(f, FormCALSAVOClient)
         d.TxtCode.Text = code
-        d.LoadCmb(d.CmbJalraNexype)
-        d.CmbJalraNexype.EditValue = "C11A"
         d.TxtSurname.Text = surname
         d.TxtFirstname.Text = "Ann"
         d.TxtICNumber.Text = "IC-" & code
         Later(f, Sub()
+                     If newType <> "" Then
+                         Ui.WhenModal(Sub(t)
+                                          Dim dt As FormCALSAVOJalraNexype = CType(t, FormCALSAVOJalraNexype)
+                                          dt.TxtCode.Text = newType
+                                          dt.TxtDesc.Text = "Type " & newType
+                                          Later(t, Sub() dt.BtnSave.PerformClick())
+                                      End Sub)
+                         d.CmbJalraNexype.PerformButtonClick(d.CmbJalraNexype.Properties.Buttons(2))
+                     End If
+                     d.LoadCmb(d.CmbJalraNexype)
+                     d.CmbJalraNexype.EditValue = "C11Z"
                      d.BtnSave.PerformClick()
                      If d.Visible Then d.Close()
                  End Sub)
@@ -94,12 +113,11 @@ Public Class AccountTests
     ' #25 Client
     <Fact>
     Public Sub ClientsAreSavedAndListed()
-        ClientTypesAreSavedAndListed()
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim screen As UcHomeCALSAVOClient = TheProgram.Open(Of UcHomeCALSAVOClient)(TheProgram.Main().BBIClient)
                    For Each code As String In {"C11K1", "C11K2", "C11K1"}
-                       Ui.WhenModal(Sub(f) TypeClient(f, code, "Tan " & code))
+                       Ui.WhenModal(Sub(f) TypeClient(f, code, "Tan " & code, If(code = "C11K1" AndAlso Ui.Messages.Count = 0, "C11Z", "")))
                        screen.BtnNew.PerformClick()
                    Next
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("C11K1 already exist in the system!"))
@@ -107,6 +125,79 @@ Public Class AccountTests
                    screen.BtnSearch.PerformClick()
                    Assert.Equal({"C11K1", "C11K2"}, GridKeys(screen.GridView1, "qClientCode").OrderBy(Function(k) k))
                    Assert.Equal("Tan C11K2", CStr(screen.GridView1.GetRowCellValue(GridKeys(screen.GridView1, "qClientCode").IndexOf("C11K2"), "Surname")))
+               End Sub)
+    End Sub
+    ''' <summary>Adds a joint holder (or beneficiary) through FormCALSAVOAccountBeneficial.</summary>
+    Private Shared Sub AddHolder(ByVal button As DevExpress.XtraEditors.SimpleButton, ByVal client As String, ByVal relationship As String)
+        Ui.WhenModal(Sub(b)
+                         Dim d As FormCALSAVOAccountBeneficial = CType(b, FormCALSAVOAccountBeneficial)
+                         d.CmbClientCode.EditValue = client
+                         d.TxtRelationship.Text = relationship
+                         Later(b, Sub() d.BtnSave.PerformClick())
+                     End Sub)
+        button.PerformClick()
+    End Sub
+
+    ' #19 Account
+    <Fact>
+    Public Sub AccountsAreOpenedWithHoldersCopiedAndDeleted()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim refused As String = ""
+                   Dim screen As UcHomeCALSAVOAccount = TheProgram.Open(Of UcHomeCALSAVOAccount)(TheProgram.Main().BBIAccount)
+                   For Each code As String In {"", "C11AC1"}
+                       Ui.WhenModal(Sub(f) Later(f, Sub()
+                                        Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
+                                        d.TxtCode.Text = code
+                                        d.TxtAccName.Text = "Account " & code
+                                        d.CmbAccountCAT.EditValue = "C11CA"
+                                        d.CmbAgentCode.EditValue = "C11AG"
+                                        d.CmbBankAccount1.EditValue = "C11BK"
+                                        d.CmbIncDistBankAcc1.EditValue = "C11BK"
+                                        For Each c As DevExpress.XtraEditors.LookUpEdit In {d.CmbRPMode, d.CmbWDLMode, d.CmbNetWorthMil, d.CmbTimeHorizon, d.CmbRiskAppetite, d.CmbCashflow, d.CmbSignMethod, d.CmbIndInsRank, d.CmbDistChannel}
+                                            c.EditValue = "1"
+                                        Next
+                                        Later(f, Sub()
+                                                     If code <> "" Then
+                                                         AddHolder(d.BtnAddJoint, "C11H1", "Self")
+                                                         AddHolder(d.BtnAddJoint, "C11H2", "Spouse")
+                                                         AddHolder(d.BtnAdd, "C11H3", "Child")
+                                                     End If
+                                                     d.BtnSave.PerformClick()
+                                                     If d.Visible Then
+                                                         refused = d.TxtCode.ErrorText
+                                                         d.Close()
+                                                     End If
+                                                 End Sub)
+                                    End Sub))
+                       screen.BtnNew.PerformClick()
+                   Next
+                   Assert.True(refused = "This value is not valid", String.Join(" | ", Ui.Messages))
+                   screen.TxtSearch.Text = "C11AC"
+                   screen.BtnSearch.PerformClick()
+                   ' Duplicate: the copy takes a new code and keeps the holders.
+                   screen.GridView1.FocusedRowHandle = 0
+                   Ui.WhenModal(Sub(f)
+                                    Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
+                                    d.TxtCode.Text = "C11AC2"
+                                    Later(f, Sub() d.BtnSave.PerformClick())
+                                End Sub)
+                   screen.BtnDuplicate.PerformClick()
+                   Assert.Equal({"C11AC1", "C11AC2"}, GridKeys(screen.GridView1, "qAccountCode").OrderBy(Function(k) k))
+                   Dim holders As New List(Of String)
+                   screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
+                   Ui.WhenModal(Sub(f)
+                                    Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
+                                    holders = GridKeys(d.GridViewJoint, "qClientCode")
+                                    holders.Add(d.CmbClientCode.EditValue & "/" & d.ChkJointFlag.Checked & "/" & d.GridView.DataRowCount)
+                                    d.Close()
+                                End Sub)
+                   screen.BtnEdit.PerformClick()
+                   Assert.Equal({"C11H1", "C11H2", "C11H1/True/1"}, holders)
+                   Ui.Answer(DialogResult.Yes)
+                   screen.BtnDelete.PerformClick()
+                   Assert.Equal({"C11AC1"}, GridKeys(screen.GridView1, "qAccountCode"))
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                End Sub)
     End Sub
 End Class

@@ -129,7 +129,7 @@ Public Class AgentTests
                    For Each ranks As Integer() In {New Integer() {1, 2}, New Integer() {1, 3}, New Integer() {1, 3}}
                        OnModal(Of UnitReg.FormCALSAVOCommissionRelationship)(Sub(d)
                                         d.LoadCmb(d.CmbAgentCom)
-                                        d.CmbAgentCom.EditValue = "A10SCAT"
+                                        d.CmbAgentCom.EditValue = "A10SC"
                                         d.CmbMasterRank.SelectedIndex = ranks(0)
                                         d.CmbSubRank.SelectedIndex = ranks(1)
                                         d.TxtRate.Text = CStr(ranks(1) / 2)
@@ -139,7 +139,7 @@ Public Class AgentTests
                        uc.BtnNew.PerformClick()
                    Next
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("already exist in the system"))
-                   uc.TxtSearch.Text = "A10SCAT"
+                   uc.TxtSearch.Text = "A10SC"
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "OvrRate", 1.5))
@@ -157,7 +157,7 @@ Public Class AgentTests
                                         d.TxtCode.Text = code
                                         d.TxtAgentName.Text = "Agent " & code
                                         d.LoadCmb(d.CmbAgentCom)
-                                        d.CmbAgentCom.EditValue = "A10SCAT"
+                                        d.CmbAgentCom.EditValue = "A10SC"
                                         d.CmbRank.SelectedIndex = 2
                                         d.dtStartDate.EditValue = New Date(2026, 1, 2)
                                         d.TxtEmail.Text = code & "@example.com"
@@ -192,6 +192,100 @@ Public Class AgentTests
                    Assert.Equal("A10 Seed Agency", seed("AgencyName"))
                    Dim hst As DataRow() = seed.GetChildRows("AgentAccHst")
                    Assert.Equal(10000D, CDec(hst.Single()("SaleVolume")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TrailerCommissionIsEnteredListedAndAnEmptyCategoryRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOTrailerComm = TheProgram.Open(Of UnitReg.UcHomeCALSAVOTrailerComm)(TheProgram.Main().BBITrailerComm)
+                   Dim refused As String = Nothing
+                   For Each entry As Object() In {New Object() {"", 1}, New Object() {"A0F", 1}, New Object() {"A0F", 2}}
+                       Dim fundCat As String = CStr(entry(0)), rank As Integer = CInt(entry(1))
+                       OnModal(Of UnitReg.FormCALSAVOTrailerComm)(Sub(d)
+                                        d.dtEffectiveDate.EditValue = New Date(2026, 1, 2)
+                                        d.LoadCmb(d.CmbFundComCat)
+                                        d.CmbFundComCat.EditValue = If(fundCat = "", Nothing, fundCat)
+                                        d.LoadCmb(d.CmbAgentComCat)
+                                        d.CmbAgentComCat.EditValue = "A10SC"
+                                        d.CmbRank.SelectedIndex = rank
+                                        d.LoadCmb(d.CmbTrailerComType)
+                                        d.CmbTrailerComType.EditValue = "A0T"
+                                        d.TxtTrailerRate.Text = CStr(rank * 0.25)
+                                        d.TxtThreshold.Text = "100000"
+                                        d.TxtThTrailerRate.Text = "0.75"
+                                        d.BtnSave.PerformClick()
+                                        If fundCat = "" Then
+                                            refused = d.CmbFundComCat.ErrorText
+                                            d.Close()
+                                        End If
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Equal("This value is not valid", refused)
+                   uc.TxtSearch.Text = "A0F"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.True(Has(uc.Grid_Data, "TrailerRate", 0.5) AndAlso Has(uc.Grid_Data, "qTrailerComType", "A0T"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentPairsAreGeneratedEnteredAndListedAndADuplicateRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeMasterAgentHst = TheProgram.Open(Of UnitReg.UcHomeMasterAgentHst)(TheProgram.Main().BBIAgentPair)
+                   For Each cmb As DevExpress.XtraEditors.ButtonEdit In {uc.cmbCloseDate, uc.CmbAgentCommCat, uc.CmbAgentCode}
+                       cmb.PerformButtonClick(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Down))
+                   Next
+                   uc.cmbCloseDate.EditValue = New Date(2025, 12, 31)
+                   Ui.Answer(DialogResult.Yes)
+                   uc.btnGenerate.PerformClick()
+                   For Each pair As String() In {New String() {"A10S1", "A10S3"}, New String() {"A10S3", "A10S1"}, New String() {"A10S1", "A10S2"}}
+                       OnModal(Of UnitReg.FormMasterAgentHst)(Sub(d)
+                                        d.cmbCloseDate.EditValue = New Date(2025, 12, 31)
+                                        d.CmbAgentCode.EditValue = pair(0)
+                                        d.CmbSubAgentCode.EditValue = pair(1)
+                                        d.CmbLstLinkAgentCode.EditValue = pair(0)
+                                        d.TxtOverrideRate.Text = "2.5"
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("already exist in the system"))
+                   uc.btnList.PerformClick()
+                   Dim pairs As List(Of String) = Rows(uc.Grid_Data).Select(Function(r) r("qAgentCode").ToString() & ">" & r("qSubAgentCode").ToString()).ToList()
+                   Assert.Contains("A10S1>A10S2", pairs)
+                   Assert.Contains("A10S2>A10S3", pairs)
+                   Assert.Contains("A10S1>A10S3", pairs)
+                   Assert.Contains("A10S3>A10S1", pairs)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentActionPromotesAnAgentAndAnEmptyAgentIsRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeAgentAction = TheProgram.Open(Of UnitReg.UcHomeAgentAction)(TheProgram.Main().BBIAgentAction)
+                   uc.BtnAction.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select an Agent Code."))
+                   For Each change As Object() In {New Object() {"A10S3", 1}, New Object() {"A10S2", 4}}
+                       Dim rankShown As Integer = -1
+                       OnModal(Of UnitReg.FormAgentAction)(Sub(d)
+                                        rankShown = CType(d.GridControlAgentAction.DataSource, DataTable).Rows.Count
+                                        d.ComboBoxEditRank.SelectedIndex = CInt(change(1)) - 1
+                                        Assert.StartsWith(If(CInt(change(1)) = 1, "Promoting", "Demoting"), d.LabelControlMsg.Text)
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       uc.CmbAgentCode.EditValue = change(0)
+                       uc.BtnAction.PerformClick()
+                       Assert.True(rankShown > 0)
+                   Next
+                   Dim agents As List(Of DataRow) = Rows(uc.Grid_Data)
+                   Assert.Equal(1, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S3")("Rank")))
+                   Assert.Equal(4, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S2")("Rank")))
                End Sub)
     End Sub
 

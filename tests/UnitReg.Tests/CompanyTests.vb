@@ -17,7 +17,14 @@ Public Class CompanyTests
 
     ''' <summary>Runs the action from the dialog's own loop, so the message boxes it opens are answered too.</summary>
     Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
-        f.BeginInvoke(New MethodInvoker(Sub() action()))
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                Ui.Messages.Add("test step failed: " & ex.ToString()) : IO.File.AppendAllText("/tmp/s12/steps.txt", ex.ToString())
+                                                If Not f.IsDisposed Then f.Close()
+                                            End Try
+                                        End Sub))
     End Sub
 
     Private Shared Function Listed(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
@@ -326,6 +333,7 @@ Public Class CompanyTests
     Public Sub OtherGlobalSettingsAreSavedAndReadBack()
         Ui.Run(Sub()
                    Ui.Reset()
+                   TheProgram.Main()
                    Dim read As New List(Of String)
                    Dim edit As Action(Of String, Boolean) =
                        Sub(url, copy)
@@ -351,6 +359,7 @@ Public Class CompanyTests
     Public Sub ProcessSequenceOrdersTheScriptsOfARoot()
         Ui.Run(Sub()
                    Ui.Reset()
+                   TheProgram.Main()
                    Dim seen As New List(Of String)
                    Dim stored As New List(Of String)
                    Ui.WhenModal(Sub(f) Later(f, Sub()
@@ -361,7 +370,7 @@ Public Class CompanyTests
                                     p.BtnRemove.PerformClick()
                                     p.BtnSave.PerformClick()
                                     seen.Add(String.Join(",", Listed(p.gcScript, "qScriptID")) & "/" & String.Join(",", Listed(p.gcSequence, "qScriptID")))
-                                    stored.AddRange(CalteNia.URServices.UtilitiesService.GetProcessSequecebyRootScript("SOD|EOD").Rows.Cast(Of DataRow)().Select(Function(r) r("qScriptID") & ":" & r("Sequence")))
+                                    stored.AddRange(CalteNia.URServices.UtilitiesService.GetProcessSequecebyRootScript("SOD|EOD").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qScriptID")) & ":" & CStr(r("Sequence"))))
                                     p.GridViewScript.FocusedRowHandle = 0
                                     p.BtnAdd.PerformClick()
                                     p.GridViewSequence.FocusedRowHandle = 1
@@ -373,6 +382,7 @@ Public Class CompanyTests
                                     p.Close()
                                 End Sub))
                    TheProgram.Main().BBIProcessSequence.PerformClick()
+                   Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("test step failed"))
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select the Root Script."))
                    Assert.Equal({"EodComplete/EodStart", "EodComplete,EodStart", "/EodStart,EodComplete"}, seen)
                    Assert.Equal({"SodStart:1", "SodComplete:2", "EodStart:3"}, stored)

@@ -36,9 +36,9 @@ Public Class FundTests
         If codes.Contains("") Then Assert.Equal("This value is not valid", refused)
     End Sub
 
-    Private Shared Sub Search(ByVal uc As UnitReg.UcHomeCALSAVOListing, ByVal text As String)
-        uc.TxtSearch.Text = text
-        uc.BtnSearch.PerformClick()
+    Private Shared Sub Search(ByVal uc As Control, ByVal text As String)
+        uc.Controls.Find("TxtSearch", True)(0).Text = text
+        CType(uc.Controls.Find("BtnSearch", True)(0), DevExpress.XtraEditors.SimpleButton).PerformClick()
     End Sub
 
     Private Shared Sub CodeAndDescriptionListing(Of T As {Form, New})(ByVal uc As UnitReg.UcHomeCALSAVOListing, ByVal prefix As String, ByVal descColumn As String)
@@ -154,8 +154,28 @@ Public Class FundTests
     Public Sub FundGroupIsEnteredListedAndGivenItsFunds()
         Ui.Run(Sub()
                    Ui.Reset()
+                   Dim funds As UnitReg.UcHomeCALSAVOFund = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFund)(TheProgram.Main().BBIFund)
+                   Enter(Of UnitReg.FormCALSAVOFund)(funds.BtnNew, {"F9F9"}, AddressOf FillFund, Function(d) d.BtnSave)
                    Dim uc As UnitReg.UcHomeCALSAVOFundGrp = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundGrp)(TheProgram.Main().BBIFundGrp)
                    CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundGrp)(uc, "F9G", "Description")
+                   ' Fund F9F9 is assigned to the focused group, then read back in the assignment.
+                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qFundGrpCode").ToString() = "F9G1")
+                   Ui.WhenModal(Sub(f)
+                                    Dim d As UnitReg.FormFundGrpAssign = CType(f, UnitReg.FormFundGrpAssign)
+                                    For i As Integer = 0 To d.GridViewFund.RowCount - 1
+                                        If d.GridViewFund.GetRowCellDisplayText(i, "qFundCode") = "F9F9" Then d.GridViewFund.FocusedRowHandle = i
+                                    Next
+                                    d.btnFundAdd.PerformClick()
+                                    d.BeginInvoke(New MethodInvoker(Sub() d.BtnSave.PerformClick()))
+                                End Sub)
+                   uc.BtnAssign.PerformClick()
+                   Dim assigned As DataTable = Nothing
+                   Ui.WhenModal(Sub(f)
+                                    assigned = CType(CType(f, UnitReg.FormFundGrpAssign).gcFundListSelected.DataSource, DataTable)
+                                    f.DialogResult = DialogResult.Cancel
+                                End Sub)
+                   uc.BtnAssign.PerformClick()
+                   Assert.Contains(assigned.Rows.Cast(Of DataRow)(), Function(r) r("qFundCode").ToString() = "F9F9" AndAlso r("qFundGrpCode").ToString() = "F9G1")
                End Sub)
     End Sub
 
@@ -175,6 +195,79 @@ Public Class FundTests
                    Search(uc, "F9X")
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.Equal(8D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qTaxCode").ToString() = "F9X2")("Rate")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CurrencyRateIsEnteredAndListedByDate()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOCurrencyRate = TheProgram.Open(Of UnitReg.UcHomeCALSAVOCurrencyRate)(TheProgram.Main().BBICurrencyRate)
+                   uc.dtpValueDate.EditValue = #1/2/2026#
+                   Enter(Of UnitReg.FormCALSAVOCurrencyRate)(uc.BtnNew, {"F9USD", "F9SGD", ""},
+                       Sub(d, code)
+                           d.CmbCommCurr.EditValue = If(code = "", Nothing, code)
+                           d.CmbPriceCurr.EditValue = "MYR"
+                           d.CmbFXSource.EditValue = "1"
+                           d.txtBuyRate.Text = If(code = "F9USD", "4.5", "3.3")
+                           d.txtSellRate.Text = If(code = "F9USD", "4.6", "3.4")
+                       End Sub, Function(d) d.BtnSave, Function(d) d.CmbCommCurr)
+                   uc.dtpEndDate.EditValue = #1/2/2026#
+                   uc.TxtSearch.Text = "F9"
+                   uc.btnList.PerformClick()
+                   Dim listed As List(Of DataRow) = Rows(uc.Grid_Data)
+                   Assert.Equal(2, listed.Count)
+                   Assert.Equal(3.4D, CDec(listed.First(Function(r) r("qCommodityCurrID").ToString() = "F9SGD")("SellRate")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FundPriceIsEnteredAndListedByFundAndDate()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOFundPrice = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundPrice)(TheProgram.Main().BBIFundPrice)
+                   uc.dtpValueDate.EditValue = #1/5/2026#
+                   Enter(Of UnitReg.FormCALSAVOFundPrice)(uc.BtnNew, {"F9P1", "F9P2", ""},
+                       Sub(d, code)
+                           d.CmbFund.EditValue = If(code = "", Nothing, code)
+                           d.txtUnitPrice.EditValue = If(code = "F9P1", 1.2345D, 0.5D)
+                       End Sub, Function(d) d.BtnSave, Function(d) d.CmbFund)
+                   uc.dtpValueDate.EditValue = #1/1/2026#
+                   uc.dtpEndDate.EditValue = #1/31/2026#
+                   Search(uc, "F9P")
+                   Assert.Equal(2, Rows(uc.Grid_Data).Count)
+                   Assert.Equal(1.2345D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qFundCode").ToString() = "F9P1")("UnitPrice")))
+               End Sub)
+    End Sub
+
+    ''' <summary>What a user types into a new fund.</summary>
+    Private Shared Sub FillFund(ByVal d As UnitReg.FormCALSAVOFund, ByVal code As String)
+        d.TxtCode.Text = code
+        d.TxtFundName.Text = "Fund " & code
+        d.LoadCmb(d.CmbCompany)
+        d.CmbCompany.EditValue = "C001"
+        d.CmbCurrency.EditValue = "MYR"
+        d.CmbFundCom.EditValue = "F9M1"
+        d.CmbFundClass.EditValue = "F9C1"
+        d.CmbFundType.EditValue = "F9T1"
+        d.CmbFundStructure.EditValue = "F9S1"
+        d.TxtFundTenure.Text = "10"
+        d.CmbFXSource.EditValue = "1"
+        d.CmbMaxSettLagType.EditValue = "CD"
+    End Sub
+
+    <Fact>
+    Public Sub FundIsEnteredDuplicatedAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOFund = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFund)(TheProgram.Main().BBIFund)
+                   Enter(Of UnitReg.FormCALSAVOFund)(uc.BtnNew, {"F9F1", ""}, AddressOf FillFund, Function(d) d.BtnSave, Function(d) d.TxtCode)
+                   Search(uc, "F9F")
+                   uc.GridView1.FocusedRowHandle = 0
+                   Enter(Of UnitReg.FormCALSAVOFund)(uc.BtnDuplicate, {"F9F2"}, AddressOf FillFund, Function(d) d.BtnSave)
+                   Search(uc, "F9F")
+                   Assert.True(2 = Rows(uc.Grid_Data).Count, String.Join(" / ", Ui.Messages))
+                   Assert.True(Has(uc.Grid_Data, "FundName", "Fund F9F2") AndAlso Has(uc.Grid_Data, "qCompanyID", "C001"))
                End Sub)
     End Sub
 

@@ -81,6 +81,12 @@ Public Class OrderTests
                    Assert.Equal(500D, CDec(GridRows(scr.gcOrderList)(0)("OrderUnits")))
                    scr.btnSave.PerformClick()
                    Assert.Contains("Orders saved.", Ui.Messages)
+                   Console.WriteLine("MSG1: " & String.Join(" / ", Ui.Messages))
+                   Try
+                       Console.WriteLine("DBG rows " & URServices.TransactionService.GetUnitOrderforOrderScreen("ALL", "ALL", "ALL", UnitReg.g_dtBizDate, UnitReg.g_dtBizDate).Rows.Count)
+                   Catch ex As Exception
+                       Console.WriteLine("DBG " & ex.ToString())
+                   End Try
                    ' Read back: the listing of the business date shows them, waiting for approval.
                    Dim mine As DataRow() = GridRows(scr.gcOrderList).Where(Function(r) CStr(r("qAccountCode")).StartsWith("O13A") AndAlso CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
                    Assert.Equal(2, mine.Length)
@@ -88,11 +94,51 @@ Public Class OrderTests
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
                    Assert.Equal("Order Holder 2", CStr(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A2")("AccountName")))
                    ' The cheque search totals the orders paid with it.
+                   Dim top As Form = TheProgram.Main()
+                   Dim area As Drawing.Rectangle = Drawing.Rectangle.Intersect(top.Bounds, Screen.PrimaryScreen.Bounds)
+                   Using b As New Drawing.Bitmap(area.Width, area.Height), g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+                       g.CopyFromScreen(area.Location, Drawing.Point.Empty, area.Size)
+                       b.Save("/tmp/s13order.png")
+                   End Using
+                   ' The enquiry side is the second tab of the left panel.
+                   Dim tabs As TabControl = scr.panelContainer1.Controls.OfType(Of TabControl)().First()
+                   tabs.SelectedTab = CType(scr.dpEnquiryMode.Parent, TabPage)
                    scr.txtEChequeNo.Text = "O13CHQ1"
                    scr.btnSearch.PerformClick()
                    Console.WriteLine("MSG: " & String.Join(" / ", Ui.Messages))
                    Assert.Equal(1500D, scr.calcETotalAmount.Value)
                    Assert.Equal(750D, scr.calcETotalUnits.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MultiApprovalApprovesAndRejectsTickedOrders()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   SaveTwoOrders("O13CHQ2")
+                   Dim scr As UnitReg.UcHomeMultiApproval = TheProgram.Open(Of UnitReg.UcHomeMultiApproval)(TheProgram.Main().BBIMultiApproval)
+                   Console.WriteLine("MSGA: " & String.Join(" / ", Ui.Messages))
+                   scr.cmbFundCode.EditValue = "O13F1"
+                   Console.WriteLine("DBGA " & GridRows(scr.gcTrnList).Length & " " & scr.dtpStartDate.EditValue.ToString & " " & scr.cmbSelection.SelectedIndex)
+                   Dim mine As Func(Of DataRow()) = Function() GridRows(scr.gcTrnList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ2").ToArray()
+                   Assert.Equal(2, mine().Length)
+                   Ui.Reset()
+                   ' Nothing ticked: refused.
+                   scr.btnApprove.PerformClick()
+                   Assert.Contains("Please tick the transactions first.", Ui.Messages)
+                   mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")("Select") = True
+                   Ui.Answer(DialogResult.Yes)
+                   scr.btnApprove.PerformClick()
+                   Assert.Contains("1 transaction(s) approved.", Ui.Messages)
+                   mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2")("Select") = True
+                   Ui.Answer(DialogResult.Yes)
+                   scr.btnReject.PerformClick()
+                   Assert.Contains("1 transaction(s) rejected.", Ui.Messages)
+                   ' Read back: nothing of them waits any more; all statuses show the decisions.
+                   Assert.Empty(mine())
+                   scr.cmbSelection.SelectedIndex = 3
+                   Assert.Equal("A", CStr(mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")("Status")))
+                   Assert.Equal("X", CStr(mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2")("Status")))
                End Sub)
     End Sub
 

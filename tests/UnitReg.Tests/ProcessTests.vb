@@ -207,4 +207,63 @@ Public Class ProcessTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RollingRollsTheCostOfTheTransactionsUpToADate()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Holding("P14R1", "P14A3", "P14F2", 1000, 500)
+                   Dim trn As New dsTransaction.UnitTrnDataTable
+                   Row(trn, "qTranID", "P14R2", "qTrnCode", "UR", "qAccountCode", "P14A3", "qFundCode", "P14F2", "qAgentCode", "P14G", "AccDate", ValDate.AddDays(-5),
+                       "ValueDate", ValDate.AddDays(-5), "TranUnits", -400D, "TransCost", 0D, "ReversalFlag", 0)
+                   URServices.TransactionService.UpdateUnitTrn(trn)
+                   Dim scr As UnitReg.UCHomeRollProcess = TheProgram.Open(Of UnitReg.UCHomeRollProcess)(TheProgram.Main().BBIRollingProcess)
+                   scr.cmbFundCode.EditValue = "P14F2"
+                   scr.cmbAccountCode.EditValue = "P14A3"
+                   Ui.Reset()
+                   ' No roll date: refused.
+                   scr.dtpRollDate.EditValue = Nothing
+                   scr.BtnProcess.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select the roll date."))
+                   scr.dtpRollDate.EditValue = ValDate
+                   scr.BtnProcess.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
+                   ' The 400 units out carry their average cost (0.50 a unit); the holding rolls to 600.
+                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Assert.Equal(2, rows.Length)
+                   Assert.Equal(-200D, CDec(rows(1)("TransCost")))
+                   Assert.Equal(600D, CDec(rows(1)("CumUnits")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IncomeDistributionMethodIsSavedPerAccountAndFundAndListed()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   Dim scr As UnitReg.UcHomeIncomeDistMethod = TheProgram.Open(Of UnitReg.UcHomeIncomeDistMethod)(TheProgram.Main().BBIIDIncDistMethod)
+                   Dim refusal As String = Nothing
+                   For Each entry As String() In {New String() {"P14A1", "P14F1", "Reinvest"}, New String() {"P14A2", "P14F1", "Payout"}}
+                       Ui.WhenModal(Sub(f)
+                                        Dim d As UnitReg.FormCalsavoIncomeDistMethod = CType(f, UnitReg.FormCalsavoIncomeDistMethod)
+                                        d.CmbFundCode.EditValue = entry(1)
+                                        d.CmbDistMethod.EditValue = entry(2)
+                                        If refusal Is Nothing Then
+                                            ' No account: refused beside the field, the dialog stays.
+                                            d.BtnSave.PerformClick()
+                                            refusal = d.dvpIncomeDistMethod.GetError(d.CmbAccountCode)
+                                        End If
+                                        d.CmbAccountCode.EditValue = entry(0)
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       scr.BtnNew.PerformClick()
+                   Next
+                   Assert.Equal("This value is not valid", refusal)
+                   scr.TxtSearch.Text = "P14"
+                   scr.BtnSearch.PerformClick()
+                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Assert.Equal("Reinvest", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("DistMethod"))
+                   Assert.Equal("Payout", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("DistMethod"))
+               End Sub)
+    End Sub
+
 End Class

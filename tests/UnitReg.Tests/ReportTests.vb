@@ -17,6 +17,201 @@ Public Class ReportTests
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs a dialog's clicks after its modal handler returns, so the message boxes they open are answered.</summary>
+    Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                Ui.Messages.Add("failed: " & ex.ToString())
+                                                f.Close()
+                                            End Try
+                                        End Sub))
+    End Sub
+
+    ''' <summary>The shared report folder (GlobalCalsavo's report path as the program loads it) and the user's own folder.</summary>
+    Private Shared ReadOnly ShareFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "r15share") & "/"
+    Private Shared ReadOnly UserFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "r15user")
+
+    ''' <summary>Types a full path into the file dialog that is open (Mono's) and clicks Open, as a user does.</summary>
+    Private Shared Sub PickFile(ByVal f As Form, ByVal fullPath As String)
+        Dim all As New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(p)
+                                             For Each ch As Control In p.Controls
+                                                 all.Add(ch) : walk(ch)
+                                             Next
+                                         End Sub
+        walk(f)
+        all.OfType(Of ComboBox)().First(Function(cb) cb.DropDownStyle = ComboBoxStyle.DropDown AndAlso cb.Visible).Text = fullPath
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>Validates an editor as leaving it does (a lookup takes its typed text).</summary>
+    Private Shared Sub Leave(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs()})
+    End Sub
+
+    ''' <summary>
+    ''' Defines a report in the Report Wizard: picks its file, answers "create as new", sets
+    ''' description and group and, for a Crystal report, shows every parameter.
+    ''' </summary>
+    Private Shared Sub DefineReport(ByVal id As String, ByVal desc As String, ByVal grp As String, ByVal file As String, Optional ByVal firstSaveWithoutId As Boolean = False)
+        Ui.WhenModal(Sub(f)
+                         Dim d = CType(f, FormWizard)
+                         Later(f, Sub()
+                                      Ui.WhenModal(Sub(fd) PickFile(fd, file))
+                                      d.TxtRptPath.PerformButtonClick(d.TxtRptPath.Properties.Buttons(0))
+                                      If firstSaveWithoutId Then d.BtnSave.PerformClick()
+                                      Ui.Answer(DialogResult.Yes)
+                                      d.TxtRptID.Text = id
+                                      Leave(d.TxtRptID)
+                                      d.TxtRptID.Text = id
+                                      d.TxtRptDesc.Text = desc
+                                      d.CmbRptGrp.Text = grp
+                                      Dim dt = TryCast(d.GridMain.DataSource, DataTable)
+                                      If dt IsNot Nothing Then
+                                          For Each r As DataRow In dt.Rows
+                                              r("ArrCaption") = r("ArrParamName").ToString().TrimStart("@"c)
+                                              r("ArrCtlType") = "TEXTBOX"
+                                              r("Visible") = "True"
+                                          Next
+                                      End If
+                                      d.BtnSave.PerformClick()
+                                      d.Close()
+                                  End Sub)
+                     End Sub)
+    End Sub
+
+    ''' <summary>Creates the report files: a Crystal template with two parameters and an Excel workbook.</summary>
+    Private Shared Sub MakeReportFiles()
+        IO.Directory.CreateDirectory(ShareFolder)
+        IO.Directory.CreateDirectory(UserFolder)
+        UnitReg.MdlGlobalVariable.g_CrystalReportPath = ShareFolder
+        IO.File.WriteAllText(IO.Path.Combine(ShareFolder, "R15Statement.rpt"), "R15 statement of {?AccountCode} up to {?@dtEnd}" & vbLf & "{AccountCalsavo.qFundCode} {AccountCalsavo.Units}" & vbLf)
+        Dim grid As New DevExpress.XtraGrid.GridControl
+        Dim view As New DevExpress.XtraGrid.Views.Grid.GridView
+        grid.MainView = view
+        Dim data As New DataTable("R15")
+        data.Columns.Add("Fund") : data.Rows.Add("R15F1")
+        grid.DataSource = data
+        If Not IO.File.Exists(IO.Path.Combine(UserFolder, "R15Holdings.xlsx")) Then grid.ExportToXlsx(IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
+    End Sub
+
+    ' #14 Report CALSAVO and #42 Report Wizard
+    <Fact>
+    Public Sub ReportDefinitionsAreMadeInTheWizardAndListed()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
+                   MakeReportFiles()
+                   DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"), True)
+                   screen.BtnNew.PerformClick()
+                   DefineReport("R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
+                   screen.BtnNew.PerformClick()
+                   Assert.Contains("Please Enter the necessary information.", Ui.Messages)
+                   Assert.Contains("R15 Statement Saved.", Ui.Messages)
+                   Assert.Contains("R15 Holdings Saved.", Ui.Messages)
+                   Dim ids = Column(screen.GridView1, "qRepID")
+                   Dim row = screen.GridView1.GetDataRow(ids.IndexOf("R15CR1"))
+                   Assert.Equal("Crystal Report", row("qRepGrp"))
+                   Assert.Equal("R15Statement.rpt", row("RptPath"))
+                   Assert.Equal("AccountCode|@dtEnd", row("ArrParamName"))
+                   Assert.Equal("Excel Report", screen.GridView1.GetDataRow(ids.IndexOf("R15XL1"))("qRepGrp"))
+                   Dim mw = TheProgram.Main() : Ui.Pump(500)
+                   Using b As New Drawing.Bitmap(mw.Width, mw.Height) : Using g = Drawing.Graphics.FromImage(b) : g.CopyFromScreen(mw.Location, Drawing.Point.Empty, mw.Size) : End Using : b.Save("/tmp/r15list.png") : End Using
+               End Sub)
+    End Sub
+
+    ''' <summary>The report definitions of ReportDefinitionsAreMadeInTheWizardAndListed, made the same way when missing.</summary>
+    Private Shared Sub EnsureReports()
+        Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
+        MakeReportFiles()
+        Dim ids = Column(screen.GridView1, "qRepID")
+        If Not ids.Contains("R15CR1") Then
+            DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"))
+            screen.BtnNew.PerformClick()
+        End If
+        If Not ids.Contains("R15XL1") Then
+            DefineReport("R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
+            screen.BtnNew.PerformClick()
+        End If
+    End Sub
+
+    ' #36 Crystal Report
+    <Fact>
+    Public Sub CrystalReportAsksItsParametersAndShowsThePreview()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   EnsureReports()
+                   Dim screen = TheProgram.Open(Of UcReportCrystalReport)(TheProgram.Main().BBICrystalReport)
+                   Assert.Contains("R15CR1", Column(screen.GridView, "qRepID"))
+                   Assert.DoesNotContain("R15XL1", Column(screen.GridView, "qRepID"))
+                   Ui.WhenModal(Sub(f)
+                                    Dim d = CType(f, FormParameter)
+                                    For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
+                                        editor.Text = If(editor.Name = "AccountCode", "R15A001", "31-Jan-2026")
+                                    Next
+                                    Later(f, Sub() d.BtnOk.PerformClick())
+                                End Sub)
+                   DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15CR1")
+                   Ui.Pump(1500)
+                   Dim preview = Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).First(Function(p) p IsNot Nothing)
+                   Dim page As String = Ui.Find(Of TextBox)(preview.CrystalReportViewer).Text
+                   preview.FindForm().Close()
+                   Assert.Contains("R15 statement of R15A001 up to 31-Jan-2026", page)
+                   Assert.Contains("URServer.db", page)
+               End Sub)
+    End Sub
+
+    ' #37 Excel Report
+    <Fact>
+    Public Sub ExcelReportIsDownloadedFromTheServerAndOpened()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   EnsureReports()
+                   Dim local As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "OneRegistryReport", "R15Holdings.xlsx")
+                   If IO.File.Exists(local) Then IO.File.Delete(local)
+                   Dim screen = TheProgram.Open(Of UcReportExcelReport)(TheProgram.Main().BBIExcelReport)
+                   Assert.Contains("R15XL1", Column(screen.GridView, "qRepID"))
+                   DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15XL1")
+                   Dim log = screen.ListBoxActionLog.Items.Cast(Of Object)().Select(Function(o) Convert.ToString(o)).ToList()
+                   Assert.Contains(log, Function(l) l.StartsWith("R15Holdings.xlsx downloaded to"))
+                   Assert.Contains(log, Function(l) l.EndsWith("R15Holdings.xlsx file opened. "))
+                   Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(UserFolder, "R15Holdings.xlsx")), IO.File.ReadAllBytes(local))
+               End Sub)
+    End Sub
+
+    ' #79 Email Activity Log (the mails come from the report e-mail's Send, here its service call)
+    <Fact>
+    Public Sub EmailLogListsTheSentMailsAndRefreshesTheirStatus()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   TheProgram.Main()
+                   Dim mails As New List(Of CalteNia.RS_GeneralService.ClientEmailContent)
+                   For Each code In {"R15C1", "R15C2"}
+                       mails.Add(New CalteNia.RS_GeneralService.ClientEmailContent With {.clientCode = code, .emailAddress = code & "@example.com", .emailSubject = "R15 Statement",
+                                 .userId = "admin", .reportParams = {New CalteNia.RS_GeneralService.ClientEmailParameter With {.key = "AccountCode", .Value = code & "A"}}})
+                   Next
+                   CalteNia.URServices.GeneralService.SendMailListWithGenerateCrystalReport("R15Statement.rpt", "R15 Log Report", mails.ToArray(), {})
+                   Dim screen = TheProgram.Open(Of UcEmailLog)(TheProgram.Main().BBIEmailActivityLog)
+                   screen.TxtReportType.Text = "R15 Log Report"
+                   screen.CmbStatus.Text = "Pending"
+                   screen.BtnSearch.PerformClick()
+                   Assert.Equal({"R15C1A", "R15C2A"}, Column(screen.GridView1, "qAccountCode").OrderBy(Function(a) a).ToArray())
+                   screen.TxtAccount.Text = "R15C2A"
+                   screen.BtnRefreshStatus.PerformClick()
+                   Assert.Equal(0, screen.GridView1.RowCount)
+                   screen.CmbStatus.Text = "ALL"
+                   screen.TxtAccount.Text = "ALL"
+                   screen.BtnSearch.PerformClick()
+                   Dim statuses = Column(screen.GridView1, "Status")
+                   Assert.Equal(2, statuses.Count)
+                   Assert.Equal("Pending", statuses(Column(screen.GridView1, "qAccountCode").IndexOf("R15C1A")))
+                   Assert.NotEqual("Pending", statuses(Column(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
+               End Sub)
+    End Sub
+
+    ' #71 Email Setting
     <Fact>
     Public Sub EmailSettingsAreSavedAndListed()
         Ui.Run(Sub()
@@ -34,7 +229,7 @@ Public Class ReportTests
                                         d.TxtPort.Text = "587"
                                         d.ChkChangeEmailPassword.Checked = True
                                         d.TxtPassword.Text = "r15secret"
-                                        d.BtnSave.PerformClick()
+                                        Later(f, Sub() d.BtnSave.PerformClick())
                                     End Sub)
                        screen.BtnNew.PerformClick()
                    Next

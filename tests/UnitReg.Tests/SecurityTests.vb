@@ -14,11 +14,6 @@ Public Class SecurityTests
         Return l
     End Function
 
-    ''' <summary>Runs a click of a modal window after the harness's handler has returned, so the windows it opens are answered too.</summary>
-    Private Shared Sub Later(ByVal f As Form, ByVal click As Action)
-        f.BeginInvoke(click)
-    End Sub
-
     Private Shared Sub NewPermission(ByVal screen As UcHomeCALSAVOPermission, ByVal control As String, ByVal winform As String, ByVal value As String)
         Ui.WhenModal(Sub(f)
                          Dim d = CType(f, FormCALSAVOPermission)
@@ -27,7 +22,7 @@ Public Class SecurityTests
                          d.CmbWinform.Text = winform
                          d.CmbProperties.Text = "Visibility"
                          d.CmbPropertiesValue.Text = value
-                         Later(d, Sub() d.BtnSave.PerformClick())
+                         d.BtnSave.PerformClick()
                      End Sub)
         screen.BtnNew.PerformClick()
     End Sub
@@ -41,7 +36,7 @@ Public Class SecurityTests
                          For i As Integer = 0 To d.CmbPermission.ItemCount - 1
                              If permissions.Contains(CStr(d.CmbPermission.Items(i).Value)) Then d.CmbPermission.SetItemChecked(i, True)
                          Next
-                         Later(d, Sub() d.BtnSave.PerformClick())
+                         d.BtnSave.PerformClick()
                      End Sub)
         screen.BtnNew.PerformClick()
     End Sub
@@ -62,7 +57,7 @@ Public Class SecurityTests
                          For i As Integer = 0 To d.ChkRole.ItemCount - 1
                              If roles.Contains(CStr(d.ChkRole.Items(i).Value)) Then d.ChkRole.SetItemChecked(i, True)
                          Next
-                         Later(d, Sub() d.BtnSave.PerformClick())
+                         d.BtnSave.PerformClick()
                      End Sub)
         screen.BtnNew.PerformClick()
     End Sub
@@ -79,20 +74,18 @@ Public Class SecurityTests
                                     d.CmbWinform.Text = "FormU16"
                                     d.CmbProperties.Text = "Visibility"
                                     d.CmbPropertiesValue.Text = "False"
-                                    Later(d, Sub()
-                                                 d.BtnSave.PerformClick()
-                                                 refused = d.TxtControlName.ErrorText & "|" & d.Visible
-                                                 d.Close()
-                                             End Sub)
+                                    d.BtnSave.PerformClick()
+                                    refused = d.TxtControlName.ErrorText & "|" & d.Visible
+                                    d.Close()
                                 End Sub)
                    screen.BtnNew.PerformClick()
                    Assert.Equal("This value is not valid|True", refused)
-                   NewPermission(screen, "U16CtlA", "FormU16", "False")
-                   NewPermission(screen, "U16CtlB", "FormU16", "True")
+                   NewPermission(screen, "U16PermA", "FormU16", "False")
+                   NewPermission(screen, "U16PermB", "FormU16", "True")
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
-                   screen.TxtSearch.Text = "U16Ctl"
+                   screen.TxtSearch.Text = "U16Perm"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"U16CtlA", "U16CtlB"}, GridValues(screen.GridView1, "qControlName").OrderBy(Function(s) s).ToArray())
+                   Assert.Equal({"U16PermA", "U16PermB"}, GridValues(screen.GridView1, "qControlName").OrderBy(Function(s) s).ToArray())
                    Assert.Contains("FormU16", GridValues(screen.GridView1, "Winform"))
                End Sub)
     End Sub
@@ -108,11 +101,9 @@ Public Class SecurityTests
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVORoleManagement)
                                     d.TxtDesc.Text = "no role code"
-                                    Later(d, Sub()
-                                                 d.BtnSave.PerformClick()
-                                                 refused = d.TxtRole.ErrorText & "|" & d.Visible
-                                                 d.Close()
-                                             End Sub)
+                                    d.BtnSave.PerformClick()
+                                    refused = d.TxtRole.ErrorText & "|" & d.Visible
+                                    d.Close()
                                 End Sub)
                    screen.BtnNew.PerformClick()
                    Assert.Equal("This value is not valid|True", refused)
@@ -147,21 +138,19 @@ Public Class SecurityTests
                                     d.TxtPassword1.Text = "secret1" : d.TxtPassword2.Text = "secret1"
                                     d.TxtFirstName.Text = "No" : d.TxtLastName.Text = "Id" : d.TxtJobTitle.Text = "Clerk"
                                     d.TxtEmail.Text = "x@example.com" : d.TxtTel.Text = "1" : d.TxtMobile.Text = "2"
-                                    Later(d, Sub()
-                                                 d.BtnSave.PerformClick()
-                                                 refused = d.TxtUserID.ErrorText & "|" & d.Visible
-                                                 d.Close()
-                                             End Sub)
+                                    d.BtnSave.PerformClick()
+                                    refused = d.TxtUserID.ErrorText & "|" & d.Visible
+                                    d.Close()
                                 End Sub)
                    screen.BtnNew.PerformClick()
                    Assert.Equal("This value is not valid|True", refused)
-                   NewUser(screen, "U16U1", "secret1", "Administrator")
-                   NewUser(screen, "U16U2", "secret2")
-                   screen.TxtSearch.Text = "U16U"
+                   NewUser(screen, "U16M1", "secret1", "Administrator")
+                   NewUser(screen, "U16M2", "secret2")
+                   screen.TxtSearch.Text = "U16M"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"U16U1", "U16U2"}, GridValues(screen.GridView1, "qUserID").OrderBy(Function(s) s).ToArray())
+                   Assert.Equal({"U16M1", "U16M2"}, GridValues(screen.GridView1, "qUserID").OrderBy(Function(s) s).ToArray())
                    ' Reset Password in the edit dialog gives the user a new password, shown once.
-                   screen.GridView1.FocusedRowHandle = GridValues(screen.GridView1, "qUserID").IndexOf("U16U1")
+                   screen.GridView1.FocusedRowHandle = GridValues(screen.GridView1, "qUserID").IndexOf("U16M1")
                    Dim roles As New List(Of String)
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVOUserManagement)
@@ -169,7 +158,7 @@ Public Class SecurityTests
                                         If d.ChkRole.Items(i).CheckState = CheckState.Checked Then roles.Add(CStr(d.ChkRole.Items(i).Value))
                                     Next
                                     Ui.Answer(DialogResult.Yes)
-                                    Later(d, Sub() d.btnResetPassword.PerformClick())
+                                    d.btnResetPassword.PerformClick()
                                 End Sub)
                    screen.BtnEdit.PerformClick()
                    Assert.Equal({"Administrator"}, roles.ToArray())
@@ -186,37 +175,37 @@ Public Class SecurityTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim main = TheProgram.Main()
-                   Dim admin = CalteNia.SecurityManager.CurrentUser
                    NewPermission(TheProgram.Open(Of UcHomeCALSAVOPermission)(main.BBIPermission), "BBISecurityPolicy", "FormUnitRegMain", "False")
                    Dim roles = TheProgram.Open(Of UcHomeCALSAVORoleManagement)(main.BBIRole)
+                   roles.TxtSearch.Text = "ADMIN"
+                   roles.BtnSearch.PerformClick()
                    roles.GridView1.FocusedRowHandle = GridValues(roles.GridView1, "qRole").IndexOf("ADMIN")
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVORoleManagement)
                                     d.TxtDesc.Text = "Administrator"
                                     d.CmbPermission.SetItemChecked(d.CmbPermission.FindStringExact("BBISecurityPolicy permission"), True)
-                                    Later(d, Sub() d.BtnSave.PerformClick())
+                                    d.BtnSave.PerformClick()
                                 End Sub)
                    roles.BtnEdit.PerformClick()
-                   NewRole(roles, "U16RH")
-                   NewUser(TheProgram.Open(Of UcHomeCALSAVOUserManagement)(main.BBIUser), "U16UH", "secret3", "U16RH title")
+                   NewRole(roles, "U16HR")
+                   NewUser(TheProgram.Open(Of UcHomeCALSAVOUserManagement)(main.BBIUser), "U16UH", "secret3", "U16HR title")
 
+                   ' The administrator signs out; the user signs in, then out; the administrator signs in again.
+                   Ui.Answer(DialogResult.Yes)
+                   main.Close()
                    Dim other = TheProgram.Start("U16UH", "secret3")
                    Try
                        Assert.NotNull(other)
                        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, other.BBISecurityPolicy.Visibility)
                        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, other.BBIUserSessionManagement.Visibility)
                    Finally
-                       ' The home and report tabs go back to the administrator's window.
                        If other IsNot Nothing Then
-                           For Each child As Form In other.MdiChildren.ToList()
-                               child.MdiParent = main
-                           Next
                            Ui.Answer(DialogResult.Yes)
                            other.Close()
                        End If
-                       CalteNia.SecurityManager.CurrentUser = admin
                    End Try
-                   Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, main.BBISecurityPolicy.Visibility)
+                   Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, TheProgram.Main().BBISecurityPolicy.Visibility)
+                   Assert.Equal(TheProgram.AdminUser, CalteNia.SecurityManager.CurrentUser.qUserID)
                End Sub)
     End Sub
 
@@ -224,6 +213,7 @@ Public Class SecurityTests
     Public Sub SecurityPolicySavesItsSettings()
         Ui.Run(Sub()
                    Ui.Reset()
+                   Dim main = TheProgram.Main()
                    Dim values As New List(Of String)
                    ' Sets the two settings (Nothing: only read them) and saves.
                    Dim policy = Sub(minLength As String, expiryDays As String)
@@ -236,15 +226,15 @@ Public Class SecurityTests
                                                      Else
                                                          tab.Controls("CtrlPasswordMinLength").Text = minLength
                                                          tab.Controls("CtrlPasswordExpiryDays").Text = expiryDays
-                                                         Later(d, Sub() d.btnSave.PerformClick())
+                                                         d.btnSave.PerformClick()
                                                      End If
                                                  End Sub)
-                                    TheProgram.Main().BBISecurityPolicy.PerformClick()
+                                    main.BBISecurityPolicy.PerformClick()
                                 End Sub
                    policy("8", "120")
                    policy(Nothing, Nothing)
                    policy("6", "90")
-                   Assert.Equal({"6/90", "8/120", "6/90"}, values.ToArray())
+                   Assert.Equal({"6/90", "8/120", "8/120"}, values.ToArray())
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Your data has been successfully saved")).Count())
                End Sub)
     End Sub
@@ -254,7 +244,6 @@ Public Class SecurityTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim main = TheProgram.Main()
-                   Dim admin = CalteNia.SecurityManager.CurrentUser
                    ' A user signs in, which opens a session.
                    NewUser(TheProgram.Open(Of UcHomeCALSAVOUserManagement)(main.BBIUser), "U16US", "secret4")
                    Dim login As New FormLogin
@@ -266,14 +255,11 @@ Public Class SecurityTests
                                     before.AddRange(GridValues(d.GridUserSession, "U_ID"))
                                     d.GridUserSession.FocusedRowHandle = before.IndexOf("U16US")
                                     Ui.Answer(DialogResult.Yes)
-                                    Later(d, Sub()
-                                                 d.btnRemoveSession.PerformClick()
-                                                 after.AddRange(GridValues(d.GridUserSession, "U_ID"))
-                                                 d.Close()
-                                             End Sub)
+                                    d.btnRemoveSession.PerformClick()
+                                    after.AddRange(GridValues(d.GridUserSession, "U_ID"))
+                                    d.Close()
                                 End Sub)
                    main.BBIUserSessionManagement.PerformClick()
-                   CalteNia.SecurityManager.CurrentUser = admin
                    Assert.Contains("U16US", before)
                    Assert.DoesNotContain("U16US", after)
                    Assert.Contains(TheProgram.AdminUser, after)

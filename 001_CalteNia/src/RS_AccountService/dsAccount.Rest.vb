@@ -3271,6 +3271,8 @@ Namespace RS_AccountService
             Private Sub InitClass()
                 Me.columnqClientCode = MyBase.Columns.Add("qClientCode", GetType(String))
                 Me.columnRelationship = MyBase.Columns.Add("Relationship", GetType(String))
+                MyBase.Columns.Add("qAccountCode", GetType(String))
+                MyBase.Columns.Add("BeneficialFlag", GetType(Integer))
             End Sub
 
             Public Function NewAccountBeneficialCalsavoRow() As AccountBeneficialCalsavoRow

@@ -980,6 +980,13 @@ Namespace RS_AgentService
             Public Sub New()
                 MyBase.New
                 Me.TableName = "AgentRankingDetails"
+                ' The ranking columns FormAgentAction reads.
+                MyBase.Columns.Add("AgentCode", GetType(String))
+                MyBase.Columns.Add("AgentName", GetType(String))
+                MyBase.Columns.Add("AgentRank", GetType(Integer))
+                MyBase.Columns.Add("SubAgentCode", GetType(String))
+                MyBase.Columns.Add("SubAgentName", GetType(String))
+                MyBase.Columns.Add("SubAgentRank", GetType(Integer))
             End Sub
 
             Friend Sub New(ByVal table As DataTable)
@@ -2079,6 +2086,10 @@ Namespace RS_AgentService
 
             Private Sub InitClass()
                 Me.columnAgentcode = MyBase.Columns.Add("Agentcode", GetType(String))
+                ' The trailer columns UcHomeAgentListing shows.
+                MyBase.Columns.Add("EndDate", GetType(Date))
+                MyBase.Columns.Add("TrailerComm", GetType(Decimal))
+                MyBase.Columns.Add("TrailerCommGST", GetType(Decimal))
             End Sub
 
             Public Function Newv_AgentTrailerHstRow() As v_AgentTrailerHstRow
@@ -2908,6 +2919,20 @@ Namespace RS_AgentService
 
             Private Sub InitClass()
                 Me.columnAgentCode = MyBase.Columns.Add("AgentCode", GetType(String))
+                ' The month-end account columns UcHomeAgentListing shows.
+                MyBase.Columns.Add("closeDate", GetType(Date))
+                MyBase.Columns.Add("SaleVolume", GetType(Decimal))
+                MyBase.Columns.Add("SaleVolwComm", GetType(Decimal))
+                MyBase.Columns.Add("BaseComm", GetType(Decimal))
+                MyBase.Columns.Add("BaseCommGST", GetType(Decimal))
+                MyBase.Columns.Add("TrailerComm", GetType(Decimal))
+                MyBase.Columns.Add("TrailerCommGST", GetType(Decimal))
+                MyBase.Columns.Add("OverrideSaleComm", GetType(Decimal))
+                MyBase.Columns.Add("OverrideSaleCommGST", GetType(Decimal))
+                MyBase.Columns.Add("TotalCommEarn", GetType(Decimal))
+                MyBase.Columns.Add("CommGST", GetType(Decimal))
+                MyBase.Columns.Add("CommPaid", GetType(Decimal))
+                MyBase.Columns.Add("CommGSTPaid", GetType(Decimal))
             End Sub
 
             Public Function Newv_AgentAccountHstRow() As v_AgentAccountHstRow
@@ -2974,6 +2999,13 @@ Namespace RS_AgentService
 
             Private Sub InitClass()
                 Me.columnAgentcode = MyBase.Columns.Add("Agentcode", GetType(String))
+                ' The override columns UcHomeAgentListing shows.
+                MyBase.Columns.Add("SubAgentCode", GetType(String))
+                MyBase.Columns.Add("CloseDate", GetType(Date))
+                MyBase.Columns.Add("SubAgentSales", GetType(Decimal))
+                MyBase.Columns.Add("SubAgentComm", GetType(Decimal))
+                MyBase.Columns.Add("OverrideComm", GetType(Decimal))
+                MyBase.Columns.Add("OverrideCommGST", GetType(Decimal))
             End Sub
 
             Public Function Newv_AgentOverrideHistoryRow() As v_AgentOverrideHistoryRow

@@ -458,7 +458,19 @@ Namespace RS_UtilitiesService
 
     <MessageContract(WrapperName:="DownloadFileResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>
     Public Class DownloadFileResponse
-        <MessageBodyMember([Namespace]:="http://tempuri.org/", Order:=0)> Public DownloadFileResult As System.IO.Stream
+        Public DownloadFileResult As System.IO.Stream
+        ''' <summary>The body: the file's bytes (Mono's XmlSerializer cannot write a Stream member).</summary>
+        <MessageBodyMember([Namespace]:="http://tempuri.org/", Order:=0)> Public Property DownloadFileBytes As Byte()
+            Get
+                If DownloadFileResult Is Nothing Then Return Nothing
+                Dim ms As New System.IO.MemoryStream()
+                DownloadFileResult.CopyTo(ms)
+                Return ms.ToArray()
+            End Get
+            Set
+                DownloadFileResult = New System.IO.MemoryStream(If(value, New Byte() {}))
+            End Set
+        End Property
     End Class
 
     <MessageContract(WrapperName:="GetPrevClosingDateHst", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>

@@ -217,15 +217,15 @@ Namespace RS_UtilitiesService
         ''' Headers are matched by name and namespace, not by order, so these three need no Order
         ''' value.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://tempuri.org/"),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public FileName As String
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://tempuri.org/"),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public FileOption As String
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://tempuri.org/"),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public UserId As String
         
@@ -233,8 +233,24 @@ Namespace RS_UtilitiesService
         ''' The stream is read while the message is written, so it must stay open and positioned at
         ''' the start until the call returns. The caller owns it and should dispose it afterwards.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
         Public FileByteStream As System.IO.Stream
+        
+        ''' <summary>
+        ''' The stream's bytes, after the three values above: Mono's XmlSerializer can write neither a
+        ''' Stream member nor these headers, so all four travel in the body.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=3)>  _
+        Public Property FileByteArray As Byte()
+            Get
+                If FileByteStream Is Nothing Then Return Nothing
+                Dim ms As New System.IO.MemoryStream()
+                FileByteStream.CopyTo(ms)
+                Return ms.ToArray()
+            End Get
+            Set
+                FileByteStream = New System.IO.MemoryStream(If(value, New Byte() {}))
+            End Set
+        End Property
         
         Public Sub New()
             MyBase.New
