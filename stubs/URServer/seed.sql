@@ -132,3 +132,4 @@ INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('A0F'
 INSERT INTO TrailerComTypeCalsavo (qTrailerComType, Description) VALUES ('A0T', 'A10 Seed Trailer Type');
 -- Security (#58 Security Policy): the policy screen reads each setting's caption line and line flag.
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_SC_ID = 2 AND S_CaptionLine IS NULL;
+INSERT INTO AgentGroupCalsavo (qAgentGroupCode, Description) VALUES ('A10SG', 'A10 Seed Agent Group');

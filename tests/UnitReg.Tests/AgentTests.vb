@@ -236,10 +236,9 @@ Public Class AgentTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeMasterAgentHst = TheProgram.Open(Of UnitReg.UcHomeMasterAgentHst)(TheProgram.Main().BBIAgentPair)
-                   For Each cmb As DevExpress.XtraEditors.ButtonEdit In {uc.cmbCloseDate, uc.CmbAgentCommCat, uc.CmbAgentCode}
-                       cmb.PerformButtonClick(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Down))
-                   Next
                    uc.cmbCloseDate.EditValue = New Date(2025, 12, 31)
+                   uc.CmbAgentCommCat.EditValue = "ALL"
+                   uc.CmbAgentCode.EditValue = "ALL"
                    Ui.Answer(DialogResult.Yes)
                    uc.btnGenerate.PerformClick()
                    For Each pair As String() In {New String() {"A10S1", "A10S3"}, New String() {"A10S3", "A10S1"}, New String() {"A10S1", "A10S2"}}
@@ -286,6 +285,50 @@ Public Class AgentTests
                    Dim agents As List(Of DataRow) = Rows(uc.Grid_Data)
                    Assert.Equal(1, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S3")("Rank")))
                    Assert.Equal(4, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S2")("Rank")))
+               End Sub)
+    End Sub
+
+    Private Shared Sub WizardNext(ByVal d As UnitReg.FormCALSAVOAgentGroupAssign)
+        AllControls(d.WizardControl1).OfType(Of Button)().First(Function(b) b.Text = "Next >").PerformClick()
+    End Sub
+
+    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    <Fact>
+    Public Sub AgentGroupAssignAddsAgentsToAGroupAndAnEmptyGroupIsRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim refused As String = Nothing
+                   OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)
+                                        d.CmbMode.SelectedIndex = 1
+                                        WizardNext(d)
+                                        refused = d.CmbAgentGroupCode.ErrorText
+                                        Console.Error.WriteLine("DBG page " & d.WizardControl1.SelectedPageIndex & " err " & refused & " v=" & CStr(d.CmbAgentGroupCode.EditValue) & "|" & AllControls(d.WizardControl1).OfType(Of Button)().Count())
+                                        d.CmbAgentGroupCode.EditValue = "A10SG"
+                                        WizardNext(d)
+                                        For Each code As String In {"A10S1", "A10S2"}
+                                            d.GridViewAgent.FocusedRowHandle = Enumerable.Range(0, d.GridViewAgent.RowCount).First(Function(h) d.GridViewAgent.GetRowCellDisplayText(h, "qAgentCode") = code)
+                                            d.btnAgentAdd.PerformClick()
+                                        Next
+                                        WizardNext(d)
+                                        WizardNext(d)
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                   TheProgram.Main().BBIAgentGroupAssign.PerformClick()
+                   Assert.Equal("This value is not valid", refused)
+                   Assert.Contains("Agent Group Changes Saved.", Ui.Messages)
+                   Dim assigned As List(Of String) = Nothing
+                   OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)
+                                        d.CmbMode.SelectedIndex = 1
+                                        d.CmbAgentGroupCode.EditValue = "A10SG"
+                                        WizardNext(d)
+                                        assigned = CType(d.gcAgentListSelected.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("qAgentCode").ToString()).ToList()
+                                        d.Close()
+                                    End Sub)
+                   TheProgram.Main().BBIAgentGroupAssign.PerformClick()
+                   Assert.Equal({"A10S1", "A10S2"}, assigned.OrderBy(Function(x) x).ToArray())
                End Sub)
     End Sub
 

@@ -252,26 +252,27 @@ Public Class CompanyTests
 
     <Fact>
     Public Sub HolidaysAreMarkedOnTheCalendarAndTheYearDeleted()
+        Dim s As UcHomeCALSAVOHoliday = Nothing
+        Dim day As Func(Of Integer, Integer, DevExpress.XtraEditors.SimpleButton) = Function(m, d) CType(s.PnlDay.Controls.Find("Date_" & m & "_" & d, True)(0), DevExpress.XtraEditors.SimpleButton)
+        Dim click As Action(Of Integer, Integer, String, String) =
+            Sub(m, d, pub, com)
+                Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                 Dim h = CType(f, FormCALSAVOHoliday)
+                                                 h.TxtPubHol.Text = pub
+                                                 h.TxtComHol.Text = com
+                                                 h.BtnSave.PerformClick()
+                                             End Sub))
+                s.Pic_MouseClick(day(m, d), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            End Sub
         Ui.Run(Sub()
                    Ui.Reset()
-                   Dim s = TheProgram.Open(Of UcHomeCALSAVOHoliday)(TheProgram.Main().BBIHoliday)
+                   s = TheProgram.Open(Of UcHomeCALSAVOHoliday)(TheProgram.Main().BBIHoliday)
                    s.cmbYear.EditValue = 2031
                    s.CmbCountry.EditValue = "MY"
                    s.BtnDelete.PerformClick()
                    Assert.Contains("Please select a valid Year, Country, and State.", Ui.Messages.Last())
                    s.CmbState.EditValue = "SGR"
                    s.BtnSearch.PerformClick()
-                   Dim day As Func(Of Integer, Integer, DevExpress.XtraEditors.SimpleButton) = Function(m, d) CType(s.PnlDay.Controls.Find("Date_" & m & "_" & d, True)(0), DevExpress.XtraEditors.SimpleButton)
-                   Dim click As Action(Of Integer, Integer, String, String) =
-                       Sub(m, d, pub, com)
-                           Ui.WhenModal(Sub(f) Later(f, Sub()
-                                            Dim h = CType(f, FormCALSAVOHoliday)
-                                            h.TxtPubHol.Text = pub
-                                            h.TxtComHol.Text = com
-                                            h.BtnSave.PerformClick()
-                                        End Sub))
-                           s.Pic_MouseClick(day(m, d), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-                       End Sub
                    click(3, 10, "K12 State Day", "")
                    click(3, 11, "K12 Second Day", "K12 Every Year")
                    s.BtnSearch.PerformClick()
@@ -279,7 +280,10 @@ Public Class CompanyTests
                    Assert.Equal(3, CInt(day(3, 11).Tag))
                    Assert.Equal("K12 State Day", day(3, 10).ToolTip)
                    Ui.Answer(DialogResult.Yes)
-                   s.BtnDelete.PerformClick()
+               End Sub)
+        ' Deleting the year asks the server once per day of it.
+        Ui.Run(Sub() s.BtnDelete.PerformClick())
+        Ui.Run(Sub()
                    Assert.Equal(0, CInt(day(3, 10).Tag))
                    Assert.Equal(2, CInt(day(3, 11).Tag))
                    click(3, 11, "", "")

@@ -25,10 +25,9 @@ Public Class FundTests
                              ' Clicked after this answer returns, so the message boxes it shows are answered too.
                              d.BeginInvoke(New MethodInvoker(Sub()
                                                                  save(d).PerformClick()
-                                                                 If code = "" Then
-                                                                     refused = If(d.Visible, CType(key(d), DevExpress.XtraEditors.BaseEdit).ErrorText, "closed")
-                                                                     d.DialogResult = DialogResult.Cancel
-                                                                 End If
+                                                                 If code = "" Then refused = If(d.Visible, CType(key(d), DevExpress.XtraEditors.BaseEdit).ErrorText, "closed")
+                                                                 ' A refused record leaves the dialog open: the user closes it.
+                                                                 If d.Visible Then d.DialogResult = DialogResult.Cancel
                                                              End Sub))
                          End Sub)
             newButton.PerformClick()

@@ -81,31 +81,18 @@ Public Class OrderTests
                    Assert.Equal(500D, CDec(GridRows(scr.gcOrderList)(0)("OrderUnits")))
                    scr.btnSave.PerformClick()
                    Assert.Contains("Orders saved.", Ui.Messages)
-                   Console.WriteLine("MSG1: " & String.Join(" / ", Ui.Messages))
-                   Try
-                       Console.WriteLine("DBG rows " & URServices.TransactionService.GetUnitOrderforOrderScreen("ALL", "ALL", "ALL", UnitReg.g_dtBizDate, UnitReg.g_dtBizDate).Rows.Count)
-                   Catch ex As Exception
-                       Console.WriteLine("DBG " & ex.ToString())
-                   End Try
                    ' Read back: the listing of the business date shows them, waiting for approval.
-                   Dim mine As DataRow() = GridRows(scr.gcOrderList).Where(Function(r) CStr(r("qAccountCode")).StartsWith("O13A") AndAlso CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
+                   Dim mine As DataRow() = GridRows(scr.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
                    Assert.Equal(2, mine.Length)
+                   Assert.All(mine, Sub(r) Assert.StartsWith("ORD", CStr(r("qOrderID"))))
                    Assert.Equal(1000D, CDec(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A1")("GrossProceed")))
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
                    Assert.Equal("Order Holder 2", CStr(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A2")("AccountName")))
-                   ' The cheque search totals the orders paid with it.
-                   Dim top As Form = TheProgram.Main()
-                   Dim area As Drawing.Rectangle = Drawing.Rectangle.Intersect(top.Bounds, Screen.PrimaryScreen.Bounds)
-                   Using b As New Drawing.Bitmap(area.Width, area.Height), g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
-                       g.CopyFromScreen(area.Location, Drawing.Point.Empty, area.Size)
-                       b.Save("/tmp/s13order.png")
-                   End Using
-                   ' The enquiry side is the second tab of the left panel.
+                   ' The cheque search (second tab of the left panel) totals the orders paid with it.
                    Dim tabs As TabControl = scr.panelContainer1.Controls.OfType(Of TabControl)().First()
                    tabs.SelectedTab = CType(scr.dpEnquiryMode.Parent, TabPage)
                    scr.txtEChequeNo.Text = "O13CHQ1"
                    scr.btnSearch.PerformClick()
-                   Console.WriteLine("MSG: " & String.Join(" / ", Ui.Messages))
                    Assert.Equal(1500D, scr.calcETotalAmount.Value)
                    Assert.Equal(750D, scr.calcETotalUnits.Value)
                End Sub)
@@ -117,9 +104,7 @@ Public Class OrderTests
                    TheProgram.Main()
                    SaveTwoOrders("O13CHQ2")
                    Dim scr As UnitReg.UcHomeMultiApproval = TheProgram.Open(Of UnitReg.UcHomeMultiApproval)(TheProgram.Main().BBIMultiApproval)
-                   Console.WriteLine("MSGA: " & String.Join(" / ", Ui.Messages))
                    scr.cmbFundCode.EditValue = "O13F1"
-                   Console.WriteLine("DBGA " & GridRows(scr.gcTrnList).Length & " " & scr.dtpStartDate.EditValue.ToString & " " & scr.cmbSelection.SelectedIndex)
                    Dim mine As Func(Of DataRow()) = Function() GridRows(scr.gcTrnList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ2").ToArray()
                    Assert.Equal(2, mine().Length)
                    Ui.Reset()

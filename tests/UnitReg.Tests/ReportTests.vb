@@ -117,8 +117,6 @@ Public Class ReportTests
                    Assert.Equal("R15Statement.rpt", row("RptPath"))
                    Assert.Equal("AccountCode|@dtEnd", row("ArrParamName"))
                    Assert.Equal("Excel Report", screen.GridView1.GetDataRow(ids.IndexOf("R15XL1"))("qRepGrp"))
-                   Dim mw = TheProgram.Main() : Ui.Pump(500)
-                   Using b As New Drawing.Bitmap(mw.Width, mw.Height) : Using g = Drawing.Graphics.FromImage(b) : g.CopyFromScreen(mw.Location, Drawing.Point.Empty, mw.Size) : End Using : b.Save("/tmp/r15list.png") : End Using
                End Sub)
     End Sub
 
