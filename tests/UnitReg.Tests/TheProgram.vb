@@ -15,7 +15,7 @@ Public Module TheProgram
     ''' <summary>Types the user and password into FormLogin, as a user would, and clicks Login.</summary>
     Public Sub TypeLogin(ByVal f As UnitReg.FormLogin, ByVal user As String, ByVal password As String)
         f.TxtWebService.Text = ServerBase
-        f.TxtServiceTimeOut.Text = "60"
+        f.TxtServiceTimeOut.Text = "1"
         f.TxtUsername.Text = user
         f.TxtPassword.Text = password
         f.BtnLogin.PerformClick()

@@ -17,6 +17,11 @@ Public Module Ui
     ''' <summary>Starts the UI thread (not from a type initializer: its thread reads this module).</summary>
     Private Sub EnsureStarted()
         If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
+        ' A UI thread left behind by a timed-out test may still hold its HTTP connections; idle
+        ' connections are dropped before the server's listener drops them.
+        Net.ServicePointManager.DefaultConnectionLimit = 20
+        Net.ServicePointManager.MaxServicePointIdleTime = 5000
+        Net.ServicePointManager.Expect100Continue = False
         Dim ready As New ManualResetEvent(False)
         seen.Clear()
         answers.Clear()
