@@ -124,12 +124,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(BatchProcessUc, "Batch Process Screen")
     End Sub
 
-#If SCREEN_UcHomeIncomeDistributionEvent Then
     Private Sub BBIIDEvent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDEvent.ItemClick
         Dim IDEventUC As New UcHomeIncomeDistributionEvent
         FormHome.AddUC(IDEventUC, "Income Distribution Event")
     End Sub
-#End If
 
     Private Sub BBIBankAccount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIBankAccount.ItemClick
         Dim CalsavoBank As New UcHomeCALSAVOBankAccount

@@ -4,8 +4,6 @@ Imports CalteNia
 Partial Public Class UcHomeMultiApproval
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Private bLoaded As Boolean
-
     Public Sub LoadCmb(ByVal v_ObjCmb As DevExpress.XtraEditors.LookUpEdit, Optional ByVal v_sKey As String = "")
         Try
             Select Case v_ObjCmb.Name
@@ -39,14 +37,13 @@ Partial Public Class UcHomeMultiApproval
     End Sub
 
     Private Sub UcHomeMultiApproval_Load(sender As Object, e As EventArgs) Handles Me.Load
-        bLoaded = True
         LoadGrid()
     End Sub
 
     ''' <summary>The orders of the filters; the tick column starts unticked.</summary>
     Private Sub LoadGrid()
         Try
-            If Not bLoaded Or dtpStartDate.EditValue Is Nothing Or dtpEndDate.EditValue Is Nothing Then Exit Sub
+            If dtpStartDate.EditValue Is Nothing Or dtpEndDate.EditValue Is Nothing Then Exit Sub
             Dim sStatus As String = "N"
             Select Case cmbSelection.SelectedIndex
                 Case 2 : sStatus = "X"

@@ -305,6 +305,8 @@ Public Class UcRPSimpleSettlement
                     ' The filters and buttons stay disabled until
                     ' UpdateSettlementTrnbyTrnIDCompleted reloads the grid and re-enables them.
                     ChangeControls(False)
+                    UpdateSettlementTrnbyTrnID(CheckedList, iTotal, IIf(chkBackdated.Checked, dtpAccDate.DateTime, dtBizDate))
+                    UpdateSettlementTrnbyTrnIDCompleted()
                 Else
                     ChangeControls(True)
                 End If

@@ -128,6 +128,25 @@ Partial Public Module TransactionOps
     End Function
 
     ''' <summary>
+    ''' The unsettled (SettleFlag 0), unreversed unit transactions of v_sTrnCode ("DR|DI") of an
+    ''' account/fund/agent ("%%": any) paid by v_dtDate, with the names of account, fund and agent.
+    ''' </summary>
+    Public Function GetUnsettleUnitTrn(ByVal c As OpCall) As Object
+        Dim codes As String() = c.Str("v_sTrnCode").Split("|"c)
+        Dim values As New List(Of Object) From {LikeAll(c.Str("v_sAccount")), LikeAll(c.Str("v_sFund")), LikeAll(c.Str("v_sAgent")), CDate(c.Arg("v_dtDate"))}
+        values.AddRange(codes)
+        Return QueryFull(c, "SELECT T.*, A.AccountName, F.FundName, G.AgentName, G.Rank FROM UnitTrn T LEFT JOIN AccountCalsavo A ON A.qAccountCode = T.qAccountCode " &
+            "LEFT JOIN FundCalsavo F ON F.qFundCode = T.qFundCode LEFT JOIN AgentCalsavo G ON G.qAgentCode = T.qAgentCode " &
+            "WHERE IFNULL(T.SettleFlag, 0) = 0 AND IFNULL(T.ReversalFlag, 0) = 0 AND T.qAccountCode LIKE @p0 AND T.qFundCode LIKE @p1 AND T.qAgentCode LIKE @p2 " &
+            "AND date(T.PayDate) <= date(@p3) AND T.qTrnCode IN (" & String.Join(", ", codes.Select(Function(x, i) "@p" & (i + 4))) & ") ORDER BY T.qTranID", values.ToArray())
+    End Function
+
+    ''' <summary>A unit transaction by its ID (fields never set come back blank).</summary>
+    Public Function GetUnitTrnbyTrnID(ByVal c As OpCall) As Object
+        Return QueryFull(c, "SELECT * FROM UnitTrn WHERE qTranID = @p0", c.Str("v_sTrnID"))
+    End Function
+
+    ''' <summary>
     ''' The orders of the approval screen: fund/account/agent ("ALL": any) traded between the dates,
     ''' of status v_sStatus ("%": any), only those with a breach when v_sBreachFlag; "Select" unticked.
     ''' </summary>

@@ -29,6 +29,40 @@ Partial Public Module TransactionOps
                           c.Str("v_sAccount"), c.Str("v_sFund"), c.Str("v_sAgent"))
     End Function
 
+    ''' <summary>Units held in a fund at a date by the accounts whose distribution method is like v_sDistMethod ("%%": all; "R": reinvest).</summary>
+    Public Function GetIncomeDistUnitbyFund(ByVal c As OpCall) As Object
+        Dim method As String = c.Str("v_sDistMethod")
+        Dim v As Object = Store.Scalar("SELECT IFNULL(SUM(T.TranUnits), 0) FROM UnitTrn T WHERE T.qFundCode = @p0 COLLATE NOCASE AND date(T.ValueDate) <= date(@p1) " &
+            "AND IFNULL(T.ReversalFlag, 0) = 0" & If(method = "%%" OrElse method = "", "", " AND T.qAccountCode IN (SELECT qAccountCode FROM IncomeDistMethodCalsavo " &
+            "WHERE qFundCode = T.qFundCode AND DistMethod LIKE @p2 || '%')"), c.Str("v_sFund"), CDate(c.Arg("v_dtExDate")), method)
+        c.SetOut("r_DistUnit", CDbl(v))
+        c.SetOut("r_DistWTHUnit", 0.0)
+        Return Nothing
+    End Function
+
+    ''' <summary>Takes back a generated event: its distribution transactions go and the event is declared (N) again.</summary>
+    Public Function ResetIncomeDistribution(ByVal c As OpCall) As Object
+        Dim id As String = c.Str("v_sEventID")
+        Dim n As Integer = Store.Execute("DELETE FROM UnitTrn WHERE qEventID = @p0", id)
+        Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'N', LastExecRecCount = 0 WHERE qEventID = @p0", id)
+        c.SetOut("r_sMsg", "Event " & id & ": " & n & " distribution transaction(s) reversed")
+        Return Nothing
+    End Function
+
+    ''' <summary>Cancels declared events (N: status C); a generated one must be reset first.</summary>
+    Public Function CancelIncomeDistEvent(ByVal c As OpCall) As Object
+        Dim msgs As New List(Of String)
+        For Each id As String In c.Str("v_sEventID").Split("|"c)
+            If Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'C' WHERE qEventID = @p0 AND Status = 'N'", id) = 1 Then
+                msgs.Add("Event " & id & " cancelled")
+            Else
+                msgs.Add("Event " & id & " is not a declared event; reset it before cancelling")
+            End If
+        Next
+        c.SetOut("r_sMsg", String.Join(";", msgs))
+        Return Nothing
+    End Function
+
 End Module
 
 Partial Public Module ProcessingOps
@@ -302,6 +336,48 @@ Partial Public Module ProcessingOps
             r("RollCost") = True
         Next
         Store.Apply(trns)
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Generates the declared events (status N) named in v_sEventID ("a|b"): every account holding
+    ''' the fund at the entitlement date gets DistributionPerUnit on its units, reinvested at
+    ''' NewUnitPrice (RI) when its distribution method is Reinvest, else paid out (DV). The event
+    ''' takes status Y with the count of accounts and units.
+    ''' </summary>
+    Public Function GenerateIncomeDistribution(ByVal c As OpCall) As Object
+        Dim msgs As New List(Of String)
+        Dim accDate As Date = BizDate()
+        For Each id As String In c.Str("v_sEventID").Split("|"c)
+            Dim ev As DataTable = Store.Query(New DataTable(), "SELECT * FROM IncomeDistributionEvent WHERE qEventID = @p0 AND Status = 'N'", id)
+            If ev.Rows.Count = 0 Then
+                msgs.Add("Event " & id & " is not a declared event")
+                Continue For
+            End If
+            Dim e As DataRow = ev.Rows(0)
+            Dim fund As String = CStr(e("qFundCode"))
+            Dim holders As DataTable = Store.Query(New DataTable(), "SELECT T.qAccountCode, MAX(T.qAgentCode) AS qAgentCode, SUM(T.TranUnits) AS Units, " &
+                "(SELECT DistMethod FROM IncomeDistMethodCalsavo M WHERE M.qAccountCode = T.qAccountCode AND M.qFundCode = T.qFundCode) AS DistMethod " &
+                "FROM UnitTrn T WHERE T.qFundCode = @p0 AND date(T.ValueDate) <= date(@p1) AND IFNULL(T.ReversalFlag, 0) = 0 " &
+                "GROUP BY T.qAccountCode HAVING SUM(T.TranUnits) > 0", fund, CDate(e("EntitlementDate")))
+            Dim perUnit As Double = Num(e("DistributionPerUnit")), price As Double = Num(e("NewUnitPrice"))
+            Dim total As Double
+            For Each h As DataRow In holders.Rows
+                Dim held As Double = CDbl(h("Units"))
+                Dim amount As Double = Math.Round(held * perUnit, 2, MidpointRounding.AwayFromZero)
+                Dim reinvest As Boolean = h("DistMethod").ToString().StartsWith("R", StringComparison.OrdinalIgnoreCase) AndAlso price > 0
+                Dim units As Double = If(reinvest, Math.Round(amount / price, Rounding(fund, "UnitRounding", 4), MidpointRounding.AwayFromZero), 0)
+                AddUnitTrn(New Dictionary(Of String, Object) From {
+                    {"qTranID", id & "-" & CStr(h("qAccountCode"))}, {"qEventID", id}, {"AccDate", accDate},
+                    {"ValueDate", If(reinvest, e("ReInvestDate"), e("PaymentDate"))}, {"PayDate", e("PaymentDate")}, {"qTrnCode", If(reinvest, "RI", "DV")},
+                    {"qFundCode", fund}, {"qAccountCode", h("qAccountCode")}, {"qAgentCode", h("qAgentCode")}, {"TransCost", If(reinvest, amount, 0)},
+                    {"TranUnits", units}, {"TranrPrice", If(reinvest, CObj(price), DBNull.Value)}, {"GrossProceed", amount}, {"NetProceed", amount}, {"DistUnits", held}})
+                total += held
+            Next
+            Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'Y', TotalUnits = @p0, LastExecRecCount = @p1, TotalRecords = @p1 WHERE qEventID = @p2", total, holders.Rows.Count, id)
+            msgs.Add("Event " & id & ": " & holders.Rows.Count & " account(s) distributed")
+        Next
+        c.SetOut("r_sMsg", String.Join(";", msgs))
         Return Nothing
     End Function
 

@@ -130,6 +130,11 @@ INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDa
 -- trailer types take three letters).
 INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('A0F', 'A10 Seed Fund Category');
 INSERT INTO TrailerComTypeCalsavo (qTrailerComType, Description) VALUES ('A0T', 'A10 Seed Trailer Type');
--- Security (#58 Security Policy): the policy screen reads each setting's caption line and line flag.
-UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_SC_ID = 2 AND S_CaptionLine IS NULL;
+-- Security (#58 Security Policy): the settings screens read each setting's caption line and line flag.
+UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
 INSERT INTO AgentGroupCalsavo (qAgentGroupCode, Description) VALUES ('A10SG', 'A10 Seed Agent Group');
+
+-- Income distribution (Ops Process): the withholding tax settings UcHomeIncomeDistributionEvent reads
+-- when it opens (none withheld; S_ST_ID 1 = text, 2 = numeric).
+INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxRate', 'Withholding tax rate of distributions', 1, 2, '0');
+INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxFundType', 'Fund type whose distributions bear withholding tax', 1, 1, '');

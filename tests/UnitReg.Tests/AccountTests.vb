@@ -16,14 +16,7 @@ Public Class AccountTests
     ' Runs the clicks of a dialog after its modal handler returns, so the message boxes they open
     ' are answered (the harness does not look at windows while a handler runs).
     Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
-        f.BeginInvoke(Sub()
-                          Try
-                              action()
-                          Catch ex As Exception
-                              Ui.Messages.Add("error " & ex.ToString())
-                              f.Close()
-                          End Try
-                      End Sub)
+        f.BeginInvoke(action)
     End Sub
 
     ' #44 Account CAT
@@ -67,6 +60,7 @@ Public Class AccountTests
                                         d.TxtDesc.Text = "Type " & code
                                         Later(f, Sub()
                                                      d.BtnSave.PerformClick()
+                                                     Console.Error.WriteLine("L2 " & code & d.Visible & String.Join("|", Ui.Messages))
                                                      If d.Visible Then
                                                          refused = d.TxtCode.ErrorText
                                                          d.Close()
@@ -133,8 +127,13 @@ Public Class AccountTests
                          Dim d As FormCALSAVOAccountBeneficial = CType(b, FormCALSAVOAccountBeneficial)
                          d.CmbClientCode.EditValue = client
                          d.TxtRelationship.Text = relationship
-                         Later(b, Sub() d.BtnSave.PerformClick())
+                         Console.Error.WriteLine("B1 " & client)
+                         Later(b, Sub()
+                                      d.BtnSave.PerformClick()
+                                      Console.Error.WriteLine("B2 " & d.Visible & " " & d.m_bSave & String.Join(",", d.dvpAcc.GetInvalidControls().Select(Function(x) x.Name)))
+                                  End Sub)
                      End Sub)
+        Console.Error.WriteLine("B0 " & button.Visible & button.Enabled & button.CanSelect)
         button.PerformClick()
     End Sub
 
@@ -146,8 +145,9 @@ Public Class AccountTests
                    Dim refused As String = ""
                    Dim screen As UcHomeCALSAVOAccount = TheProgram.Open(Of UcHomeCALSAVOAccount)(TheProgram.Main().BBIAccount)
                    For Each code As String In {"", "C11AC1"}
-                       Ui.WhenModal(Sub(f) Later(f, Sub()
+                       Ui.WhenModal(Sub(f)
                                         Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
+                                        Console.Error.WriteLine("H1 " & code)
                                         d.TxtCode.Text = code
                                         d.TxtAccName.Text = "Account " & code
                                         d.CmbAccountCAT.EditValue = "C11CA"
@@ -157,22 +157,28 @@ Public Class AccountTests
                                         For Each c As DevExpress.XtraEditors.LookUpEdit In {d.CmbRPMode, d.CmbWDLMode, d.CmbNetWorthMil, d.CmbTimeHorizon, d.CmbRiskAppetite, d.CmbCashflow, d.CmbSignMethod, d.CmbIndInsRank, d.CmbDistChannel}
                                             c.EditValue = "1"
                                         Next
+                                        Console.Error.WriteLine("H2 " & code)
                                         Later(f, Sub()
+                                                     Console.Error.WriteLine("L1 " & code)
                                                      If code <> "" Then
+                                                         d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
+                                                         d.XtraTabControl1.SelectedTabPage = d.XtraTabPageAccDetails
                                                          AddHolder(d.BtnAddJoint, "C11H1", "Self")
                                                          AddHolder(d.BtnAddJoint, "C11H2", "Spouse")
+                                                         d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          AddHolder(d.BtnAdd, "C11H3", "Child")
                                                      End If
                                                      d.BtnSave.PerformClick()
+                                                     Console.Error.WriteLine("L2 " & code & d.Visible & String.Join("|", Ui.Messages) & String.Join(",", d.dvpData.GetInvalidControls().Select(Function(x) x.Name)) & " " & CStr(d.CmbClientCode.EditValue) & " " & d.GridViewJoint.DataRowCount)
                                                      If d.Visible Then
                                                          refused = d.TxtCode.ErrorText
                                                          d.Close()
                                                      End If
                                                  End Sub)
-                                    End Sub))
+                                    End Sub)
                        screen.BtnNew.PerformClick()
                    Next
-                   Assert.True(refused = "This value is not valid", String.Join(" | ", Ui.Messages))
+                   Assert.Equal("This value is not valid", refused)
                    screen.TxtSearch.Text = "C11AC"
                    screen.BtnSearch.PerformClick()
                    ' Duplicate: the copy takes a new code and keeps the holders.

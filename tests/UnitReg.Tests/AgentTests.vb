@@ -289,7 +289,7 @@ Public Class AgentTests
     End Sub
 
     Private Shared Sub WizardNext(ByVal d As UnitReg.FormCALSAVOAgentGroupAssign)
-        AllControls(d.WizardControl1).OfType(Of Button)().First(Function(b) b.Text = "Next >").PerformClick()
+        AllControls(d.WizardControl1).OfType(Of Button)().First(Function(b) b.Text = "Next >" OrElse b.Text = "Finish").PerformClick()
     End Sub
 
     Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -300,12 +300,12 @@ Public Class AgentTests
     Public Sub AgentGroupAssignAddsAgentsToAGroupAndAnEmptyGroupIsRefused()
         Ui.Run(Sub()
                    Ui.Reset()
+                   Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
                    Dim refused As String = Nothing
                    OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)
                                         d.CmbMode.SelectedIndex = 1
                                         WizardNext(d)
                                         refused = d.CmbAgentGroupCode.ErrorText
-                                        Console.Error.WriteLine("DBG page " & d.WizardControl1.SelectedPageIndex & " err " & refused & " v=" & CStr(d.CmbAgentGroupCode.EditValue) & "|" & AllControls(d.WizardControl1).OfType(Of Button)().Count())
                                         d.CmbAgentGroupCode.EditValue = "A10SG"
                                         WizardNext(d)
                                         For Each code As String In {"A10S1", "A10S2"}
@@ -316,7 +316,7 @@ Public Class AgentTests
                                         WizardNext(d)
                                         If d.Visible Then d.Close()
                                     End Sub)
-                   TheProgram.Main().BBIAgentGroupAssign.PerformClick()
+                   main.BBIAgentGroupAssign.PerformClick()
                    Assert.Equal("This value is not valid", refused)
                    Assert.Contains("Agent Group Changes Saved.", Ui.Messages)
                    Dim assigned As List(Of String) = Nothing
@@ -327,7 +327,7 @@ Public Class AgentTests
                                         assigned = CType(d.gcAgentListSelected.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("qAgentCode").ToString()).ToList()
                                         d.Close()
                                     End Sub)
-                   TheProgram.Main().BBIAgentGroupAssign.PerformClick()
+                   main.BBIAgentGroupAssign.PerformClick()
                    Assert.Equal({"A10S1", "A10S2"}, assigned.OrderBy(Function(x) x).ToArray())
                End Sub)
     End Sub

@@ -21,7 +21,7 @@ Public Class CompanyTests
                                             Try
                                                 action()
                                             Catch ex As Exception
-                                                Ui.Messages.Add("test step failed: " & ex.ToString()) : IO.File.AppendAllText("/tmp/s12/steps.txt", ex.ToString())
+                                                Ui.Messages.Add("test step failed: " & ex.ToString())
                                                 If Not f.IsDisposed Then f.Close()
                                             End Try
                                         End Sub))
@@ -251,7 +251,7 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub HolidaysAreMarkedOnTheCalendarAndTheYearDeleted()
+    Public Sub HolidaysAreMarkedOnTheCalendarByCountryStateAndYear()
         Dim s As UcHomeCALSAVOHoliday = Nothing
         Dim day As Func(Of Integer, Integer, DevExpress.XtraEditors.SimpleButton) = Function(m, d) CType(s.PnlDay.Controls.Find("Date_" & m & "_" & d, True)(0), DevExpress.XtraEditors.SimpleButton)
         Dim click As Action(Of Integer, Integer, String, String) =
@@ -279,13 +279,15 @@ Public Class CompanyTests
                    Assert.Equal(1, CInt(day(3, 10).Tag))
                    Assert.Equal(3, CInt(day(3, 11).Tag))
                    Assert.Equal("K12 State Day", day(3, 10).ToolTip)
-                   Ui.Answer(DialogResult.Yes)
-               End Sub)
-        ' Deleting the year asks the server once per day of it.
-        Ui.Run(Sub() s.BtnDelete.PerformClick())
-        Ui.Run(Sub()
+                   click(3, 10, "", "")
+                   click(3, 11, "K12 Second Day", "")
                    Assert.Equal(0, CInt(day(3, 10).Tag))
-                   Assert.Equal(2, CInt(day(3, 11).Tag))
+                   Assert.Equal(1, CInt(day(3, 11).Tag))
+                   s.cmbYear.EditValue = 2032
+                   s.BtnSearch.PerformClick()
+                   Assert.Equal(0, CInt(day(3, 11).Tag))
+                   s.cmbYear.EditValue = 2031
+                   s.BtnSearch.PerformClick()
                    click(3, 11, "", "")
                    Assert.Equal(0, CInt(day(3, 11).Tag))
                End Sub)

@@ -127,4 +127,36 @@ Public Class OrderTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SettlementSettlesTickedTrades()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim trn As New RS_TransactionService.dsTransaction.UnitTrnDataTable
+                   For i As Integer = 1 To 2
+                       Dim r As DataRow = trn.NewRow()
+                       r("qTranID") = "O13T" & i : r("qTrnCode") = "DR" : r("qAccountCode") = "O13A3" : r("qFundCode") = "O13F1" : r("qAgentCode") = "O13G"
+                       r("AccDate") = UnitReg.g_dtBizDate : r("ValueDate") = UnitReg.g_dtBizDate : r("PayDate") = UnitReg.g_dtBizDate : r("GrossProceed") = 100D * i
+                       trn.Rows.Add(Required(r))
+                   Next
+                   URServices.TransactionService.UpdateUnitTrn(trn)
+                   Dim scr As UnitReg.UcRPSimpleSettlement = TheProgram.Open(Of UnitReg.UcRPSimpleSettlement)(TheProgram.Main().BBISettlementTrn)
+                   scr.cmbAccountCode.EditValue = "O13A3"
+                   scr.btnListTran.PerformClick()
+                   Assert.Equal(2, GridRows(scr.gcUnsettleTran).Count(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
+                   Ui.Reset()
+                   ' Nothing ticked: refused.
+                   scr.btnSaveSett.PerformClick()
+                   Assert.Contains("No Selection detected", Ui.Messages)
+                   ' Tick both rows in the grid.
+                   For h As Integer = 0 To scr.GridView1.RowCount - 1
+                       If CStr(scr.GridView1.GetRowCellValue(h, "qTranID")).StartsWith("O13T") Then scr.GridView1.SetRowCellValue(h, "Selection", True)
+                   Next
+                   scr.btnSaveSett.PerformClick()
+                   ' Read back: settled trades leave the unsettled listing and carry the flag.
+                   Assert.Empty(GridRows(scr.gcUnsettleTran).Where(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
+                   Assert.Equal(1, CInt(URServices.TransactionService.GetUnitTrnbyTrnID("O13T2").Rows(0)("SettleFlag")))
+               End Sub)
+    End Sub
+
 End Class

@@ -266,4 +266,39 @@ Public Class ProcessTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub IncomeDistributionEventsAreListedGeneratedAndCancelled()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Holding("P14H3", "P14A2", "P14F2", 800, 800)
+                   Dim exDate As Date = ValDate.AddDays(1)
+                   Dim events As New dsTransaction.IncomeDistributionEventDataTable
+                   For Each id As String In {"P14E1", "P14E2"}
+                       Row(events, "qEventID", id, "qFundCode", "P14F2", "DistType", "I", "DistNo", 1, "EntitlementDate", ValDate, "ExDate", exDate, "PaymentDate", exDate,
+                           "ReInvestDate", exDate, "DistributionPerUnit", 0.1, "GrossDistPerUnit", 0.1, "NewUnitPrice", 1.0, "Status", "N", "FundCoID", "C001")
+                   Next
+                   URServices.TransactionService.UpdateIncomeDistEvent(events)
+
+                   Dim scr As UnitReg.UcHomeIncomeDistributionEvent = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
+                   scr.dtpGenExDate.EditValue = exDate
+                   scr.btnList.PerformClick()
+                   Dim listed = Function() CType(scr.gcGenIncDist.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("qEventID")).StartsWith("P14E")).ToList()
+                   Assert.Equal(2, listed().Count)
+                   Ui.Reset()
+                   ' Nothing ticked: refused.
+                   scr.btnGenerate.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select Event(s)."))
+                   listed().First(Function(r) CStr(r("qEventID")) = "P14E1")("Select") = True
+                   scr.btnGenerate.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done!"))
+                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14E1: 1 account(s) distributed"))
+                   listed().First(Function(r) CStr(r("qEventID")) = "P14E2")("Select") = True
+                   scr.btnCancel.PerformClick()
+                   Dim rows = listed()
+                   Assert.Equal("Y", rows.First(Function(r) CStr(r("qEventID")) = "P14E1")("Status"))
+                   Assert.Equal("C", rows.First(Function(r) CStr(r("qEventID")) = "P14E2")("Status"))
+               End Sub)
+    End Sub
+
 End Class
