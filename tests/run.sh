@@ -13,6 +13,7 @@ if [ -f "$server" ]; then
     pid=$!
     trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
+    sleep 20   # calls in the server's first seconds can go unanswered under Mono
     export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_EXE="$PWD/$server"
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)

@@ -165,7 +165,7 @@ Public Class HandlerInvoker
 End Class
 
 ''' <summary>
-''' Writes the reply as WCF does, except for a FaultReply, which goes out as a fault whose detail is
+''' Writes the reply as WCF does (on a connection it then closes), except for a FaultReply, which goes out as a fault whose detail is
 ''' the ServiceFault in the form Mono's client reads it back (DataContractSerializer of the type).
 ''' </summary>
 Public Class FaultFormatter
@@ -185,9 +185,19 @@ Public Class FaultFormatter
 
     Public Function SerializeReply(ByVal messageVersion As MessageVersion, ByVal parameters() As Object, ByVal result As Object) As Message Implements IDispatchMessageFormatter.SerializeReply
         Dim fault As FaultReply = TryCast(result, FaultReply)
-        If fault Is Nothing Then Return _inner.SerializeReply(messageVersion, parameters, result)
-        Dim mf As MessageFault = MessageFault.CreateFault(FaultCode.CreateSenderFaultCode(Nothing), New FaultReason(fault.Reason),
-                                                         fault.Detail, New DataContractSerializer(fault.Detail.GetType()))
-        Return Message.CreateMessage(messageVersion, mf, fault.Action)
+        Dim reply As Message
+        If fault Is Nothing Then
+            reply = _inner.SerializeReply(messageVersion, parameters, result)
+        Else
+            Dim mf As MessageFault = MessageFault.CreateFault(FaultCode.CreateSenderFaultCode(Nothing), New FaultReason(fault.Reason),
+                                                             fault.Detail, New DataContractSerializer(fault.Detail.GetType()))
+            reply = Message.CreateMessage(messageVersion, mf, fault.Action)
+        End If
+        ' Each reply closes its connection: Mono's listener drops idle kept-alive connections after
+        ' 15 s, and a request the client sends on one as it drops is never answered.
+        Dim http As New HttpResponseMessageProperty()
+        http.Headers(Net.HttpResponseHeader.Connection) = "close"
+        reply.Properties(HttpResponseMessageProperty.Name) = http
+        Return reply
     End Function
 End Class

@@ -5,7 +5,7 @@ Imports Xunit
 Public Class ServiceTests
     Private Shared Sub Connect(ByVal base As String)
         URServices.BaseWebServiceAddress = base
-        URServices.ServiceTimeout = 60
+        URServices.ServiceTimeout = 1
         URServices.InitWebServiceAddress()
     End Sub
 
