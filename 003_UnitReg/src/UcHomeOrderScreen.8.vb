@@ -28,15 +28,7 @@ Partial Public Class UcHomeOrderScreen
         bCalc = False
         reCalOnOff = True
 
-        ' Orders keyed here take their ID and the audit fields when saved.
-        DTOrder = New RS_TransactionService.dsTransaction.UnitOrderDataTable
-        DTOrder.PrimaryKey = Nothing
-        For Each col As DataColumn In DTOrder.Columns
-            col.AllowDBNull = True
-        Next
-        DTOrder.Columns.Add("AccountName")
-        DTOrder.Columns.Add("OriAccCode")
-        gcOrderList.DataSource = DTOrder
+        NewOrderTable()
 
         LoadCmb(cmbFundCode) : LoadCmb(cmbAccountCode) : LoadCmb(cmbAgentCode) : LoadCmb(cmbPlanCode)
         LoadCmb(cmbEFundCode) : LoadCmb(cmbEAccountCode) : LoadCmb(cmbEAgentCode)
@@ -46,6 +38,18 @@ Partial Public Class UcHomeOrderScreen
 
         ResetEntry()
         bCalc = True
+    End Sub
+
+    ''' <summary>The grid takes a new, empty list of orders to key; they take their ID and audit fields when saved.</summary>
+    Private Sub NewOrderTable()
+        DTOrder = New RS_TransactionService.dsTransaction.UnitOrderDataTable
+        DTOrder.PrimaryKey = Nothing
+        For Each col As DataColumn In DTOrder.Columns
+            col.AllowDBNull = True
+        Next
+        DTOrder.Columns.Add("AccountName")
+        DTOrder.Columns.Add("OriAccCode")
+        gcOrderList.DataSource = DTOrder
     End Sub
 
     ''' <summary>Clears the entry side for the next order; the grid keeps what was added.</summary>
@@ -365,6 +369,8 @@ Partial Public Class UcHomeOrderScreen
                 Exit Sub
             End If
 
+            ' After a save or an enquiry the grid shows stored orders; keying starts a new list.
+            If Not TypeOf DTOrder Is RS_TransactionService.dsTransaction.UnitOrderDataTable Then NewOrderTable()
             Dim dr As DataRow = DTOrder.NewRow
             dr("qOrderID") = ""
             dr("TradeDate") = dtpTradeDate.EditValue

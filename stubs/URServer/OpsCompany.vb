@@ -90,3 +90,11 @@ Partial Public Module UtilitiesOps
     End Function
 
 End Module
+
+Partial Public Module GeneralOps
+
+    Public Function GetCounterPartybyCPCode(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qCPCode = @p0 COLLATE NOCASE", c.Str("v_sCPCode"))
+    End Function
+
+End Module

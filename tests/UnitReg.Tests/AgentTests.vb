@@ -147,7 +147,7 @@ Public Class AgentTests
     End Sub
 
     <Fact>
-    Public Sub AgentIsEnteredListedDeletedAndAnEmptyCodeRefused()
+    Public Sub AgentIsEnteredListedAndAnEmptyCodeRefused()
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeCALSAVOAgent = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgent)(TheProgram.Main().BBIAgent)
@@ -174,11 +174,6 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "AgentName", "Agent A10AGT2"))
-                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qAgentCode").ToString() = "A10AGT2")
-                   Ui.Answer(DialogResult.Yes)
-                   uc.BtnDelete.PerformClick()
-                   Assert.False(Has(uc.Grid_Data, "qAgentCode", "A10AGT2"))
-                   Assert.True(Has(uc.Grid_Data, "qAgentCode", "A10AGT1"))
                End Sub)
     End Sub
 

@@ -44,6 +44,8 @@ Public Class OrderTests
 
     ''' <summary>Keys one order on the order screen and adds it to the grid.</summary>
     Private Shared Sub KeyOrder(ByVal scr As UnitReg.UcHomeOrderScreen, ByVal acc As String, ByVal price As Decimal, ByVal gross As Decimal, ByVal cheque As String)
+        ' The entry side is the first tab of the left panel.
+        scr.panelContainer1.Controls.OfType(Of TabControl)().First().SelectedTab = CType(scr.dpOrderMode.Parent, TabPage)
         scr.cmbTrnCode.SelectedIndex = 0
         scr.cmbFundCode.EditValue = "O13F1"
         scr.cmbAccountCode.EditValue = acc

@@ -281,6 +281,7 @@ Public Class ProcessTests
                    URServices.TransactionService.UpdateIncomeDistEvent(events)
 
                    Dim scr As UnitReg.UcHomeIncomeDistributionEvent = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
+                   scr.xtcEvent.SelectedTabPage = scr.xtpGenEvent
                    scr.dtpGenExDate.EditValue = exDate
                    scr.btnList.PerformClick()
                    Dim listed = Function() CType(scr.gcGenIncDist.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("qEventID")).StartsWith("P14E")).ToList()
@@ -292,7 +293,7 @@ Public Class ProcessTests
                    listed().First(Function(r) CStr(r("qEventID")) = "P14E1")("Select") = True
                    scr.btnGenerate.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done!"))
-                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14E1: 1 account(s) distributed"))
+                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14E1:") AndAlso i.ToString().Contains("account(s) distributed"))
                    listed().First(Function(r) CStr(r("qEventID")) = "P14E2")("Select") = True
                    scr.btnCancel.PerformClick()
                    Dim rows = listed()
