@@ -86,12 +86,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(_Uc, "Attribute CALSAVO")
     End Sub
 
-#If SCREEN_UCHomeEnquiry Then
     Private Sub BBIEnquiry_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIEnquiry.ItemClick
         Dim _Uc As New UCHomeEnquiry
         FormHome.AddUC(_Uc, "Enquiry Screen")
     End Sub
-#End If
 
     Private Sub BBIProcessSequence_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIProcessSequence.ItemClick
         ' This screen opens modally through ShowDialog rather than as a tab. The ribbon window

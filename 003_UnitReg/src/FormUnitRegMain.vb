@@ -379,12 +379,10 @@ Partial Public Class FormUnitRegMain
         formAgentGroupAssign.ShowDialog()
     End Sub
 
-#If SCREEN_UcHomeCALSAVOAgentFundTrailer Then
     Private Sub BBIAgentFundTrailer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentFundTrailer.ItemClick
         Dim UcAgentFundTrailer As New UcHomeCALSAVOAgentFundTrailer
         FormHome.AddUC(UcAgentFundTrailer, "Agent Fund Trailer")
     End Sub
-#End If
     Private Sub BBIHoliday_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIHoliday.ItemClick
         Dim UcCALSAVOHoliday As New UcHomeCALSAVOHoliday
         FormHome.AddUC(UcCALSAVOHoliday, "Holiday")
