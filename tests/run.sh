@@ -5,6 +5,7 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build UnitReg.sln -c Debug -nologo -v q
 export MONO_IOMAP=all
+mkdir -p "$HOME/Desktop"   # Mono's file dialogs open there and refuse a missing folder
 server=stubs/URServer/bin/Debug/URServer.exe
 pid=""
 if [ -f "$server" ]; then
@@ -17,13 +18,20 @@ if [ -f "$server" ]; then
     export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_EXE="$PWD/$server"
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+tests=tests/UnitReg.Tests/bin/Debug/UnitReg.Tests.dll
+# Logout ends the program (Application.Exit), so it runs on its own, after the others.
+logout=UnitReg.Tests.ShellTests.LogoutRecordsTheClosedSessionAndEndsTheProgram
 set +e
-timeout 2400 xvfb-run -a mono "$runner" tests/UnitReg.Tests/bin/Debug/UnitReg.Tests.dll -parallel none > tests/last-run.txt 2>&1
-rc=$?
+timeout 2400 xvfb-run -a mono "$runner" $tests -parallel none -nomethod $logout > tests/last-run.txt 2>&1
+rc1=$?
+timeout 600 xvfb-run -a mono "$runner" $tests -parallel none -method $logout >> tests/last-run.txt 2>&1
+rc2=$?
 set -e
 cat tests/last-run.txt
-summary=$(grep -E "^=== TEST EXECUTION SUMMARY ===" -A3 tests/last-run.txt | grep -E "Total: " | tail -1)
-total=$(echo "$summary" | sed -E 's/.*Total: ([0-9]+).*/\1/')
-failed=$(echo "$summary" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
+total=0; failed=0
+for line in $(grep -E "^   UnitReg.Tests +Total: " tests/last-run.txt | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+).*/\1:\2:\3/'); do
+    IFS=: read -r t e f <<< "$line"
+    total=$((total + t)); failed=$((failed + e + f))
+done
 echo "$((total - failed)) passed, $failed failed"
-exit $rc
+[ $rc1 -eq 0 ] && [ $rc2 -eq 0 ]

@@ -21,15 +21,15 @@ Public Class ShellTests
         Ui.Run(Sub()
                    Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
                    Dim home As UnitReg.FormHome = main.MdiChildren.OfType(Of UnitReg.FormHome)().Single()
-                   Dim before As Integer = home.XtcHome.TabPages.Count
+                   Dim tabs As Func(Of Integer) = Function() home.XtcHome.TabPages.Cast(Of TabPage)().Count(Function(p) p.Text = "Switch Group")
                    main.BBISwitchGroup.PerformClick()
                    main.BBISwitchGroup.PerformClick()
-                   Assert.Equal(before + 1, home.XtcHome.TabPages.Count)
+                   Assert.Equal(1, tabs())
                    Ui.Reset()
                    Ui.Answer(DialogResult.Yes)
                    Ui.ClickCloseButton(home.XtcHome, home.XtcHome.SelectedIndex)
                    Assert.Contains("Confirm to close this Tab?", Ui.Messages)
-                   Assert.Equal(before, home.XtcHome.TabPages.Count)
+                   Assert.Equal(0, tabs())
                End Sub)
     End Sub
 
