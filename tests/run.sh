@@ -10,7 +10,10 @@ export MONO_IOMAP=all
 mkdir -p "$HOME/Desktop"   # Mono's file dialogs open there and refuse a missing folder
 server=stubs/URServer/bin/Debug/URServer.exe
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
-tests=tests/UnitReg.Tests/bin/Debug/UnitReg.Tests.dll
+bin=tests/UnitReg.Tests/bin/Debug
+# The Excel report screen installs its add-in into the Windows folder C:\xllAddin when that is
+# missing; Mono cannot map a drive letter, so the folder is made beforehand, beside the tests.
+mkdir -p "$bin/C:\\xllAddin"
 export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_EXE="$PWD/$server"
 # Logout ends the program (Application.Exit), so it runs on its own, after the rest of its class.
 logout=UnitReg.Tests.ShellTests.LogoutRecordsTheClosedSessionAndEndsTheProgram
@@ -25,8 +28,9 @@ run() {   # run ARGS...: one xunit run against a fresh server
     pid=$!
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
     sleep 15   # calls in the server's first seconds can go unanswered under Mono
-    timeout 1200 xvfb-run -a mono "$runner" $tests -parallel none "$@" >> tests/last-run.txt 2>&1 || rc=1
-    kill $pid; wait $pid 2>/dev/null || true
+    (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> tests/last-run.txt 2>&1 || rc=1
+    kill $pid 2>/dev/null || true
+    wait $pid 2>/dev/null || true
     pid=""
 }
 for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/UnitReg.Tests/*.vb); do
