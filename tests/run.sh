@@ -38,10 +38,10 @@ for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/UnitReg.T
 done
 run -method $logout
 cat tests/last-run.txt
-total=0; failed=0
-for line in $(grep -E "^   UnitReg.Tests +Total: " tests/last-run.txt | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+).*/\1:\2:\3/'); do
-    IFS=: read -r t e f <<< "$line"
-    total=$((total + t)); failed=$((failed + e + f))
+total=0; failed=0; skipped=0
+for line in $(grep -E "^   UnitReg.Tests +Total: " tests/last-run.txt | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1:\2:\3:\4/'); do
+    IFS=: read -r t e f k <<< "$line"
+    total=$((total + t)); failed=$((failed + e + f)); skipped=$((skipped + k))
 done
-echo "$((total - failed)) passed, $failed failed"
+echo "$((total - failed - skipped)) passed, $failed failed, $skipped skipped"
 exit $rc
