@@ -15,7 +15,6 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UCHomeUnitsTransferNew Then
     Private Sub BBIUnitsTransfer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIUnitsTransfer.ItemClick
         Try
             Dim _Uc As New UCHomeUnitsTransferNew
@@ -24,7 +23,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBITransferringProcess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransferringProcess.ItemClick
         Try
@@ -98,7 +96,6 @@ Partial Public Class FormUnitRegMain
         _FrmProcessSeq.ShowDialog()
     End Sub
 
-#If SCREEN_UcHomeIntegration Then
     Private Sub BBIIntegration_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIntegration.ItemClick
         Try
             Dim _Uc As New UcHomeIntegration
@@ -107,7 +104,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBIFundGrp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundGrp.ItemClick
         Try
@@ -118,7 +114,6 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UcHomePerfFeeEqualisation Then
     Private Sub BBIPerfFeeEqualisation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIPerfFeeEqualisation.ItemClick
         Try
             Dim _Uc As New UcHomePerfFeeEqualisation
@@ -127,7 +122,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBIEmailActivityLog_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIEmailActivityLog.ItemClick
         Try
@@ -140,7 +134,6 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UCHomeAssignBatchID Then
     Private Sub BBITransactionBatching_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionBatching.ItemClick
         Try
             Dim _Uc As New UCHomeAssignBatchID
@@ -149,7 +142,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBITaxRate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITaxRate.ItemClick
         Try

@@ -102,12 +102,10 @@ Partial Public Class FormUnitRegMain
     End Sub
 #End If
 
-#If SCREEN_UcHomeReversal Then
     Private Sub BBITransactionReversal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionReversal.ItemClick
         Dim ReversalUC As New UcHomeReversal
         FormHome.AddUC(ReversalUC, "Edit and Reversal Screen")
     End Sub
-#End If
 
     Private Sub BBISwitchingProcess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISwitchingProcess.ItemClick
         Dim SwitchingProcessUC As New UcHomeSwitchingProcess
@@ -214,12 +212,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(CalsavoJalraNexype, "Client Type CALSAVO")
     End Sub
 
-#If SCREEN_UcHomeCALSAVOCommissionChart Then
     Private Sub BBICommission_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICommissionChart.ItemClick
         Dim CalsavoCommission As New UcHomeCALSAVOCommissionChart
         FormHome.AddUC(CalsavoCommission, "Commission CALSAVO")
     End Sub
-#End If
 
     Private Sub BBICompany_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBICompany.ItemClick
         Dim CalsavoCompany As New UcHomeCALSAVOCompany
@@ -343,12 +339,10 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UcHomeExternalUploadTrn Then
     Private Sub BBIExternalUploadTrn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIExternalUploadTrn.ItemClick
         Dim UcExternalUpload As New UcHomeExternalUploadTrn
         FormHome.AddUC(UcExternalUpload, "External Upload Screen")
     End Sub
-#End If
 
 #If SCREEN_UcClientView Then
     Private Sub BBIAccountHolding_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClientView.ItemClick
@@ -521,7 +515,6 @@ Partial Public Class FormUnitRegMain
         End Try
     End Sub
 
-#If SCREEN_UcHomeAgentPayment Then
     Private Sub BBIAgentPayment_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentPayment.ItemClick
         Try
             Dim UcAgentPayment As New UcHomeAgentPayment
@@ -530,7 +523,6 @@ Partial Public Class FormUnitRegMain
             ModExceptionHandler.HandledException(ex, "")
         End Try
     End Sub
-#End If
 
     Private Sub BBISwitchGroup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBISwitchGroup.ItemClick
         Try

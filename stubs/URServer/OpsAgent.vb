@@ -98,6 +98,66 @@ Partial Public Module AgentOps
             "WHERE IFNULL(S.qAgentComCategory, '') LIKE @p1", d, cat)
     End Function
 
+    ''' <summary>
+    ''' Adds to the commission chart the rows it lacks: one per fund commission category, agent
+    ''' commission category, account category and rank (0 to 4), at rate 0; stored rates stay.
+    ''' </summary>
+    Public Function CreateAvailCommChart(ByVal c As OpCall) As Object
+        Return Store.Execute(
+            "INSERT INTO CommChartCalsavo (qFundComCategory, qAgentComCategory, AccountCAT, Rank, CommRate, LastKeyInBy, LastKeyInDate) " &
+            "SELECT F.qFundComCategory, A.qAgentComCategory, C.AccountCAT, R.Rank, 0, 'system', datetime('now','localtime') " &
+            "FROM FundComCategoryCalsavo F, AgentComCategoryCalsavo A, AccountCATCalsavo C, " &
+            "(SELECT 0 AS Rank UNION SELECT 1 UNION SELECT 2 UNION SELECT 3 UNION SELECT 4) R " &
+            "WHERE NOT EXISTS (SELECT 1 FROM CommChartCalsavo X WHERE X.qFundComCategory = F.qFundComCategory AND X.qAgentComCategory = A.qAgentComCategory " &
+            "AND X.AccountCAT = C.AccountCAT AND X.Rank = R.Rank)")
+    End Function
+
+    ''' <summary>
+    ''' The agents' commission of a close date from their month-end accounts: earned, paid so far
+    ''' and outstanding; v_sAgentCode is a LIKE pattern.
+    ''' </summary>
+    Public Function GetAgentAccountSummary(ByVal c As OpCall) As Object
+        Return Store.Query(CType(c.NewResult(), DataTable),
+            "SELECT H.qAgentCode AS AgentCode, A.AgentName, H.closeDate AS CloseDate, H.SaleVolume, H.BaseComm, H.TrailerComm, H.OverrideSaleComm, " &
+            "H.TotalCommEarn, IFNULL(H.CommPaid, 0) AS CommPaid, H.TotalCommEarn - IFNULL(H.CommPaid, 0) AS Outstanding " &
+            "FROM AgentAccountHst H INNER JOIN AgentCalsavo A ON A.qAgentCode = H.qAgentCode " &
+            "WHERE H.closeDate = @p0 AND H.qAgentCode LIKE @p1 ORDER BY H.qAgentCode",
+            New Object() {CDate(c.Arg("v_dtCloseDate")).Date, c.Str("v_sAgentCode")}, True)
+    End Function
+
+    ''' <summary>
+    ''' Pays the outstanding commission of the close date of each agent sent (column AgentCode):
+    ''' a payment row (Status P) and the month-end account marked paid.
+    ''' </summary>
+    Public Function AddAgentPayment(ByVal c As OpCall) As Object
+        Dim close As Date = CDate(c.Arg("v_dtCloseDate")).Date
+        For Each r As DataRow In c.Table().Rows
+            Store.Execute("INSERT INTO AgentPaymentTrn (qAgentCode, CloseDate, PaymentDate, PaymentAmount, Reference, Status, LastKeyInBy, LastKeyInDate) " &
+                          "SELECT qAgentCode, closeDate, @p2, TotalCommEarn - IFNULL(CommPaid, 0), '', 'P', 'system', datetime('now','localtime') " &
+                          "FROM AgentAccountHst WHERE qAgentCode = @p0 AND closeDate = @p1 AND TotalCommEarn - IFNULL(CommPaid, 0) <> 0",
+                          CStr(r("AgentCode")), close, CDate(c.Arg("v_dtPaymentDate")).Date)
+            Store.Execute("UPDATE AgentAccountHst SET CommPaid = TotalCommEarn WHERE qAgentCode = @p0 AND closeDate = @p1", CStr(r("AgentCode")), close)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Reverses the payments sent (qPaymentID): Status R with the date, the amount owed again.</summary>
+    Public Function RevAgentPayment(ByVal c As OpCall) As Object
+        For Each r As DataRow In c.Table().Rows
+            Store.Execute("UPDATE AgentAccountHst SET CommPaid = IFNULL(CommPaid, 0) - (SELECT P.PaymentAmount FROM AgentPaymentTrn P WHERE P.qPaymentID = @p0) " &
+                          "WHERE EXISTS (SELECT 1 FROM AgentPaymentTrn P WHERE P.qPaymentID = @p0 AND P.Status = 'P' AND P.qAgentCode = AgentAccountHst.qAgentCode " &
+                          "AND P.CloseDate = AgentAccountHst.closeDate)", CInt(r("qPaymentID")))
+            Store.Execute("UPDATE AgentPaymentTrn SET Status = 'R', RevDate = @p1 WHERE qPaymentID = @p0 AND Status = 'P'", CInt(r("qPaymentID")), CDate(c.Arg("v_dtRevDate")).Date)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The payments of a close date of the agents like v_sAgentCode.</summary>
+    Public Function GetAgentPaymentTran(ByVal c As OpCall) As Object
+        Return Store.Fill(CType(c.NewResult(), DataTable), "qAgentCode LIKE @p0 AND CloseDate = @p1 ORDER BY qPaymentID",
+                          c.Str("v_sAgentCode"), CDate(c.Arg("v_dtCloseDate")).Date)
+    End Function
+
 End Module
 
 Partial Public Module TransactionOps

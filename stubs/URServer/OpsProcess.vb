@@ -67,19 +67,19 @@ End Module
 
 Partial Public Module ProcessingOps
 
-    Private Function BizDate() As Date
+    Friend Function BizDate() As Date
         Dim v As Object = Store.Scalar("SELECT BizDate FROM GlobalCalsavo LIMIT 1")
         Return If(v Is Nothing OrElse IsDBNull(v), Today, CDate(v).Date)
     End Function
 
     ''' <summary>The stored unit price of a fund on a value date, or Nothing.</summary>
-    Private Function Price(ByVal fund As String, ByVal valueDate As Date) As Double?
+    Friend Function Price(ByVal fund As String, ByVal valueDate As Date) As Double?
         Dim v As Object = Store.Scalar("SELECT UnitPrice FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1)", fund, valueDate.Date)
         If v Is Nothing OrElse IsDBNull(v) OrElse CDbl(v) <= 0 Then Return Nothing
         Return CDbl(v)
     End Function
 
-    Private Function Rounding(ByVal fund As String, ByVal column As String, ByVal fallback As Integer) As Integer
+    Friend Function Rounding(ByVal fund As String, ByVal column As String, ByVal fallback As Integer) As Integer
         Dim v As Object = Store.Scalar("SELECT " & column & " FROM FundCalsavo WHERE qFundCode = @p0 COLLATE NOCASE", fund)
         Return If(v Is Nothing OrElse IsDBNull(v), fallback, CInt(v))
     End Function
@@ -95,7 +95,7 @@ Partial Public Module ProcessingOps
     ''' <summary>
     ''' Stores one unit transaction; CumUnits is the holding after it. Fields not given stay empty.
     ''' </summary>
-    Private Sub AddUnitTrn(ByVal fields As Dictionary(Of String, Object))
+    Friend Sub AddUnitTrn(ByVal fields As Dictionary(Of String, Object))
         Dim dt As DataTable = Store.Query(New DataTable("UnitTrn"), "SELECT * FROM UnitTrn WHERE 1 = 0")
         Dim r As DataRow = dt.NewRow()
         Dim cost As Double
@@ -381,14 +381,172 @@ Partial Public Module ProcessingOps
         Return Nothing
     End Function
 
-    Private Function Num(ByVal v As Object) As Double
+    Friend Function Num(ByVal v As Object) As Double
         Return If(v Is Nothing OrElse IsDBNull(v), 0, CDbl(v))
     End Function
 
-    Private Function Flag(ByVal v As Object) As Boolean
+    Friend Function Flag(ByVal v As Object) As Boolean
         If v Is Nothing OrElse IsDBNull(v) Then Return False
         Dim b As Boolean
         Return Val(v.ToString()) <> 0 OrElse (Boolean.TryParse(v.ToString(), b) AndAlso b)
+    End Function
+
+End Module
+
+' Performance fee equalisation (UcHomePerfFeeEqualisation) and the creation/cancellation summary
+' uploaded to OnePortfolio (UcHomeIntegration).
+Partial Public Module TransactionOps
+
+    Private ReadOnly EqualisationColumns As String() = {"qEventID", "ValueDate", "AccDate", "qMasterID", "qAccountCode", "qAgentCode", "qFundCode",
+        "Units", "AccountHWM", "FundHWM", "NAVPrice", "GrossPerfFeePrice", "PerfFeeRate", "HurdleRate", "PerfFeePayable", "HurdlePrice", "EqualCreditIssue",
+        "EqualCreditLoss", "ContRedemption", "TrueValuePerShare", "EqualCreditAmt", "EqualCreditUnit", "ContRedeemAmt", "ContRedeemUnit", "RedeemFlag",
+        "UploadFlag", "KeyInBy", "KeyInDate", "RedeemTrnID", "PerfFeePayableAmt"}
+
+    ''' <summary>The equalisation rows of a fund and valuation date, with the account's name and the fund's roundings.</summary>
+    Public Function GetPerfFeeEqualisationData(ByVal c As OpCall) As Object
+        Return Store.Query(CType(c.NewResult(), DataTable),
+            "SELECT E.*, IFNULL(A.AccountName, '') AS AccountName, IFNULL(F.UnitRounding, 4) AS UnitRounding, IFNULL(F.PriceRounding, 4) AS PriceRounding " &
+            "FROM PerfFeeEqualisationTrn E LEFT JOIN AccountCalsavo A ON A.qAccountCode = E.qAccountCode LEFT JOIN FundCalsavo F ON F.qFundCode = E.qFundCode " &
+            "WHERE date(E.ValueDate) = date(@p0) AND E.qFundCode = @p1 COLLATE NOCASE ORDER BY E.qEventID", CDate(c.Arg("v_dtValDate")), c.Str("v_sFundCode"))
+    End Function
+
+    ''' <summary>
+    ''' Generates (again) the equalisation of a fund at a valuation date for each account holding it
+    ''' (UploadFlag N; rows generated before and not processed are replaced). The fund's HWM is the
+    ''' override, else its highest stored price before the date; the account's HWM the highest HWM its
+    ''' holdings entered at (else the fund's). Per unit, at PerfFeeRate above HurdlePrice
+    ''' (HWM raised by HurdleRate): the fee payable on the gross price, the equalisation credit paid
+    ''' above the hurdle at entry (less what the price has since lost), and the contingent redemption
+    ''' of the gain up to the hurdle of holdings that entered below it. Credit and redemption are
+    ''' turned into units at the NAV price.
+    ''' </summary>
+    Public Function GenPerfFeeEqualisation(ByVal c As OpCall) As Object
+        Dim fund As String = c.Str("v_sFundCode"), master As String = c.Str("v_sMasterID")
+        Dim valDate As Date = CDate(c.Arg("v_dtValDate")).Date, accDate As Date = CDate(c.Arg("v_dtAccDate")).Date
+        Dim f As DataTable = Store.Query(New DataTable(), "SELECT IFNULL(PerfFeeRate, 0) AS R, IFNULL(HurdleRate, 0) AS H FROM FundCalsavo WHERE qFundCode = @p0 COLLATE NOCASE", fund)
+        If f.Rows.Count = 0 Then Throw Rule("No fund " & fund)
+        Dim nav As Double = CDbl(c.Arg("v_dNAVPrice"))
+        If nav <= 0 Then nav = If(ProcessingOps.Price(fund, valDate), 0)
+        If nav <= 0 Then Throw Rule("No unit price of fund " & fund & " on " & valDate.ToString("dd-MMM-yyyy"))
+        Dim gross As Double = CDbl(c.Arg("v_dOvrGrossPerfFeePrice"))
+        If gross <= 0 Then gross = nav
+        Dim fundHWM As Double = CDbl(c.Arg("v_dOvrFundHWM"))
+        If fundHWM <= 0 Then fundHWM = CDbl(Store.Scalar("SELECT IFNULL(MAX(UnitPrice), @p2) FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) < date(@p1)", fund, valDate, nav))
+        Dim rate As Double = CDbl(f.Rows(0)("R")) / 100, hurdleRate As Double = CDbl(f.Rows(0)("H"))
+        Dim hurdle As Double = fundHWM * (1 + hurdleRate / 100)
+        Dim unitDec As Integer = ProcessingOps.Rounding(fund, "UnitRounding", 4)
+        Dim holders As DataTable = Store.Query(New DataTable(), "SELECT qAccountCode, IFNULL(MAX(qAgentCode), '') AS qAgentCode, SUM(TranUnits) AS Units, " &
+            "MAX(CASE WHEN TranUnits > 0 THEN HWM END) AS HWM FROM UnitTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) <= date(@p1) " &
+            "AND IFNULL(ReversalFlag, 0) = 0 GROUP BY qAccountCode HAVING SUM(TranUnits) > 0 ORDER BY qAccountCode", fund, valDate)
+        Store.Execute("DELETE FROM PerfFeeEqualisationTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1) AND UploadFlag = 'N'", fund, valDate)
+        Dim dt As DataTable = Store.Query(New DataTable("PerfFeeEqualisationTrn"), "SELECT * FROM PerfFeeEqualisationTrn WHERE 1 = 0")
+        Dim n As Integer = 0
+        Dim feePerUnit As Double = Math.Max(0, gross - hurdle) * rate
+        For Each h As DataRow In holders.Rows
+            n += 1
+            Dim units As Double = CDbl(h("Units"))
+            Dim accHWM As Double = If(IsDBNull(h("HWM")) OrElse CDbl(h("HWM")) <= 0, fundHWM, CDbl(h("HWM")))
+            Dim issue As Double = Math.Max(0, accHWM - hurdle) * rate
+            Dim loss As Double = Math.Min(issue, Math.Max(0, accHWM - gross) * rate)
+            Dim contRed As Double = Math.Max(0, Math.Min(gross, hurdle) - accHWM) * rate
+            Dim creditAmt As Double = Math.Round((issue - loss) * units, 2, MidpointRounding.AwayFromZero)
+            Dim redeemAmt As Double = Math.Round(contRed * units, 2, MidpointRounding.AwayFromZero)
+            Dim redeemUnits As Double = Math.Round(redeemAmt / nav, unitDec, MidpointRounding.AwayFromZero)
+            Dim r As DataRow = dt.NewRow()
+            Dim values As Object() = {master & "-" & n, valDate, accDate, master, h("qAccountCode"), h("qAgentCode"), fund, units, accHWM, fundHWM, nav, gross,
+                rate * 100, hurdleRate, feePerUnit, hurdle, issue, loss, contRed, gross - feePerUnit + issue - loss - contRed, creditAmt,
+                Math.Round(creditAmt / nav, unitDec, MidpointRounding.AwayFromZero), redeemAmt, redeemUnits, redeemUnits > 0, "N", "SYSTEM", Now, "",
+                Math.Round(feePerUnit * units, 2, MidpointRounding.AwayFromZero)}
+            For i As Integer = 0 To values.Length - 1
+                r(EqualisationColumns(i)) = values(i)
+            Next
+            dt.Rows.Add(r)
+        Next
+        Store.Apply(dt)
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Saves the rows sent and processes the generated ones (N) of the fund and valuation date: the
+    ''' equalisation credit is issued as units (EC) and the contingent redemption takes units (CR),
+    ''' both at the NAV price on the accounting date; the row takes UploadFlag Y.
+    ''' </summary>
+    Public Function SaveNProcessPerfFeeEqual(ByVal c As OpCall) As Object
+        Dim sent As DataTable = c.Table()
+        If sent IsNot Nothing Then
+            sent.TableName = "PerfFeeEqualisationTrn"
+            Store.Apply(sent)
+        End If
+        Dim rows As DataTable = Store.Query(New DataTable(), "SELECT * FROM PerfFeeEqualisationTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1) " &
+            "AND qMasterID = @p2 AND UploadFlag = 'N' ORDER BY qEventID", c.Str("v_sFundCode"), CDate(c.Arg("v_dtValDate")), c.Str("v_sMasterID"))
+        For Each r As DataRow In rows.Rows
+            Dim redeemID As String = ""
+            For Each leg As String() In {New String() {"EC", "EqualCreditUnit", "EqualCreditAmt"}, New String() {"CR", "ContRedeemUnit", "ContRedeemAmt"}}
+                Dim units As Double = ProcessingOps.Num(r(leg(1)))
+                If units <= 0 Then Continue For
+                Dim id As String = CStr(r("qEventID")) & "-" & leg(0)
+                If leg(0) = "CR" Then
+                    units = -units
+                    redeemID = id
+                End If
+                ProcessingOps.AddUnitTrn(New Dictionary(Of String, Object) From {
+                    {"qTranID", id}, {"qEventID", r("qEventID")}, {"qMasterID", r("qMasterID")}, {"AccDate", CDate(c.Arg("v_dtAccDate")).Date},
+                    {"ValueDate", r("ValueDate")}, {"qTrnCode", leg(0)}, {"qFundCode", r("qFundCode")}, {"qAccountCode", r("qAccountCode")},
+                    {"qAgentCode", r("qAgentCode")}, {"TranUnits", units}, {"TranrPrice", r("NAVPrice")}, {"TransCost", If(units > 0, ProcessingOps.Num(r(leg(2))), 0)},
+                    {"GrossProceed", r(leg(2))}, {"NetProceed", r(leg(2))}, {"HWM", r("AccountHWM")}})
+            Next
+            Store.Execute("UPDATE PerfFeeEqualisationTrn SET UploadFlag = 'Y', RedeemTrnID = @p0, AccDate = @p1 WHERE qEventID = @p2", redeemID, CDate(c.Arg("v_dtAccDate")).Date, r("qEventID"))
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Cancels the rows sent that are generated and not yet processed (UploadFlag N: C).</summary>
+    Public Function CancelPerfFeeEqualTrn(ByVal c As OpCall) As Object
+        For Each r As DataRow In c.Table().Rows
+            Store.Execute("UPDATE PerfFeeEqualisationTrn SET UploadFlag = 'C' WHERE qEventID = @p0 AND UploadFlag = 'N'", r("qEventID"))
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Reverses the processed rows sent (UploadFlag Y: R): their unit transactions are reversed at v_dtRevDate.</summary>
+    Public Function RevPerfFeeEqualUploadedTrn(ByVal c As OpCall) As Object
+        For Each r As DataRow In c.Table().Rows
+            If Store.Execute("UPDATE PerfFeeEqualisationTrn SET UploadFlag = 'R' WHERE qEventID = @p0 AND UploadFlag = 'Y'", r("qEventID")) = 1 Then
+                Store.Execute("UPDATE UnitTrn SET ReversalFlag = 1, RevDate = @p0, RevBy = 'SYSTEM' WHERE qEventID = @p1", CDate(c.Arg("v_dtRevDate")).Date, r("qEventID"))
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Units created (issued) and cancelled (taken out) per fund and value date from the unreversed
+    ''' unit transactions, for a fund ("%%": all) and fund universe ("%%": all), with the date the
+    ''' figures were last uploaded to OnePortfolio (CrCnUploadOP) when they still match.
+    ''' </summary>
+    Public Function GetCrCnSummaryByValueDate(ByVal c As OpCall) As Object
+        Dim dt As DataTable = CType(c.NewResult(), DataTable)
+        For Each col As String In {"qFundCode", "FundName", "FundUniverse", "ValueDate", "CRUnits", "CRAmount", "CNUnits", "CNAmount", "NetUnits", "NetAmount", "UploadDate"}
+            dt.Columns.Add(col, If(col.EndsWith("Date"), GetType(Date), If(col.StartsWith("C") OrElse col.StartsWith("Net"), GetType(Decimal), GetType(String))))
+        Next
+        Return Store.Query(dt, "SELECT S.*, S.CRUnits + S.CNUnits AS NetUnits, S.CRAmount - S.CNAmount AS NetAmount, U.UploadDate FROM (" &
+            "SELECT T.qFundCode, F.FundName, F.FundUniverse, date(T.ValueDate) AS ValueDate, " &
+            "SUM(CASE WHEN T.TranUnits > 0 THEN T.TranUnits ELSE 0 END) AS CRUnits, SUM(CASE WHEN T.TranUnits > 0 THEN IFNULL(T.NetProceed, 0) ELSE 0 END) AS CRAmount, " &
+            "SUM(CASE WHEN T.TranUnits < 0 THEN T.TranUnits ELSE 0 END) AS CNUnits, SUM(CASE WHEN T.TranUnits < 0 THEN IFNULL(T.NetProceed, 0) ELSE 0 END) AS CNAmount " &
+            "FROM UnitTrn T LEFT JOIN FundCalsavo F ON F.qFundCode = T.qFundCode WHERE IFNULL(T.ReversalFlag, 0) = 0 AND date(T.ValueDate) BETWEEN date(@p0) AND date(@p1) " &
+            "AND T.qFundCode LIKE @p2 AND IFNULL(F.FundUniverse, '') LIKE @p3 GROUP BY T.qFundCode, date(T.ValueDate)) S " &
+            "LEFT JOIN CrCnUploadOP U ON U.qFundCode = S.qFundCode AND date(U.ValueDate) = S.ValueDate AND ABS(U.CRUnits - S.CRUnits) < 0.00005 AND ABS(U.CNUnits - S.CNUnits) < 0.00005 " &
+            "ORDER BY S.ValueDate, S.qFundCode", {CDate(c.Arg("v_dtStartDate")), CDate(c.Arg("v_dtEndDate")), c.Str("v_sFundCode"), c.Str("v_sFundUniverse")}, False)
+    End Function
+
+    ''' <summary>Uploads the summary rows sent to OnePortfolio: each is recorded (CrCnUploadOP) with the upload date.</summary>
+    Public Function UploadCRCNToOP(ByVal c As OpCall) As Object
+        Dim n As Integer = 0
+        For Each r As DataRow In c.Table().Rows
+            n += Store.Execute("INSERT OR REPLACE INTO CrCnUploadOP (qFundCode, ValueDate, CRUnits, CRAmount, CNUnits, CNAmount, UploadDate) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)",
+                               r("qFundCode"), CDate(r("ValueDate")).Date, r("CRUnits"), r("CRAmount"), r("CNUnits"), r("CNAmount"), Now)
+        Next
+        c.SetOut("v_sMsg", n & " record(s) uploaded to OnePortfolio.")
+        Return True
     End Function
 
 End Module

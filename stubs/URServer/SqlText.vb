@@ -1,6 +1,6 @@
 ' Part of the stand-in for the application server (URServer): turns the few SQL Server idioms the
 ' client sends (TOP n, alias = expr, ISNULL, + joining strings, GETDATE(), INFORMATION_SCHEMA.TABLES,
-' dd-MMM-yyyy date literals) into SQLite.
+' dd-MMM-yyyy date literals, the dbo. schema, a number compared with a string) into SQLite.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -19,6 +19,11 @@ Public NotInheritable Class SqlText
         s = Regex.Replace(s, "\bINFORMATION_SCHEMA\.TABLES\b",
                           "(SELECT name AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%')",
                           RegexOptions.IgnoreCase)
+        ' SQLite has no schemas: dbo.Table and [dbo].[Table] name the table itself.
+        s = Regex.Replace(s, "(?<![\w.\]])\[?dbo\]?\.", "", RegexOptions.IgnoreCase)
+        ' SQL Server compares a number with a string (1 = '1', 1 = @p0) as numbers; SQLite never finds them equal.
+        s = Regex.Replace(s, "(?<![\w.@'])(\d+(?:\.\d+)?)\s*(=|<>|!=)\s*('(?:[^']|'')*'|@\w+)", "$1 $2 CAST($3 AS NUMERIC)")
+        s = Regex.Replace(s, "('(?:[^']|'')*'|@\w+)\s*(=|<>|!=)\s*(\d+(?:\.\d+)?)(?![\w.])", "CAST($1 AS NUMERIC) $2 $3")
         ' Dates are stored as 'yyyy-MM-dd HH:mm:ss'; the client writes 'd-MMM-yyyy'.
         s = Regex.Replace(s, "'(\d{1,2}-[A-Za-z]{3}-\d{4})'",
                           Function(m)

@@ -72,7 +72,7 @@ Partial Public Module UtilitiesOps
 
     ''' <summary>The v_Field of the v_Table row whose v_PKey is v_KeyRecord [AND v_ExtraCondition].</summary>
     Public Function GetDesc(ByVal c As OpCall) As Object
-        Dim sql As String = "SELECT " & SqlText.ColumnList(c.Str("v_Field")) & " FROM " & SqlText.Translate(c.Str("v_Table")) & " WHERE " & c.Str("v_PKey") & " = @p0"
+        Dim sql As String = "SELECT " & SqlText.ColumnList(c.Str("v_Field")) & " FROM " & SqlText.Translate(c.Str("v_Table")) & " WHERE " & SqlText.Translate(c.Str("v_PKey") & " = @p0")
         If c.Str("v_ExtraCondition").Trim() <> "" Then sql &= " AND (" & SqlText.Translate(c.Str("v_ExtraCondition")) & ")"
         Dim v As Object = Store.Scalar(sql & " LIMIT 1", c.Str("v_KeyRecord"))
         Return If(v Is Nothing OrElse IsDBNull(v), "", CStr(v))

@@ -10,7 +10,7 @@ VALUES ('C001', 'C001', 'UnitReg Company', '2026-01-02 00:00:00', 'admin');
 INSERT INTO GlobalCalsavo (qCompanyID, Description, MthEndCloseDay, BizDate, LstBizDate, CloseDate, CurrSequence,
     CurrCloseSequence, EODLock, ProcessType, GSTRate, SkipWeekendHoliday, GlobalCurrency, KeyInDate, KeyInBy)
 VALUES ('C001', 'UnitReg Company', 31, '2026-01-02 00:00:00', '2025-12-31 00:00:00', '2025-12-31 00:00:00', 1,
-    0, 0, 0, 0, 1, 'MYR', '2026-01-02 00:00:00', 'admin');
+    6, 0, 0, 0, 1, 'MYR', '2026-01-02 00:00:00', 'admin');
 
 INSERT INTO _SettingCategory (SC_ID, SC_Title, SC_Type) VALUES (1, 'Global', 'GLOBAL');
 INSERT INTO _SettingCategory (SC_ID, SC_Title, SC_Type) VALUES (2, 'Security Policy', 'SECURITY');
@@ -138,3 +138,27 @@ INSERT INTO AgentGroupCalsavo (qAgentGroupCode, Description) VALUES ('A10SG', 'A
 -- when it opens (none withheld; S_ST_ID 1 = text, 2 = numeric).
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxRate', 'Withholding tax rate of distributions', 1, 2, '0');
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxFundType', 'Fund type whose distributions bear withholding tax', 1, 1, '');
+
+-- Transactions (OpsTransaction): running numbers of transfer pads (UCHomeUnitsTransferNew, "TRF")
+-- and transaction batches (UCHomeAssignBatchID, "BAT"); the batch reference of switch and
+-- transfer pads (UpdateOrderSwitchTransferStatusbyIDArray; orders keep it in SettleReconKey).
+INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
+    ResetByYear, ResetByMth, KeyInDate, KeyInBy)
+VALUES ('TRF', 'Units Transfer', '', 2026, 1, 0, 6, 0, 0, 0, '2026-01-02 00:00:00', 'admin'),
+       ('BAT', 'Transaction Batch', '', 2026, 1, 0, 6, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
+ALTER TABLE SwitchPadWrk ADD COLUMN SettleReconKey TEXT;
+ALTER TABLE TransferPad ADD COLUMN SettleReconKey TEXT;
+
+-- Performance fee and integration (Ops Process): the running number of equalisation runs
+-- (UcHomePerfFeeEqualisation, "PFE"); the creation/cancellation figures uploaded to OnePortfolio
+-- (UcHomeIntegration, UploadCRCNToOP), which no typed table holds.
+INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
+    ResetByYear, ResetByMth, KeyInDate, KeyInBy)
+VALUES ('PFE', 'Performance Fee Equalisation', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
+CREATE TABLE IF NOT EXISTS CrCnUploadOP (qFundCode TEXT, ValueDate DATETIME, CRUnits NUMERIC, CRAmount NUMERIC, CNUnits NUMERIC,
+    CNAmount NUMERIC, UploadDate DATETIME, PRIMARY KEY (qFundCode, ValueDate));
+-- Commission chart (OpsAgent): an account category for the chart's rows (CreateAvailCommChart).
+INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('A10AC', 'A10 Seed Account CAT');
+-- Global Setting (#48, Ops Company): settings inserted after the caption-line update above get theirs too
+-- (FormGlobalSetting reads S_CaptionLine and S_PutLineAfter of every OTHER setting it shows).
+UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;

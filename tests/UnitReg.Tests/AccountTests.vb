@@ -59,7 +59,9 @@ Public Class AccountTests
                                         d.TxtCode.Text = code
                                         d.TxtDesc.Text = "Type " & code
                                         Later(f, Sub()
+                                                     Console.Error.WriteLine("DBG save " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      d.BtnSave.PerformClick()
+                                                     Console.Error.WriteLine("DBG saved " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If d.Visible Then
                                                          If d.dvpData.GetInvalidControls().Contains(d.TxtCode) Then refused = d.dvpData.GetValidationRule(d.TxtCode).ErrorText
                                                          d.Close()
@@ -133,7 +135,7 @@ Public Class AccountTests
     End Sub
 
     ' #19 Account
-    <Fact(Skip:="unfinished: a dialog it opens (joint holder) is left open under the harness and nothing is saved")>
+    <Fact>
     Public Sub AccountsAreOpenedWithHoldersCopiedAndDeleted()
         Ui.Run(Sub()
                    Ui.Reset()
@@ -152,6 +154,7 @@ Public Class AccountTests
                                             c.EditValue = "1"
                                         Next
                                         Later(f, Sub()
+                                                     Console.Error.WriteLine("DBG later " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If code <> "" Then
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageAccDetails
@@ -160,7 +163,9 @@ Public Class AccountTests
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          AddHolder(d.BtnAdd, "C11H3", "Child")
                                                      End If
+                                                     Console.Error.WriteLine("DBG save " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      d.BtnSave.PerformClick()
+                                                     Console.Error.WriteLine("DBG saved " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If d.Visible Then
                                                          If d.dvpData.GetInvalidControls().Contains(d.TxtCode) Then refused = d.dvpData.GetValidationRule(d.TxtCode).ErrorText
                                                          d.Close()

@@ -174,6 +174,52 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "AgentName", "Agent A10AGT2"))
+                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qAgentCode").ToString() = "A10AGT1")
+                   Ui.Answer(DialogResult.Yes)
+                   uc.BtnDelete.PerformClick()
+                   Assert.Contains("Confirm Delete A10AGT1?", Ui.Messages)
+                   Assert.Equal({"A10AGT2"}, Rows(uc.Grid_Data).Select(Function(r) r("qAgentCode").ToString()).ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentFundTrailerIsEnteredListedAndAnEmptyGroupRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
+                   Dim funds As New CalteNia.RS_AccountService.dsAccount.FundCalsavoDataTable
+                   For Each code As String In {"A10F1", "A10F2"}
+                       Dim f As DataRow = funds.NewRow()
+                       For Each col As DataColumn In funds.Columns
+                           If Not col.AllowDBNull Then f(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(Today), Convert.ChangeType(0, col.DataType)))
+                       Next
+                       f("qFundCode") = code : f("FundName") = "Fund " & code : f("qCompanyID") = "C001"
+                       funds.Rows.Add(f)
+                   Next
+                   If CalteNia.URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "A10F1", "") = "" Then CalteNia.URServices.AccountingService.UpdateFundCalsavo(funds)
+                   Dim uc As UnitReg.UcHomeCALSAVOAgentFundTrailer = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgentFundTrailer)(main.BBIAgentFundTrailer)
+                   Dim refused As String = Nothing
+                   For Each entry As String() In {New String() {"", "A10F1"}, New String() {"A10SG", "A10F1"}, New String() {"A10SG", "A10F2"}}
+                       OnModal(Of UnitReg.FormCALSAVOAgentFundTrailer)(Sub(d)
+                                        d.LoadCmb(d.CmbAgentGroupCode)
+                                        d.CmbAgentGroupCode.EditValue = If(entry(0) = "", Nothing, entry(0))
+                                        d.LoadCmb(d.CmbFundCode)
+                                        d.CmbFundCode.EditValue = entry(1)
+                                        d.TxtTrailerRate1.Text = If(entry(1) = "A10F1", "0.5", "0.25")
+                                        d.TxtTrailerRate2.Text = "0.1"
+                                        d.BtnSave.PerformClick()
+                                        If entry(0) = "" Then
+                                            refused = d.CmbAgentGroupCode.ErrorText
+                                            d.Close()
+                                        End If
+                                    End Sub)
+                       uc.BtnNew.PerformClick()
+                   Next
+                   Assert.Equal("This value is not valid", refused)
+                   uc.TxtSearch.Text = "A10F"
+                   uc.BtnSearch.PerformClick()
+                   Assert.Equal(2, Rows(uc.GridControl1).Count)
+                   Assert.True(Has(uc.GridControl1, "TrailerRate1", 0.25) AndAlso Has(uc.GridControl1, "qAgentGroupCode", "A10SG"))
                End Sub)
     End Sub
 
@@ -280,6 +326,60 @@ Public Class AgentTests
                    Dim agents As List(Of DataRow) = Rows(uc.Grid_Data)
                    Assert.Equal(1, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S3")("Rank")))
                    Assert.Equal(4, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S2")("Rank")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CommissionChartIsGeneratedItsRatesSavedAndListedAndAnEmptyFundCategoryRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOCommissionChart = TheProgram.Open(Of UnitReg.UcHomeCALSAVOCommissionChart)(TheProgram.Main().BBICommissionChart)
+                   uc.btnList.PerformClick()
+                   Assert.Contains("Please select a Fund Commission Category.", Ui.Messages)
+                   uc.CmbFundCommCat.EditValue = "A0F"
+                   uc.CmbAgentCommCat.EditValue = "A10SC"
+                   Ui.Answer(DialogResult.Yes)
+                   uc.btnGenerate.PerformClick()
+                   Assert.Equal({0, 1, 2, 3, 4}, Rows(uc.Grid_Data).Where(Function(r) r("AccountCAT").ToString() = "A10AC").Select(Function(r) CInt(r("Rank"))).OrderBy(Function(k) k).ToArray())
+                   For Each rank As Integer In {1, 2}
+                       uc.GridView1.SetRowCellValue(Rows(uc.Grid_Data).FindIndex(Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate", rank * 1.25D)
+                   Next
+                   uc.BtnSave.PerformClick()
+                   Assert.Contains("Data Successfully Saved.", Ui.Messages)
+                   uc.CmbAccountCat.EditValue = "A10AC"
+                   uc.btnList.PerformClick()
+                   Dim rates As Dictionary(Of Integer, Decimal) = Rows(uc.Grid_Data).ToDictionary(Function(r) CInt(r("Rank")), Function(r) CDec(r("CommRate")))
+                   Assert.Equal(5, rates.Count)
+                   Assert.True(rates(1) = 1.25D AndAlso rates(2) = 2.5D AndAlso rates(3) = 0D)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgentPaymentPaysTheCommissionOfAMonthCloseAndReversesAPaymentAndAnEmptyDateIsRefused()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeAgentPayment = TheProgram.Open(Of UnitReg.UcHomeAgentPayment)(TheProgram.Main().BBIAgentPayment)
+                   uc.cmbCloseDate.EditValue = New Date(2025, 12, 31)
+                   uc.CmbAgentCode.EditValue = "ALL"
+                   uc.btnList.PerformClick()
+                   Dim outstanding As Func(Of String, Decimal) = Function(a) CDec(Rows(uc.Grid_Data).First(Function(r) r("AgentCode").ToString() = a)("Outstanding"))
+                   Assert.True(outstanding("A10S1") = 320D AndAlso outstanding("A10S2") = 150D)
+                   For Each r As DataRow In Rows(uc.Grid_Data)
+                       r("Select") = True
+                   Next
+                   uc.dtPaymentDate.EditValue = Nothing
+                   uc.BtnPay.PerformClick()
+                   Assert.Contains("Please enter the Payment Date.", Ui.Messages)
+                   uc.dtPaymentDate.EditValue = New Date(2026, 1, 5)
+                   Ui.Answer(DialogResult.Yes)
+                   uc.BtnPay.PerformClick()
+                   Assert.True(outstanding("A10S1") = 0D AndAlso outstanding("A10S2") = 0D)
+                   Assert.Equal({"A10S1:320:P", "A10S2:150:P"}, Rows(uc.Grid_Payment).Select(Function(r) r("qAgentCode").ToString() & ":" & CDec(r("PaymentAmount")).ToString("0") & ":" & r("Status").ToString()).ToArray())
+                   Rows(uc.Grid_Payment).First(Function(r) r("qAgentCode").ToString() = "A10S1")("Select") = True
+                   Ui.Answer(DialogResult.Yes)
+                   uc.BtnReverse.PerformClick()
+                   Assert.Equal("R", Rows(uc.Grid_Payment).First(Function(r) r("qAgentCode").ToString() = "A10S1")("Status"))
+                   Assert.True(outstanding("A10S1") = 320D AndAlso outstanding("A10S2") = 0D)
                End Sub)
     End Sub
 

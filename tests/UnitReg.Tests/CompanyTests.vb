@@ -336,6 +336,32 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
+    Public Sub OtherGlobalSettingsAreSavedAndReadBack()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   TheProgram.Main()
+                   Dim read As New List(Of String)
+                   Dim edit As Action(Of String, Boolean) =
+                       Sub(url, copy)
+                           Ui.WhenModal(Sub(f) Later(f, Sub()
+                                            Dim g = CType(f, FormGlobalSetting)
+                                            read.Add(g.TabMain.TabPages(0).Controls("CtrlWebUrlCrystalReportWebViewer").Text & "|" &
+                                                     CType(g.TabMain.TabPages(0).Controls("CtrlExcelCopyFromShareFolder"), DevExpress.XtraEditors.CheckEdit).Checked)
+                                            g.TabMain.TabPages(0).Controls("CtrlWebUrlCrystalReportWebViewer").Text = url
+                                            CType(g.TabMain.TabPages(0).Controls("CtrlExcelCopyFromShareFolder"), DevExpress.XtraEditors.CheckEdit).Checked = copy
+                                            Ui.Answer(DialogResult.Yes)
+                                            g.BtnOK.PerformClick()
+                                        End Sub))
+                           TheProgram.Main().BBIGlobalSettingCalsavo.PerformClick()
+                       End Sub
+                   edit("http://127.0.0.1/K12", True)
+                   edit("", False)
+                   Assert.Equal({"|False", "http://127.0.0.1/K12|True"}, read)
+                   Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("rror"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ProcessSequenceOrdersTheScriptsOfARoot()
         Ui.Run(Sub()
                    Ui.Reset()

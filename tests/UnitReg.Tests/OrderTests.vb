@@ -129,6 +129,54 @@ Public Class OrderTests
                End Sub)
     End Sub
 
+    ''' <summary>Answers a file dialog: types the file name and clicks its Open/Save button.</summary>
+    Private Shared Sub TypeFileName(ByVal f As Form, ByVal file As String)
+        Dim all As New List(Of Control) From {f}
+        For i As Integer = 0 To Integer.MaxValue
+            If i >= all.Count Then Exit For
+            all.AddRange(all(i).Controls.Cast(Of Control)())
+        Next
+        all.OfType(Of ComboBox)().First(Function(b) b.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ExternalUploadPostsTheOrdersOfTheTemplate()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim scr As UnitReg.UcHomeExternalUploadTrn = TheProgram.Open(Of UnitReg.UcHomeExternalUploadTrn)(TheProgram.Main().BBIExternalUploadTrn)
+                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "O13Upload" & Now.Ticks & ".xlsx")
+                   Ui.Reset()
+                   ' The template, saved where the save dialog is told; the user fills three lines in Excel.
+                   Ui.WhenModal(Sub(f) TypeFileName(f, file))
+                   scr.BtnGenUploadFile.PerformClick()
+                   Assert.Contains("Upload file template created successfully.", Ui.Messages)
+                   Dim xl As Object = CreateObject("Excel.Application")
+                   Dim wb As Object = xl.Workbooks.Open(file), ws As Object = wb.Worksheets(1)
+                   Assert.Equal("Payment Reference", ws.Cells(1, 27).Value)
+                   For Each line As Object() In {New Object() {2, "O13A1", 800}, New Object() {3, "O13A2", 300}, New Object() {4, "", 100}}
+                       For Each cv As Object() In {New Object() {1, line(1)}, New Object() {2, "O13F1"}, New Object() {3, "UP"}, New Object() {4, "O13G"}, New Object() {10, 2}, New Object() {11, line(2)}, New Object() {27, "O13UPL"}}
+                           ws.Cells(line(0), cv(0)).Value = cv(1)
+                       Next
+                   Next
+                   wb.SaveAs(file)
+                   ' Upload: the line without an account is refused, the others are shown for review.
+                   scr.ButtonEditPath.Text = file
+                   scr.btnUpload.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Line 4: account, fund and agent are required."))
+                   Assert.Equal({400D, 150D}, GridRows(scr.gcUploaded).Select(Function(r) CDec(r("OrderUnits"))).ToArray())
+                   scr.BtnUpdate.PerformClick()
+                   Assert.Contains("2 order(s) posted.", Ui.Messages)
+                   ' Read back: the order screen lists them, waiting for approval.
+                   Dim ord As UnitReg.UcHomeOrderScreen = TheProgram.Open(Of UnitReg.UcHomeOrderScreen)(TheProgram.Main().BBIOrderScreen)
+                   ord.btnRefresh.PerformClick()
+                   Dim mine As DataRow() = GridRows(ord.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13UPL").ToArray()
+                   Assert.Equal({"O13A1", "O13A2"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
+                   Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub SettlementSettlesTickedTrades()
         Ui.Run(Sub()

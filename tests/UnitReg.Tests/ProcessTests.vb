@@ -9,12 +9,12 @@ Public Class ProcessTests
 
     Private Shared ReadOnly ValDate As New Date(2025, 11, 14)
 
-    ''' <summary>Funds P14F1, P14F2 (P14F2 has no price), accounts P14A1..P14A4, P14F1's price on ValDate.</summary>
+    ''' <summary>Funds P14F1..P14F5 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
     Private Shared Sub StaticData()
         If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "P14F1", "") <> "" Then Return
         Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
-        For Each f As String In {"P14F1", "P14F2", "P14F3"}
-            Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4)
+        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5"}
+            Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4, "PerfFeeRate", 20.0, "FundUniverse", If(f = "P14F5", "P14U", ""))
         Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
         Dim accs As New RS_AccountService.dsAccount.AccountCalsavoDataTable
@@ -25,6 +25,8 @@ Public Class ProcessTests
         Dim prices As New dsTransaction.UnitPricesTrnDataTable
         Row(prices, "qFundCode", "P14F1", "ValueDate", ValDate, "UnitPrice", 0.5)
         Row(prices, "qFundCode", "P14F3", "ValueDate", ValDate, "UnitPrice", 2.0)
+        Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate.AddDays(-30), "UnitPrice", 1.0)
+        Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate, "UnitPrice", 1.5)
         URServices.TransactionService.UpdateUnitPrices(prices)
     End Sub
 
@@ -44,11 +46,11 @@ Public Class ProcessTests
         dt.Rows.Add(r)
     End Sub
 
-    ''' <summary>A holding: a purchase already booked (a unit transaction).</summary>
-    Private Shared Sub Holding(ByVal id As String, ByVal acc As String, ByVal fund As String, ByVal units As Double, ByVal cost As Double)
+    ''' <summary>A holding: a purchase already booked (a unit transaction); extra name/value pairs set more fields.</summary>
+    Private Shared Sub Holding(ByVal id As String, ByVal acc As String, ByVal fund As String, ByVal units As Double, ByVal cost As Double, ByVal ParamArray extra() As Object)
         Dim trn As New dsTransaction.UnitTrnDataTable
-        Row(trn, "qTranID", id, "qTrnCode", "UP", "qAccountCode", acc, "qFundCode", fund, "qAgentCode", "P14G", "AccDate", ValDate.AddDays(-10),
-            "ValueDate", ValDate.AddDays(-10), "TranUnits", CDec(units), "CumUnits", CDec(units), "TransCost", CDec(cost), "ReversalFlag", 0)
+        Row(trn, New Object() {"qTranID", id, "qTrnCode", "UP", "qAccountCode", acc, "qFundCode", fund, "qAgentCode", "P14G", "AccDate", ValDate.AddDays(-10),
+            "ValueDate", ValDate.AddDays(-10), "TranUnits", CDec(units), "CumUnits", CDec(units), "TransCost", CDec(cost), "ReversalFlag", 0}.Concat(extra).ToArray())
         URServices.TransactionService.UpdateUnitTrn(trn)
     End Sub
 
@@ -184,11 +186,7 @@ Public Class ProcessTests
     Public Sub MonthEndRunsTheEndOfMonthStepsAndRecordsTheClosing()
         Ui.Run(Sub()
                    TheProgram.Main()
-                   If URServices.UtilitiesService.GetDesc("Sequence", "ProcessSequenceCalsavo", "qScriptID", "EomComplete", "") = "" Then Scripts("EOM", "P14EOM1", "P14EOM2", "EomComplete")
-                   ' The last closing is complete: its sequence is EomComplete's (the globals screen keeps it).
-                   Dim g = URServices.UtilitiesService.GlobalData()
-                   g(0).CurrCloseSequence = CInt(URServices.UtilitiesService.GetDesc("Sequence", "ProcessSequenceCalsavo", "qScriptID", "EomComplete", ""))
-                   URServices.UtilitiesService.UpdateGlobalCalsavo(g)
+                   ' The seed's last closing is complete: its CurrCloseSequence is EomComplete's.
                    Dim scr As UnitReg.UcHomeMonthEndBatchProcess = TheProgram.Open(Of UnitReg.UcHomeMonthEndBatchProcess)(TheProgram.Main().BBIMonthEndProcess)
                    Ui.Reset()
                    ' Closing on the business date before its end of day is refused.
@@ -299,6 +297,65 @@ Public Class ProcessTests
                    Dim rows = listed()
                    Assert.Equal("Y", rows.First(Function(r) CStr(r("qEventID")) = "P14E1")("Status"))
                    Assert.Equal("C", rows.First(Function(r) CStr(r("qEventID")) = "P14E2")("Status"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PerfFeeEqualisationIsGeneratedCancelledProcessedAndReversed()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   ' Holdings entered at HWM 1.00, above it (1.25) and below it (0.80); P14F4's HWM is 1.00, its price 1.50.
+                   Holding("P14Q1", "P14A1", "P14F4", 1000, 1000, "HWM", 1.0)
+                   Holding("P14Q2", "P14A2", "P14F4", 500, 625, "HWM", 1.25)
+                   Holding("P14Q3", "P14A3", "P14F4", 1000, 800, "HWM", 0.8)
+                   Dim scr As UnitReg.UcHomePerfFeeEqualisation = TheProgram.Open(Of UnitReg.UcHomePerfFeeEqualisation)(TheProgram.Main().BBIPerfFeeEqualisation)
+                   Ui.Reset()
+                   scr.BtnGenerate.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select the fund code."))
+                   scr.cmbFundCode.EditValue = "P14F4"
+                   scr.dtpValDate.EditValue = ValDate
+                   scr.BtnGenerate.PerformClick()
+                   scr.BtnCancel.PerformClick()
+                   Assert.Equal({"C", "C", "C"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("UploadFlag"))).ToArray())
+                   scr.BtnGenerate.PerformClick()
+                   scr.BtnSaveProcess.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
+                   Dim done As DataRow() = GridRows(scr.Grid_Data).Where(Function(r) CStr(r("UploadFlag")) = "Y").ToArray()
+                   Assert.Equal(3, done.Length)
+                   ' 20% of the 0.10 a unit paid above the HWM comes back as units at 1.50; 20% of the 0.20 gained below it is redeemed.
+                   Assert.Equal(16.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("EqualCreditUnit")))
+                   Assert.Equal(26.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A3")("ContRedeemUnit")))
+                   Assert.Equal(100D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("PerfFeePayableAmt")))
+                   scr.BtnReverse.PerformClick()
+                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("UploadFlag")) = "R"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IntegrationSummarisesCreationsAndCancellationsAndUploadsThem()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Holding("P14I1", "P14A1", "P14F5", 1000, 1000, "NetProceed", 1000D)
+                   Holding("P14I2", "P14A2", "P14F5", 300, 300, "NetProceed", 300D)
+                   Holding("P14I3", "P14A1", "P14F5", -200, -200, "NetProceed", 210D, "qTrnCode", "UR", "ValueDate", ValDate.AddDays(-9))
+                   Dim scr As UnitReg.UcHomeIntegration = TheProgram.Open(Of UnitReg.UcHomeIntegration)(TheProgram.Main().BBIIntegration)
+                   Ui.Reset()
+                   scr.dtpStartDate.EditValue = Nothing
+                   scr.BtnRefresh.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select the value date range."))
+                   scr.dtpStartDate.EditValue = ValDate.AddDays(-10)
+                   scr.dtpEndDate.EditValue = ValDate
+                   scr.CmbFundUniverse.Text = "P14U"
+                   scr.BtnRefresh.PerformClick()
+                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Assert.Equal({1300D, 0D}, rows.Select(Function(r) CDec(r("CRUnits"))).ToArray())
+                   Assert.Equal({0D, -200D}, rows.Select(Function(r) CDec(r("CNUnits"))).ToArray())
+                   Assert.True(rows.All(Function(r) IsDBNull(r("UploadDate"))))
+                   scr.BtnUpload.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("2 record(s) uploaded to OnePortfolio."))
+                   Assert.True(GridRows(scr.Grid_Data).All(Function(r) Not IsDBNull(r("UploadDate"))))
                End Sub)
     End Sub
 

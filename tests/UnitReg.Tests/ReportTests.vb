@@ -179,20 +179,68 @@ Public Class ReportTests
                End Sub)
     End Sub
 
-    ' #79 Email Activity Log (the mails come from the report e-mail's Send, here its service call)
+    ''' <summary>Fills the columns a typed row requires and the test leaves empty (blank, zero, a date).</summary>
+    Private Shared Function Filled(ByVal r As DataRow) As DataRow
+        For Each col As DataColumn In r.Table.Columns
+            If Not col.AllowDBNull AndAlso IsDBNull(r(col)) Then r(col) = If(col.DataType Is GetType(String), "", If(col.DataType Is GetType(Date), CObj(#1/2/1980#), If(col.DataType Is GetType(Byte()), New Byte() {}, Convert.ChangeType(0, col.DataType))))
+        Next
+        Return r
+    End Function
+
+    ''' <summary>Clients R15C1 and R15C2 (mailed automatically), an account R15CnA each, and their e-mail setting R15ES.</summary>
+    Private Shared Sub EnsureClients()
+        If CalteNia.URServices.AccountingService.GetAccountbyAccountCode("R15C1A").Rows.Count > 0 Then Return
+        Dim settings As New CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable
+        Dim s As DataRow = settings.NewRow()
+        For Each col As DataColumn In settings.Columns.Cast(Of DataColumn)().Where(Function(c) c.DataType Is GetType(String))
+            s(col) = ""
+        Next
+        s("qEmailSettingID") = "R15ES" : s("EmailSubject") = "{ReportName} {DateMonth}" : s("EmailHost") = "smtp.r15.test"
+        settings.Rows.Add(s)
+        CalteNia.URServices.GeneralService.UpdateEmailSetting(settings)
+        Dim clients As New CalteNia.RS_AccountService.dsAccount.ClientCalsavoDataTable
+        Dim accounts As New CalteNia.RS_AccountService.dsAccount.AccountCalsavoDataTable
+        For Each code In {"R15C1", "R15C2"}
+            Dim c As DataRow = clients.NewRow()
+            c("qClientCode") = code : c("Firstname") = "Ann" : c("Email") = code & "@example.com" : c("AutoEmail") = 1 : c("ClientStatus") = "A" : c("qEmailSettingID") = "R15ES"
+            clients.Rows.Add(Filled(c))
+            Dim a As DataRow = accounts.NewRow()
+            a("qAccountCode") = code & "A" : a("qClientCode") = code : a("AccountName") = "Ann " & code : a("qCompanyID") = "C001"
+            accounts.Rows.Add(Filled(a))
+        Next
+        CalteNia.URServices.AccountingService.UpdateClientCalsavo(clients)
+        CalteNia.URServices.AccountingService.UpdateAccountCalsavo(accounts)
+    End Sub
+
+    ' #79 Email Activity Log (the mails are sent from the Crystal report preview through FormReportEmailDetails)
     <Fact>
     Public Sub EmailLogListsTheSentMailsAndRefreshesTheirStatus()
         Ui.Run(Sub()
                    Ui.Reset()
-                   TheProgram.Main()
-                   Dim mails As New List(Of CalteNia.RS_GeneralService.ClientEmailContent)
-                   For Each code In {"R15C1", "R15C2"}
-                       mails.Add(New CalteNia.RS_GeneralService.ClientEmailContent With {.clientCode = code, .emailAddress = code & "@example.com", .emailSubject = "R15 Statement",
-                                 .userId = "admin", .reportParams = {New CalteNia.RS_GeneralService.ClientEmailParameter With {.key = "AccountCode", .Value = code & "A"}}})
+                   EnsureReports()
+                   EnsureClients()
+                   Dim reports = TheProgram.Open(Of UcReportCrystalReport)(TheProgram.Main().BBICrystalReport)
+                   For Each acc In {"R15C1A", "R15C2A"}
+                       Ui.WhenModal(Sub(f)
+                                        Dim d = CType(f, FormParameter)
+                                        For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
+                                            editor.Text = If(editor.Name = "AccountCode", acc, "31-Jan-2026")
+                                        Next
+                                        Later(f, Sub() d.BtnOk.PerformClick())
+                                    End Sub)
+                       DoubleClickRow(reports.Grid_ReportTree, reports.GridView, "qRepID", "R15CR1")
+                       Dim preview = Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).First(Function(p) p IsNot Nothing)
+                       Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                        Ui.Answer(DialogResult.Yes)
+                                                        CType(f, FormReportEmailDetails).BtnSend.PerformClick()
+                                                    End Sub))
+                       preview.BtnEmail.PerformClick()
+                       preview.FindForm().Close()
                    Next
-                   CalteNia.URServices.GeneralService.SendMailListWithGenerateCrystalReport("R15Statement.rpt", "R15 Log Report", mails.ToArray(), {})
+                   Console.Error.WriteLine("DBG " & String.Join(" // ", Ui.Messages))
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Email(s) will be sent to 1 cilents.")).Count())
                    Dim screen = TheProgram.Open(Of UcEmailLog)(TheProgram.Main().BBIEmailActivityLog)
-                   screen.TxtReportType.Text = "R15 Log Report"
+                   screen.TxtReportType.Text = "R15 Statement"
                    screen.CmbStatus.Text = "Pending"
                    screen.BtnSearch.PerformClick()
                    Assert.Equal({"R15C1A", "R15C2A"}, Column(screen.GridView1, "qAccountCode").OrderBy(Function(a) a).ToArray())

@@ -2156,6 +2156,15 @@ Namespace RS_AgentService
 
             Private Sub InitClass()
                 Me.columnqAgentComCategory = MyBase.Columns.Add("qAgentComCategory", GetType(String))
+                ' The chart's other columns, as UcHomeCALSAVOCommissionChart lists and saves them:
+                ' one rate per fund category, agent category, account category and rank.
+                MyBase.Columns.Add("qFundComCategory", GetType(String))
+                MyBase.Columns.Add("AccountCAT", GetType(String))
+                MyBase.Columns.Add("Rank", GetType(Integer))
+                MyBase.Columns.Add("CommRate", GetType(Decimal))
+                MyBase.Columns.Add("LastKeyInBy", GetType(String))
+                MyBase.Columns.Add("LastKeyInDate", GetType(Date))
+                Me.PrimaryKey = New DataColumn() {MyBase.Columns("qFundComCategory"), Me.columnqAgentComCategory, MyBase.Columns("AccountCAT"), MyBase.Columns("Rank")}
             End Sub
 
             Public Function NewCommChartCalsavoRow() As CommChartCalsavoRow
@@ -2622,6 +2631,18 @@ Namespace RS_AgentService
             Public Sub New()
                 MyBase.New
                 Me.TableName = "AgentPaymentTrn"
+                ' The columns of a commission payment, as UcHomeAgentPayment lists, pays and reverses
+                ' them: the agent's commission of a close date paid on a date (Status P), or reversed (R).
+                Dim id As DataColumn = MyBase.Columns.Add("qPaymentID", GetType(Integer))
+                id.AutoIncrement = True
+                For Each col As String In {"qAgentCode", "Reference", "Status", "LastKeyInBy"}
+                    MyBase.Columns.Add(col, GetType(String))
+                Next
+                For Each col As String In {"CloseDate", "PaymentDate", "RevDate", "LastKeyInDate"}
+                    MyBase.Columns.Add(col, GetType(Date))
+                Next
+                MyBase.Columns.Add("PaymentAmount", GetType(Decimal))
+                Me.PrimaryKey = New DataColumn() {id}
             End Sub
 
             Friend Sub New(ByVal table As DataTable)

@@ -1,0 +1,235 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class UcHomeIntegration
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.pHeader = New System.Windows.Forms.Panel()
+        Me.PicLogo = New DevExpress.XtraEditors.PictureEdit()
+        Me.LblHeaderDesc = New DevExpress.XtraEditors.LabelControl()
+        Me.LblHeader = New DevExpress.XtraEditors.LabelControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.dtpStartDate = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.dtpEndDate = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.CmbFundUniverse = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.cmbFundCode = New FendarenControls.FendarenLookUpEdit()
+        Me.Grid_Data = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.pFooter = New DevExpress.XtraEditors.PanelControl()
+        Me.BtnExcel = New DevExpress.XtraEditors.SimpleButton()
+        Me.BtnRefresh = New DevExpress.XtraEditors.SimpleButton()
+        Me.BtnUpload = New DevExpress.XtraEditors.SimpleButton()
+        Me.pHeader.SuspendLayout()
+        Me.GroupControl1.SuspendLayout()
+        Me.pFooter.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PicLogo
+        '
+        Me.PicLogo.EditValue = My.Resources.Resources.Fendaren_UnitReg
+        Me.PicLogo.Location = New System.Drawing.Point(50, 1)
+        Me.PicLogo.Name = "PicLogo"
+        Me.PicLogo.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.PicLogo.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
+        Me.PicLogo.Size = New System.Drawing.Size(59, 60)
+        '
+        'LblHeaderDesc
+        '
+        Me.LblHeaderDesc.Appearance.Font = New System.Drawing.Font("Segoe UI Light", 9.0!, System.Drawing.FontStyle.Italic)
+        Me.LblHeaderDesc.Appearance.ForeColor = System.Drawing.Color.White
+        Me.LblHeaderDesc.Location = New System.Drawing.Point(125, 34)
+        Me.LblHeaderDesc.Name = "LblHeaderDesc"
+        Me.LblHeaderDesc.Text = "Unit Registry Creation / Cancellation Upload Screen"
+        '
+        'LblHeader
+        '
+        Me.LblHeader.Appearance.Font = New System.Drawing.Font("Segoe UI Light", 12.0!)
+        Me.LblHeader.Appearance.ForeColor = System.Drawing.Color.White
+        Me.LblHeader.Location = New System.Drawing.Point(125, 5)
+        Me.LblHeader.Name = "LblHeader"
+        Me.LblHeader.Text = "Integration Process"
+        '
+        'pHeader
+        '
+        Me.pHeader.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(163, Byte), Integer), CType(CType(235, Byte), Integer))
+        Me.pHeader.Controls.Add(Me.PicLogo)
+        Me.pHeader.Controls.Add(Me.LblHeaderDesc)
+        Me.pHeader.Controls.Add(Me.LblHeader)
+        Me.pHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pHeader.Name = "pHeader"
+        Me.pHeader.Size = New System.Drawing.Size(990, 65)
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Controls.Add(Me.LabelControl1)
+        Me.GroupControl1.Controls.Add(Me.dtpStartDate)
+        Me.GroupControl1.Controls.Add(Me.LabelControl2)
+        Me.GroupControl1.Controls.Add(Me.dtpEndDate)
+        Me.GroupControl1.Controls.Add(Me.LabelControl3)
+        Me.GroupControl1.Controls.Add(Me.CmbFundUniverse)
+        Me.GroupControl1.Controls.Add(Me.LabelControl4)
+        Me.GroupControl1.Controls.Add(Me.cmbFundCode)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(990, 62)
+        Me.GroupControl1.Text = "Creation / Cancellation Summary"
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Location = New System.Drawing.Point(20, 32)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Text = "Start Date"
+        '
+        'dtpStartDate
+        '
+        Me.dtpStartDate.Location = New System.Drawing.Point(125, 29)
+        Me.dtpStartDate.Name = "dtpStartDate"
+        Me.dtpStartDate.Properties.DisplayFormat.FormatString = "dd-MMM-yyyy"
+        Me.dtpStartDate.Properties.Mask.EditMask = "dd-MMM-yyyy"
+        Me.dtpStartDate.Size = New System.Drawing.Size(120, 22)
+        Me.dtpStartDate.TabIndex = 0
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Location = New System.Drawing.Point(260, 32)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Text = "End Date"
+        '
+        'dtpEndDate
+        '
+        Me.dtpEndDate.Location = New System.Drawing.Point(365, 29)
+        Me.dtpEndDate.Name = "dtpEndDate"
+        Me.dtpEndDate.Properties.DisplayFormat.FormatString = "dd-MMM-yyyy"
+        Me.dtpEndDate.Properties.Mask.EditMask = "dd-MMM-yyyy"
+        Me.dtpEndDate.Size = New System.Drawing.Size(120, 22)
+        Me.dtpEndDate.TabIndex = 1
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Location = New System.Drawing.Point(500, 32)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Text = "Fund Universe"
+        '
+        'CmbFundUniverse
+        '
+        Me.CmbFundUniverse.Location = New System.Drawing.Point(605, 29)
+        Me.CmbFundUniverse.Name = "CmbFundUniverse"
+        Me.CmbFundUniverse.Size = New System.Drawing.Size(120, 22)
+        Me.CmbFundUniverse.TabIndex = 2
+        '
+        'LabelControl4
+        '
+        Me.LabelControl4.Location = New System.Drawing.Point(740, 32)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Text = "Fund Code"
+        '
+        'cmbFundCode
+        '
+        Me.cmbFundCode.Location = New System.Drawing.Point(845, 29)
+        Me.cmbFundCode.Name = "cmbFundCode"
+        Me.cmbFundCode.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)})
+        Me.cmbFundCode.Size = New System.Drawing.Size(120, 22)
+        Me.cmbFundCode.TabIndex = 3
+        '
+        'Grid_Data
+        '
+        Me.Grid_Data.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Grid_Data.MainView = Me.GridView1
+        Me.Grid_Data.Name = "Grid_Data"
+        Me.Grid_Data.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.GridControl = Me.Grid_Data
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'BtnExcel
+        '
+        Me.BtnExcel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BtnExcel.ImageOptions.Image = My.Resources.Resources.Fendaren_Excel_S
+        Me.BtnExcel.Name = "BtnExcel"
+        Me.BtnExcel.Size = New System.Drawing.Size(130, 60)
+        Me.BtnExcel.TabIndex = 7
+        Me.BtnExcel.Text = "Excel"
+        '
+        'BtnRefresh
+        '
+        Me.BtnRefresh.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BtnRefresh.ImageOptions.Image = My.Resources.Resources.Fendaren_Refresh_S
+        Me.BtnRefresh.Name = "BtnRefresh"
+        Me.BtnRefresh.Size = New System.Drawing.Size(130, 60)
+        Me.BtnRefresh.TabIndex = 6
+        Me.BtnRefresh.Text = "Refresh"
+        '
+        'BtnUpload
+        '
+        Me.BtnUpload.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BtnUpload.ImageOptions.Image = My.Resources.Resources.Fendaren_Upload
+        Me.BtnUpload.Name = "BtnUpload"
+        Me.BtnUpload.Size = New System.Drawing.Size(130, 60)
+        Me.BtnUpload.TabIndex = 5
+        Me.BtnUpload.Text = "Upload"
+        '
+        'pFooter
+        '
+        Me.pFooter.Controls.Add(Me.BtnExcel)
+        Me.pFooter.Controls.Add(Me.BtnRefresh)
+        Me.pFooter.Controls.Add(Me.BtnUpload)
+        Me.pFooter.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.pFooter.Name = "pFooter"
+        Me.pFooter.Size = New System.Drawing.Size(990, 64)
+        '
+        'UcHomeIntegration
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.Grid_Data)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.pFooter)
+        Me.Controls.Add(Me.pHeader)
+        Me.Name = "UcHomeIntegration"
+        Me.Size = New System.Drawing.Size(990, 610)
+        Me.pHeader.ResumeLayout(False)
+        Me.GroupControl1.ResumeLayout(False)
+        Me.pFooter.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
+    Friend WithEvents pHeader As System.Windows.Forms.Panel
+    Friend WithEvents PicLogo As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LblHeaderDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpStartDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpEndDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbFundUniverse As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbFundCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents Grid_Data As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents pFooter As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnExcel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnRefresh As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnUpload As DevExpress.XtraEditors.SimpleButton
+End Class
