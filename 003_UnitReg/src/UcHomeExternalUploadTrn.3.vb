@@ -194,6 +194,15 @@ Partial Public Class UcHomeExternalUploadTrn
         LoadAccGrid()
     End Sub
 
+    ''' <summary>
+    ''' Releases Excel's COM wrapper (the template code's calls). Without COM (Mono) Excel is the
+    ''' stand-in of stubs/Excel, whose plain objects are left to the garbage collector.
+    ''' </summary>
+    Private Shared Function ReleaseComObject(ByVal o As Object) As Integer
+        If System.Runtime.InteropServices.Marshal.IsComObject(o) Then Return System.Runtime.InteropServices.Marshal.ReleaseComObject(o)
+        Return 0
+    End Function
+
     ''' <summary>Lines that break a fund rule are tinted.</summary>
     Private Sub gvUploadedTrn_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles gvUploadedTrn.RowStyle
         If e.RowHandle < 0 Then Exit Sub

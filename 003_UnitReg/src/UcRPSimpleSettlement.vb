@@ -70,7 +70,7 @@ Public Class UcRPSimpleSettlement
     Private Sub LoadSettlementView()
         Try
             If dtpSettleDate.EditValue.Equals(DateTime.MinValue) Then Exit Sub
-            Dim dtUnsettleRev = New CalteNia.RS_TransactionService.dsTransaction.UnsettleUnitTranDataTable
+            Dim dtUnsettleRev = GetSettledUnitTrn()
 
             'Add a hidden checkbox column for the grid
             Dim rcheckboxColumn As New DataColumn("Selection", GetType(Boolean))
@@ -322,6 +322,7 @@ Public Class UcRPSimpleSettlement
                 End If
                 Dim i As Integer
                 For i = 0 To dtTran.Rows.Count - 1
+                    ReverseSettlementTrnbyTrnID(dtTran.Rows(i)("qTranID"))
                 Next
                 MsgBox("Reversed " & dtTran.Rows.Count & " records.", MsgBoxStyle.Information, "Reverse Successfully")
                 LoadSettlementView()

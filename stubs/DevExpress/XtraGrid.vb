@@ -714,8 +714,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         ''' <summary>The list the grid shows (the DataTable or list given to GridControl.DataSource).</summary>
+        ''' <summary>The rows the view shows: the DataView of a bound DataTable, else the grid's DataSource.</summary>
         Public ReadOnly Property DataSource As Object
             Get
+                If _view IsNot Nothing AndAlso _grid IsNot Nothing AndAlso _grid.MainView Is Me Then Return _view
                 Return _grid?.DataSource
             End Get
         End Property

@@ -55,7 +55,7 @@ Partial Public Module UtilitiesOps
         If c.Str("v_sCriteria").Trim() <> "" Then where.Add("(" & SqlText.Translate(c.Str("v_sCriteria")) & ")")
         If where.Count > 0 Then sql &= " WHERE " & String.Join(" AND ", where)
         If c.Str("v_sOrderBy").Trim() <> "" Then sql &= " ORDER BY " & SqlText.Translate(c.Str("v_sOrderBy"))
-        Return Store.Query(CType(c.NewResult(), DataTable), sql, values.ToArray(), True)
+        Return Store.Query(CType(c.NewResult(), DataTable), SqlText.Translate(sql), values.ToArray(), True)
     End Function
 
     ''' <summary>DELETE FROM v_sTableName WHERE v_sCol = v_skey [AND v_sCriteria].</summary>

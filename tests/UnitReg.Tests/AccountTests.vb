@@ -129,9 +129,14 @@ Public Class AccountTests
                          d.LoadCmb(d.CmbClientCode)
                          d.CmbClientCode.SetMyValue(client)
                          d.TxtRelationship.Text = relationship
-                         Later(b, Sub() d.BtnSave.PerformClick())
+                         Console.Error.WriteLine("DBG holder " & client & " value=" & CStr(d.CmbClientCode.EditValue) & " acc=" & d.TxtAccCode.Text)
+                         Later(b, Sub()
+                                      d.BtnSave.PerformClick()
+                                      Console.Error.WriteLine("DBG holder saved " & client & " visible=" & d.Visible & " " & d.m_bSave)
+                                  End Sub)
                      End Sub)
         button.PerformClick()
+        Console.Error.WriteLine("DBG after click " & client & " msgs=" & String.Join("|", Ui.Messages))
     End Sub
 
     ' #19 Account

@@ -206,6 +206,16 @@ Public Class OrderTests
                    ' Read back: settled trades leave the unsettled listing and carry the flag.
                    Assert.Empty(GridRows(scr.gcUnsettleTran).Where(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
                    Assert.Equal(1, CInt(URServices.TransactionService.GetUnitTrnbyTrnID("O13T2").Rows(0)("SettleFlag")))
+                   ' Reverse: the trades settled on the date are listed; the ticked one is unsettled again.
+                   scr.CmbAction.SelectedIndex = 1
+                   scr.btnListTran.PerformClick()
+                   Dim settled As Func(Of String()) = Function() GridRows(scr.gcUnsettleTran).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("O13T")).ToArray()
+                   Assert.Equal({"O13T1", "O13T2"}, settled())
+                   scr.GridViewReversal.SetRowCellValue(Array.IndexOf(settled(), "O13T1"), "Selection", True)
+                   scr.btnSaveSett.PerformClick()
+                   Assert.Contains("Reversed 1 records.", Ui.Messages)
+                   Assert.Equal({"O13T2"}, settled())
+                   Assert.Equal(0, CInt(URServices.TransactionService.GetUnitTrnbyTrnID("O13T1").Rows(0)("SettleFlag")))
                End Sub)
     End Sub
 

@@ -237,7 +237,6 @@ Public Class ReportTests
                        preview.BtnEmail.PerformClick()
                        preview.FindForm().Close()
                    Next
-                   Console.Error.WriteLine("DBG " & String.Join(" // ", Ui.Messages))
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Email(s) will be sent to 1 cilents.")).Count())
                    Dim screen = TheProgram.Open(Of UcEmailLog)(TheProgram.Main().BBIEmailActivityLog)
                    screen.TxtReportType.Text = "R15 Statement"
