@@ -192,7 +192,13 @@ Partial Public Class FormCALSAVOAccount
         Dim holders As List(Of DataRow) = DTJ.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).ToList
         CmbClientCode.SetMyValue(If(holders.Count > 0, holders(0)("qClientCode"), Nothing))
         CmbClientAddressCode.SetMyValue(If(holders.Count > 0, holders(0)("qClientCode"), Nothing))
-        ChkJointFlag.Checked = holders.Count > 1
+    End Sub
+
+    ''' <summary>The joint holders' list and its buttons show while the account is joint.</summary>
+    Private Sub ChkJointFlag_CheckedChanged(sender As Object, e As EventArgs) Handles ChkJointFlag.CheckedChanged
+        GCJointClient.Visible = ChkJointFlag.Checked
+        BtnAddJoint.Visible = ChkJointFlag.Checked
+        BtnRemoveJoint.Visible = ChkJointFlag.Checked
     End Sub
 
     Private Sub BtnAddJoint_Click(sender As Object, e As EventArgs) Handles BtnAddJoint.Click

@@ -95,12 +95,10 @@ Partial Public Class FormUnitRegMain
     End Sub
 
 
-#If SCREEN_UcHomeFundSwitch Then
     Private Sub BBIFundSwitch_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundSwitch.ItemClick
         Dim FundSwitchUc As New UcHomeFundSwitch
         FormHome.AddUC(FundSwitchUc, "Fund Switch Screen")
     End Sub
-#End If
 
     Private Sub BBITransactionReversal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBITransactionReversal.ItemClick
         Dim ReversalUC As New UcHomeReversal

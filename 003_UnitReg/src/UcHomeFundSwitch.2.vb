@@ -9,7 +9,7 @@ Partial Public Class UcHomeFundSwitch
     ''' <summary>
     ''' Both settlement dates depend on the agent, so a change of agent recalculates both of them.
     ''' </summary>
-    Private Sub CmbAgentCode_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub CmbAgentCode_EditValueChanged(sender As Object, e As EventArgs) Handles CmbAgentCode.EditValueChanged, CmbAccCode.EditValueChanged, cmbFundFrom.EditValueChanged, CmbFundTo.EditValueChanged
         Try
             ' VB And does not short-circuit, so every condition is evaluated. The date range turns
             ' away an unset DateEdit before a settlement date is requested.
@@ -70,7 +70,7 @@ Partial Public Class UcHomeFundSwitch
 
     End Sub
 
-    Private Sub dtpAccDate_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpAccDate_EditValueChanged(sender As Object, e As EventArgs) Handles dtpAccDate.EditValueChanged
         Try
             If dtpAccDate.DateTime > CDate("1-Jan-1900") And dtpAccDate.DateTime < CDate("1-Jan-3000") Then
                 LoadGrid()
@@ -82,7 +82,7 @@ Partial Public Class UcHomeFundSwitch
         End Try
     End Sub
 
-    Private Sub CalcEditUnitFrom_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub CalcEditUnitFrom_EditValueChanged(sender As Object, e As EventArgs) Handles CalcEditUnitFrom.EditValueChanged
 
         Dim iCalsavoUnitRounding As Int32
 
@@ -104,7 +104,7 @@ Partial Public Class UcHomeFundSwitch
 
     End Sub
 
-    Private Sub CalcEditUnitTo_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub CalcEditUnitTo_EditValueChanged(sender As Object, e As EventArgs) Handles CalcEditUnitTo.EditValueChanged
 
         Dim iCalsavoUnitRounding As Int32
 
@@ -119,7 +119,7 @@ Partial Public Class UcHomeFundSwitch
 
     End Sub
 
-    Private Sub dtpValueDate_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpValueDate_EditValueChanged(sender As Object, e As EventArgs) Handles dtpValueDate.EditValueChanged
         Try
             If dtpValueDate.DateTime > CDate("1-Jan-1900") And dtpValueDate.DateTime < CDate("1-Jan-3000") And cmbFundFrom.Text <> "" And CmbAgentCode.Text <> "" Then
                 Dim sSettDate As DateTime = CalteNia.URServices.TransactionService.GetSettDate(cmbFundFrom.Text, CmbAgentCode.Text, "SO", dtpValueDate.DateTime, 1)
@@ -133,7 +133,7 @@ Partial Public Class UcHomeFundSwitch
         End Try
     End Sub
 
-    Private Sub dtpValueDateTo_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpValueDateTo_EditValueChanged(sender As Object, e As EventArgs) Handles dtpValueDateTo.EditValueChanged
         Try
             If dtpValueDateTo.DateTime > CDate("1-Jan-1900") And dtpValueDateTo.DateTime < CDate("1-Jan-3000") And CmbFundTo.Text <> "" And CmbAgentCode.Text <> "" Then
                 Dim sSettDate As DateTime = CalteNia.URServices.TransactionService.GetSettDate(CmbFundTo.Text, CmbAgentCode.Text, "SI", dtpValueDateTo.DateTime, 1)
@@ -146,7 +146,7 @@ Partial Public Class UcHomeFundSwitch
         End Try
     End Sub
 
-    Private Sub ceSwitchAll_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ceSwitchAll_CheckedChanged(sender As Object, e As EventArgs) Handles ceSwitchAll.CheckedChanged
         If ceSwitchAll.Checked = True Then
             ' Switch-all sends 0 units and blocks manual entry. ComplianceCheck then clears the
             ' breach list.
@@ -164,7 +164,7 @@ Partial Public Class UcHomeFundSwitch
 
     Public Delegate Sub EditorSelectAllProc(c As Control)
 
-    Private Sub calcEdit_Enter(sender As Object, e As EventArgs)
+    Private Sub calcEdit_Enter(sender As Object, e As EventArgs) Handles CalcEditUnitFrom.Enter, CalcEditValueFrom.Enter, CalcEditUnitTo.Enter, CalcEditSwitchFee.Enter
         ' BeginInvoke runs SelectAll after the Enter event has finished, so the caret placed by
         ' the mouse click does not undo the selection.
         BeginInvoke(New EditorSelectAllProc(AddressOf EditorSelectAll), CType(sender, Control))
@@ -175,7 +175,7 @@ Partial Public Class UcHomeFundSwitch
         CType(c.Controls(0), TextBox).SelectAll()
     End Sub
 
-    Private Sub calcEdit_LostFocus(sender As Object, e As EventArgs)
+    Private Sub calcEdit_LostFocus(sender As Object, e As EventArgs) Handles CalcEditUnitFrom.LostFocus, CalcEditValueFrom.LostFocus
         ComplianceCheck()
     End Sub
 
@@ -221,7 +221,7 @@ Partial Public Class UcHomeFundSwitch
 
 #End Region
 
-    Private Sub CalcEditSwitchFee_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub CalcEditSwitchFee_EditValueChanged(sender As Object, e As EventArgs) Handles CalcEditSwitchFee.EditValueChanged
         Try
             CalcGSTFee()
         Catch ex As Exception

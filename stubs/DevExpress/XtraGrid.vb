@@ -812,7 +812,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Private _filtering As Boolean
         Private Sub ApplyCustomFilter()
-            If CustomRowFilterEvent Is Nothing OrElse _filtering Then Return
+            If CustomRowFilterEvent Is Nothing OrElse _filtering OrElse Dgv.DataSource Is Nothing Then Return
             _filtering = True
             Try
                 Dim cm = TryCast(_grid.BindingContext?(Dgv.DataSource), CurrencyManager)

@@ -1,6 +1,6 @@
 ' Part of the stand-in for the application server (URServer): the operations of the order and
-' transaction screens (order screen, multi approval, settlement), computed from the stored orders
-' (UnitOrder), funds, campaigns, tax rates, prices (UnitPricesTrn) and holdings (UnitTrn).
+' transaction screens (order screen, multi approval, settlement, fund switch), computed from the
+' stored orders (UnitOrder), switch pads (SwitchPadWrk), funds, campaigns, tax rates, prices (UnitPricesTrn) and holdings (UnitTrn).
 ' Order status: N new (waiting for approval), A approved, X rejected, C cancelled, U booked.
 
 Partial Public Module TransactionOps
@@ -186,6 +186,45 @@ Partial Public Module TransactionOps
         dt.AcceptChanges()
         c.SetOut("v_sDT", dt)
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Stores the switch pads sent: a new pad without an ID takes the next "SW" number and waits
+    ''' for approval on both sides (status/statusTo N) unless sent with a status.
+    ''' </summary>
+    Public Function UpdateSwitchPadwrk(ByVal c As OpCall) As Object
+        Dim dt As DataTable = c.Table()
+        Dim n As Integer = CInt(Store.Scalar("SELECT IFNULL(MAX(CAST(SUBSTR(qSwitchID, 3) AS INTEGER)), 0) FROM SwitchPadWrk WHERE qSwitchID LIKE 'SW%'"))
+        For Each r As DataRow In dt.Rows
+            If r.RowState <> DataRowState.Added Then Continue For
+            If IsDBNull(r("qSwitchID")) OrElse CStr(r("qSwitchID")) = "" Then
+                n += 1
+                r("qSwitchID") = "SW" & n.ToString("000000")
+            End If
+            For Each col As String In {"status", "statusTo"}
+                If IsDBNull(r(col)) OrElse CStr(r(col)) = "" Then r(col) = "N"
+            Next
+        Next
+        Handlers.ApplyRows(dt)
+        Return Nothing
+    End Function
+
+    ''' <summary>The switch pads of an accounting date (account/funds "%%": any), with the names of account and funds.</summary>
+    Public Function GetSwitchpadview(ByVal c As OpCall) As Object
+        Return SwitchPadView(c, "%")
+    End Function
+
+    ''' <summary>As GetSwitchpadview, of one status (of the switch-out side).</summary>
+    Public Function GetSwitchpadviewwithStatus(ByVal c As OpCall) As Object
+        Return SwitchPadView(c, c.Str("v_sStatus"))
+    End Function
+
+    Private Function SwitchPadView(ByVal c As OpCall, ByVal status As String) As Object
+        Return QueryFull(c, "SELECT S.*, A.AccountName, FF.FundName AS FundFromName, FT.FundName AS FundToName FROM SwitchPadWrk S " &
+            "LEFT JOIN AccountCalsavo A ON A.qAccountCode = S.qAccountCode LEFT JOIN FundCalsavo FF ON FF.qFundCode = S.qFundFrom " &
+            "LEFT JOIN FundCalsavo FT ON FT.qFundCode = S.qFundTo WHERE S.qAccountCode LIKE @p0 AND S.qFundFrom LIKE @p1 AND S.qFundTo LIKE @p2 " &
+            "AND date(S.AccDate) = date(@p3) AND S.status LIKE @p4 ORDER BY S.qSwitchID",
+            LikeAll(c.Str("v_sAccount")), LikeAll(c.Str("v_sFundFrom")), LikeAll(c.Str("v_sFundTo")), CDate(c.Arg("v_dtAccDate")), status)
     End Function
 
     Private Function SecurityOps_User() As String

@@ -162,3 +162,19 @@ INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('A10AC', 'A10 Se
 -- Global Setting (#48, Ops Company): settings inserted after the caption-line update above get theirs too
 -- (FormGlobalSetting reads S_CaptionLine and S_PutLineAfter of every OTHER setting it shows).
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
+
+-- Accounts and clients (OpsAccount): what the account dialog (FormCALSAVOAccount) looks up: an
+-- account category, an agent, a bank account, three clients and a value of each attribute it asks;
+-- the EPF account openings the upload screen stores (UcHomeCALSAVOAccountUpload) until
+-- EPF_LoadAccount opens their accounts, which no typed table holds (columns in the order of the file).
+INSERT INTO AccountCATCalsavo (AccountCAT, Description, Corporate, LastKeyInBy, LastKeyInDate) VALUES ('C11SC', 'C11 Seed Category', 0, 'admin', '2026-01-02 00:00:00');
+INSERT INTO AgentCalsavo (qAgentCode, AgentName, Status, qCompanyID, LastKeyInDate, LastKeyInBy) VALUES ('C11SG', 'C11 Seed Agent', 'A', 'C001', '2026-01-02 00:00:00', 'admin');
+INSERT INTO BankAccountCalsavo (qBankAccount, BankAccName, LastKeyInDate, LastKeyInBy) VALUES ('C11SB', 'C11 Seed Bank Account', '2026-01-02 00:00:00', 'admin');
+INSERT INTO ClientCalsavo (qClientCode, Surname, Firstname, ICNumber, qCompanyID, LastKeyInBy, LastKeyInDate)
+VALUES ('C11S1', 'Lee', 'One', 'IC-C11S1', 'C001', 'admin', '2026-01-02 00:00:00'), ('C11S2', 'Lee', 'Two', 'IC-C11S2', 'C001', 'admin', '2026-01-02 00:00:00'),
+       ('C11S3', 'Lee', 'Three', 'IC-C11S3', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO AttributeCalsavo (AttributeCode, Attribute, Description, KeyInDate, KeyInBy)
+SELECT Code, '1', 'C11 Seed ' || Code, '2026-01-02 00:00:00', 'admin' FROM (SELECT 'PaymentMode' AS Code UNION SELECT 'NetWorthMill' UNION SELECT 'TimeHorizon'
+    UNION SELECT 'RiskAppetite' UNION SELECT 'CashFlow' UNION SELECT 'SignatoryMethod' UNION SELECT 'IndInsRank' UNION SELECT 'DistChannel');
+CREATE TABLE IF NOT EXISTS EPF_AccountOpening_Pending (EPFAccountNo TEXT, MemberName TEXT, ICNumber TEXT, qAgentCode TEXT,
+    EPFInvestmentCode TEXT, OpeningDate DATETIME, LoadedBy TEXT, LoadedDate DATETIME);

@@ -59,9 +59,7 @@ Public Class AccountTests
                                         d.TxtCode.Text = code
                                         d.TxtDesc.Text = "Type " & code
                                         Later(f, Sub()
-                                                     Console.Error.WriteLine("DBG save " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      d.BtnSave.PerformClick()
-                                                     Console.Error.WriteLine("DBG saved " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If d.Visible Then
                                                          If d.dvpData.GetInvalidControls().Contains(d.TxtCode) Then refused = d.dvpData.GetValidationRule(d.TxtCode).ErrorText
                                                          d.Close()
@@ -129,14 +127,9 @@ Public Class AccountTests
                          d.LoadCmb(d.CmbClientCode)
                          d.CmbClientCode.SetMyValue(client)
                          d.TxtRelationship.Text = relationship
-                         Console.Error.WriteLine("DBG holder " & client & " value=" & CStr(d.CmbClientCode.EditValue) & " acc=" & d.TxtAccCode.Text)
-                         Later(b, Sub()
-                                      d.BtnSave.PerformClick()
-                                      Console.Error.WriteLine("DBG holder saved " & client & " visible=" & d.Visible & " " & d.m_bSave)
-                                  End Sub)
+                         Later(b, Sub() d.BtnSave.PerformClick())
                      End Sub)
         button.PerformClick()
-        Console.Error.WriteLine("DBG after click " & client & " msgs=" & String.Join("|", Ui.Messages))
     End Sub
 
     ' #19 Account
@@ -151,26 +144,25 @@ Public Class AccountTests
                                         Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
                                         d.TxtCode.Text = code
                                         d.TxtAccName.Text = "Account " & code
-                                        d.CmbAccountCAT.EditValue = "C11CA"
-                                        d.CmbAgentCode.EditValue = "C11AG"
-                                        d.CmbBankAccount1.EditValue = "C11BK"
-                                        d.CmbIncDistBankAcc1.EditValue = "C11BK"
+                                        d.CmbAccountCAT.EditValue = "C11SC"
+                                        d.CmbAgentCode.EditValue = "C11SG"
+                                        d.CmbBankAccount1.EditValue = "C11SB"
+                                        d.CmbIncDistBankAcc1.EditValue = "C11SB"
                                         For Each c As DevExpress.XtraEditors.LookUpEdit In {d.CmbRPMode, d.CmbWDLMode, d.CmbNetWorthMil, d.CmbTimeHorizon, d.CmbRiskAppetite, d.CmbCashflow, d.CmbSignMethod, d.CmbIndInsRank, d.CmbDistChannel}
                                             c.EditValue = "1"
                                         Next
                                         Later(f, Sub()
-                                                     Console.Error.WriteLine("DBG later " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If code <> "" Then
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageAccDetails
-                                                         AddHolder(d.BtnAddJoint, "C11H1", "Self")
-                                                         AddHolder(d.BtnAddJoint, "C11H2", "Spouse")
+                                                         d.ChkJointFlag.Checked = True
+                                                         AddHolder(d.BtnAddJoint, "C11S1", "Self")
+                                                         AddHolder(d.BtnAddJoint, "C11S2", "Spouse")
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
-                                                         AddHolder(d.BtnAdd, "C11H3", "Child")
+                                                         AddHolder(d.BtnAdd, "C11S3", "Child")
                                                      End If
-                                                     Console.Error.WriteLine("DBG save " & code & " msgs=" & String.Join("|", Ui.Messages))
+                                                     Console.Error.WriteLine("DBG client=" & CStr(d.CmbClientCode.EditValue) & " addr=" & CStr(d.CmbClientAddressCode.EditValue) & " joint=" & String.Join(",", GridKeys(d.GridViewJoint, "qClientCode")) & " ben=" & String.Join(",", GridKeys(d.GridView, "qClientCode")))
                                                      d.BtnSave.PerformClick()
-                                                     Console.Error.WriteLine("DBG saved " & code & " msgs=" & String.Join("|", Ui.Messages))
                                                      If d.Visible Then
                                                          If d.dvpData.GetInvalidControls().Contains(d.TxtCode) Then refused = d.dvpData.GetValidationRule(d.TxtCode).ErrorText
                                                          d.Close()
@@ -190,6 +182,7 @@ Public Class AccountTests
                                     Later(f, Sub() d.BtnSave.PerformClick())
                                 End Sub)
                    screen.BtnDuplicate.PerformClick()
+                   Console.Error.WriteLine("DBG " & String.Join("|", Ui.Messages))
                    Assert.Equal({"C11AC1", "C11AC2"}, GridKeys(screen.GridView1, "qAccountCode").OrderBy(Function(k) k))
                    Dim holders As New List(Of String)
                    screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
@@ -200,7 +193,7 @@ Public Class AccountTests
                                     d.Close()
                                 End Sub)
                    screen.BtnEdit.PerformClick()
-                   Assert.Equal({"C11H1", "C11H2", "C11H1/True/1"}, holders)
+                   Assert.Equal({"C11S1", "C11S2", "C11S1/True/1"}, holders)
                    Ui.Answer(DialogResult.Yes)
                    screen.BtnDelete.PerformClick()
                    Assert.Equal({"C11AC1"}, GridKeys(screen.GridView1, "qAccountCode"))

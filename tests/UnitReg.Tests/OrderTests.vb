@@ -2,17 +2,20 @@ Imports System.Windows.Forms
 Imports CalteNia
 Imports Xunit
 
-' The orders and transactions (issue 13) through their screens: order screen, multi approval.
+' The orders and transactions (issue 13) through their screens: order screen, multi approval,
+' fund switch, external upload, settlement.
 ' Funds, accounts and agents are made through the program's services (keys O13...).
 Public Class OrderTests
 
-    ''' <summary>Fund O13F1, agent O13G, accounts O13A1..O13A3 (agent O13G).</summary>
+    ''' <summary>Funds O13F1, O13F2, agent O13G, accounts O13A1..O13A3 (agent O13G).</summary>
     Private Shared Sub StaticData()
         If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "O13F1", "") <> "" Then Return
         Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
-        Dim f As DataRow = funds.NewRow()
-        f("qFundCode") = "O13F1" : f("FundName") = "Order Fund" : f("qCompanyID") = "C001" : f("UnitRounding") = 4 : f("SettlementLag") = 3
-        funds.Rows.Add(Required(f))
+        For Each code As String In {"O13F1", "O13F2"}
+            Dim f As DataRow = funds.NewRow()
+            f("qFundCode") = code : f("FundName") = If(code = "O13F1", "Order Fund", "Switch Fund") : f("qCompanyID") = "C001" : f("UnitRounding") = 4 : f("SettlementLag") = 3
+            funds.Rows.Add(Required(f))
+        Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
         Dim agents As New RS_AgentService.dsAgent.AgentCalsavoDataTable
         Dim g As DataRow = agents.NewRow()
@@ -129,6 +132,36 @@ Public Class OrderTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FundSwitchSavesSwitchPads()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim scr As UnitReg.UcHomeFundSwitch = TheProgram.Open(Of UnitReg.UcHomeFundSwitch)(TheProgram.Main().BBIFundSwitch)
+                   Ui.Reset()
+                   ' No account: refused.
+                   scr.BtnSave.PerformClick()
+                   Assert.Contains("Please select the account, the agent and the funds to switch from and to.", Ui.Messages)
+                   For Each sw As Object() In {New Object() {"O13A1", 100D}, New Object() {"O13A2", 40D}}
+                       scr.CmbAccCode.EditValue = sw(0)
+                       scr.CmbAgentCode.EditValue = "O13G"
+                       scr.cmbFundFrom.EditValue = "O13F1"
+                       scr.CmbFundTo.EditValue = "O13F2"
+                       scr.CalcEditUnitFrom.EditValue = sw(1)
+                       scr.CalcEditSwitchFee.EditValue = 5D
+                       scr.BtnSave.PerformClick()
+                   Next
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m = "Fund switch saved.").Count())
+                   ' Read back: the switch pads of the day, waiting for approval, with the fund names.
+                   Dim mine As DataRow() = GridRows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
+                   Assert.Equal({"O13A1", "O13A2"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
+                   Assert.Equal({100D, 40D}, mine.Select(Function(r) CDec(r("UnitFrom"))).ToArray())
+                   Assert.All(mine, Sub(r) Assert.StartsWith("SW", CStr(r("qSwitchID"))))
+                   Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("status"))))
+                   Assert.Equal("Order Fund", CStr(mine(0)("FundFromName")))
+               End Sub)
+    End Sub
+
     ''' <summary>Answers a file dialog: types the file name and clicks its Open/Save button.</summary>
     Private Shared Sub TypeFileName(ByVal f As Form, ByVal file As String)
         Dim all As New List(Of Control) From {f}
@@ -157,7 +190,7 @@ Public Class OrderTests
                    Assert.Equal("Payment Reference", ws.Cells(1, 27).Value)
                    For Each line As Object() In {New Object() {2, "O13A1", 800}, New Object() {3, "O13A2", 300}, New Object() {4, "", 100}}
                        For Each cv As Object() In {New Object() {1, line(1)}, New Object() {2, "O13F1"}, New Object() {3, "UP"}, New Object() {4, "O13G"}, New Object() {10, 2}, New Object() {11, line(2)}, New Object() {27, "O13UPL"}}
-                           ws.Cells(line(0), cv(0)).Value = cv(1)
+                           ws.Cells(CInt(line(0)), CInt(cv(0))).Value = cv(1)
                        Next
                    Next
                    wb.SaveAs(file)

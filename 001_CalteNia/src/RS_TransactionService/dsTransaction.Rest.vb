@@ -2966,6 +2966,51 @@ Namespace RS_TransactionService
             Public Sub New()
                 MyBase.New
                 Me.TableName = "SwitchPadWrk"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+
+            Public Overrides Function Clone() As DataTable
+                Dim cln As SwitchPadWrkDataTable = CType(MyBase.Clone,SwitchPadWrkDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+
+            Protected Overrides Function CreateInstance() As DataTable
+                Return New SwitchPadWrkDataTable()
+            End Function
+
+            Private Sub InitClass()
+                MyBase.Columns.Add("qSwitchID", GetType(String))
+                MyBase.Columns.Add("qAccountCode", GetType(String))
+                MyBase.Columns.Add("qAgentCode", GetType(String))
+                MyBase.Columns.Add("AccDate", GetType(Date))
+                MyBase.Columns.Add("ValueDate", GetType(Date))
+                MyBase.Columns.Add("SettleDate", GetType(Date))
+                MyBase.Columns.Add("qFundFrom", GetType(String))
+                MyBase.Columns.Add("UnitFrom", GetType(Decimal))
+                MyBase.Columns.Add("ValueFrom", GetType(Decimal))
+                MyBase.Columns.Add("AccDateTo", GetType(Date))
+                MyBase.Columns.Add("ValueDateTo", GetType(Date))
+                MyBase.Columns.Add("SettleDateTo", GetType(Date))
+                MyBase.Columns.Add("qFundTo", GetType(String))
+                MyBase.Columns.Add("UnitTo", GetType(Decimal))
+                MyBase.Columns.Add("UPFrCharRate", GetType(Double))
+                MyBase.Columns.Add("UPFrCharAmt", GetType(Decimal))
+                MyBase.Columns.Add("SwitchFee", GetType(Decimal))
+                MyBase.Columns.Add("SwitchFeeGST", GetType(Decimal))
+                MyBase.Columns.Add("status", GetType(String))
+                MyBase.Columns.Add("statusTo", GetType(String))
+                MyBase.Columns.Add("FullSwitch", GetType(Boolean))
+                MyBase.Columns.Add("TransMode", GetType(String))
+                MyBase.Columns.Add("BreachFlag", GetType(Short))
+                MyBase.Columns.Add("BreachDesc", GetType(String))
+                MyBase.Columns.Add("LastKeyInBy", GetType(String))
+                MyBase.Columns.Add("LastKeyInDate", GetType(Date))
+                MyBase.Columns.Add("LastApprovedBy", GetType(String))
+                MyBase.Columns.Add("LastApprovedDate", GetType(Date))
+                Me.PrimaryKey = New DataColumn() {MyBase.Columns("qSwitchID")}
             End Sub
 
             Friend Sub New(ByVal table As DataTable)
