@@ -86,6 +86,11 @@ Partial Public Class FormCALSAVOAccount
         Return If(o Is Nothing OrElse IsDBNull(o), "", o.ToString)
     End Function
 
+    ''' <summary>Status and dormant alert are stored as the first two letters of the item chosen.</summary>
+    Private Shared Function ItemOf(ByVal cmb As ComboBoxEdit, ByVal code As String) As Object
+        Return cmb.Properties.Items.Cast(Of Object).FirstOrDefault(Function(i) code <> "" AndAlso i.ToString.StartsWith(code))
+    End Function
+
     Private Sub FormCALSAVOAccount_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             For Each c As LookUpEdit In {CmbAccountCAT, CmbClientCode, CmbClientAddressCode, CmbAgentCode, CmbRPMode, CmbWDLMode, CmbNetWorthMil, CmbTimeHorizon, CmbRiskAppetite, CmbCashflow,
@@ -128,8 +133,8 @@ Partial Public Class FormCALSAVOAccount
                     CmbSignMethod.SetMyValue(r("SignatoryMethod"))
                     ChkWholesaleFlag.Checked = V(r("WholesaleFlag")) = "True"
                     ChkJointFlag.Checked = V(r("JointFlag")) = "True"
-                    CmbStatus.EditValue = V(r("Status"))
-                    CmbDormantAlert.EditValue = V(r("DormantAlert"))
+                    CmbStatus.EditValue = ItemOf(CmbStatus, V(r("Status")))
+                    CmbDormantAlert.EditValue = ItemOf(CmbDormantAlert, V(r("DormantAlert")))
                     TxtEPFInvCode.Text = V(r("EPFInvestmentCode"))
                     CmbNetWorthMil.SetMyValue(r("NetWorthMillion"))
                     CmbTimeHorizon.SetMyValue(r("TimeHorizon"))
@@ -300,6 +305,7 @@ Partial Public Class FormCALSAVOAccount
         Try
             If dvpData.Validate Then
                 Dim dtAcc As dsAccount.AccountCalsavoDataTable
+                Dim nr As DataRow = Nothing
                 Dim dtNow As Date = URServices.UtilitiesService.G_dtSysNow
                 If TxtCode.Enabled Then
                     ' A new account (or a copy) may not take a code already stored.
@@ -308,15 +314,15 @@ Partial Public Class FormCALSAVOAccount
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
-                    Dim nr As DataRow = dtAcc.NewRow
+                    ' The new row joins the table once its required fields are filled below.
+                    nr = dtAcc.NewRow
                     nr("qAccountCode") = TxtCode.Text
                     nr("LastApprovedBy") = SecurityManager.CurrentUser.qUserID
                     nr("LastApprovedDate") = dtNow
-                    dtAcc.Rows.Add(nr)
                 Else
                     dtAcc = URServices.AccountingService.GetAccountbyAccountCode(m_Code)
                 End If
-                For Each r As DataRow In dtAcc.Rows
+                For Each r As DataRow In If(nr IsNot Nothing, {nr}, dtAcc.Rows.Cast(Of DataRow).ToArray)
                     r("qClientCode") = CmbClientCode.EditValue
                     r("qAgentCode") = CmbAgentCode.EditValue
                     r("qClientAddressCode") = CmbClientAddressCode.EditValue
@@ -342,8 +348,8 @@ Partial Public Class FormCALSAVOAccount
                     r("SignatoryMethod") = CmbSignMethod.EditValue
                     r("WholesaleFlag") = ChkWholesaleFlag.Checked
                     r("JointFlag") = ChkJointFlag.Checked
-                    r("Status") = CmbStatus.Text
-                    r("DormantAlert") = CmbDormantAlert.Text
+                    r("Status") = Strings.Left(CmbStatus.Text, 2)
+                    r("DormantAlert") = Strings.Left(CmbDormantAlert.Text, 2)
                     r("EPFInvestmentCode") = TxtEPFInvCode.Text
                     r("NetWorthMillion") = CmbNetWorthMil.EditValue
                     r("TimeHorizon") = CmbTimeHorizon.EditValue
@@ -353,6 +359,7 @@ Partial Public Class FormCALSAVOAccount
                     r("LastKeyInBy") = SecurityManager.CurrentUser.qUserID
                     r("LastKeyInDate") = dtNow
                 Next
+                If nr IsNot Nothing Then dtAcc.Rows.Add(nr)
                 URServices.AccountingService.UpdateAccountCalsavo(dtAcc)
                 ' Holders, beneficiaries and attachments are kept under the account's code.
                 For Each t As DataTable In {DTJ, DTB, DTAttachments}

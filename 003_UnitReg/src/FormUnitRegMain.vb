@@ -342,12 +342,10 @@ Partial Public Class FormUnitRegMain
         FormHome.AddUC(UcExternalUpload, "External Upload Screen")
     End Sub
 
-#If SCREEN_UcClientView Then
     Private Sub BBIAccountHolding_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIClientView.ItemClick
         Dim UcAccountHolding As New UcClientView
         FormHome.AddUC(UcAccountHolding, "Client View")
     End Sub
-#End If
 
     Private Sub BBIIDIncDistMethod_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIDIncDistMethod.ItemClick
         Dim UcIDIncDistMethod As New UcHomeIncomeDistMethod

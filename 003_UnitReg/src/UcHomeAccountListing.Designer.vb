@@ -360,6 +360,7 @@ Partial Class UcHomeAccountListing
         '
         'EndDate
         '
+        Me.EndDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.EndDate.Location = New System.Drawing.Point(600, 70)
         Me.EndDate.Name = "EndDate"
         Me.EndDate.Size = New System.Drawing.Size(200, 21)
@@ -377,6 +378,7 @@ Partial Class UcHomeAccountListing
         '
         'StartDate
         '
+        Me.StartDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.StartDate.Location = New System.Drawing.Point(273, 70)
         Me.StartDate.Name = "StartDate"
         Me.StartDate.Size = New System.Drawing.Size(200, 21)

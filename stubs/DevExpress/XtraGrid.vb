@@ -713,7 +713,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Set
         End Property
 
-        ''' <summary>The list the grid shows (the DataTable or list given to GridControl.DataSource).</summary>
         ''' <summary>The rows the view shows: the DataView of a bound DataTable, else the grid's DataSource.</summary>
         Public ReadOnly Property DataSource As Object
             Get

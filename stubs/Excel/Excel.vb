@@ -481,7 +481,12 @@ Namespace Microsoft.Office.Interop.Excel
             Dim cell As ICell = row.GetCell(c - 1)
             If cell Is Nothing AndAlso create Then
                 cell = row.CreateCell(c - 1)
-                Dim columnStyle As ICellStyle = _sheet.GetColumnStyle(c - 1)
+                Dim columnStyle As ICellStyle = Nothing
+                Try
+                    columnStyle = _sheet.GetColumnStyle(c - 1)
+                Catch ex As InvalidOperationException
+                    ' NPOI: a column read from a file with a width but no style of its own.
+                End Try
                 If columnStyle IsNot Nothing Then cell.CellStyle = columnStyle
             End If
             Return cell

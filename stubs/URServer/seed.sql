@@ -178,3 +178,9 @@ SELECT Code, '1', 'C11 Seed ' || Code, '2026-01-02 00:00:00', 'admin' FROM (SELE
     UNION SELECT 'RiskAppetite' UNION SELECT 'CashFlow' UNION SELECT 'SignatoryMethod' UNION SELECT 'IndInsRank' UNION SELECT 'DistChannel');
 CREATE TABLE IF NOT EXISTS EPF_AccountOpening_Pending (EPFAccountNo TEXT, MemberName TEXT, ICNumber TEXT, qAgentCode TEXT,
     EPFInvestmentCode TEXT, OpeningDate DATETIME, LoadedBy TEXT, LoadedDate DATETIME);
+-- Report e-mail (#36/#15, Ops Report): FormReportEmailDetails takes the e-mail setting of the first stored client
+-- (GetDesc on ClientCalsavo WHERE 1 = '1'); no screen sets a client's setting, so the clients seeded above share one.
+INSERT INTO _EmailSetting (qEmailSettingID, EmailFilePath, EmailLine1, EmailLine2, EmailLine3, EmailLine4, EmailLine5, EmailCc, AttachmentPassword,
+    EmailSubject, EmailUser, EmailAddress, EmailPassword, EmailHost, EmailPort)
+VALUES ('R15ES', '', 'Dear client,', '', '', '', '{CompanyDetails}', '', '{ICNumber}', '{ReportName} {DateMonth}', '', 'r15@example.com', '', 'smtp.r15.test', 25);
+UPDATE ClientCalsavo SET qEmailSettingID = 'R15ES' WHERE qEmailSettingID IS NULL;

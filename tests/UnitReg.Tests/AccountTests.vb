@@ -19,6 +19,96 @@ Public Class AccountTests
         f.BeginInvoke(action)
     End Sub
 
+    ''' <summary>Stores rows in a server table: the fields named, blanks in the other fields its typed row requires.</summary>
+    Private Shared Sub Stored(ByVal dt As DataTable, ByVal cols As String(), ByVal ParamArray rows As Object()())
+        For Each values As Object() In rows
+            Dim r As DataRow = dt.NewRow()
+            For Each col As DataColumn In dt.Columns
+                If Not col.AllowDBNull Then r(col) = If(col.DataType Is GetType(String), CObj(""), If(col.DataType Is GetType(Date), CObj(#1/2/2026#), Activator.CreateInstance(col.DataType)))
+            Next
+            For i As Integer = 0 To cols.Length - 1
+                r(cols(i)) = values(i)
+            Next
+            dt.Rows.Add(r)
+        Next
+        CalteNia.URServices.UtilitiesService.InsertByDataTable(dt.TableName, dt)
+    End Sub
+
+    ''' <summary>
+    ''' Two accounts holding fund C11F as the booking process leaves them: unit transactions of
+    ''' December (one reversed) and of the business date, and the fund's unit price at the month end.
+    ''' </summary>
+    Private Shared Sub Holdings()
+        If CalteNia.URServices.AccountingService.GetAccountbyAccountCode("C11V1").Rows.Count > 0 Then Return
+        Stored(New CalteNia.RS_AccountService.dsAccount.AccountCalsavoDataTable, {"qAccountCode", "qClientCode", "qAgentCode", "AccountName", "Status"},
+               {"C11V1", "C11S1", "C11SG", "Holder One", "Ac"}, {"C11V2", "C11S2", "C11SG", "Holder Two", "Ac"})
+        Stored(New CalteNia.RS_TransactionService.dsTransaction.UnitTrnDataTable, {"qTranID", "qTrnCode", "qAccountCode", "qFundCode", "qAgentCode", "AccDate", "TranUnits", "TransCost", "ReversalFlag"},
+               {"C11T1", "UP", "C11V1", "C11F", "C11SG", #12/10/2025#, 100D, 110D, 0}, {"C11T2", "UP", "C11V1", "C11F", "C11SG", #12/20/2025#, 50D, 60D, 0},
+               {"C11T3", "UP", "C11V2", "C11F", "C11SG", #12/20/2025#, 30D, 33D, 0}, {"C11T4", "UP", "C11V2", "C11F", "C11SG", #12/21/2025#, 40D, 44D, 1},
+               {"C11T5", "UP", "C11V2", "C11F", "C11SG", #1/2/2026#, 10D, 12D, 0})
+        Dim prices As New DataTable("UnitPricesTrn")
+        prices.Columns.Add("qFundCode")
+        prices.Columns.Add("ValueDate", GetType(Date))
+        prices.Columns.Add("UnitPrice", GetType(Decimal))
+        Stored(prices, {"qFundCode", "ValueDate", "UnitPrice"}, {"C11F", #12/31/2025#, 1.2D})
+    End Sub
+
+    ' #20 Account Listing
+    <Fact>
+    Public Sub HoldingsAreListedForStoredAccounts()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   Holdings()
+                   Dim screen As UcHomeAccountListing = TheProgram.Open(Of UcHomeAccountListing)(TheProgram.Main().BBIAccountListing)
+                   Dim accounts As DataTable = CType(screen.GCAccListing.DataSource, DataTable)
+                   Dim held As String() = accounts.Select("qAccountCode LIKE 'C11V*'").SelectMany(Function(a) a.GetChildRows("AccByFundHst")).
+                       Select(Function(h) CStr(h("AccountCode")) & ":" & CDec(h("Units")) & ":" & CDec(h("Value")) & ":" & CDate(h("CloseDate")).ToString("yyyyMMdd")).ToArray()
+                   Assert.Equal({"C11V1:150:180:20251231", "C11V2:30:36:20251231"}, held)
+               End Sub)
+    End Sub
+
+    ' #69 Account Upload
+    <Fact>
+    Public Sub UploadedAccountOpeningsBecomeAccounts()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   Ui.Reset()
+                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "C11Upload" & Now.Ticks & ".csv")
+                   IO.File.WriteAllLines(file, {"EPFAccountNo,MemberName,ICNumber,AgentCode,InvestmentCode,OpeningDate", "C11E1,Member One,C11IC1,C11SG,E01,2026-01-02",
+                                                "C11E2,Member Two,C11IC2,C11SG,E01,20260102", "C11E3,Member Three,C11IC3,C11SG,E01,someday"})
+                   Dim screen As UcHomeCALSAVOAccountUpload = TheProgram.Open(Of UcHomeCALSAVOAccountUpload)(TheProgram.Main().BBIAccountUpload)
+                   ' The path typed into the file box stands when its file dialog is cancelled.
+                   screen.btnSelectFile.Text = file
+                   Ui.Answer(DialogResult.Cancel)
+                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(screen.btnSelectFile, New Object() {EventArgs.Empty})
+                   screen.btnUpload.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Line 4 unable to parse and will be skipped."))
+                   Assert.Equal(2, screen.GridViewEPFAccount.RowCount)
+                   screen.btnSave.PerformClick()
+                   Assert.Contains("Data successfully uploaded - 2 row(s) updated.", Ui.Messages)
+                   Dim accounts As UcHomeCALSAVOAccount = TheProgram.Open(Of UcHomeCALSAVOAccount)(TheProgram.Main().BBIAccount)
+                   accounts.TxtSearch.Text = "C11E"
+                   accounts.BtnSearch.PerformClick()
+                   Assert.Equal({"C11E1:Member One", "C11E2:Member Two"}, GridKeys(accounts.GridView1, "qAccountCode").Zip(GridKeys(accounts.GridView1, "AccountName"), Function(k, n) k & ":" & n).OrderBy(Function(k) k))
+                   Assert.Equal("C11IC2", CalteNia.URServices.AccountingService.GetAccountbyAccountCode("C11E2").Rows(0)("qClientCode"))
+               End Sub)
+    End Sub
+
+    ' #50 Client View
+    <Fact>
+    Public Sub ClientViewShowsOneAccountsHoldingsAndTransactions()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   Holdings()
+                   Dim screen As UcClientView = TheProgram.Open(Of UcClientView)(TheProgram.Main().BBIClientView)
+                   screen.CmbAccountCode.EditValue = "C11V2"
+                   Assert.Equal("Holder Two/C11S2/C11SG", screen.TxtAccountName.Text & "/" & screen.TxtClient.Text & "/" & screen.TxtAgent.Text)
+                   ' Held now: the December purchase and today's, not the reversed one.
+                   Assert.Equal({"C11F:40:48"}, GridKeys(screen.gvHoldings, "qFundCode").Select(Function(f, i) f & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Units")) & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Value"))).ToArray())
+                   Assert.Equal({"C11T3", "C11T4", "C11T5"}, GridKeys(screen.gvTransactions, "qTranID"))
+               End Sub)
+    End Sub
+
     ' #44 Account CAT
     <Fact>
     Public Sub AccountCategoriesAreSavedAndListed()
@@ -161,7 +251,6 @@ Public Class AccountTests
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          AddHolder(d.BtnAdd, "C11S3", "Child")
                                                      End If
-                                                     Console.Error.WriteLine("DBG client=" & CStr(d.CmbClientCode.EditValue) & " addr=" & CStr(d.CmbClientAddressCode.EditValue) & " joint=" & String.Join(",", GridKeys(d.GridViewJoint, "qClientCode")) & " ben=" & String.Join(",", GridKeys(d.GridView, "qClientCode")))
                                                      d.BtnSave.PerformClick()
                                                      If d.Visible Then
                                                          If d.dvpData.GetInvalidControls().Contains(d.TxtCode) Then refused = d.dvpData.GetValidationRule(d.TxtCode).ErrorText
@@ -182,7 +271,6 @@ Public Class AccountTests
                                     Later(f, Sub() d.BtnSave.PerformClick())
                                 End Sub)
                    screen.BtnDuplicate.PerformClick()
-                   Console.Error.WriteLine("DBG " & String.Join("|", Ui.Messages))
                    Assert.Equal({"C11AC1", "C11AC2"}, GridKeys(screen.GridView1, "qAccountCode").OrderBy(Function(k) k))
                    Dim holders As New List(Of String)
                    screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
@@ -194,6 +282,7 @@ Public Class AccountTests
                                 End Sub)
                    screen.BtnEdit.PerformClick()
                    Assert.Equal({"C11S1", "C11S2", "C11S1/True/1"}, holders)
+                   screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
                    Ui.Answer(DialogResult.Yes)
                    screen.BtnDelete.PerformClick()
                    Assert.Equal({"C11AC1"}, GridKeys(screen.GridView1, "qAccountCode"))

@@ -190,7 +190,7 @@ Public Class OrderTests
                    Assert.Equal("Payment Reference", ws.Cells(1, 27).Value)
                    For Each line As Object() In {New Object() {2, "O13A1", 800}, New Object() {3, "O13A2", 300}, New Object() {4, "", 100}}
                        For Each cv As Object() In {New Object() {1, line(1)}, New Object() {2, "O13F1"}, New Object() {3, "UP"}, New Object() {4, "O13G"}, New Object() {10, 2}, New Object() {11, line(2)}, New Object() {27, "O13UPL"}}
-                           ws.Cells(CInt(line(0)), CInt(cv(0))).Value = cv(1)
+                           If CStr(cv(1)) <> "" Then ws.Cells(CInt(line(0)), CInt(cv(0))).Value = cv(1)
                        Next
                    Next
                    wb.SaveAs(file)

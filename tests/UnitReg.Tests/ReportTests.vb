@@ -187,17 +187,9 @@ Public Class ReportTests
         Return r
     End Function
 
-    ''' <summary>Clients R15C1 and R15C2 (mailed automatically), an account R15CnA each, and their e-mail setting R15ES.</summary>
+    ''' <summary>Clients R15C1 and R15C2 (mailed automatically, with the seeded e-mail setting R15ES) and an account R15CnA each.</summary>
     Private Shared Sub EnsureClients()
         If CalteNia.URServices.AccountingService.GetAccountbyAccountCode("R15C1A").Rows.Count > 0 Then Return
-        Dim settings As New CalteNia.RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable
-        Dim s As DataRow = settings.NewRow()
-        For Each col As DataColumn In settings.Columns.Cast(Of DataColumn)().Where(Function(c) c.DataType Is GetType(String))
-            s(col) = ""
-        Next
-        s("qEmailSettingID") = "R15ES" : s("EmailSubject") = "{ReportName} {DateMonth}" : s("EmailHost") = "smtp.r15.test"
-        settings.Rows.Add(s)
-        CalteNia.URServices.GeneralService.UpdateEmailSetting(settings)
         Dim clients As New CalteNia.RS_AccountService.dsAccount.ClientCalsavoDataTable
         Dim accounts As New CalteNia.RS_AccountService.dsAccount.AccountCalsavoDataTable
         For Each code In {"R15C1", "R15C2"}

@@ -354,7 +354,7 @@ Namespace RS_AccountService
             End Sub
 
             Private Sub InitClass()
-                Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
+                Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(String))
                 Me.columnAgentCode = MyBase.Columns.Add("AgentCode", GetType(String))
                 Me.columnFundCode = MyBase.Columns.Add("FundCode", GetType(String))
                 Me.columnUnits = MyBase.Columns.Add("Units", GetType(Decimal))
@@ -3407,7 +3407,7 @@ Namespace RS_AccountService
 
             Private Sub InitClass()
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
-                Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(Integer))
+                Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(String))
             End Sub
 
             Public Function Newv_AccountClientRow() As v_AccountClientRow
