@@ -290,6 +290,26 @@ Public Class CompanyTests
                    s.BtnSearch.PerformClick()
                    click(3, 11, "", "")
                    Assert.Equal(0, CInt(day(3, 11).Tag))
+                   ' Upload: a workbook of two holidays (date, description, state, country under a header row).
+                   Dim file As String = Path.Combine(Path.GetTempPath(), "K12Holidays" & Now.Ticks & ".xlsx")
+                   Dim xl As Object = CreateObject("Excel.Application")
+                   Dim wb As Object = xl.Workbooks.Add(), ws As Object = wb.Worksheets(1)
+                   Dim lines As Object()() = {New Object() {"Date", "Description", "State", "Country"}, New Object() {"2031-05-01", "K12 Labour Day", "SGR", "MY"}, New Object() {"2031-08-31", "K12 Merdeka", "SGR", "MY"}}
+                   For r As Integer = 0 To 2
+                       For col As Integer = 0 To 3
+                           ws.Cells(r + 1, col + 1).Value = lines(r)(col)
+                       Next
+                   Next
+                   wb.SaveAs(file)
+                   Ui.WhenModal(Sub(f) OrderTests.TypeFileName(f, file))
+                   s.BtnUpload.PerformClick()
+                   Assert.Contains("Upload complete. Success: 2, Updated: 0", Ui.Messages)
+                   Assert.Equal("K12 Labour Day/K12 Merdeka", day(5, 1).ToolTip & "/" & day(8, 31).ToolTip)
+                   ' Delete the year, once confirmed: the calendar is empty again.
+                   Ui.Answer(DialogResult.Yes)
+                   s.BtnDelete.PerformClick()
+                   Assert.Contains("All public holidays for 2031 deleted.", Ui.Messages)
+                   Assert.All(s.PnlDay.Controls.OfType(Of DevExpress.XtraEditors.SimpleButton)(), Sub(b) Assert.Equal(0, CInt(b.Tag)))
                End Sub)
     End Sub
 

@@ -163,7 +163,7 @@ Public Class OrderTests
     End Sub
 
     ''' <summary>Answers a file dialog: types the file name and clicks its Open/Save button.</summary>
-    Private Shared Sub TypeFileName(ByVal f As Form, ByVal file As String)
+    Friend Shared Sub TypeFileName(ByVal f As Form, ByVal file As String)
         Dim all As New List(Of Control) From {f}
         For i As Integer = 0 To Integer.MaxValue
             If i >= all.Count Then Exit For
