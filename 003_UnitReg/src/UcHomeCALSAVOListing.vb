@@ -49,6 +49,11 @@ Public Class UcHomeCALSAVOListing
         Return Nothing
     End Function
 
+    ''' <summary>How the delete confirmation names v_Row: its key.</summary>
+    Protected Overridable Function RowName(ByVal v_Row As DataRow) As String
+        Return CStr(v_Row(m_Key))
+    End Function
+
     ''' <summary>Deletes the stored record of v_Row (by its key).</summary>
     Protected Overridable Sub DeleteRow(ByVal v_Row As DataRow)
         URServices.UtilitiesService.DeleteTableRow(m_Table, m_Key, CStr(v_Row(m_Key)), "")
@@ -109,7 +114,7 @@ Public Class UcHomeCALSAVOListing
             ' A negative row handle means there is no focused data row, so nothing is deleted.
             If GridView1.FocusedRowHandle > -1 Then
                 Dim dr As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
-                If MessageBox.Show("Confirm Delete " & CStr(dr(m_Key)) & "?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                If MessageBox.Show("Confirm Delete " & RowName(dr) & "?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     DeleteRow(dr)
                     Call LoadGrid()
                 End If

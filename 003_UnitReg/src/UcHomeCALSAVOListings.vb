@@ -1,7 +1,7 @@
 Imports CalteNia
 
-' The listing screens of the fund and money static data (UcHomeCALSAVOListing): each names its
-' table, the columns it shows (key first) and the dialog that adds or edits a record.
+' The listing screens of static data (UcHomeCALSAVOListing): each names its table, the columns
+' it shows (key first) and the dialog that adds or edits a record.
 
 Public Class UcHomeCALSAVOFundClass
     Inherits UcHomeCALSAVOListing
@@ -139,5 +139,90 @@ Public Class UcHomeCALSAVOFundPrice
             dr.Delete()
         Next
         URServices.TransactionService.UpdateUnitPrices(dt)
+    End Sub
+End Class
+
+Public Class UcHomeCALSAVOCampaign
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Campaign CALSAVO", "CampaignCalsavo", "qCampaignCode|AccountCAT|StartDate|EndDate|upfrontRate|CommissionRate|LastKeyInDate|LastKeyInBy", "Campaign Code|Account CAT|Start Date|End Date|Upfront Rate|Commission Rate|Last Key In Date|Last Key In By")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormCALSAVOCampaign
+        If v_Row IsNot Nothing Then CType(Dialog, FormCALSAVOCampaign).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+Public Class UcHomeCALSAVOChargeCode
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Charge Code CALSAVO", "ChargeCodeCalsavo", "qChargeCode|Description|CalcBasis|Minimum|Maximum|LastKeyInDate|LastKeyInBy", "Charge Code|Description|Calc. Basis|Minimum|Maximum|Last Key In Date|Last Key In By")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormCALSAVOChargeCode
+        If v_Row IsNot Nothing Then CType(Dialog, FormCALSAVOChargeCode).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+Public Class UcHomeGlobal
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Global CALSAVO", "GlobalCalsavo", "qCompanyID|Description|BizDate|CurrSequence|EODLock|CloseDate|CurrCloseSequence|MthEndCloseDay|KeyInDate|KeyInBy", "Company ID|Description|Business Date|Current Sequence|EOD Lock|Close Date|Close Sequence|Month End Close Day|Key In Date|Key In By")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormGlobal
+        If v_Row IsNot Nothing Then CType(Dialog, FormGlobal).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+Public Class UcHomeCALSAVOClient
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Client CALSAVO", "ClientCalsavo", "qClientCode|Surname|Firstname|ICNumber|LastKeyInDate|LastKeyInBy", "Client Code|Surname|First Name|IC Number|Last Key In Date|Last Key In By")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormCALSAVOClient(0)
+        If v_Row IsNot Nothing Then CType(Dialog, FormCALSAVOClient).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+Public Class UcHomeCALSAVOJalraNexype
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Client Type CALSAVO", "JalraNexype", "qJalraNexype|Description|LastKeyInDate|LastKeyInBy", "Client Type|Description|Last Key In Date|Last Key In By")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormCALSAVOJalraNexype
+        If v_Row IsNot Nothing Then CType(Dialog, FormCALSAVOJalraNexype).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+Public Class UCHomeCALSAVOSubAgentType
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Sub Agent Type CALSAVO", "SubAgentTypeCalsavo", "SubAgentType|Description", "Sub Agent Type|Description")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dialog = New FormCALSAVOSubAgentType
+        If v_Row IsNot Nothing Then CType(Dialog, FormCALSAVOSubAgentType).setCode(CStr(v_Row(m_Key)))
+    End Function
+End Class
+
+''' <summary>Override rates by agent commission category, master and sub rank (the three make its key).</summary>
+Public Class UcHomeCALSAVOCommissionRelationship
+    Inherits UcHomeCALSAVOListing
+    Public Sub New()
+        MyBase.New("Commission Relationship CALSAVO", "CommRelationshipCalsavo", "qAgentComCategory|MasterRank|SubRank|OvrRate", "Agent Comm Category|Master Rank|Sub Rank|Override Rate")
+    End Sub
+    Protected Overrides Function Dialog(ByVal v_Row As DataRow) As Form
+        Dim frm As New FormCALSAVOCommissionRelationship
+        If v_Row IsNot Nothing Then frm.setCode(v_Row("qAgentComCategory"), v_Row("MasterRank"), v_Row("SubRank"))
+        Return frm
+    End Function
+    Protected Overrides Function RowName(ByVal v_Row As DataRow) As String
+        Return v_Row("qAgentComCategory") & " - Master Rank: " & v_Row("MasterRank") & " - Sub Rank: " & v_Row("SubRank")
+    End Function
+    Protected Overrides Sub DeleteRow(ByVal v_Row As DataRow)
+        URServices.UtilitiesService.DeleteTableRow("CommRelationshipCalsavo", "qAgentComCategory", CStr(v_Row("qAgentComCategory")), "MasterRank=" & Val(v_Row("MasterRank")) & " AND SubRank=" & Val(v_Row("SubRank")))
     End Sub
 End Class
