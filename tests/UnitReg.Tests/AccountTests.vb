@@ -5,13 +5,6 @@ Imports Xunit
 ' Jobs of the accounts and clients group (issue 11), run through the program's own screens.
 Public Class AccountTests
 
-    Private Shared Function GridKeys(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
-        Dim keys As New List(Of String)
-        For i As Integer = 0 To view.DataRowCount - 1
-            keys.Add(CStr(view.GetRowCellValue(i, field)))
-        Next
-        Return keys
-    End Function
 
     ' Runs the clicks of a dialog after its modal handler returns, so the message boxes they open
     ' are answered (the harness does not look at windows while a handler runs).
@@ -89,7 +82,7 @@ Public Class AccountTests
                    Dim accounts As UcHomeCALSAVOAccount = TheProgram.Open(Of UcHomeCALSAVOAccount)(TheProgram.Main().BBIAccount)
                    accounts.TxtSearch.Text = "C11E"
                    accounts.BtnSearch.PerformClick()
-                   Assert.Equal({"C11E1:Member One", "C11E2:Member Two"}, GridKeys(accounts.GridView1, "qAccountCode").Zip(GridKeys(accounts.GridView1, "AccountName"), Function(k, n) k & ":" & n).OrderBy(Function(k) k))
+                   Assert.Equal({"C11E1:Member One", "C11E2:Member Two"}, Values(accounts.GridView1, "qAccountCode").Zip(Values(accounts.GridView1, "AccountName"), Function(k, n) k & ":" & n).OrderBy(Function(k) k))
                    Assert.Equal("C11IC2", CalteNia.URServices.AccountingService.GetAccountbyAccountCode("C11E2").Rows(0)("qClientCode"))
                End Sub)
     End Sub
@@ -104,8 +97,8 @@ Public Class AccountTests
                    screen.CmbAccountCode.EditValue = "C11V2"
                    Assert.Equal("Holder Two/C11S2/C11SG", screen.TxtAccountName.Text & "/" & screen.TxtClient.Text & "/" & screen.TxtAgent.Text)
                    ' Held now: the December purchase and today's, not the reversed one.
-                   Assert.Equal({"C11F:40:48"}, GridKeys(screen.gvHoldings, "qFundCode").Select(Function(f, i) f & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Units")) & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Value"))).ToArray())
-                   Assert.Equal({"C11T3", "C11T4", "C11T5"}, GridKeys(screen.gvTransactions, "qTranID"))
+                   Assert.Equal({"C11F:40:48"}, Values(screen.gvHoldings, "qFundCode").Select(Function(f, i) f & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Units")) & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Value"))).ToArray())
+                   Assert.Equal({"C11T3", "C11T4", "C11T5"}, Values(screen.gvTransactions, "qTranID"))
                End Sub)
     End Sub
 
@@ -132,7 +125,7 @@ Public Class AccountTests
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    screen.TxtSearch.Text = "C11C"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"C11CA", "C11CB"}, GridKeys(screen.GridView1, "AccountCAT").OrderBy(Function(k) k))
+                   Assert.Equal({"C11CA", "C11CB"}, Values(screen.GridView1, "AccountCAT").OrderBy(Function(k) k))
                End Sub)
     End Sub
 
@@ -162,7 +155,7 @@ Public Class AccountTests
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    screen.TxtSearch.Text = "C11"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"C11A", "C11B"}, GridKeys(screen.GridView1, "qJalraNexype").OrderBy(Function(k) k))
+                   Assert.Equal({"C11A", "C11B"}, Values(screen.GridView1, "qJalraNexype").OrderBy(Function(k) k))
                End Sub)
     End Sub
 
@@ -206,8 +199,8 @@ Public Class AccountTests
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("C11K1 already exist in the system!"))
                    screen.TxtSearch.Text = "C11K"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"C11K1", "C11K2"}, GridKeys(screen.GridView1, "qClientCode").OrderBy(Function(k) k))
-                   Assert.Equal("Tan C11K2", CStr(screen.GridView1.GetRowCellValue(GridKeys(screen.GridView1, "qClientCode").IndexOf("C11K2"), "Surname")))
+                   Assert.Equal({"C11K1", "C11K2"}, Values(screen.GridView1, "qClientCode").OrderBy(Function(k) k))
+                   Assert.Equal("Tan C11K2", CStr(screen.GridView1.GetRowCellValue(Values(screen.GridView1, "qClientCode").IndexOf("C11K2"), "Surname")))
                End Sub)
     End Sub
     ''' <summary>Adds a joint holder (or beneficiary) through FormCALSAVOAccountBeneficial.</summary>
@@ -271,21 +264,21 @@ Public Class AccountTests
                                     Later(f, Sub() d.BtnSave.PerformClick())
                                 End Sub)
                    screen.BtnDuplicate.PerformClick()
-                   Assert.Equal({"C11AC1", "C11AC2"}, GridKeys(screen.GridView1, "qAccountCode").OrderBy(Function(k) k))
+                   Assert.Equal({"C11AC1", "C11AC2"}, Values(screen.GridView1, "qAccountCode").OrderBy(Function(k) k))
                    Dim holders As New List(Of String)
-                   screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
                    Ui.WhenModal(Sub(f)
                                     Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
-                                    holders = GridKeys(d.GridViewJoint, "qClientCode")
+                                    holders = Values(d.GridViewJoint, "qClientCode")
                                     holders.Add(d.CmbClientCode.EditValue & "/" & d.ChkJointFlag.Checked & "/" & d.GridView.DataRowCount)
                                     d.Close()
                                 End Sub)
                    screen.BtnEdit.PerformClick()
                    Assert.Equal({"C11S1", "C11S2", "C11S1/True/1"}, holders)
-                   screen.GridView1.FocusedRowHandle = GridKeys(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
                    Ui.Answer(DialogResult.Yes)
                    screen.BtnDelete.PerformClick()
-                   Assert.Equal({"C11AC1"}, GridKeys(screen.GridView1, "qAccountCode"))
+                   Assert.Equal({"C11AC1"}, Values(screen.GridView1, "qAccountCode"))
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                End Sub)
     End Sub

@@ -9,13 +9,6 @@ Public Class AgentTests
         Ui.WhenModal(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() fill(CType(f, T)))))
     End Sub
 
-    Private Shared Function Rows(ByVal grid As DevExpress.XtraGrid.GridControl) As List(Of DataRow)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
-    End Function
-
-    Private Shared Function Has(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal col As String, ByVal value As Object) As Boolean
-        Return Rows(grid).Any(Function(r) r(col).ToString() = value.ToString())
-    End Function
 
     <Fact>
     Public Sub AgencyIsEnteredAndListed()
@@ -174,7 +167,7 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "AgentName", "Agent A10AGT2"))
-                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qAgentCode").ToString() = "A10AGT1")
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qAgentCode").ToString() = "A10AGT1")
                    Ui.Answer(DialogResult.Yes)
                    uc.BtnDelete.PerformClick()
                    Assert.Contains("Confirm Delete A10AGT1?", Ui.Messages)
@@ -323,7 +316,7 @@ Public Class AgentTests
                        uc.BtnAction.PerformClick()
                        Assert.True(rankShown > 0)
                    Next
-                   Dim agents As List(Of DataRow) = Rows(uc.Grid_Data)
+                   Dim agents As DataRow() = Rows(uc.Grid_Data)
                    Assert.Equal(1, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S3")("Rank")))
                    Assert.Equal(4, CInt(agents.First(Function(r) r("qAgentCode").ToString() = "A10S2")("Rank")))
                End Sub)
@@ -342,7 +335,7 @@ Public Class AgentTests
                    uc.btnGenerate.PerformClick()
                    Assert.Equal({0, 1, 2, 3, 4}, Rows(uc.Grid_Data).Where(Function(r) r("AccountCAT").ToString() = "A10AC").Select(Function(r) CInt(r("Rank"))).OrderBy(Function(k) k).ToArray())
                    For Each rank As Integer In {1, 2}
-                       uc.GridView1.SetRowCellValue(Rows(uc.Grid_Data).FindIndex(Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate", rank * 1.25D)
+                       uc.GridView1.SetRowCellValue(Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate", rank * 1.25D)
                    Next
                    uc.BtnSave.PerformClick()
                    Assert.Contains("Data Successfully Saved.", Ui.Messages)

@@ -15,17 +15,6 @@ Public Class CompanyTests
         button.PerformClick()
     End Sub
 
-    ''' <summary>Runs the action from the dialog's own loop, so the message boxes it opens are answered too.</summary>
-    Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
-        f.BeginInvoke(New MethodInvoker(Sub()
-                                            Try
-                                                action()
-                                            Catch ex As Exception
-                                                Ui.Messages.Add("test step failed: " & ex.ToString())
-                                                If Not f.IsDisposed Then f.Close()
-                                            End Try
-                                        End Sub))
-    End Sub
 
     Private Shared Function Listed(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r(column).ToString()).ToList()

@@ -4,13 +4,6 @@ Imports Xunit
 
 Public Class FundTests
 
-    Private Shared Function Rows(ByVal grid As DevExpress.XtraGrid.GridControl) As List(Of DataRow)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
-    End Function
-
-    Private Shared Function Has(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal col As String, ByVal value As Object) As Boolean
-        Return Rows(grid).Any(Function(r) r(col).ToString() = value.ToString())
-    End Function
 
     ''' <summary>
     ''' Clicks New once per code; the dialog (of type T) is filled by fill(dialog, code), and its
@@ -158,7 +151,7 @@ Public Class FundTests
                    Dim uc As UnitReg.UcHomeCALSAVOFundGrp = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundGrp)(TheProgram.Main().BBIFundGrp)
                    CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundGrp)(uc, "F9G", "Description")
                    ' Fund F9F9 is assigned to the focused group, then read back in the assignment.
-                   uc.GridView1.FocusedRowHandle = Rows(uc.Grid_Data).FindIndex(Function(r) r("qFundGrpCode").ToString() = "F9G1")
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qFundGrpCode").ToString() = "F9G1")
                    Ui.WhenModal(Sub(f)
                                     Dim d As UnitReg.FormFundGrpAssign = CType(f, UnitReg.FormFundGrpAssign)
                                     For i As Integer = 0 To d.GridViewFund.RowCount - 1
@@ -214,7 +207,7 @@ Public Class FundTests
                    uc.dtpEndDate.EditValue = #1/2/2026#
                    uc.TxtSearch.Text = "F9"
                    uc.btnList.PerformClick()
-                   Dim listed As List(Of DataRow) = Rows(uc.Grid_Data)
+                   Dim listed As DataRow() = Rows(uc.Grid_Data)
                    Assert.Equal(2, listed.Count)
                    Assert.Equal(3.4D, CDec(listed.First(Function(r) r("qCommodityCurrID").ToString() = "F9SGD")("SellRate")))
                End Sub)

@@ -41,9 +41,6 @@ Public Class OrderTests
         Return r
     End Function
 
-    Private Shared Function GridRows(ByVal grid As DevExpress.XtraGrid.GridControl) As DataRow()
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
-    End Function
 
     ''' <summary>Keys one order on the order screen and adds it to the grid.</summary>
     Private Shared Sub KeyOrder(ByVal scr As UnitReg.UcHomeOrderScreen, ByVal acc As String, ByVal price As Decimal, ByVal gross As Decimal, ByVal cheque As String)
@@ -82,12 +79,12 @@ Public Class OrderTests
                    KeyOrder(scr, "O13A1", 2D, 1000D, "O13CHQ1")
                    KeyOrder(scr, "O13A2", 2D, 500D, "O13CHQ1")
                    ' Units follow the amount at the price.
-                   Assert.Equal(2, GridRows(scr.gcOrderList).Length)
-                   Assert.Equal(500D, CDec(GridRows(scr.gcOrderList)(0)("OrderUnits")))
+                   Assert.Equal(2, Ui.Rows(scr.gcOrderList).Length)
+                   Assert.Equal(500D, CDec(Ui.Rows(scr.gcOrderList)(0)("OrderUnits")))
                    scr.btnSave.PerformClick()
                    Assert.Contains("Orders saved.", Ui.Messages)
                    ' Read back: the listing of the business date shows them, waiting for approval.
-                   Dim mine As DataRow() = GridRows(scr.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
+                   Dim mine As DataRow() = Ui.Rows(scr.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
                    Assert.Equal(2, mine.Length)
                    Assert.All(mine, Sub(r) Assert.StartsWith("ORD", CStr(r("qOrderID"))))
                    Assert.Equal(1000D, CDec(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A1")("GrossProceed")))
@@ -110,7 +107,7 @@ Public Class OrderTests
                    SaveTwoOrders("O13CHQ2")
                    Dim scr As UnitReg.UcHomeMultiApproval = TheProgram.Open(Of UnitReg.UcHomeMultiApproval)(TheProgram.Main().BBIMultiApproval)
                    scr.cmbFundCode.EditValue = "O13F1"
-                   Dim mine As Func(Of DataRow()) = Function() GridRows(scr.gcTrnList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ2").ToArray()
+                   Dim mine As Func(Of DataRow()) = Function() Ui.Rows(scr.gcTrnList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ2").ToArray()
                    Assert.Equal(2, mine().Length)
                    Ui.Reset()
                    ' Nothing ticked: refused.
@@ -153,7 +150,7 @@ Public Class OrderTests
                    Next
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m = "Fund switch saved.").Count())
                    ' Read back: the switch pads of the day, waiting for approval, with the fund names.
-                   Dim mine As DataRow() = GridRows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
+                   Dim mine As DataRow() = Ui.Rows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
                    Assert.Equal({"O13A1", "O13A2"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
                    Assert.Equal({100D, 40D}, mine.Select(Function(r) CDec(r("UnitFrom"))).ToArray())
                    Assert.All(mine, Sub(r) Assert.StartsWith("SW", CStr(r("qSwitchID"))))
@@ -198,13 +195,13 @@ Public Class OrderTests
                    scr.ButtonEditPath.Text = file
                    scr.btnUpload.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Line 4: account, fund and agent are required."))
-                   Assert.Equal({400D, 150D}, GridRows(scr.gcUploaded).Select(Function(r) CDec(r("OrderUnits"))).ToArray())
+                   Assert.Equal({400D, 150D}, Ui.Rows(scr.gcUploaded).Select(Function(r) CDec(r("OrderUnits"))).ToArray())
                    scr.BtnUpdate.PerformClick()
                    Assert.Contains("2 order(s) posted.", Ui.Messages)
                    ' Read back: the order screen lists them, waiting for approval.
                    Dim ord As UnitReg.UcHomeOrderScreen = TheProgram.Open(Of UnitReg.UcHomeOrderScreen)(TheProgram.Main().BBIOrderScreen)
                    ord.btnRefresh.PerformClick()
-                   Dim mine As DataRow() = GridRows(ord.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13UPL").ToArray()
+                   Dim mine As DataRow() = Ui.Rows(ord.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13UPL").ToArray()
                    Assert.Equal({"O13A1", "O13A2"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
                End Sub)
@@ -226,7 +223,7 @@ Public Class OrderTests
                    Dim scr As UnitReg.UcRPSimpleSettlement = TheProgram.Open(Of UnitReg.UcRPSimpleSettlement)(TheProgram.Main().BBISettlementTrn)
                    scr.cmbAccountCode.EditValue = "O13A3"
                    scr.btnListTran.PerformClick()
-                   Assert.Equal(2, GridRows(scr.gcUnsettleTran).Count(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
+                   Assert.Equal(2, Ui.Rows(scr.gcUnsettleTran).Count(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
                    Ui.Reset()
                    ' Nothing ticked: refused.
                    scr.btnSaveSett.PerformClick()
@@ -237,12 +234,12 @@ Public Class OrderTests
                    Next
                    scr.btnSaveSett.PerformClick()
                    ' Read back: settled trades leave the unsettled listing and carry the flag.
-                   Assert.Empty(GridRows(scr.gcUnsettleTran).Where(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
+                   Assert.Empty(Ui.Rows(scr.gcUnsettleTran).Where(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
                    Assert.Equal(1, CInt(URServices.TransactionService.GetUnitTrnbyTrnID("O13T2").Rows(0)("SettleFlag")))
                    ' Reverse: the trades settled on the date are listed; the ticked one is unsettled again.
                    scr.CmbAction.SelectedIndex = 1
                    scr.btnListTran.PerformClick()
-                   Dim settled As Func(Of String()) = Function() GridRows(scr.gcUnsettleTran).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("O13T")).ToArray()
+                   Dim settled As Func(Of String()) = Function() Ui.Rows(scr.gcUnsettleTran).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("O13T")).ToArray()
                    Assert.Equal({"O13T1", "O13T2"}, settled())
                    scr.GridViewReversal.SetRowCellValue(Array.IndexOf(settled(), "O13T1"), "Selection", True)
                    scr.btnSaveSett.PerformClick()

@@ -54,9 +54,6 @@ Public Class ProcessTests
         URServices.TransactionService.UpdateUnitTrn(trn)
     End Sub
 
-    Private Shared Function GridRows(ByVal grid As DevExpress.XtraGrid.GridControl) As DataRow()
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
-    End Function
 
     <Fact>
     Public Sub BookingBooksTheOrdersOfAValueDateAtThatDatesPrice()
@@ -72,13 +69,13 @@ Public Class ProcessTests
                    Dim scr As UnitReg.UcHomeBookingProcess = TheProgram.Open(Of UnitReg.UcHomeBookingProcess)(TheProgram.Main().BBIBookingProcess)
                    scr.cmbFundCode.EditValue = "ALL"
                    scr.dtpValueDate.EditValue = ValDate
-                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qOrderID")).StartsWith("P14O")))
+                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qOrderID")).StartsWith("P14O")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
                    ' The fund without a price is named and its order stays pending.
                    Assert.Contains(scr.ListWarning.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14O3") AndAlso i.ToString().Contains("no unit price"))
-                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal("U", rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("Status"))
                    Assert.Equal(2000D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("OrderUnits")))
                    Assert.Equal(500D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O2")("OrderUnits")))
@@ -101,13 +98,13 @@ Public Class ProcessTests
                    URServices.TransactionService.UpdateSwitchPadwrk(pads)
 
                    Dim scr As UnitReg.UcHomeSwitchingProcess = TheProgram.Open(Of UnitReg.UcHomeSwitchingProcess)(TheProgram.Main().BBISwitchingProcess)
-                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
+                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
                    ' The account that holds no units is named; its pad stays listed.
                    Assert.Contains(scr.ListWarning.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14S3") AndAlso i.ToString().Contains("holds 0 units"))
-                   Assert.Equal({"P14S3"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("qSwitchID"))).Where(Function(id) id.StartsWith("P14S")).ToArray())
+                   Assert.Equal({"P14S3"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qSwitchID"))).Where(Function(id) id.StartsWith("P14S")).ToArray())
                    ' 400 units at 0.50 buy 100 units at 2.00; 200 units less a fee of 10 buy 45.
                    Assert.Equal(100D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S1").Rows(0)("UnitTo")))
                    Assert.Equal(45D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S2").Rows(0)("UnitTo")))
@@ -128,12 +125,12 @@ Public Class ProcessTests
                    URServices.TransactionService.UpdateTransferPad(pads)
 
                    Dim scr As UnitReg.UCHomeTransferringProcess = TheProgram.Open(Of UnitReg.UCHomeTransferringProcess)(TheProgram.Main().BBITransferringProcess)
-                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("qTranID")).StartsWith("P14T")))
+                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qTranID")).StartsWith("P14T")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    ' The account that holds none of the fund is named; its pad stays listed.
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("P14T3") AndAlso m.Contains("holds 0 units"))
-                   Assert.Equal({"P14T3"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("P14T")).ToArray())
+                   Assert.Equal({"P14T3"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("P14T")).ToArray())
                    Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T1").Rows(0)("status"))
                    Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T2").Rows(0)("status"))
                End Sub)
@@ -172,13 +169,13 @@ Public Class ProcessTests
                    Assert.Equal("True", scr.LabelEODFlag.Text)
                    Dim nextDay As Date = URServices.UtilitiesService.GetWeekDay(biz, 1, "False")
                    Assert.Equal(nextDay, CDate(scr.LblBizDate.Text))
-                   Assert.True(GridRows(scr.Grid_Data).Where(Function(r) CStr(r("RootScript")) = "EOD").All(Function(r) CStr(r("col_Message")) = "100% Completed"))
+                   Assert.True(Ui.Rows(scr.Grid_Data).Where(Function(r) CStr(r("RootScript")) = "EOD").All(Function(r) CStr(r("col_Message")) = "100% Completed"))
                    scr.CmbProcessType.SelectedIndex = 0
                    scr.BtnStart.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Start Of Day Completed"))
                    Assert.Equal("False", scr.LabelEODFlag.Text)
                    Assert.Equal(nextDay, CDate(scr.LblBizDate.Text))
-                   Assert.True(GridRows(scr.Grid_Data).All(Function(r) CStr(r("col_Message")) = "100% Completed"))
+                   Assert.True(Ui.Rows(scr.Grid_Data).All(Function(r) CStr(r("col_Message")) = "100% Completed"))
                End Sub)
     End Sub
 
@@ -197,7 +194,7 @@ Public Class ProcessTests
                    End If
                    Dim close As Date = scr.dtEndOfMonth.Properties.MinValue
                    scr.dtEndOfMonth.EditValue = close
-                   Assert.NotEmpty(GridRows(scr.Grid_Data))
+                   Assert.NotEmpty(Ui.Rows(scr.Grid_Data))
                    scr.BtnStart.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Month End Batch Process Completed"))
                    ' The screen reads the closing back as the last month close.
@@ -227,7 +224,7 @@ Public Class ProcessTests
                    scr.BtnProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
                    ' The 400 units out carry their average cost (0.50 a unit); the holding rolls to 600.
-                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal(2, rows.Length)
                    Assert.Equal(-200D, CDec(rows(1)("TransCost")))
                    Assert.Equal(600D, CDec(rows(1)("CumUnits")))
@@ -258,7 +255,7 @@ Public Class ProcessTests
                    Assert.Equal("This value is not valid", refusal)
                    scr.TxtSearch.Text = "P14"
                    scr.BtnSearch.PerformClick()
-                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal("Reinvest", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("DistMethod"))
                    Assert.Equal("Payout", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("DistMethod"))
                End Sub)
@@ -317,18 +314,18 @@ Public Class ProcessTests
                    scr.dtpValDate.EditValue = ValDate
                    scr.BtnGenerate.PerformClick()
                    scr.BtnCancel.PerformClick()
-                   Assert.Equal({"C", "C", "C"}, GridRows(scr.Grid_Data).Select(Function(r) CStr(r("UploadFlag"))).ToArray())
+                   Assert.Equal({"C", "C", "C"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("UploadFlag"))).ToArray())
                    scr.BtnGenerate.PerformClick()
                    scr.BtnSaveProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
-                   Dim done As DataRow() = GridRows(scr.Grid_Data).Where(Function(r) CStr(r("UploadFlag")) = "Y").ToArray()
+                   Dim done As DataRow() = Ui.Rows(scr.Grid_Data).Where(Function(r) CStr(r("UploadFlag")) = "Y").ToArray()
                    Assert.Equal(3, done.Length)
                    ' 20% of the 0.10 a unit paid above the HWM comes back as units at 1.50; 20% of the 0.20 gained below it is redeemed.
                    Assert.Equal(16.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("EqualCreditUnit")))
                    Assert.Equal(26.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A3")("ContRedeemUnit")))
                    Assert.Equal(100D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("PerfFeePayableAmt")))
                    scr.BtnReverse.PerformClick()
-                   Assert.Equal(3, GridRows(scr.Grid_Data).Count(Function(r) CStr(r("UploadFlag")) = "R"))
+                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("UploadFlag")) = "R"))
                End Sub)
     End Sub
 
@@ -349,13 +346,13 @@ Public Class ProcessTests
                    scr.dtpEndDate.EditValue = ValDate
                    scr.CmbFundUniverse.Text = "P14U"
                    scr.BtnRefresh.PerformClick()
-                   Dim rows As DataRow() = GridRows(scr.Grid_Data)
+                   Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal({1300D, 0D}, rows.Select(Function(r) CDec(r("CRUnits"))).ToArray())
                    Assert.Equal({0D, -200D}, rows.Select(Function(r) CDec(r("CNUnits"))).ToArray())
                    Assert.True(rows.All(Function(r) IsDBNull(r("UploadDate"))))
                    scr.BtnUpload.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("2 record(s) uploaded to OnePortfolio."))
-                   Assert.True(GridRows(scr.Grid_Data).All(Function(r) Not IsDBNull(r("UploadDate"))))
+                   Assert.True(Ui.Rows(scr.Grid_Data).All(Function(r) Not IsDBNull(r("UploadDate"))))
                End Sub)
     End Sub
 

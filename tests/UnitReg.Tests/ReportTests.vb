@@ -7,27 +7,13 @@ Imports Xunit
 Public Class ReportTests
 
     ''' <summary>The texts of a grid column, row by row.</summary>
-    Private Shared Function Column(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
-        Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, field))).ToList()
-    End Function
 
     ''' <summary>Double-clicks a grid on the row whose field holds value.</summary>
     Private Shared Sub DoubleClickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal value As String)
-        view.FocusedRowHandle = Column(view, field).IndexOf(value)
+        view.FocusedRowHandle = Values(view, field).IndexOf(value)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs a dialog's clicks after its modal handler returns, so the message boxes they open are answered.</summary>
-    Private Shared Sub Later(ByVal f As Form, ByVal action As Action)
-        f.BeginInvoke(New MethodInvoker(Sub()
-                                            Try
-                                                action()
-                                            Catch ex As Exception
-                                                Ui.Messages.Add("failed: " & ex.ToString())
-                                                f.Close()
-                                            End Try
-                                        End Sub))
-    End Sub
 
     ''' <summary>The shared report folder (GlobalCalsavo's report path as the program loads it) and the user's own folder.</summary>
     Private Shared ReadOnly ShareFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "r15share") & "/"
@@ -111,7 +97,7 @@ Public Class ReportTests
                    Assert.Contains("Please Enter the necessary information.", Ui.Messages)
                    Assert.Contains("R15 Statement Saved.", Ui.Messages)
                    Assert.Contains("R15 Holdings Saved.", Ui.Messages)
-                   Dim ids = Column(screen.GridView1, "qRepID")
+                   Dim ids = Values(screen.GridView1, "qRepID")
                    Dim row = screen.GridView1.GetDataRow(ids.IndexOf("R15CR1"))
                    Assert.Equal("Crystal Report", row("qRepGrp"))
                    Assert.Equal("R15Statement.rpt", row("RptPath"))
@@ -124,7 +110,7 @@ Public Class ReportTests
     Private Shared Sub EnsureReports()
         Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
         MakeReportFiles()
-        Dim ids = Column(screen.GridView1, "qRepID")
+        Dim ids = Values(screen.GridView1, "qRepID")
         If Not ids.Contains("R15CR1") Then
             DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"))
             screen.BtnNew.PerformClick()
@@ -142,8 +128,8 @@ Public Class ReportTests
                    Ui.Reset()
                    EnsureReports()
                    Dim screen = TheProgram.Open(Of UcReportCrystalReport)(TheProgram.Main().BBICrystalReport)
-                   Assert.Contains("R15CR1", Column(screen.GridView, "qRepID"))
-                   Assert.DoesNotContain("R15XL1", Column(screen.GridView, "qRepID"))
+                   Assert.Contains("R15CR1", Values(screen.GridView, "qRepID"))
+                   Assert.DoesNotContain("R15XL1", Values(screen.GridView, "qRepID"))
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormParameter)
                                     For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
@@ -170,7 +156,7 @@ Public Class ReportTests
                    Dim local As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "OneRegistryReport", "R15Holdings.xlsx")
                    If IO.File.Exists(local) Then IO.File.Delete(local)
                    Dim screen = TheProgram.Open(Of UcReportExcelReport)(TheProgram.Main().BBIExcelReport)
-                   Assert.Contains("R15XL1", Column(screen.GridView, "qRepID"))
+                   Assert.Contains("R15XL1", Values(screen.GridView, "qRepID"))
                    DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15XL1")
                    Dim log = screen.ListBoxActionLog.Items.Cast(Of Object)().Select(Function(o) Convert.ToString(o)).ToList()
                    Assert.Contains(log, Function(l) l.StartsWith("R15Holdings.xlsx downloaded to"))
@@ -234,17 +220,17 @@ Public Class ReportTests
                    screen.TxtReportType.Text = "R15 Statement"
                    screen.CmbStatus.Text = "Pending"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"R15C1A", "R15C2A"}, Column(screen.GridView1, "qAccountCode").OrderBy(Function(a) a).ToArray())
+                   Assert.Equal({"R15C1A", "R15C2A"}, Values(screen.GridView1, "qAccountCode").OrderBy(Function(a) a).ToArray())
                    screen.TxtAccount.Text = "R15C2A"
                    screen.BtnRefreshStatus.PerformClick()
                    Assert.Equal(0, screen.GridView1.RowCount)
                    screen.CmbStatus.Text = "ALL"
                    screen.TxtAccount.Text = "ALL"
                    screen.BtnSearch.PerformClick()
-                   Dim statuses = Column(screen.GridView1, "Status")
+                   Dim statuses = Values(screen.GridView1, "Status")
                    Assert.Equal(2, statuses.Count)
-                   Assert.Equal("Pending", statuses(Column(screen.GridView1, "qAccountCode").IndexOf("R15C1A")))
-                   Assert.NotEqual("Pending", statuses(Column(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
+                   Assert.Equal("Pending", statuses(Values(screen.GridView1, "qAccountCode").IndexOf("R15C1A")))
+                   Assert.NotEqual("Pending", statuses(Values(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
                End Sub)
     End Sub
 
@@ -271,7 +257,7 @@ Public Class ReportTests
                        screen.BtnNew.PerformClick()
                    Next
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
-                   Dim subjects = Column(screen.GridView1, "EmailSubject")
+                   Dim subjects = Values(screen.GridView1, "EmailSubject")
                    Assert.Contains("R15 Statement {ReportName}", subjects)
                    Assert.Contains("R15 Notice {Date}", subjects)
                    Dim row = screen.GridView1.GetDataRow(subjects.IndexOf("R15 Notice {Date}"))

@@ -6,13 +6,6 @@ Imports UnitReg
 
 Public Class SecurityTests
 
-    Private Shared Function GridValues(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
-        Dim l As New List(Of String)
-        For i As Integer = 0 To view.RowCount - 1
-            l.Add(Convert.ToString(view.GetRowCellValue(i, field)))
-        Next
-        Return l
-    End Function
 
     Private Shared Sub NewPermission(ByVal screen As UcHomeCALSAVOPermission, ByVal control As String, ByVal winform As String, ByVal value As String)
         Ui.WhenModal(Sub(f)
@@ -85,8 +78,8 @@ Public Class SecurityTests
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    screen.TxtSearch.Text = "U16Perm"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"U16PermA", "U16PermB"}, GridValues(screen.GridView1, "qControlName").OrderBy(Function(s) s).ToArray())
-                   Assert.Contains("FormU16", GridValues(screen.GridView1, "Winform"))
+                   Assert.Equal({"U16PermA", "U16PermB"}, Values(screen.GridView1, "qControlName").OrderBy(Function(s) s).ToArray())
+                   Assert.Contains("FormU16", Values(screen.GridView1, "Winform"))
                End Sub)
     End Sub
 
@@ -111,9 +104,9 @@ Public Class SecurityTests
                    NewRole(screen, "U16R2")
                    screen.TxtSearch.Text = "U16R"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"U16R1", "U16R2"}, GridValues(screen.GridView1, "qRole").OrderBy(Function(s) s).ToArray())
+                   Assert.Equal({"U16R1", "U16R2"}, Values(screen.GridView1, "qRole").OrderBy(Function(s) s).ToArray())
                    ' The edit dialog shows the permission the role was given ticked.
-                   screen.GridView1.FocusedRowHandle = GridValues(screen.GridView1, "qRole").IndexOf("U16R1")
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qRole").IndexOf("U16R1")
                    Dim ticked As New List(Of String)
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVORoleManagement)
@@ -148,9 +141,9 @@ Public Class SecurityTests
                    NewUser(screen, "U16M2", "secret2")
                    screen.TxtSearch.Text = "U16M"
                    screen.BtnSearch.PerformClick()
-                   Assert.Equal({"U16M1", "U16M2"}, GridValues(screen.GridView1, "qUserID").OrderBy(Function(s) s).ToArray())
+                   Assert.Equal({"U16M1", "U16M2"}, Values(screen.GridView1, "qUserID").OrderBy(Function(s) s).ToArray())
                    ' Reset Password in the edit dialog gives the user a new password, shown once.
-                   screen.GridView1.FocusedRowHandle = GridValues(screen.GridView1, "qUserID").IndexOf("U16M1")
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qUserID").IndexOf("U16M1")
                    Dim roles As New List(Of String)
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVOUserManagement)
@@ -179,7 +172,7 @@ Public Class SecurityTests
                    Dim roles = TheProgram.Open(Of UcHomeCALSAVORoleManagement)(main.BBIRole)
                    roles.TxtSearch.Text = "ADMIN"
                    roles.BtnSearch.PerformClick()
-                   roles.GridView1.FocusedRowHandle = GridValues(roles.GridView1, "qRole").IndexOf("ADMIN")
+                   roles.GridView1.FocusedRowHandle = Values(roles.GridView1, "qRole").IndexOf("ADMIN")
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVORoleManagement)
                                     d.TxtDesc.Text = "Administrator"
@@ -252,11 +245,11 @@ Public Class SecurityTests
                    Dim before As New List(Of String), after As New List(Of String)
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormUserSessionManagement)
-                                    before.AddRange(GridValues(d.GridUserSession, "U_ID"))
+                                    before.AddRange(Values(d.GridUserSession, "U_ID"))
                                     d.GridUserSession.FocusedRowHandle = before.IndexOf("U16US")
                                     Ui.Answer(DialogResult.Yes)
                                     d.btnRemoveSession.PerformClick()
-                                    after.AddRange(GridValues(d.GridUserSession, "U_ID"))
+                                    after.AddRange(Values(d.GridUserSession, "U_ID"))
                                     d.Close()
                                 End Sub)
                    main.BBIUserSessionManagement.PerformClick()

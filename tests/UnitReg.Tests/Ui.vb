@@ -134,6 +134,36 @@ Public Module Ui
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Runs the action from the dialog's own loop, so the message boxes it opens are answered too; a
+    ''' step that throws is recorded in Messages ("test step failed: ...") and closes the dialog.
+    ''' </summary>
+    Public Sub Later(ByVal f As Form, ByVal action As Action)
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                Messages.Add("test step failed: " & ex.ToString())
+                                                If Not f.IsDisposed Then f.Close()
+                                            End Try
+                                        End Sub))
+    End Sub
+
+    ''' <summary>The rows a grid shows (the rows of the DataTable bound to it).</summary>
+    Public Function Rows(ByVal grid As DevExpress.XtraGrid.GridControl) As DataRow()
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    ''' <summary>True when a row of the grid holds the value in the column.</summary>
+    Public Function Has(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal col As String, ByVal value As Object) As Boolean
+        Return Rows(grid).Any(Function(r) r(col).ToString() = value.ToString())
+    End Function
+
+    ''' <summary>The values of a field in the rows of a grid view, in the order shown.</summary>
+    Public Function Values(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
+        Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, field))).ToList()
+    End Function
+
     ''' <summary>The first control of type T below the parent (the tab page a screen opened on, ...).</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control) As T
         For Each c As Control In parent.Controls
