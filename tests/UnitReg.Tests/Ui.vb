@@ -38,8 +38,25 @@ Public Module Ui
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        If uiThread Is Nothing AndAlso Generation = 0 Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopUiThread
         uiThread = t
         Generation += 1
+    End Sub
+
+    ''' <summary>
+    ''' Ends the UI thread before the test domain unloads: Mono aborts a thread that is painting a
+    ''' window and then times out finalizing the domain, and the runner fails. The windows are
+    ''' disposed (not closed, which would ask to log out) and the message loop ends.
+    ''' </summary>
+    Private Sub StopUiThread(ByVal sender As Object, ByVal e As EventArgs)
+        If uiThread Is Nothing OrElse Not uiThread.IsAlive Then Return
+        host.BeginInvoke(New MethodInvoker(Sub()
+                                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   f.Dispose()
+                                               Next
+                                               Application.ExitThread()
+                                           End Sub))
+        uiThread.Join(10000)
     End Sub
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is rethrown.</summary>
