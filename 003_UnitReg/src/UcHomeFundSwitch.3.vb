@@ -76,6 +76,15 @@ Partial Public Class UcHomeFundSwitch
 
             Dim dt As New RS_TransactionService.dsTransaction.SwitchPadWrkDataTable
             Dim dr As DataRow = dt.NewRow
+            If LblSwitchID.Text <> "" Then
+                ' A pad reopened from the grid is saved again under its ID while it waits for approval.
+                dt = URServices.TransactionService.GetSwitchpadbySwitchID(LblSwitchID.Text)
+                dr = dt.Rows(0)
+                If dr("status").ToString <> "N" Then
+                    MessageBox.Show("Switch " & LblSwitchID.Text & " is no longer pending and cannot be changed.", "Fund Switch", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
+            End If
             dr("qSwitchID") = LblSwitchID.Text
             dr("qAccountCode") = CmbAccCode.Text
             dr("qAgentCode") = CmbAgentCode.Text
@@ -101,11 +110,37 @@ Partial Public Class UcHomeFundSwitch
             dr("BreachDesc") = If(iBreachFlag = 1, sBreachDesc, "")
             dr("LastKeyInBy") = SecurityManager.CurrentUser.qUserID
             dr("LastKeyInDate") = Now
-            dt.Rows.Add(dr)
+            If dr.RowState = DataRowState.Detached Then dt.Rows.Add(dr)
             URServices.TransactionService.UpdateSwitchPadwrk(dt)
             MessageBox.Show("Fund switch saved.", "Fund Switch", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ResetEntry()
             LoadGrid()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads the pad double-clicked into the entry. Its ID is set first, so the units available
+    ''' leave out what this pad already takes.
+    ''' </summary>
+    Private Sub GridViewFundSwitch_DoubleClick(sender As Object, e As EventArgs) Handles GridViewFundSwitch.DoubleClick
+        Try
+            If GridViewFundSwitch.FocusedRowHandle < 0 Then Exit Sub
+            Dim dt As RS_TransactionService.dsTransaction.SwitchPadWrkDataTable = URServices.TransactionService.GetSwitchpadbySwitchID(GridViewFundSwitch.GetRowCellValue(GridViewFundSwitch.FocusedRowHandle, "qSwitchID"))
+            If dt.Rows.Count = 0 Then Exit Sub
+            Dim dr As DataRow = dt.Rows(0)
+            LblSwitchID.Text = dr("qSwitchID")
+            dtpValueDate.EditValue = dr("ValueDate") : dtpValueDateTo.EditValue = dr("ValueDateTo")
+            CmbAccCode.EditValue = dr("qAccountCode") : CmbAgentCode.EditValue = dr("qAgentCode")
+            cmbFundFrom.EditValue = dr("qFundFrom") : CmbFundTo.EditValue = dr("qFundTo")
+            dtpSettleDate.EditValue = dr("SettleDate") : dtpSettleDateTo.EditValue = dr("SettleDateTo")
+            dtpAccDateTo.EditValue = dr("AccDateTo")
+            ceSwitchAll.Checked = CBool(dr("FullSwitch"))
+            CalcEditUnitFrom.EditValue = dr("UnitFrom") : CalcEditValueFrom.EditValue = dr("ValueFrom") : CalcEditUnitTo.EditValue = dr("UnitTo")
+            CalcEditUpFrontChrg.EditValue = dr("UPFrCharAmt")
+            CalcEditSwitchFee.EditValue = dr("SwitchFee") : CalcEditSwitchFeeGST.EditValue = dr("SwitchFeeGST")
+            cmbTransMode.Text = dr("TransMode").ToString
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try

@@ -156,6 +156,16 @@ Public Class OrderTests
                    Assert.All(mine, Sub(r) Assert.StartsWith("SW", CStr(r("qSwitchID"))))
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("status"))))
                    Assert.Equal("Order Fund", CStr(mine(0)("FundFromName")))
+                   ' Reopened from the grid and saved again under its ID: changed, not added.
+                   Dim id As String = CStr(mine(1)("qSwitchID"))
+                   DoubleClickRow(scr.GridControlFundSwitch, scr.GridViewFundSwitch, "qSwitchID", id)
+                   Assert.Equal(id, scr.LblSwitchID.Text)
+                   Assert.Equal("O13A2", scr.CmbAccCode.Text)
+                   scr.CalcEditUnitFrom.EditValue = 50D
+                   scr.BtnSave.PerformClick()
+                   mine = Ui.Rows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
+                   Assert.Equal({100D, 50D}, mine.Select(Function(r) CDec(r("UnitFrom"))).ToArray())
+                   Assert.Equal(id, CStr(mine(1)("qSwitchID")))
                End Sub)
     End Sub
 

@@ -6,15 +6,6 @@ Imports Xunit
 ''' <summary>Reports and e-mail (issue 15): e-mail settings, report definitions, Crystal and Excel reports, e-mail log.</summary>
 Public Class ReportTests
 
-    ''' <summary>The texts of a grid column, row by row.</summary>
-
-    ''' <summary>Double-clicks a grid on the row whose field holds value.</summary>
-    Private Shared Sub DoubleClickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal value As String)
-        view.FocusedRowHandle = Values(view, field).IndexOf(value)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
-    End Sub
-
-
     ''' <summary>The shared report folder (GlobalCalsavo's report path as the program loads it) and the user's own folder.</summary>
     Private Shared ReadOnly ShareFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "r15share") & "/"
     Private Shared ReadOnly UserFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "r15user")

@@ -181,6 +181,12 @@ Public Module Ui
         Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, field))).ToList()
     End Function
 
+    ''' <summary>Double-clicks a grid (the table inside it, as the mouse does) on the row whose field holds value.</summary>
+    Public Sub DoubleClickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal value As String)
+        view.FocusedRowHandle = Values(view, field).IndexOf(value)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Find(Of DataGridView)(grid), New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>The first control of type T below the parent (the tab page a screen opened on, ...).</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control) As T
         For Each c As Control In parent.Controls
