@@ -23,21 +23,37 @@ Partial Public Module TransactionOps
             c.Str("v_sStatus"), CDate(c.Arg("v_sAccDate")))
     End Function
 
-    ''' <summary>The unit transactions of an account, fund and agent ("%%": all), in the order they were booked.</summary>
+    ''' <summary>The unit transactions of an account, fund and agent ("%%": all), in the order they were booked (fields left empty: blank).</summary>
     Public Function GetTrnsByFundAccountAgent(ByVal c As OpCall) As Object
-        Return Store.Fill(CType(c.NewResult(), DataTable), "qAccountCode LIKE @p0 AND qFundCode LIKE @p1 AND IFNULL(qAgentCode, '') LIKE @p2 ORDER BY qAccountCode, qFundCode, AccDate, ValueDate, qTranID",
-                          c.Str("v_sAccount"), c.Str("v_sFund"), c.Str("v_sAgent"))
+        Return QueryFull(c, "SELECT * FROM UnitTrn WHERE qAccountCode LIKE @p0 AND qFundCode LIKE @p1 AND IFNULL(qAgentCode, '') LIKE @p2 ORDER BY qAccountCode, qFundCode, AccDate, ValueDate, qTranID",
+                         c.Str("v_sAccount"), c.Str("v_sFund"), c.Str("v_sAgent"))
     End Function
 
-    ''' <summary>Units held in a fund at a date by the accounts whose distribution method is like v_sDistMethod ("%%": all; "R": reinvest).</summary>
+    ''' <summary>
+    ''' The accounts holding a fund at a date whose distribution method is like v_sDistMethod ("%%":
+    ''' all; "R": reinvest): their units, method and withholding tax flag (their category's DistWTHTaxFlag).
+    ''' </summary>
+    Friend Function DistHolders(ByVal dt As DataTable, ByVal fund As String, ByVal at As Date, ByVal method As String) As DataTable
+        Return Store.Query(dt, "SELECT T.qFundCode, T.qAccountCode, A.OriAccCode, A.AccountName, MAX(T.qAgentCode) AS qAgentCode, SUM(T.TranUnits) AS Units, " &
+            "IFNULL(M.DistMethod, '') AS DistMethod, IFNULL(C.DistWTHTaxFlag, 0) AS DistWTHTaxFlag FROM UnitTrn T " &
+            "LEFT JOIN AccountCalsavo A ON A.qAccountCode = T.qAccountCode LEFT JOIN AccountCATCalsavo C ON C.AccountCAT = A.AccountCAT " &
+            "LEFT JOIN IncomeDistMethodCalsavo M ON M.qAccountCode = T.qAccountCode AND M.qFundCode = T.qFundCode " &
+            "WHERE T.qFundCode = @p0 COLLATE NOCASE AND date(T.ValueDate) <= date(@p1) AND IFNULL(T.ReversalFlag, 0) = 0" &
+            If(method = "%%" OrElse method = "", "", " AND M.DistMethod LIKE @p2 || '%'") &
+            " GROUP BY T.qAccountCode HAVING SUM(T.TranUnits) > 0 ORDER BY T.qAccountCode", {fund, at, method}, True)
+    End Function
+
+    ''' <summary>Units held in a fund at a date by the accounts of a distribution method (DistHolders), and those of them bearing withholding tax.</summary>
     Public Function GetIncomeDistUnitbyFund(ByVal c As OpCall) As Object
-        Dim method As String = c.Str("v_sDistMethod")
-        Dim v As Object = Store.Scalar("SELECT IFNULL(SUM(T.TranUnits), 0) FROM UnitTrn T WHERE T.qFundCode = @p0 COLLATE NOCASE AND date(T.ValueDate) <= date(@p1) " &
-            "AND IFNULL(T.ReversalFlag, 0) = 0" & If(method = "%%" OrElse method = "", "", " AND T.qAccountCode IN (SELECT qAccountCode FROM IncomeDistMethodCalsavo " &
-            "WHERE qFundCode = T.qFundCode AND DistMethod LIKE @p2 || '%')"), c.Str("v_sFund"), CDate(c.Arg("v_dtExDate")), method)
-        c.SetOut("r_DistUnit", CDbl(v))
-        c.SetOut("r_DistWTHUnit", 0.0)
+        Dim holders As DataTable = DistHolders(New DataTable(), c.Str("v_sFund"), CDate(c.Arg("v_dtExDate")), c.Str("v_sDistMethod"))
+        c.SetOut("r_DistUnit", holders.Rows.Cast(Of DataRow)().Sum(Function(r) CDbl(r("Units"))))
+        c.SetOut("r_DistWTHUnit", holders.Rows.Cast(Of DataRow)().Where(Function(r) CBool(r("DistWTHTaxFlag"))).Sum(Function(r) CDbl(r("Units"))))
         Return Nothing
+    End Function
+
+    ''' <summary>The holdings an event distributes on (FormIncomeDistCumUnits): DistHolders per account.</summary>
+    Public Function GetDistUnitByFundAccDetails(ByVal c As OpCall) As Object
+        Return DistHolders(CType(c.NewResult(), DataTable), c.Str("v_sFundCode"), CDate(c.Arg("v_dtDate")), c.Str("v_sDistMethod"))
     End Function
 
     ''' <summary>Takes back a generated event: its distribution transactions go and the event is declared (N) again.</summary>
@@ -356,10 +372,7 @@ Partial Public Module ProcessingOps
             End If
             Dim e As DataRow = ev.Rows(0)
             Dim fund As String = CStr(e("qFundCode"))
-            Dim holders As DataTable = Store.Query(New DataTable(), "SELECT T.qAccountCode, MAX(T.qAgentCode) AS qAgentCode, SUM(T.TranUnits) AS Units, " &
-                "(SELECT DistMethod FROM IncomeDistMethodCalsavo M WHERE M.qAccountCode = T.qAccountCode AND M.qFundCode = T.qFundCode) AS DistMethod " &
-                "FROM UnitTrn T WHERE T.qFundCode = @p0 AND date(T.ValueDate) <= date(@p1) AND IFNULL(T.ReversalFlag, 0) = 0 " &
-                "GROUP BY T.qAccountCode HAVING SUM(T.TranUnits) > 0", fund, CDate(e("EntitlementDate")))
+            Dim holders As DataTable = TransactionOps.DistHolders(New DataTable(), fund, CDate(e("EntitlementDate")), "%%")
             Dim perUnit As Double = Num(e("DistributionPerUnit")), price As Double = Num(e("NewUnitPrice"))
             Dim total As Double
             For Each h As DataRow In holders.Rows

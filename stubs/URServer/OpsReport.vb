@@ -2,7 +2,7 @@
 ' e-mail screens (issue 15). Report files sent by FormWizard (UploadFile) are kept in the data
 ' folder under files/<FileOption>, where UcReportExcelReport downloads them (DownloadFile). Mail is
 ' not sent out: SendMailListWithGenerateCrystalReport records each mail it would send to the SMTP
-' server of the stored e-mail setting in _EmailNotification (Status Pending); Email_RefreshEmailStatus
+' server of the client's e-mail setting in _EmailNotification (Status Pending); Email_RefreshEmailStatus
 ' settles the pending ones (Sent, or Failed when the setting names no SMTP server).
 Imports System.IO
 Imports System.IO.Compression
@@ -71,11 +71,8 @@ Partial Public Module GeneralOps
         Return "<html><body><p>" & c.Str("emailBody") & "</p><p>" & c.Str("emailFooter") & "</p></body></html>"
     End Function
 
-    ''' <summary>Records one mail per client (Pending) for the SMTP server of the first e-mail setting.</summary>
+    ''' <summary>Records one mail per client (Pending) for the SMTP server of the e-mail setting the client names.</summary>
     Public Function SendMailListWithGenerateCrystalReport(ByVal c As OpCall) As Object
-        Dim setting As DataTable = Store.Query(New DataTable(), "SELECT EmailHost, EmailPort FROM _EmailSetting ORDER BY qEmailSettingID LIMIT 1")
-        Dim host As Object = If(setting.Rows.Count > 0, setting.Rows(0)("EmailHost"), Nothing)
-        Dim port As Object = If(setting.Rows.Count > 0, setting.Rows(0)("EmailPort"), Nothing)
         Dim extra As New List(Of String)
         For Each a As CalteNia.RS_GeneralService.FileUploadContent In If(CType(c.Arg("additionalAttachments"), CalteNia.RS_GeneralService.FileUploadContent()), {})
             extra.Add(a.fileName)
@@ -86,6 +83,9 @@ Partial Public Module GeneralOps
                 If p.key.ToLower().Contains("accountcode") Then account = p.Value
             Next
             If account Is Nothing Then account = CStr(Store.Scalar("SELECT qAccountCode FROM AccountCalsavo WHERE qClientCode = @p0 LIMIT 1", m.clientCode))
+            Dim setting As DataTable = Store.Query(New DataTable(), "SELECT S.EmailHost, S.EmailPort FROM _EmailSetting S JOIN ClientCalsavo C ON C.qEmailSettingID = S.qEmailSettingID WHERE C.qClientCode = @p0", m.clientCode)
+            Dim host As Object = If(setting.Rows.Count > 0, setting.Rows(0)("EmailHost"), Nothing)
+            Dim port As Object = If(setting.Rows.Count > 0, setting.Rows(0)("EmailPort"), Nothing)
             Dim attachments As New List(Of String) From {c.Str("reportName") & " - " & m.clientCode & ".pdf"}
             attachments.AddRange(extra)
             Store.Execute("INSERT INTO _EmailNotification (qAccountCode, qClientCode, ReportType, EmailTo, EmailCc, EmailSubject, EmailBody, Attachment, EmailHost, EmailPort, Status, SentDate, KeyInBy) " &

@@ -120,6 +120,12 @@ INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES ('2025-12-31 00:00:00'
 INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
 VALUES ('2025-12-31 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
        ('2025-12-31 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
+-- The Agent Listing test enters agents A10L1 (agency A10SAG) and A10L2 (agency A10LAG); their
+-- month-end accounts of a close the payment screen does not list, nothing owed.
+INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10LAG', 'A10 Listing Agency', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
+VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 0, 0, 30, 0, 30),
+       ('2025-11-30 00:00:00', 'A10L2', 2000, 2000, 60, 0, 0, 60, 0, 60);
 
 -- FormGlobalSetting shows the "OTHER" settings on the tabs of the GLOBAL categories.
 UPDATE _SettingCategory SET SC_Type = 'GLOBAL' WHERE SC_ID = 3 AND SC_Type = 'OTHER';
@@ -135,9 +141,18 @@ UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine I
 INSERT INTO AgentGroupCalsavo (qAgentGroupCode, Description) VALUES ('A10SG', 'A10 Seed Agent Group');
 
 -- Income distribution (Ops Process): the withholding tax settings UcHomeIncomeDistributionEvent reads
--- when it opens (none withheld; S_ST_ID 1 = text, 2 = numeric).
+-- when it opens (none withheld; S_ST_ID 1 = text, 2 = numeric) and the running number of the
+-- events it declares ("EVT").
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxRate', 'Withholding tax rate of distributions', 1, 2, '0');
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('DistWTHTaxFundType', 'Fund type whose distributions bear withholding tax', 1, 1, '');
+INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
+    ResetByYear, ResetByMth, KeyInDate, KeyInBy)
+VALUES ('EVT', 'Income Distribution Event', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
+-- Month end (Ops Process): a second end-of-month step (P14EomStep) before EomComplete, which
+-- moves one place on with the closing sequence the seed's completed closing stands at.
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('P14EomStep', 'EOM', 6);
+UPDATE ProcessSequenceCalsavo SET Sequence = 7 WHERE qScriptID = 'EomComplete' AND Sequence = 6;
+UPDATE GlobalCalsavo SET CurrCloseSequence = 7 WHERE CurrCloseSequence = 6;
 
 -- Transactions (OpsTransaction): running numbers of transfer pads (UCHomeUnitsTransferNew, "TRF")
 -- and transaction batches (UCHomeAssignBatchID, "BAT"); the batch reference of switch and
@@ -184,3 +199,7 @@ INSERT INTO _EmailSetting (qEmailSettingID, EmailFilePath, EmailLine1, EmailLine
     EmailSubject, EmailUser, EmailAddress, EmailPassword, EmailHost, EmailPort)
 VALUES ('R15ES', '', 'Dear client,', '', '', '', '{CompanyDetails}', '', '{ICNumber}', '{ReportName} {DateMonth}', '', 'r15@example.com', '', 'smtp.r15.test', 25);
 UPDATE ClientCalsavo SET qEmailSettingID = 'R15ES' WHERE qEmailSettingID IS NULL;
+-- The campaign test (K12) picks these codes in the campaign dialog's lookups.
+INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('K12CAT', 'K12 Seed Account CAT');
+INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description) VALUES ('K12AG', 'K12 Seed Agent Category');
+INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('K12', 'K12 Seed Fund Category');

@@ -94,11 +94,16 @@ Public Class AccountTests
                    TheProgram.Main()
                    Holdings()
                    Dim screen As UcClientView = TheProgram.Open(Of UcClientView)(TheProgram.Main().BBIClientView)
+                   Dim held As Func(Of String()) = Function() Values(screen.gvHoldings, "qFundCode").Select(Function(f, i) f & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Units")) & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Value"))).ToArray()
                    screen.CmbAccountCode.EditValue = "C11V2"
                    Assert.Equal("Holder Two/C11S2/C11SG", screen.TxtAccountName.Text & "/" & screen.TxtClient.Text & "/" & screen.TxtAgent.Text)
                    ' Held now: the December purchase and today's, not the reversed one.
-                   Assert.Equal({"C11F:40:48"}, Values(screen.gvHoldings, "qFundCode").Select(Function(f, i) f & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Units")) & ":" & CDec(screen.gvHoldings.GetRowCellValue(i, "Value"))).ToArray())
+                   Assert.Equal({"C11F:40:48"}, held())
                    Assert.Equal({"C11T3", "C11T4", "C11T5"}, Values(screen.gvTransactions, "qTranID"))
+                   ' The other account: its two purchases at the month-end price.
+                   screen.CmbAccountCode.EditValue = "C11V1"
+                   Assert.Equal({"C11F:150:180"}, held())
+                   Assert.Equal({"C11T1", "C11T2"}, Values(screen.gvTransactions, "qTranID"))
                End Sub)
     End Sub
 

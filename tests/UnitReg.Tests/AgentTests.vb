@@ -220,12 +220,26 @@ Public Class AgentTests
     Public Sub AgentListingShowsTheAgentsWithTheirAccounts()
         Ui.Run(Sub()
                    Ui.Reset()
+                   ' Two agents of two agencies entered; their month-end accounts are seeded (the month-end process writes them).
+                   Dim entry As UnitReg.UcHomeCALSAVOAgent = TheProgram.Open(Of UnitReg.UcHomeCALSAVOAgent)(TheProgram.Main().BBIAgent)
+                   For Each agent As String() In {New String() {"A10L1", "A10SAG"}, New String() {"A10L2", "A10LAG"}}
+                       OnModal(Of UnitReg.FormCALSAVOAgent)(Sub(d)
+                                        d.TxtCode.Text = agent(0)
+                                        d.TxtAgentName.Text = "Agent " & agent(0)
+                                        d.LoadCmb(d.CmbAgentCom)
+                                        d.CmbAgentCom.EditValue = "A10SC"
+                                        d.LoadCmb(d.CmbAgencyCode)
+                                        d.CmbAgencyCode.EditValue = agent(1)
+                                        d.CmbRank.SelectedIndex = 2
+                                        d.dtStartDate.EditValue = New Date(2026, 1, 2)
+                                        d.BtnSave.PerformClick()
+                                    End Sub)
+                       entry.BtnNew.PerformClick()
+                   Next
                    Dim uc As UnitReg.UcHomeAgentListing = TheProgram.Open(Of UnitReg.UcHomeAgentListing)(TheProgram.Main().BBIAgentListing)
-                   Dim agents As DataTable = CType(uc.GCAgentListing.DataSource, DataTable)
-                   Dim seed As DataRow = agents.Rows.Cast(Of DataRow)().First(Function(r) r("qAgentCode").ToString() = "A10S1")
-                   Assert.Equal("A10 Seed Agency", seed("AgencyName"))
-                   Dim hst As DataRow() = seed.GetChildRows("AgentAccHst")
-                   Assert.Equal(10000D, CDec(hst.Single()("SaleVolume")))
+                   Dim listed As String() = CType(uc.GCAgentListing.DataSource, DataTable).Select("qAgentCode LIKE 'A10L*'", "qAgentCode").
+                       Select(Function(a) a("qAgentCode").ToString() & ":" & a("AgencyName").ToString() & ":" & String.Join(",", a.GetChildRows("AgentAccHst").Select(Function(h) CDec(h("SaleVolume")).ToString("0")))).ToArray()
+                   Assert.Equal({"A10L1:A10 Seed Agency:1000", "A10L2:A10 Listing Agency:2000"}, listed)
                End Sub)
     End Sub
 

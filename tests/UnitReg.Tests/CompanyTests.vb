@@ -121,11 +121,12 @@ Public Class CompanyTests
                    For Each code As String In {"", "K12CMA", "K12CMB"}
                        InDialog(Of FormCALSAVOCampaign)(s.BtnNew, Sub(d)
                                                                       d.TxtCode.Text = code
-                                                                      d.CmbAccountCat.EditValue = "K12CAT"
+                                                                      For Each pick In {Tuple.Create(d.CmbAccountCat, "K12CAT"), Tuple.Create(d.CmbAgentCom, "K12AG"), Tuple.Create(d.CmbFundCom, "K12")}
+                                                                          d.LoadCmb(pick.Item1)
+                                                                          pick.Item1.EditValue = pick.Item2
+                                                                      Next
                                                                       d.dtStartDate.DateTime = #3/1/2026#
                                                                       d.dtEndDate.DateTime = #3/31/2026#
-                                                                      d.CmbAgentCom.EditValue = "K12AGC"
-                                                                      d.CmbFundCom.EditValue = "K12FDC"
                                                                       d.TxtUpfrontRate.Text = "0.05"
                                                                       d.TxtCommissionRate.Text = "0.02"
                                                                       d.BtnSave.PerformClick()
@@ -136,7 +137,8 @@ Public Class CompanyTests
                    s.TxtSearch.Text = "K12CM"
                    s.BtnSearch.PerformClick()
                    Assert.Equal({"K12CMA", "K12CMB"}, Listed(s.Grid_Data, "qCampaignCode"))
-                   Assert.Equal(#3/31/2026#, CDate(CType(s.Grid_Data.DataSource, DataTable).Rows(1)("EndDate")))
+                   Dim b As DataRow = CType(s.Grid_Data.DataSource, DataTable).Rows(1)
+                   Assert.Equal("2026-03-31/K12CAT/K12AG/K12", CDate(b("EndDate")).ToString("yyyy-MM-dd") & "/" & CStr(b("AccountCAT")) & "/" & CStr(b("qAgentComCategory")) & "/" & CStr(b("qFundComCategory")))
                End Sub)
     End Sub
 
@@ -231,7 +233,7 @@ Public Class CompanyTests
                                                                        If attr = "" Then refused = d.TxtAttribute.ErrorText
                                                                    End Sub)
                    Next
-                   Assert.False(String.IsNullOrEmpty(refused))
+                   Assert.Equal("This value is not valid", refused)
                    s.TxtSearch.Text = "K12A"
                    s.BtnSearch.PerformClick()
                    Assert.Equal({"K12AA", "K12AB"}, Listed(s.Grid_Data, "Attribute"))
@@ -365,7 +367,8 @@ Public Class CompanyTests
                        End Sub
                    edit("http://127.0.0.1/K12", True)
                    edit("", False)
-                   Assert.Equal({"|False", "http://127.0.0.1/K12|True"}, read)
+                   edit("", False)
+                   Assert.Equal({"|False", "http://127.0.0.1/K12|True", "|False"}, read)
                    Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("rror"))
                End Sub)
     End Sub

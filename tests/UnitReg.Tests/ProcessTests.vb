@@ -9,11 +9,11 @@ Public Class ProcessTests
 
     Private Shared ReadOnly ValDate As New Date(2025, 11, 14)
 
-    ''' <summary>Funds P14F1..P14F5 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
+    ''' <summary>Funds P14F1..P14F6 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
     Private Shared Sub StaticData()
         If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "P14F1", "") <> "" Then Return
         Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
-        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5"}
+        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5", "P14F6"}
             Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4, "PerfFeeRate", 20.0, "FundUniverse", If(f = "P14F5", "P14U", ""))
         Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
@@ -54,6 +54,15 @@ Public Class ProcessTests
         URServices.TransactionService.UpdateUnitTrn(trn)
     End Sub
 
+
+    ''' <summary>The unit transactions the Rolling screen lists for a fund and an account ("ALL": any).</summary>
+    Private Shared Function Transactions(ByVal fund As String, ByVal account As String) As DataRow()
+        Dim scr As UnitReg.UCHomeRollProcess = TheProgram.Open(Of UnitReg.UCHomeRollProcess)(TheProgram.Main().BBIRollingProcess)
+        scr.cmbFundCode.EditValue = fund
+        scr.cmbAccountCode.EditValue = account
+        scr.BtnRefresh.PerformClick()
+        Return Ui.Rows(scr.Grid_Data)
+    End Function
 
     <Fact>
     Public Sub BookingBooksTheOrdersOfAValueDateAtThatDatesPrice()
@@ -106,8 +115,8 @@ Public Class ProcessTests
                    Assert.Contains(scr.ListWarning.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14S3") AndAlso i.ToString().Contains("holds 0 units"))
                    Assert.Equal({"P14S3"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qSwitchID"))).Where(Function(id) id.StartsWith("P14S")).ToArray())
                    ' 400 units at 0.50 buy 100 units at 2.00; 200 units less a fee of 10 buy 45.
-                   Assert.Equal(100D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S1").Rows(0)("UnitTo")))
-                   Assert.Equal(45D, CDec(URServices.TransactionService.GetSwitchpadbySwitchID("P14S2").Rows(0)("UnitTo")))
+                   Dim units = Transactions("ALL", "P14A3").Where(Function(r) CStr(r("qTranID")).StartsWith("P14S")).Select(Function(r) CStr(r("qTranID")) & ":" & CDec(r("TranUnits")).ToString("0.##"))
+                   Assert.Equal({"P14S1-SO:-400", "P14S2-SO:-200", "P14S1-SI:100", "P14S2-SI:45"}.OrderBy(Function(x) x), units.OrderBy(Function(x) x))
                End Sub)
     End Sub
 
@@ -131,30 +140,15 @@ Public Class ProcessTests
                    ' The account that holds none of the fund is named; its pad stays listed.
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("P14T3") AndAlso m.Contains("holds 0 units"))
                    Assert.Equal({"P14T3"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("P14T")).ToArray())
-                   Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T1").Rows(0)("status"))
-                   Assert.Equal("U", URServices.TransactionService.GetTransferPadByTranID("P14T2").Rows(0)("status"))
+                   Dim units = Transactions("P14F3", "ALL").Where(Function(r) CStr(r("qTranID")).StartsWith("P14T")).Select(Function(r) CStr(r("qTranID")) & ":" & CStr(r("qAccountCode")) & ":" & CDec(r("TranUnits")).ToString("0.##"))
+                   Assert.Equal({"P14T1-TI:P14A2:100", "P14T1-TO:P14A1:-100", "P14T2-TI:P14A4:150", "P14T2-TO:P14A1:-150"}, units.OrderBy(Function(x) x))
                End Sub)
-    End Sub
-
-    ''' <summary>Batch scripts, as the process sequence screen saves them, when the root has none.</summary>
-    Private Shared Sub Scripts(ByVal root As String, ByVal ParamArray ids() As String)
-        Dim known = URServices.UtilitiesService.GetProcessSequecebyRootScript("SOD|EOD|EOM")
-        If known.Rows.Cast(Of DataRow)().Any(Function(r) CStr(r("RootScript")) = root) Then Return
-        Dim seq As Integer = If(root = "EOM", 0, known.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("RootScript")) <> "EOM").Select(Function(r) CInt(r("Sequence"))).DefaultIfEmpty(0).Max())
-        Dim dt As New RS_UtilitiesService.dsCommonCalsavo.ProcessSequenceCalsavoDataTable
-        For Each id As String In ids
-            seq += 1
-            Row(dt, "qScriptID", id, "RootScript", root, "Sequence", seq)
-        Next
-        URServices.UtilitiesService.UpdateProcessSequenceCalsavo(dt, root)
     End Sub
 
     <Fact>
     Public Sub BatchEndOfDayLocksAndRollsTheDateAndStartOfDayOpensIt()
         Ui.Run(Sub()
                    TheProgram.Main()
-                   Scripts("SOD", "P14SOD1")
-                   Scripts("EOD", "P14EOD1", "P14EOD2")
                    Dim biz As Date = URServices.UtilitiesService.GlobalData()(0).BizDate
                    Dim scr As UnitReg.UcHomeBatchProcess = TheProgram.Open(Of UnitReg.UcHomeBatchProcess)(TheProgram.Main().BBIBatchProcess)
                    Ui.Reset()
@@ -183,21 +177,20 @@ Public Class ProcessTests
     Public Sub MonthEndRunsTheEndOfMonthStepsAndRecordsTheClosing()
         Ui.Run(Sub()
                    TheProgram.Main()
-                   ' The seed's last closing is complete: its CurrCloseSequence is EomComplete's.
+                   ' The seed's last closing is complete (its CurrCloseSequence is EomComplete's); the day is open.
+                   UnitReg.UpdateCurrEODLock(False)
                    Dim scr As UnitReg.UcHomeMonthEndBatchProcess = TheProgram.Open(Of UnitReg.UcHomeMonthEndBatchProcess)(TheProgram.Main().BBIMonthEndProcess)
                    Ui.Reset()
                    ' Closing on the business date before its end of day is refused.
                    scr.dtEndOfMonth.EditValue = UnitReg.g_dtBizDate
-                   If Not UnitReg.g_EODLock Then
-                       scr.BtnStart.PerformClick()
-                       Assert.Contains(Ui.Messages, Function(m) m.Contains("End of Day not Complete!"))
-                   End If
+                   scr.BtnStart.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("End of Day not Complete!"))
                    Dim close As Date = scr.dtEndOfMonth.Properties.MinValue
                    scr.dtEndOfMonth.EditValue = close
-                   Assert.NotEmpty(Ui.Rows(scr.Grid_Data))
+                   Assert.Equal({"EomStart", "P14EomStep"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qScriptID"))))
                    scr.BtnStart.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Month End Batch Process Completed"))
-                   ' The screen reads the closing back as the last month close.
+                   ' The screen reads the closing back as the last month close (recorded once both steps ran).
                    Assert.Equal(close, CDate(scr.LblCloseDate.Text))
                End Sub)
     End Sub
@@ -262,38 +255,72 @@ Public Class ProcessTests
     End Sub
 
     <Fact>
-    Public Sub IncomeDistributionEventsAreListedGeneratedAndCancelled()
+    Public Sub IncomeDistributionEventsAreDeclaredGeneratedReversedAndCancelled()
         Ui.Run(Sub()
                    TheProgram.Main()
                    StaticData()
-                   Holding("P14H3", "P14A2", "P14F2", 800, 800)
+                   ' P14A1 reinvests its distributions of P14F6; P14A2 is paid out.
+                   Holding("P14H3", "P14A2", "P14F6", 800, 800)
+                   Holding("P14H4", "P14A1", "P14F6", 200, 200)
+                   Dim method As New dsTransaction.IncomeDistMethodCalsavoDataTable
+                   Row(method, "qAccountCode", "P14A1", "qFundCode", "P14F6", "DistMethod", "Reinvest")
+                   URServices.TransactionService.UpdateIncomeDisMethod(method)
                    Dim exDate As Date = ValDate.AddDays(1)
-                   Dim events As New dsTransaction.IncomeDistributionEventDataTable
-                   For Each id As String In {"P14E1", "P14E2"}
-                       Row(events, "qEventID", id, "qFundCode", "P14F2", "DistType", "I", "DistNo", 1, "EntitlementDate", ValDate, "ExDate", exDate, "PaymentDate", exDate,
-                           "ReInvestDate", exDate, "DistributionPerUnit", 0.1, "GrossDistPerUnit", 0.1, "NewUnitPrice", 1.0, "Status", "N", "FundCoID", "C001")
-                   Next
-                   URServices.TransactionService.UpdateIncomeDistEvent(events)
-
                    Dim scr As UnitReg.UcHomeIncomeDistributionEvent = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
+                   Ui.Reset()
+                   Dim refusal As String = Nothing
+                   Dim holdings As String() = Nothing
+                   For Each perUnit As Decimal In {0.1D, 0.2D}
+                       scr.chkNewEvent.Checked = True
+                       scr.cmbDistType.EditValue = "I"
+                       scr.dtpEntitlementDate.EditValue = ValDate
+                       scr.dtpExDate.EditValue = exDate
+                       scr.dtpPayDate.EditValue = exDate
+                       scr.dtpReInvestDate.EditValue = exDate
+                       scr.LoadCmb(scr.cmbFundCode, "P14F6")
+                       scr.cmbFundCode.EditValue = "P14F6"
+                       scr.calcNewUnitPrice.Value = 2D
+                       If refusal Is Nothing Then
+                           ' The holdings the event distributes on.
+                           scr.btnHolDetails.PerformClick()
+                           Dim details As UnitReg.FormIncomeDistCumUnits = Application.OpenForms.OfType(Of UnitReg.FormIncomeDistCumUnits)().Last()
+                           holdings = Ui.Rows(details.gcHolDetails).Select(Function(r) CStr(r("qAccountCode")) & ":" & CDec(r("Units")) & ":" & CStr(r("DistMethod"))).ToArray()
+                           details.Close()
+                           ' No distribution per unit: the zero net distribution is confirmed, the declaration refused beside the field.
+                           Ui.Answer(DialogResult.Yes)
+                           scr.btnSave.PerformClick()
+                           refusal = scr.DxValidationEvent.GetError(scr.calcDistPerUnit)
+                       End If
+                       scr.calcGDistPerUnnit.Value = perUnit
+                       scr.calcDistPerUnit.Value = perUnit
+                       scr.btnSave.PerformClick()
+                   Next
+                   Assert.Equal({"P14A1:200:Reinvest", "P14A2:800:"}, holdings)
+                   Assert.Equal("Distribution Per Unit Cannot be Zero", refusal)
+                   Dim ids As String() = Ui.Messages.Where(Function(m) m.StartsWith("New Income Distribution Event ID created: ")).Select(Function(m) m.Split(" "c).Last()).ToArray()
+                   Assert.Equal(2, ids.Length)
+
                    scr.xtcEvent.SelectedTabPage = scr.xtpGenEvent
                    scr.dtpGenExDate.EditValue = exDate
                    scr.btnList.PerformClick()
-                   Dim listed = Function() CType(scr.gcGenIncDist.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("qEventID")).StartsWith("P14E")).ToList()
-                   Assert.Equal(2, listed().Count)
-                   Ui.Reset()
-                   ' Nothing ticked: refused.
-                   scr.btnGenerate.PerformClick()
-                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select Event(s)."))
-                   listed().First(Function(r) CStr(r("qEventID")) = "P14E1")("Select") = True
+                   Dim listed = Function() Ui.Rows(scr.gcGenIncDist).Where(Function(r) ids.Contains(CStr(r("qEventID")))).ToList()
+                   Assert.Equal({"1", "2"}, listed().Select(Function(r) r("DistNo").ToString()))
+                   listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Select") = True
                    scr.btnGenerate.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done!"))
-                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains("P14E1:") AndAlso i.ToString().Contains("account(s) distributed"))
-                   listed().First(Function(r) CStr(r("qEventID")) = "P14E2")("Select") = True
+                   Assert.Equal("Y", listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Status"))
+                   ' 0.10 a unit: P14A1's 20.00 buys 10 units at 2.00 (RI), P14A2 is paid 80.00 (DV).
+                   Dim dist = Transactions("P14F6", "ALL").Where(Function(r) r("qEventID").ToString() = ids(0))
+                   Assert.Equal({"RI:P14A1:20:10", "DV:P14A2:80:0"}, dist.Select(Function(r) CStr(r("qTrnCode")) & ":" & CStr(r("qAccountCode")) & ":" & CDec(r("NetProceed")).ToString("0.##") & ":" & CDec(r("TranUnits")).ToString("0.##")))
+
+                   scr = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
+                   listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Select") = True
+                   scr.btnResetStatus.PerformClick()
+                   Assert.Contains(Ui.Messages, Function(m) m.Contains("Reversal Done!"))
+                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains(ids(0) & ": 2 distribution transaction(s) reversed"))
+                   listed().First(Function(r) CStr(r("qEventID")) = ids(1))("Select") = True
                    scr.btnCancel.PerformClick()
-                   Dim rows = listed()
-                   Assert.Equal("Y", rows.First(Function(r) CStr(r("qEventID")) = "P14E1")("Status"))
-                   Assert.Equal("C", rows.First(Function(r) CStr(r("qEventID")) = "P14E2")("Status"))
+                   Assert.Equal({"N", "C"}, listed().Select(Function(r) CStr(r("Status"))))
                End Sub)
     End Sub
 

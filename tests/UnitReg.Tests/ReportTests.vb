@@ -59,19 +59,20 @@ Public Class ReportTests
                      End Sub)
     End Sub
 
-    ''' <summary>Creates the report files: a Crystal template with two parameters and an Excel workbook.</summary>
+    ''' <summary>Creates the report files: a Crystal template with two parameters and two Excel workbooks.</summary>
     Private Shared Sub MakeReportFiles()
         IO.Directory.CreateDirectory(ShareFolder)
         IO.Directory.CreateDirectory(UserFolder)
         UnitReg.MdlGlobalVariable.g_CrystalReportPath = ShareFolder
         IO.File.WriteAllText(IO.Path.Combine(ShareFolder, "R15Statement.rpt"), "R15 statement of {?AccountCode} up to {?@dtEnd}" & vbLf & "{AccountCalsavo.qFundCode} {AccountCalsavo.Units}" & vbLf)
-        Dim grid As New DevExpress.XtraGrid.GridControl
-        Dim view As New DevExpress.XtraGrid.Views.Grid.GridView
-        grid.MainView = view
-        Dim data As New DataTable("R15")
-        data.Columns.Add("Fund") : data.Rows.Add("R15F1")
-        grid.DataSource = data
-        If Not IO.File.Exists(IO.Path.Combine(UserFolder, "R15Holdings.xlsx")) Then grid.ExportToXlsx(IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
+        For Each name In {"R15Holdings", "R15Balances"}
+            Dim grid As New DevExpress.XtraGrid.GridControl
+            grid.MainView = New DevExpress.XtraGrid.Views.Grid.GridView
+            Dim data As New DataTable(name)
+            data.Columns.Add("Fund") : data.Rows.Add(name)
+            grid.DataSource = data
+            If Not IO.File.Exists(IO.Path.Combine(UserFolder, name & ".xlsx")) Then grid.ExportToXlsx(IO.Path.Combine(UserFolder, name & ".xlsx"))
+        Next
     End Sub
 
     ' #14 Report CALSAVO and #42 Report Wizard
@@ -84,7 +85,8 @@ Public Class ReportTests
                    DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"), True)
                    screen.BtnNew.PerformClick()
                    DefineReport("R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
-                   screen.BtnNew.PerformClick()
+                   TheProgram.Main().BBIWizard.PerformClick()
+                   screen.BtnRefresh.PerformClick()
                    Assert.Contains("Please Enter the necessary information.", Ui.Messages)
                    Assert.Contains("R15 Statement Saved.", Ui.Messages)
                    Assert.Contains("R15 Holdings Saved.", Ui.Messages)
@@ -94,22 +96,56 @@ Public Class ReportTests
                    Assert.Equal("R15Statement.rpt", row("RptPath"))
                    Assert.Equal("AccountCode|@dtEnd", row("ArrParamName"))
                    Assert.Equal("Excel Report", screen.GridView1.GetDataRow(ids.IndexOf("R15XL1"))("qRepGrp"))
+                   ' Edit (double-click): the wizard opens on the definition; then Delete after confirmation.
+                   Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                    Dim d = CType(f, FormWizard)
+                                                    Assert.Equal("R15 Holdings", d.TxtRptDesc.Text)
+                                                    d.TxtRptDesc.Text = "R15 Holdings Monthly"
+                                                    d.BtnSave.PerformClick()
+                                                    d.Close()
+                                                End Sub))
+                   DoubleClickRow(screen.Grid_Data, screen.GridView1, "qRepID", "R15XL1")
+                   Assert.Equal("R15 Holdings Monthly", Values(screen.GridView1, "RepDesc")(Values(screen.GridView1, "qRepID").IndexOf("R15XL1")))
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qRepID").IndexOf("R15XL1")
+                   Ui.Answer(DialogResult.Yes)
+                   screen.BtnDelete.PerformClick()
+                   Assert.Contains("Confirm Delete R15XL1?", Ui.Messages)
+                   Assert.DoesNotContain("R15XL1", Values(screen.GridView1, "qRepID"))
+                   Assert.Contains("R15CR1", Values(screen.GridView1, "qRepID"))
                End Sub)
     End Sub
 
-    ''' <summary>The report definitions of ReportDefinitionsAreMadeInTheWizardAndListed, made the same way when missing.</summary>
+    ''' <summary>The report definitions of ReportDefinitionsAreMadeInTheWizardAndListed (and a second Excel report), made the same way when missing.</summary>
     Private Shared Sub EnsureReports()
         Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
         MakeReportFiles()
         Dim ids = Values(screen.GridView1, "qRepID")
-        If Not ids.Contains("R15CR1") Then
-            DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"))
+        Dim defs = {{"R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt")},
+                    {"R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx")},
+                    {"R15XL2", "R15 Balances", "Excel Report", IO.Path.Combine(UserFolder, "R15Balances.xlsx")}}
+        For i = 0 To defs.GetLength(0) - 1
+            If ids.Contains(defs(i, 0)) Then Continue For
+            DefineReport(defs(i, 0), defs(i, 1), defs(i, 2), defs(i, 3))
             screen.BtnNew.PerformClick()
-        End If
-        If Not ids.Contains("R15XL1") Then
-            DefineReport("R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
-            screen.BtnNew.PerformClick()
-        End If
+        Next
+    End Sub
+
+    ''' <summary>Types the Crystal report's parameters into the FormParameter that opens next and clicks OK.</summary>
+    Private Shared Sub AnswerParameters(ByVal account As String)
+        Ui.WhenModal(Sub(f)
+                         Dim d = CType(f, FormParameter)
+                         For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
+                             editor.Text = If(editor.Name = "AccountCode", account, "31-Jan-2026")
+                         Next
+                         Later(f, Sub() d.BtnOk.PerformClick())
+                     End Sub)
+    End Sub
+
+    ''' <summary>Sets the company setting that sends Crystal reports to the web viewer (empty: the local preview).</summary>
+    Private Shared Sub SetWebViewer(ByVal url As String)
+        Dim settings = CalteNia.URServices.SettingService.GetSettingBySettingType("GLOBAL")
+        settings.First(Function(r) r.S_Name = "WebUrlCrystalReportWebViewer").S_Value = url
+        CalteNia.URServices.SettingService.UpdateSetting(settings)
     End Sub
 
     ' #36 Crystal Report
@@ -118,16 +154,11 @@ Public Class ReportTests
         Ui.Run(Sub()
                    Ui.Reset()
                    EnsureReports()
+                   Ui.Reset()
                    Dim screen = TheProgram.Open(Of UcReportCrystalReport)(TheProgram.Main().BBICrystalReport)
                    Assert.Contains("R15CR1", Values(screen.GridView, "qRepID"))
                    Assert.DoesNotContain("R15XL1", Values(screen.GridView, "qRepID"))
-                   Ui.WhenModal(Sub(f)
-                                    Dim d = CType(f, FormParameter)
-                                    For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
-                                        editor.Text = If(editor.Name = "AccountCode", "R15A001", "31-Jan-2026")
-                                    Next
-                                    Later(f, Sub() d.BtnOk.PerformClick())
-                                End Sub)
+                   AnswerParameters("R15A001")
                    DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15CR1")
                    Ui.Pump(1500)
                    Dim preview = Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).First(Function(p) p IsNot Nothing)
@@ -135,6 +166,18 @@ Public Class ReportTests
                    preview.FindForm().Close()
                    Assert.Contains("R15 statement of R15A001 up to 31-Jan-2026", page)
                    Assert.Contains("URServer.db", page)
+                   ' With the web-viewer setting the report opens in FormCrystalReportWebViewer instead.
+                   SetWebViewer("http://127.0.0.1/r15viewer/")
+                   Try
+                       AnswerParameters("R15A002")
+                       DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15CR1")
+                       ' (Mono's WebBrowser has no engine here: the page it would post to cannot be read back.)
+                       Application.OpenForms.OfType(Of FormCrystalReportWebViewer)().Single().Close()
+                       Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) Ui.Find(Of UCRRReportPreview)(f) IsNot Nothing)
+                       Assert.Empty(Ui.Messages)
+                   Finally
+                       SetWebViewer("")
+                   End Try
                End Sub)
     End Sub
 
@@ -144,15 +187,31 @@ Public Class ReportTests
         Ui.Run(Sub()
                    Ui.Reset()
                    EnsureReports()
-                   Dim local As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "OneRegistryReport", "R15Holdings.xlsx")
+                   Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "OneRegistryReport")
+                   Dim local As String = IO.Path.Combine(folder, "R15Holdings.xlsx")
                    If IO.File.Exists(local) Then IO.File.Delete(local)
                    Dim screen = TheProgram.Open(Of UcReportExcelReport)(TheProgram.Main().BBIExcelReport)
                    Assert.Contains("R15XL1", Values(screen.GridView, "qRepID"))
+                   Assert.Contains("R15XL2", Values(screen.GridView, "qRepID"))
                    DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15XL1")
                    Dim log = screen.ListBoxActionLog.Items.Cast(Of Object)().Select(Function(o) Convert.ToString(o)).ToList()
                    Assert.Contains(log, Function(l) l.StartsWith("R15Holdings.xlsx downloaded to"))
                    Assert.Contains(log, Function(l) l.EndsWith("R15Holdings.xlsx file opened. "))
                    Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(UserFolder, "R15Holdings.xlsx")), IO.File.ReadAllBytes(local))
+                   ' Download All (after confirmation) fetches every permitted template again.
+                   For Each name In {"R15Holdings.xlsx", "R15Balances.xlsx"}
+                       If IO.File.Exists(IO.Path.Combine(folder, name)) Then IO.File.Delete(IO.Path.Combine(folder, name))
+                   Next
+                   ' (Under Mono the program's C:\xllAddin is the folder C:/xllAddin below the working folder.)
+                   Dim addins As String = IO.Path.Combine(Environment.CurrentDirectory, "C:", "xllAddin")
+                   If IO.Directory.Exists(addins) Then IO.Directory.Delete(addins, True)
+                   IO.Directory.CreateDirectory(addins)
+                   Ui.Answer(DialogResult.Yes)
+                   screen.btnDownloadAll.PerformClick()
+                   Assert.Equal("Download process complete!!!", Convert.ToString(screen.ListBoxActionLog.Items(screen.ListBoxActionLog.Items.Count - 1)))
+                   For Each name In {"R15Holdings.xlsx", "R15Balances.xlsx"}
+                       Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(UserFolder, name)), IO.File.ReadAllBytes(IO.Path.Combine(folder, name)))
+                   Next
                End Sub)
     End Sub
 
@@ -164,14 +223,14 @@ Public Class ReportTests
         Return r
     End Function
 
-    ''' <summary>Clients R15C1 and R15C2 (mailed automatically, with the seeded e-mail setting R15ES) and an account R15CnA each.</summary>
-    Private Shared Sub EnsureClients()
+    ''' <summary>Clients R15C1 and R15C2 (mailed automatically through the e-mail setting given) and an account R15CnA each.</summary>
+    Private Shared Sub EnsureClients(ByVal emailSettingId As String)
         If CalteNia.URServices.AccountingService.GetAccountbyAccountCode("R15C1A").Rows.Count > 0 Then Return
         Dim clients As New CalteNia.RS_AccountService.dsAccount.ClientCalsavoDataTable
         Dim accounts As New CalteNia.RS_AccountService.dsAccount.AccountCalsavoDataTable
         For Each code In {"R15C1", "R15C2"}
             Dim c As DataRow = clients.NewRow()
-            c("qClientCode") = code : c("Firstname") = "Ann" : c("Email") = code & "@example.com" : c("AutoEmail") = 1 : c("ClientStatus") = "A" : c("qEmailSettingID") = "R15ES"
+            c("qClientCode") = code : c("Firstname") = "Ann" : c("Email") = code & "@example.com" : c("AutoEmail") = 1 : c("ClientStatus") = "A" : c("qEmailSettingID") = emailSettingId
             clients.Rows.Add(Filled(c))
             Dim a As DataRow = accounts.NewRow()
             a("qAccountCode") = code & "A" : a("qClientCode") = code : a("AccountName") = "Ann " & code : a("qCompanyID") = "C001"
@@ -187,26 +246,35 @@ Public Class ReportTests
         Ui.Run(Sub()
                    Ui.Reset()
                    EnsureReports()
-                   EnsureClients()
+                   EnsureClients(EnsureEmailSetting())
                    Dim reports = TheProgram.Open(Of UcReportCrystalReport)(TheProgram.Main().BBICrystalReport)
+                   Dim previewed As Boolean = False
                    For Each acc In {"R15C1A", "R15C2A"}
-                       Ui.WhenModal(Sub(f)
-                                        Dim d = CType(f, FormParameter)
-                                        For Each editor As DevExpress.XtraEditors.BaseEdit In d.GetParamObj
-                                            editor.Text = If(editor.Name = "AccountCode", acc, "31-Jan-2026")
-                                        Next
-                                        Later(f, Sub() d.BtnOk.PerformClick())
-                                    End Sub)
+                       AnswerParameters(acc)
                        DoubleClickRow(reports.Grid_ReportTree, reports.GridView, "qRepID", "R15CR1")
                        Dim preview = Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).First(Function(p) p IsNot Nothing)
                        Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                        Dim d = CType(f, FormReportEmailDetails)
+                                                        If Not previewed Then
+                                                            ' Once: Download with no client checked is refused; the mail is previewed.
+                                                            d.cblClients.SetItemChecked(0, False)
+                                                            d.btnDownloadReport.PerformClick()
+                                                            d.cblClients.SetItemChecked(0, True)
+                                                            Ui.WhenModal(Sub(p) Later(p, Sub()
+                                                                                             previewed = TypeOf p Is FormEmailTemplateDisplay
+                                                                                             p.Close()
+                                                                                         End Sub))
+                                                            d.btnPreviewEmail.PerformClick()
+                                                        End If
                                                         Ui.Answer(DialogResult.Yes)
-                                                        CType(f, FormReportEmailDetails).BtnSend.PerformClick()
+                                                        d.BtnSend.PerformClick()
                                                     End Sub))
                        preview.BtnEmail.PerformClick()
                        preview.FindForm().Close()
                    Next
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Email(s) will be sent to 1 cilents.")).Count())
+                   Assert.Contains("Please check at least one clients to generate the report", Ui.Messages)
+                   Assert.True(previewed)
                    Dim screen = TheProgram.Open(Of UcEmailLog)(TheProgram.Main().BBIEmailActivityLog)
                    screen.TxtReportType.Text = "R15 Statement"
                    screen.CmbStatus.Text = "Pending"
@@ -221,9 +289,35 @@ Public Class ReportTests
                    Dim statuses = Values(screen.GridView1, "Status")
                    Assert.Equal(2, statuses.Count)
                    Assert.Equal("Pending", statuses(Values(screen.GridView1, "qAccountCode").IndexOf("R15C1A")))
-                   Assert.NotEqual("Pending", statuses(Values(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
+                   Assert.Equal("Sent", statuses(Values(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
+                   Assert.Equal("Delivered to mail.r15.test", Values(screen.GridView1, "StatusRemark")(Values(screen.GridView1, "qAccountCode").IndexOf("R15C2A")))
                End Sub)
     End Sub
+
+    ''' <summary>Saves an e-mail setting through New on the Email Setting screen.</summary>
+    Private Shared Sub SaveEmailSetting(ByVal screen As UcHomeCALSAVOEmailSetting, ByVal subject As String, ByVal host As String)
+        Ui.WhenModal(Sub(f)
+                         Dim d = CType(f, FormEmailSetting)
+                         d.TxtSubject.Text = subject
+                         d.TextLine1.Text = "Dear client,"
+                         d.TextLine5.Text = "{CompanyDetails}"
+                         d.TxtUser.Text = "r15mailer"
+                         d.TextEmailAddress.Text = "r15@example.com"
+                         d.TxtHost.Text = host
+                         d.TxtPort.Text = "587"
+                         d.ChkChangeEmailPassword.Checked = True
+                         d.TxtPassword.Text = "r15secret"
+                         Later(f, Sub() d.BtnSave.PerformClick())
+                     End Sub)
+        screen.BtnNew.PerformClick()
+    End Sub
+
+    ''' <summary>The ID of the setting "R15 Statement {ReportName}" of EmailSettingsAreSavedAndListed, saved the same way when missing.</summary>
+    Private Shared Function EnsureEmailSetting() As String
+        Dim screen = TheProgram.Open(Of UcHomeCALSAVOEmailSetting)(TheProgram.Main().BBIEmailSettingCalsavo)
+        If Not Values(screen.GridView1, "EmailSubject").Contains("R15 Statement {ReportName}") Then SaveEmailSetting(screen, "R15 Statement {ReportName}", "mail.r15.test")
+        Return Values(screen.GridView1, "qEmailSettingID")(Values(screen.GridView1, "EmailSubject").IndexOf("R15 Statement {ReportName}"))
+    End Function
 
     ' #71 Email Setting
     <Fact>
@@ -231,29 +325,29 @@ Public Class ReportTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim screen = TheProgram.Open(Of UcHomeCALSAVOEmailSetting)(TheProgram.Main().BBIEmailSettingCalsavo)
-                   For Each subject In {"R15 Statement {ReportName}", "R15 Notice {Date}"}
-                       Ui.WhenModal(Sub(f)
-                                        Dim d = CType(f, FormEmailSetting)
-                                        d.TxtSubject.Text = subject
-                                        d.TextLine1.Text = "Dear client,"
-                                        d.TextLine5.Text = "{CompanyDetails}"
-                                        d.TxtUser.Text = "r15mailer"
-                                        d.TextEmailAddress.Text = "r15@example.com"
-                                        d.TxtHost.Text = "smtp.r15.test"
-                                        d.TxtPort.Text = "587"
-                                        d.ChkChangeEmailPassword.Checked = True
-                                        d.TxtPassword.Text = "r15secret"
-                                        Later(f, Sub() d.BtnSave.PerformClick())
-                                    End Sub)
-                       screen.BtnNew.PerformClick()
-                   Next
+                   SaveEmailSetting(screen, "R15 Statement {ReportName}", "mail.r15.test")
+                   SaveEmailSetting(screen, "R15 Notice {Date}", "smtp.r15.test")
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    Dim subjects = Values(screen.GridView1, "EmailSubject")
                    Assert.Contains("R15 Statement {ReportName}", subjects)
-                   Assert.Contains("R15 Notice {Date}", subjects)
                    Dim row = screen.GridView1.GetDataRow(subjects.IndexOf("R15 Notice {Date}"))
                    Assert.Equal("smtp.r15.test", row("EmailHost"))
                    Assert.Equal("r15secret", DecryptString(row("EmailPassword"), "r15mailer"))
+                   ' Edit (double-click) changes the host; Delete after confirmation removes the setting.
+                   Dim id As String = row("qEmailSettingID")
+                   Ui.WhenModal(Sub(f)
+                                    Dim d = CType(f, FormEmailSetting)
+                                    d.TxtHost.Text = "smtp2.r15.test"
+                                    Later(f, Sub() d.BtnSave.PerformClick())
+                                End Sub)
+                   DoubleClickRow(screen.Grid_Data, screen.GridView1, "qEmailSettingID", id)
+                   Assert.Equal("smtp2.r15.test", Values(screen.GridView1, "EmailHost")(Values(screen.GridView1, "qEmailSettingID").IndexOf(id)))
+                   screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qEmailSettingID").IndexOf(id)
+                   Ui.Answer(DialogResult.Yes)
+                   screen.BtnDelete.PerformClick()
+                   Assert.Contains("Confirm Delete " & id & "?", Ui.Messages)
+                   Assert.DoesNotContain(id, Values(screen.GridView1, "qEmailSettingID"))
+                   Assert.Contains("R15 Statement {ReportName}", Values(screen.GridView1, "EmailSubject"))
                End Sub)
     End Sub
 

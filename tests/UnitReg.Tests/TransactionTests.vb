@@ -60,6 +60,7 @@ Public Class TransactionTests
     Public Sub EditAndReversalEditsReversesAndCancelsTransactions()
         Ui.Run(Sub()
                    TheProgram.Main()
+                   StaticData()
                    Purchase("T13R1", "T13A1", 100D)
                    Purchase("T13R2", "T13A1", 200D)
                    Purchase("T13R3", "T13A2", 50D)
@@ -86,11 +87,15 @@ Public Class TransactionTests
                    Ui.Answer(DialogResult.Yes)
                    scr.btnCancelTrn.PerformClick()
                    Assert.Contains("1 transaction(s) cancelled.", Ui.Messages)
-                   ' Read back: only T13R3 is left, with its edit; the opposite transactions are booked.
+                   ' Read back: only T13R3 is left, with its edit; the opposite transactions are booked (the
+                   ' screen lists unreversed ones only: the client view lists all of the account's).
                    Assert.Equal({"T13R3"}, Mine(scr.gcReversal, "TranID").Select(Function(r) CStr(r("TranID"))).ToArray())
                    Assert.Equal("T13 edited", CStr(Mine(scr.gcEdit, "qTranID").Single()("Remarks")))
-                   Assert.Equal(-100D, CDec(URServices.TransactionService.GetUnitTrnbyTrnID("T13R1R").Rows(0)("TranUnits")))
-                   Assert.Equal(-100D, CDec(URServices.TransactionService.GetUnitTrnbyTrnID("T13R2C").Rows(0)("GrossProceed")))
+                   Dim view As UnitReg.UcClientView = TheProgram.Open(Of UnitReg.UcClientView)(TheProgram.Main().BBIClientView)
+                   view.CmbAccountCode.EditValue = "T13A1"
+                   Dim booked As DataRow() = Ui.Rows(view.gcTransactions)
+                   Assert.Equal({"T13R1", "T13R1R", "T13R2", "T13R2C"}, booked.Select(Function(r) CStr(r("qTranID"))).OrderBy(Function(k) k))
+                   Assert.Equal({-100D, -100D}, {CDec(booked.Single(Function(r) CStr(r("qTranID")) = "T13R1R")("TranUnits")), CDec(booked.Single(Function(r) CStr(r("qTranID")) = "T13R2C")("GrossProceed"))})
                End Sub)
     End Sub
 

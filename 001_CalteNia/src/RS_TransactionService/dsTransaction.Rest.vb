@@ -3521,6 +3521,13 @@ Namespace RS_TransactionService
             End Sub
 
             Private Sub InitClass()
+                MyBase.Columns.Add("qFundCode", GetType(String))
+                MyBase.Columns.Add("qAccountCode", GetType(String))
+                MyBase.Columns.Add("OriAccCode", GetType(String))
+                MyBase.Columns.Add("AccountName", GetType(String))
+                MyBase.Columns.Add("qAgentCode", GetType(String))
+                MyBase.Columns.Add("Units", GetType(Decimal))
+                MyBase.Columns.Add("DistMethod", GetType(String))
                 Me.columnDistWTHTaxFlag = MyBase.Columns.Add("DistWTHTaxFlag", GetType(Boolean))
             End Sub
 
