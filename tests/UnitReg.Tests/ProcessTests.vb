@@ -304,21 +304,22 @@ Public Class ProcessTests
                    scr.dtpGenExDate.EditValue = exDate
                    scr.btnList.PerformClick()
                    Dim listed = Function() Ui.Rows(scr.gcGenIncDist).Where(Function(r) ids.Contains(CStr(r("qEventID")))).ToList()
+                   Dim listedEvent = Function(id As String) listed().First(Function(r) CStr(r("qEventID")) = id)
                    Assert.Equal({"1", "2"}, listed().Select(Function(r) r("DistNo").ToString()))
-                   listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Select") = True
+                   listedEvent(ids(0))("Select") = True
                    scr.btnGenerate.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done!"))
-                   Assert.Equal("Y", listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Status"))
+                   Assert.Equal("Y", listedEvent(ids(0))("Status"))
                    ' 0.10 a unit: P14A1's 20.00 buys 10 units at 2.00 (RI), P14A2 is paid 80.00 (DV).
                    Dim dist = Transactions("P14F6", "ALL").Where(Function(r) r("qEventID").ToString() = ids(0))
                    Assert.Equal({"RI:P14A1:20:10", "DV:P14A2:80:0"}, dist.Select(Function(r) CStr(r("qTrnCode")) & ":" & CStr(r("qAccountCode")) & ":" & CDec(r("NetProceed")).ToString("0.##") & ":" & CDec(r("TranUnits")).ToString("0.##")))
 
                    scr = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
-                   listed().First(Function(r) CStr(r("qEventID")) = ids(0))("Select") = True
+                   listedEvent(ids(0))("Select") = True
                    scr.btnResetStatus.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Reversal Done!"))
                    Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains(ids(0) & ": 2 distribution transaction(s) reversed"))
-                   listed().First(Function(r) CStr(r("qEventID")) = ids(1))("Select") = True
+                   listedEvent(ids(1))("Select") = True
                    scr.btnCancel.PerformClick()
                    Assert.Equal({"N", "C"}, listed().Select(Function(r) CStr(r("Status"))))
                End Sub)

@@ -38,7 +38,7 @@ Public Module Ui
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
-        If uiThread Is Nothing AndAlso Generation = 0 Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopUiThread
+        If Generation = 0 Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopUiThread
         uiThread = t
         Generation += 1
     End Sub
