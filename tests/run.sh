@@ -5,19 +5,23 @@
 # "N passed, N failed" at the end.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+# BuildTag=NAME builds into bin.NAME/obj.NAME, PORT picks the servers' port and CLASSES the test
+# classes, so that several runs can go side by side.
 dotnet build UnitReg.sln -c Debug -nologo -v q
 export MONO_IOMAP=all
 mkdir -p "$HOME/Desktop"   # Mono's file dialogs open there and refuse a missing folder
-server=stubs/URServer/bin/Debug/URServer.exe
+bin_dir=bin${BuildTag:+.$BuildTag}/Debug
+server=stubs/URServer/$bin_dir/URServer.exe
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
-bin=tests/UnitReg.Tests/bin/Debug
+bin=tests/UnitReg.Tests/$bin_dir
 # The Excel report screen installs its add-in into the Windows folder C:\xllAddin when that is
 # missing; Mono cannot map a drive letter, so the folder is made beforehand, beside the tests.
 mkdir -p "$bin/C:\\xllAddin"
-export URSERVER_BASE=http://127.0.0.1:8733/URServer URSERVER_EXE="$PWD/$server"
+export URSERVER_BASE=http://127.0.0.1:${PORT:-8733}/URServer URSERVER_EXE="$PWD/$server"
 # Logout ends the program (Application.Exit), so it runs on its own, after the rest of its class.
 logout=UnitReg.Tests.ShellTests.LogoutRecordsTheClosedSessionAndEndsTheProgram
-: > tests/last-run.txt
+last=tests/last-run${BuildTag:+.$BuildTag}.txt
+: > $last
 rc=0
 pid=""
 trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
@@ -28,18 +32,18 @@ run() {   # run ARGS...: one xunit run against a fresh server
     pid=$!
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
     sleep 15   # calls in the server's first seconds can go unanswered under Mono
-    (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> tests/last-run.txt 2>&1 || rc=1
+    (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
     kill $pid 2>/dev/null || true
     wait $pid 2>/dev/null || true
     pid=""
 }
-for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/UnitReg.Tests/*.vb); do
+for class in ${CLASSES:-$(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/UnitReg.Tests/*.vb)}; do
     run -class UnitReg.Tests.$class -nomethod $logout
 done
-run -method $logout
-cat tests/last-run.txt
+[ -z "${CLASSES:-}" ] && run -method $logout
+cat $last
 total=0; failed=0; skipped=0
-for line in $(grep -E "^   UnitReg.Tests +Total: " tests/last-run.txt | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1:\2:\3:\4/'); do
+for line in $(grep -E "^   UnitReg.Tests +Total: " $last | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1:\2:\3:\4/'); do
     IFS=: read -r t e f k <<< "$line"
     total=$((total + t)); failed=$((failed + e + f)); skipped=$((skipped + k))
 done
