@@ -31,7 +31,6 @@ run() {   # run ARGS...: one xunit run against a fresh server
     mono "$server" "$URSERVER_BASE" "$data" < /dev/null > "$data/server.log" 2>&1 &
     pid=$!
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
-    sleep 15   # calls in the server's first seconds can go unanswered under Mono
     (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
     kill $pid 2>/dev/null || true
     wait $pid 2>/dev/null || true

@@ -5,6 +5,8 @@ Imports System.Security.Cryptography.X509Certificates
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels
 Imports System.ServiceModel.Description
+Imports System.ServiceModel.Dispatcher
+Imports System.Threading
 Imports Microsoft.ServiceModel.Samples
 
 Public Class URServices
@@ -151,6 +153,12 @@ Public Class URServices
             SettingService = New RS_SettingService.SettingServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/SettingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(SettingService.Endpoint)
 
+            If onMono Then
+                For Each ep As ServiceEndpoint In {AccountingService.Endpoint, AgentService.Endpoint, UtilitiesService.Endpoint, TransactionService.Endpoint, GeneralService.Endpoint, ProcessService.Endpoint, ReportingService.Endpoint, SecurityService.Endpoint, SettingService.Endpoint}
+                    ep.Behaviors.Add(New NoSynchronizationContextBehavior)
+                Next
+            End If
+
         Catch ex As Exception
 
             ' Clients created before a failure stay assigned.
@@ -158,6 +166,39 @@ Public Class URServices
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Under Mono a call made on the UI thread can wait for ever: the HTTP client hands a step of
+    ''' its work to the thread's SynchronizationContext, which the waiting call itself blocks. Each
+    ''' call therefore runs without one; the reply puts it back (after a fault the next control
+    ''' created installs it again).
+    ''' </summary>
+    Private Class NoSynchronizationContextBehavior
+        Implements IEndpointBehavior, IClientMessageInspector
+
+        Public Sub ApplyClientBehavior(endpoint As ServiceEndpoint, clientRuntime As ClientRuntime) Implements IEndpointBehavior.ApplyClientBehavior
+            clientRuntime.MessageInspectors.Add(Me)
+        End Sub
+
+        Public Function BeforeSendRequest(ByRef request As Message, channel As IClientChannel) As Object Implements IClientMessageInspector.BeforeSendRequest
+            Dim context As SynchronizationContext = SynchronizationContext.Current
+            SynchronizationContext.SetSynchronizationContext(Nothing)
+            Return context
+        End Function
+
+        Public Sub AfterReceiveReply(ByRef reply As Message, correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
+            SynchronizationContext.SetSynchronizationContext(CType(correlationState, SynchronizationContext))
+        End Sub
+
+        Public Sub AddBindingParameters(endpoint As ServiceEndpoint, bindingParameters As BindingParameterCollection) Implements IEndpointBehavior.AddBindingParameters
+        End Sub
+
+        Public Sub ApplyDispatchBehavior(endpoint As ServiceEndpoint, endpointDispatcher As EndpointDispatcher) Implements IEndpointBehavior.ApplyDispatchBehavior
+        End Sub
+
+        Public Sub Validate(endpoint As ServiceEndpoint) Implements IEndpointBehavior.Validate
+        End Sub
+    End Class
 
     ''' <summary>
     ''' Removes one default behavior so the two below can be added. RemoveAt throws when the index

@@ -22,8 +22,6 @@ Public Class PrivateServer
         _process = Process.Start(info)
         While Not _process.StandardOutput.ReadLine().Contains("listening")
         End While
-        ' Calls in the server's first seconds can go unanswered under Mono.
-        Threading.Thread.Sleep(20000)
     End Sub
 
     ''' <summary>Enter stops the server, as on its console.</summary>

@@ -160,8 +160,9 @@ Public Class ReportTests
                    Assert.DoesNotContain("R15XL1", Values(screen.GridView, "qRepID"))
                    AnswerParameters("R15A001")
                    DoubleClickRow(screen.Grid_ReportTree, screen.GridView, "qRepID", "R15CR1")
-                   Ui.Pump(1500)
-                   Dim preview = Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).First(Function(p) p IsNot Nothing)
+                   Dim previews = Function() Application.OpenForms.Cast(Of Form)().Select(Function(f) Ui.Find(Of UCRRReportPreview)(f)).Where(Function(p) p IsNot Nothing)
+                   Ui.PumpUntil(Function() previews().Any())
+                   Dim preview = previews().First()
                    Dim page As String = Ui.Find(Of TextBox)(preview.CrystalReportViewer).Text
                    preview.FindForm().Close()
                    Assert.Contains("R15 statement of R15A001 up to 31-Jan-2026", page)

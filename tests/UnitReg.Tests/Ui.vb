@@ -17,11 +17,6 @@ Public Module Ui
     ''' <summary>Starts the UI thread (not from a type initializer: its thread reads this module).</summary>
     Private Sub EnsureStarted()
         If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
-        ' A UI thread left behind by a timed-out test may still hold its HTTP connections; idle
-        ' connections are dropped before the server's listener drops them.
-        Net.ServicePointManager.DefaultConnectionLimit = 20
-        Net.ServicePointManager.MaxServicePointIdleTime = 5000
-        Net.ServicePointManager.Expect100Continue = False
         Dim ready As New ManualResetEvent(False)
         seen.Clear()
         answers.Clear()
@@ -105,22 +100,32 @@ Public Module Ui
         Messages.Clear()
     End Sub
 
-    ''' <summary>Lets the UI thread handle pending events (timers, BeginInvoke) for a while.</summary>
-    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
-        Dim until As Date = Now.AddMilliseconds(milliseconds)
-        While Now < until
+    ''' <summary>Lets the UI thread handle pending events (timers, BeginInvoke) until the condition holds (a minute at most).</summary>
+    Public Sub PumpUntil(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddMinutes(1)
+        While Not condition() AndAlso Now < until
             Application.DoEvents()
             Thread.Sleep(20)
         End While
     End Sub
 
+    Private lastTick As Date = Now
+
     Private Sub Poll(ByVal sender As Object, ByVal e As EventArgs)
+        ' While the program works (no tick for a while) its open dialogs do not age.
+        Dim busy As TimeSpan = Now - lastTick - TimeSpan.FromMilliseconds(100)
+        lastTick = Now
+        If busy.TotalSeconds > 1 Then
+            For Each f As Form In seen.Keys.ToList()
+                If seen(f) < Date.MaxValue.AddDays(-2) Then seen(f) = seen(f).Add(busy)
+            Next
+        End If
         If Environment.GetEnvironmentVariable("UI_TRACE") IsNot Nothing Then Console.Error.WriteLine("poll " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Modal & ":" & x.Visible)))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If seen.ContainsKey(f) Then
-                ' A modal window its handler left open is cancelled after a while, so a failing
-                ' test does not hold the UI thread.
+                ' A modal window its handler left open is cancelled after 20 idle seconds, so a
+                ' failing test does not hold the UI thread.
                 If Now > seen(f).AddSeconds(20) Then
                     Messages.Add("left open " & f.GetType().Name)
                     seen(f) = Date.MaxValue.AddDays(-1)
