@@ -14,9 +14,6 @@ bin_dir=bin${BuildTag:+.$BuildTag}/Debug
 server=stubs/URServer/$bin_dir/URServer.exe
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 bin=tests/UnitReg.Tests/$bin_dir
-# The Excel report screen installs its add-in into the Windows folder C:\xllAddin when that is
-# missing; Mono cannot map a drive letter, so the folder is made beforehand, beside the tests.
-mkdir -p "$bin/C:\\xllAddin"
 export URSERVER_BASE=http://127.0.0.1:${PORT:-8733}/URServer URSERVER_EXE="$PWD/$server"
 # Logout ends the program (Application.Exit), so it runs on its own, after the rest of its class.
 logout=UnitReg.Tests.ShellTests.LogoutRecordsTheClosedSessionAndEndsTheProgram
@@ -31,6 +28,8 @@ run() {   # run ARGS...: one xunit run against a fresh server
     mono "$server" "$URSERVER_BASE" "$data" < /dev/null > "$data/server.log" 2>&1 &
     pid=$!
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
+    # The tests' own data (agents, clients, codes the tests pick), on top of the seed.
+    python3 -c "import sqlite3,sys; c=sqlite3.connect(sys.argv[1]); c.executescript(open(sys.argv[2]).read()); c.commit()" "$data/URServer.db" tests/UnitReg.Tests/TestData.sql
     (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
     kill $pid 2>/dev/null || true
     wait $pid 2>/dev/null || true

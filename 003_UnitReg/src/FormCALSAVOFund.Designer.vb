@@ -315,6 +315,12 @@ Partial Class FormCALSAVOFund
         Me.TxtFundTenure.Name = "TxtFundTenure"
         Me.TxtFundTenure.Size = New System.Drawing.Size(200, 22)
         Me.TxtFundTenure.TabIndex = 10
+        Me.TxtFundTenure.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtFundTenure.Properties.Appearance.Options.UseBackColor = True
+        Dim RuleTxtFundTenure As New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        RuleTxtFundTenure.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        RuleTxtFundTenure.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtFundTenure, RuleTxtFundTenure)
         Me.GroupControl1.Controls.Add(Me.LabelControl7)
         Me.GroupControl1.Controls.Add(Me.TxtFundTenure)
         '

@@ -57,8 +57,8 @@ Public Module MainModule
             Case "COUNTERPARTYSDF" : sTable = "CounterPartyCalsavo" : sFields = "qCPCode|CPName" : sCaptions = "Counter Party|Name"
             Case "BANKACCOUNT", "BANKACCOUNTSDF" : sTable = "BankAccountCalsavo" : sFields = "qBankAccount|BankAccName" : sCaptions = "Bank Account|Account Name"
             Case "BENCHMARKSDF" : sTable = "BenchMarkCalsavo" : sFields = "Benchmark|Description" : sCaptions = "Benchmark|Description"
-            Case "SWITCHGROUPSDF" : sTable = "SwitchGroupCalsavo" : sFields = "qSwitchGroup|Description" : sCaptions = "Switch Group|Description"
-            Case "TAXCODESDF" : sTable = "aaAAATaxRateCalsavo" : sFields = "qTaxCode|EffectiveDate|Rate" : sCaptions = "Tax Code|Effective Date|Rate"
+            Case "SWITCHGROUPSDF" : sTable = "SwitchGroupCalsavo" : sFields = "qSwitchGroup|SwitchFee|MaxSwitchCount" : sCaptions = "Switch Group|Switch Fee|Max Switch Count"
+            Case "TAXCODESDF" : sTable = "" : sFields = "qTaxCode" : sCaptions = "Tax Code"
             Case "PROCESSSSEQUENCE" : sTable = "ProcessSequenceCalsavo" : sFields = "qScriptID|Sequence|RootScript" : sCaptions = "Script|Sequence|Root Script"
             Case "CAMPAIGNSDF" : sTable = "CampaignCalsavo" : sFields = "qCampaignCode|StartDate|EndDate" : sCaptions = "Campaign|Start Date|End Date"
             Case "CHARGECODESDF" : sTable = "ChargeCodeCalsavo" : sFields = "qChargeCode|Description" : sCaptions = "Charge Code|Description"
@@ -72,7 +72,17 @@ Public Module MainModule
         If v_sCaptionList IsNot Nothing Then sCaptions = v_sCaptionList
         If v_sWidthList Is Nothing Then v_sWidthList = String.Join("|", sFields.Split("|"c).Select(Function(f, i) If(i = 0, "100", "200")))
 
-        Dim dt As DataTable = URServices.UtilitiesService.GetLookUpData(sFields, sTable, v_sKey, v_sCriteria, Nothing, Nothing)
+        Dim dt As DataTable
+        If sTable = "" Then
+            ' The tax codes are those the program reads GST rates by (g_dGSTRate): UPF on buying, USF
+            ' on selling, switching and transferring, COMM on commission; a code needs no rate to be listed.
+            dt = QuickDTColumn(New DataTable, sFields)
+            For Each sCode As String In {"UPF", "USF", "COMM"}
+                dt.Rows.Add(sCode)
+            Next
+        Else
+            dt = URServices.UtilitiesService.GetLookUpData(sFields, sTable, v_sKey, v_sCriteria, Nothing, Nothing)
+        End If
         If v_bAddAll Then
             Dim dr As DataRow = dt.NewRow
             For i As Integer = 0 To Math.Min(1, dt.Columns.Count - 1)

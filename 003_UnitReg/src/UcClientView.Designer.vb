@@ -305,6 +305,8 @@ Partial Class UcClientView
         'colHUnits
         '
         Me.colHUnits.Caption = "Units"
+        Me.colHUnits.DisplayFormat.FormatString = "#,##0.0000;(#,##0.0000);0.0000"
+        Me.colHUnits.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colHUnits.FieldName = "Units"
         Me.colHUnits.Name = "colHUnits"
         Me.colHUnits.Visible = True
@@ -313,6 +315,8 @@ Partial Class UcClientView
         'colHCost
         '
         Me.colHCost.Caption = "Cost"
+        Me.colHCost.DisplayFormat.FormatString = "#,##0.00;(#,##0.00);0.00"
+        Me.colHCost.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colHCost.FieldName = "Cost"
         Me.colHCost.Name = "colHCost"
         Me.colHCost.Visible = True
@@ -321,6 +325,8 @@ Partial Class UcClientView
         'colHValue
         '
         Me.colHValue.Caption = "Value"
+        Me.colHValue.DisplayFormat.FormatString = "#,##0.00;(#,##0.00);0.00"
+        Me.colHValue.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colHValue.FieldName = "Value"
         Me.colHValue.Name = "colHValue"
         Me.colHValue.Visible = True
@@ -386,6 +392,8 @@ Partial Class UcClientView
         'colTTranUnits
         '
         Me.colTTranUnits.Caption = "Units"
+        Me.colTTranUnits.DisplayFormat.FormatString = "#,##0.0000;(#,##0.0000);0.0000"
+        Me.colTTranUnits.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colTTranUnits.FieldName = "TranUnits"
         Me.colTTranUnits.Name = "colTTranUnits"
         Me.colTTranUnits.Visible = True
@@ -394,6 +402,8 @@ Partial Class UcClientView
         'colTTranrPrice
         '
         Me.colTTranrPrice.Caption = "Price"
+        Me.colTTranrPrice.DisplayFormat.FormatString = "#,##0.0000;(#,##0.0000);0.0000"
+        Me.colTTranrPrice.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colTTranrPrice.FieldName = "TranrPrice"
         Me.colTTranrPrice.Name = "colTTranrPrice"
         Me.colTTranrPrice.Visible = True
@@ -402,6 +412,8 @@ Partial Class UcClientView
         'colTNetProceed
         '
         Me.colTNetProceed.Caption = "Net Proceed"
+        Me.colTNetProceed.DisplayFormat.FormatString = "#,##0.00;(#,##0.00);0.00"
+        Me.colTNetProceed.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colTNetProceed.FieldName = "NetProceed"
         Me.colTNetProceed.Name = "colTNetProceed"
         Me.colTNetProceed.Visible = True

@@ -212,6 +212,7 @@ Partial Class UcHomeCALSAVOAgent
         Me.gvColAgentRank.AppearanceCell.Options.UseTextOptions = True
         Me.gvColAgentRank.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.gvColAgentRank.Caption = "Rank"
+        Me.gvColAgentRank.ColumnEdit = Me.RBtnEditChange
         Me.gvColAgentRank.FieldName = "Rank"
         Me.gvColAgentRank.MinWidth = 23
         Me.gvColAgentRank.Name = "gvColAgentRank"

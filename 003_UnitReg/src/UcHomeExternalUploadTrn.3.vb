@@ -103,7 +103,8 @@ Partial Public Class UcHomeExternalUploadTrn
         dBankCharges = CellNum(v, 15) : dUpFrontAmount = CellNum(v, 16) : dUpfrontRebate = CellNum(v, 18) : dUpfrontGST = CellNum(v, 19)
         dUpFrontRate = CellNum(v, 20) : dCommAmount = CellNum(v, 21) : dCommBaseRate = CellNum(v, 23) : dCommAdj = CellNum(v, 24)
         dNetProceed = CellNum(v, 25)
-        If dNetProceed = 0 Then dNetProceed = dGrossProceed - dUpFrontAmount - CellNum(v, 17) - dUpfrontGST - dBankCharges + dUpfrontRebate
+        ' As on the order screen: a buy takes the charges off the gross, a sell adds them.
+        If dNetProceed = 0 Then dNetProceed = dGrossProceed + If(sTrnCode = "UP", -1, 1) * (dUpFrontAmount + CellNum(v, 17) + dUpfrontRebate + dBankCharges + dUpfrontGST)
         sChequeNo = Cell(v, 26)
 
         Dim dtBreach As RS_TransactionService.dsTransaction.spComplianceCheckDataTable
@@ -143,7 +144,7 @@ Partial Public Class UcHomeExternalUploadTrn
         dr("TransMode") = Cell(v, 27)
         dr("CommGST") = CellNum(v, 28)
         dr("Remarks") = "External upload"
-        dr("BreachFlag") = If(dtBreach.Rows.Count > 0 AndAlso dtBreach(0).BreachFlag, 1, 0)
+        dr("BreachFlag") = If(dtBreach.Rows.Count > 0 AndAlso dtBreach(0).BreachFlag = 1, 1, 0)
         dr("BreachDesc") = If(dtBreach.Rows.Count > 0, dtBreach(0).BreachDesc, "")
         dr("FullRedemption") = False
         dr("Status") = "N"

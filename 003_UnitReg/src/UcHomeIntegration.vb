@@ -9,6 +9,10 @@ Public Class UcHomeIntegration
         AddHandler cmbFundCode.ButtonPressed, AddressOf CmbControl_ButtonPressed
         AddHandler cmbFundCode.ProcessNewValue, AddressOf CmbControl_ProcessNewValue
         CmbFundUniverse.Properties.Items.Add("ALL")
+        ' The universes the funds are in, each once.
+        For Each sUniverse As String In URServices.UtilitiesService.GetLookUpData("FundUniverse", "FundCalsavo", "", Nothing, Nothing, "FundUniverse").Rows.Cast(Of DataRow)().Select(Function(r) r("FundUniverse").ToString()).Where(Function(u) u <> "").Distinct()
+            CmbFundUniverse.Properties.Items.Add(sUniverse)
+        Next
         CmbFundUniverse.Text = "ALL"
         cmbFundCode.SetMyValue("ALL")
         dtpStartDate.EditValue = g_dtBizDate

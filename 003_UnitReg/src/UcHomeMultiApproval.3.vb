@@ -88,6 +88,7 @@ Partial Public Class UcHomeMultiApproval
         gvTrnList.PostEditor()
         Dim dt As DataTable = dtAll.Clone
         For Each dr As DataRow In dtAll.Rows
+            dr.EndEdit()
             If dr("Select") IsNot DBNull.Value AndAlso CBool(dr("Select")) Then dt.ImportRow(dr)
         Next
         If dt.Rows.Count = 0 Then

@@ -237,7 +237,13 @@ Partial Public Class UcHomeOrderScreen
     End Sub
 
     Private Sub calcNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles calcNetProceed.EditValueChanged
-        ' Net is the result of CalcOthers; nothing depends on it here.
+        ' By amount, a net typed gives back the gross through the charges of CalcOthers (a buy adds
+        ' them, a sell takes them off); the gross then carries the units and the rates. The net
+        ' CalcOthers sets gives back the same gross, which raises nothing.
+        If bCalc And RGInvestMode.SelectedIndex = 0 Then
+            Dim dCharges As Double = dUpFrontAmount + dCpgUpFrontAmt + dUpfrontRebate + dBankCharges + dUpfrontGST
+            calcGrossProceed.Value = CDec(Math.Round(CalcValue(calcNetProceed) + If(cmbTrnCode.SelectedIndex = 0, dCharges, -dCharges), 2, MidpointRounding.AwayFromZero))
+        End If
     End Sub
 
     Private Sub calcUpfChargeRate_EditValueChanged(sender As Object, e As EventArgs) Handles calcUpfChargeRate.EditValueChanged

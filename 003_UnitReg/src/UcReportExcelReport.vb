@@ -8,7 +8,8 @@ Imports CalteNia.RS_GeneralService
 Public Class UcReportExcelReport
     ReadOnly ReportPath As String = getLocalReportDirectory()
 
-    ReadOnly xllAddinDirectoryPath As String = "C:\xllAddin"
+    ' A full path: under Mono, MONO_IOMAP maps its backslashes in every file call (those of a bare "C:\..." only in FileStream).
+    ReadOnly xllAddinDirectoryPath As String = Path.GetFullPath("C:\xllAddin")
 
     Public Sub New()
 

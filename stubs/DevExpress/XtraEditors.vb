@@ -551,7 +551,7 @@ Namespace DevExpress.XtraEditors
         Protected Sub ReloadItems()
             Updating += 1
             Try
-                Dim typed = If(Combo.DropDownStyle = ComboBoxStyle.DropDown, Combo.Text, Nothing)
+                Dim typed = If(Combo.DropDownStyle = ComboBoxStyle.DropDown, Combo.Text, Nothing), shown = _shown
                 Combo.BeginUpdate()
                 Combo.Items.Clear()
                 For Each r In Properties.GetRows()
@@ -559,9 +559,9 @@ Namespace DevExpress.XtraEditors
                 Next
                 Combo.EndUpdate()
                 ShowValue(EditValue)
-                ' A text being typed (the search a ProcessNewValue handler reloads the list for) stays.
-                If typed IsNot Nothing AndAlso typed <> "" AndAlso Combo.Text <> typed AndAlso (Combo.Focused OrElse EditValue Is Nothing) Then
-                    Combo.Text = typed : Combo.SelectionStart = typed.Length
+                ' A text being typed (the search a ProcessNewValue handler reloads the list for) stays, selected.
+                If typed IsNot Nothing AndAlso typed <> "" AndAlso typed <> shown AndAlso Combo.Text <> typed AndAlso (Combo.Focused OrElse EditValue Is Nothing) Then
+                    Combo.Text = typed : Combo.SelectionStart = 0 : Combo.SelectionLength = typed.Length
                 End If
             Finally
                 Updating -= 1
@@ -572,6 +572,7 @@ Namespace DevExpress.XtraEditors
             Dim it = TryCast(Combo.SelectedItem, LookUpItem)
             SetEditValue(it?.Value, False)
         End Sub
+        Private _shown As String
         Protected Overrides Sub ShowValue(v As Object)
             Dim i = -1
             If v IsNot Nothing Then
@@ -580,7 +581,9 @@ Namespace DevExpress.XtraEditors
                 Next
             End If
             Combo.SelectedIndex = i
-            If i < 0 AndAlso Combo.DropDownStyle = ComboBoxStyle.DropDown Then Combo.Text = Properties.NullText
+            ' A value the list does not hold (or not yet) shows as given.
+            If i < 0 AndAlso Combo.DropDownStyle = ComboBoxStyle.DropDown Then Combo.Text = If(v Is Nothing, Properties.NullText, Properties.GetDisplayText(v))
+            _shown = Combo.Text
         End Sub
         Protected Overrides ReadOnly Property TextSetsValue As Boolean
             Get
@@ -605,6 +608,7 @@ Namespace DevExpress.XtraEditors
                 EditValue = hit.Value
                 Return
             End If
+            If EditValue IsNot Nothing AndAlso t = Properties.GetDisplayText(EditValue) Then Return
             Dim a As New ProcessNewValueEventArgs(t)
             RaiseEvent ProcessNewValue(Me, a)
             Properties.RaiseProcessNewValue(Me, a)

@@ -1,6 +1,7 @@
 ' Stand-in for FendarenControls.FendarenLookUpEdit (the maker's lookup editor). Written from its
-' callers: a DevExpress LookUpEdit with one member of its own, SetMyValue, which selects a key
-' given as text or value, now if the list is loaded, otherwise as soon as its data source is set.
+' callers: a DevExpress LookUpEdit with one member of its own, SetMyValue, which gives it a key as
+' text or value at once, and selects that key's row now if the list is loaded, otherwise as soon as
+' its data source is set.
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository
 
@@ -17,8 +18,8 @@ Namespace FendarenControls
         End Sub
 
         ''' <summary>
-        ''' Selects the row whose key matches value (compared as text, so "1" finds 1); an empty value
-        ''' clears the selection. Before the list is loaded, the value waits for it.
+        ''' Gives the value at once and selects the row whose key matches it (compared as text, so "1"
+        ''' finds 1); an empty value clears the selection. Before the list is loaded, the row waits for it.
         ''' </summary>
         Public Sub SetMyValue(ByVal value As Object)
             If value Is Nothing OrElse value Is DBNull.Value OrElse Convert.ToString(value) = "" Then
@@ -28,14 +29,17 @@ Namespace FendarenControls
             End If
             _pendingValue = value
             _hasPending = True
+            EditValue = value
             ApplyPendingValue(Me, EventArgs.Empty)
         End Sub
 
         Private Sub ApplyPendingValue(ByVal sender As Object, ByVal e As EventArgs)
             If Not _hasPending OrElse Properties.DataSource Is Nothing Then Return
-            _hasPending = False
+            If Not Equals(EditValue, _pendingValue) Then _hasPending = False : Return
             Dim row As Object = Properties.GetDataSourceRowByKeyValue(_pendingValue)
-            EditValue = If(row Is Nothing, _pendingValue, Properties.GetKeyValue(row))
+            If row Is Nothing Then Return
+            _hasPending = False
+            EditValue = Properties.GetKeyValue(row)
         End Sub
 
     End Class

@@ -1,7 +1,7 @@
 ' Part of the stand-in for the application server (URServer): finds the handler of an operation.
 ' A service's own module (SecurityOps, SettingOps, UtilitiesOps, ...) answers the operations that
 ' need their own rule; the rest go to the generic rule: Get…[by…] reads the result's table filtered
-' by the request's values, Update…/Save…/Add… applies the rows sent, Delete… deletes the rows the
+' by the request's values (fields its typed table requires and the row leaves empty: blank), Update…/Save…/Add… applies the rows sent, Delete… deletes the rows the
 ' request's values name. An operation neither can answer comes back as a fault naming it.
 Imports System.Reflection
 Imports System.Text.RegularExpressions
@@ -40,7 +40,7 @@ Public Module Handlers
             If Store.HasTable(dt.TableName) Then
                 Dim where As String = Nothing
                 Dim values As List(Of Object) = Nothing
-                If MatchArgs(c, dt.TableName, where, values) Then Return Store.Fill(dt, where, values.ToArray())
+                If MatchArgs(c, dt.TableName, where, values) Then Return TransactionOps.QueryFull(c, "SELECT * FROM " & Store.Q(dt.TableName) & If(where = "", "", " WHERE " & where), values.ToArray())
             End If
         End If
         If c.Op.StartsWith("Delete", StringComparison.OrdinalIgnoreCase) Then

@@ -162,15 +162,15 @@ End Module
 
 Partial Public Module TransactionOps
 
-    ''' <summary>The unit transactions of the listed agents accounted after v_dtLstCloseDate up to v_dtCloseDate.</summary>
+    ''' <summary>The unit transactions of the listed agents accounted after v_dtLstCloseDate up to v_dtCloseDate, with their fund's currency (fields left empty: blank).</summary>
     Public Function GetAgentTransaction(ByVal c As OpCall) As Object
-        Return Store.Query(CType(c.NewResult(), DataTable),
-            "SELECT T.qAgentCode AS AgentCode, CAST(strftime('%Y%m', T.AccDate) AS INTEGER) AS AccMonth, T.qFundCode AS FundCode, " &
+        Return QueryFull(c,
+            "SELECT T.qAgentCode AS AgentCode, CAST(strftime('%Y%m', T.AccDate) AS INTEGER) AS AccMonth, T.qFundCode AS FundCode, F.FundCurrency, " &
             "T.qAccountCode AS AccountCode, T.qTrnCode, T.TranUnits, T.TransCost, T.AccDate, T.TranrPrice AS TranPrice, T.GrossProceed, " &
             "T.UPFrCharRate, T.UPFrCharAmt, T.BaseCommRate, T.BaseCommAmt, T.BankChargesAmt, T.GSTAmount, T.NetProceed, T.ReversalFlag, T.ServiceFee, " &
             "T.BaseCommAmt * (SELECT IFNULL(MAX(GSTRate), 0) / 100.0 FROM GlobalCalsavo) AS CommGST " &
-            "FROM UnitTrn T INNER JOIN AgentCalsavo A ON A.qAgentCode = T.qAgentCode WHERE T.AccDate > @p0 AND T.AccDate <= @p1 ORDER BY T.AccDate",
-            New Object() {CDate(c.Arg("v_dtLstCloseDate")), CDate(c.Arg("v_dtCloseDate"))}, True)
+            "FROM UnitTrn T INNER JOIN AgentCalsavo A ON A.qAgentCode = T.qAgentCode LEFT JOIN FundCalsavo F ON F.qFundCode = T.qFundCode " &
+            "WHERE T.AccDate > @p0 AND T.AccDate <= @p1 ORDER BY T.AccDate", CDate(c.Arg("v_dtLstCloseDate")), CDate(c.Arg("v_dtCloseDate")))
     End Function
 
 End Module

@@ -13,7 +13,7 @@ Partial Public Module TransactionOps
     ''' Fills the result's typed table from a query; the fields its typed columns require and the
     ''' stored row leaves empty (audit fields never set) take a blank value ("", 0, False, 1-Jan-1900).
     ''' </summary>
-    Private Function QueryFull(ByVal c As OpCall, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+    Friend Function QueryFull(ByVal c As OpCall, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Dim dt As DataTable = CType(c.NewResult(), DataTable)
         Dim required As List(Of DataColumn) = dt.Columns.Cast(Of DataColumn)().Where(Function(col) Not col.AllowDBNull).ToList()
         required.ForEach(Sub(col) col.AllowDBNull = True)
@@ -249,18 +249,21 @@ Partial Public Module GeneralOps
     End Function
 
     ''' <summary>
-    ''' The charges of an order: the campaign's upfront rate (or the rate sent when v_bOvr) and its
-    ''' commission rate on the gross amount, GST from the tax rates (UPF/USF, COMM) of the value date.
-    ''' A sale ("S") carries its upfront charge only.
+    ''' The charges of an order on the gross amount: the campaign parts at the stored campaign's
+    ''' upfront and commission rates, the upfront charge at the rate sent when v_bOvr (no charge code
+    ''' is stored: "0"), GST from the tax rates (UPF/USF, COMM) of the value date on each total.
+    ''' A sale ("S") carries its upfront charges only.
     ''' </summary>
     Public Function GetUnitOrderChargesDetails(ByVal c As OpCall) As Object
         Dim cp As DataTable = Store.Query(New DataTable(), "SELECT * FROM CampaignCalsavo WHERE qCampaignCode = @p0 COLLATE NOCASE", c.Str("v_sCampaign"))
         Dim gross As Double = CDbl(c.Arg("v_dGrossProceed"))
         Dim sell As Boolean = c.Str("v_sTranType") = "S"
-        Dim rate As Double = If(CBool(c.Arg("v_bOvr")), CDbl(c.Arg("v_dOvrUpfrontRate")), If(cp.Rows.Count > 0, TransactionOps_Num(cp.Rows(0)("upfrontRate")), 0))
-        Dim commRate As Double = If(cp.Rows.Count > 0 AndAlso Not sell, TransactionOps_Num(cp.Rows(0)("CommissionRate")), 0)
+        Dim rate As Double = If(CBool(c.Arg("v_bOvr")), CDbl(c.Arg("v_dOvrUpfrontRate")), 0)
+        Dim cpgRate As Double = If(cp.Rows.Count > 0, TransactionOps_Num(cp.Rows(0)("upfrontRate")), 0)
+        Dim cpgCommRate As Double = If(cp.Rows.Count > 0 AndAlso Not sell, TransactionOps_Num(cp.Rows(0)("CommissionRate")), 0)
         Dim upf As Double = Math.Round(gross * rate, 2, MidpointRounding.AwayFromZero)
-        Dim comm As Double = Math.Round(gross * commRate, 2, MidpointRounding.AwayFromZero)
+        Dim cpgUpf As Double = Math.Round(gross * cpgRate, 2, MidpointRounding.AwayFromZero)
+        Dim cpgComm As Double = Math.Round(gross * cpgCommRate, 2, MidpointRounding.AwayFromZero)
         Dim d As Date = CDate(c.Arg("v_dtValueDate"))
         Dim dt As New DataTable("Charges")
         For Each n As String In {"ErrMsg", "ChargeCode"}
@@ -270,7 +273,7 @@ Partial Public Module GeneralOps
             dt.Columns.Add(n, GetType(Double))
         Next
         dt.Rows.Add(If(cp.Rows.Count = 0 AndAlso Not CBool(c.Arg("v_bOvr")), "No campaign " & c.Str("v_sCampaign") & " for fund " & c.Str("v_sFund"), ""), "0",
-                    upf, 0, Gst(If(sell, "USF", "UPF"), d, upf), Gst("COMM", d, comm), rate, 0, comm, 0, commRate, 0)
+                    upf, cpgUpf, Gst(If(sell, "USF", "UPF"), d, upf + cpgUpf), Gst("COMM", d, cpgComm), rate, cpgRate, 0, cpgComm, 0, cpgCommRate)
         Return dt
     End Function
 

@@ -5,12 +5,12 @@
 
 Partial Public Module TransactionOps
 
-    ''' <summary>The orders of a value date and fund ("%%": all) whose status is none of v_sStatus ("X|N|C").</summary>
+    ''' <summary>The orders of a value date and fund ("%%": all) whose status is none of v_sStatus ("X|N|C") (fields left empty: blank).</summary>
     Public Function GetUnitOrderByValueDateNFilterOutStatus(ByVal c As OpCall) As Object
         Dim out As String() = c.Str("v_sStatus").Split("|"c)
         Dim values As New List(Of Object) From {CDate(c.Arg("v_dtValueDate")).Date, c.Str("v_sFundCode")}
         values.AddRange(out)
-        Return Store.Query(CType(c.NewResult(), DataTable),
+        Return QueryFull(c,
             "SELECT O.*, A.AccountName, A.OriAccCode FROM UnitOrder O LEFT JOIN AccountCalsavo A ON A.qAccountCode = O.qAccountCode " &
             "WHERE date(O.ValueDate) = date(@p0) AND O.qFundCode LIKE @p1 AND IFNULL(O.Status, '') NOT IN (" &
             String.Join(", ", out.Select(Function(s, i) "@p" & (i + 2))) & ") ORDER BY O.qOrderID", values.ToArray())
@@ -60,7 +60,7 @@ Partial Public Module TransactionOps
     Public Function ResetIncomeDistribution(ByVal c As OpCall) As Object
         Dim id As String = c.Str("v_sEventID")
         Dim n As Integer = Store.Execute("DELETE FROM UnitTrn WHERE qEventID = @p0", id)
-        Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'N', LastExecRecCount = 0 WHERE qEventID = @p0", id)
+        Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'N', StatusDesc = 'New', LastExecRecCount = 0 WHERE qEventID = @p0", id)
         c.SetOut("r_sMsg", "Event " & id & ": " & n & " distribution transaction(s) reversed")
         Return Nothing
     End Function
@@ -69,7 +69,7 @@ Partial Public Module TransactionOps
     Public Function CancelIncomeDistEvent(ByVal c As OpCall) As Object
         Dim msgs As New List(Of String)
         For Each id As String In c.Str("v_sEventID").Split("|"c)
-            If Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'C' WHERE qEventID = @p0 AND Status = 'N'", id) = 1 Then
+            If Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'C', StatusDesc = 'Cancelled' WHERE qEventID = @p0 AND Status = 'N'", id) = 1 Then
                 msgs.Add("Event " & id & " cancelled")
             Else
                 msgs.Add("Event " & id & " is not a declared event; reset it before cancelling")
@@ -374,7 +374,7 @@ Partial Public Module ProcessingOps
             Dim fund As String = CStr(e("qFundCode"))
             Dim holders As DataTable = TransactionOps.DistHolders(New DataTable(), fund, CDate(e("EntitlementDate")), "%%")
             Dim perUnit As Double = Num(e("DistributionPerUnit")), price As Double = Num(e("NewUnitPrice"))
-            Dim total As Double
+            Dim total As Double = 0
             For Each h As DataRow In holders.Rows
                 Dim held As Double = CDbl(h("Units"))
                 Dim amount As Double = Math.Round(held * perUnit, 2, MidpointRounding.AwayFromZero)
@@ -387,7 +387,7 @@ Partial Public Module ProcessingOps
                     {"TranUnits", units}, {"TranrPrice", If(reinvest, CObj(price), DBNull.Value)}, {"GrossProceed", amount}, {"NetProceed", amount}, {"DistUnits", held}})
                 total += held
             Next
-            Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'Y', TotalUnits = @p0, LastExecRecCount = @p1, TotalRecords = @p1 WHERE qEventID = @p2", total, holders.Rows.Count, id)
+            Store.Execute("UPDATE IncomeDistributionEvent SET Status = 'Y', StatusDesc = 'Processed!', TotalUnits = @p0, LastExecRecCount = @p1, TotalRecords = @p1 WHERE qEventID = @p2", total, holders.Rows.Count, id)
             msgs.Add("Event " & id & ": " & holders.Rows.Count & " account(s) distributed")
         Next
         c.SetOut("r_sMsg", String.Join(";", msgs))

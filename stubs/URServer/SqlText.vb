@@ -1,6 +1,6 @@
 ' Part of the stand-in for the application server (URServer): turns the few SQL Server idioms the
 ' client sends (TOP n, alias = expr, ISNULL, + joining strings, GETDATE(), INFORMATION_SCHEMA.TABLES,
-' dd-MMM-yyyy date literals, the dbo. schema, a number compared with a string) into SQLite.
+' dd-MMM-yyyy and short (01/31/2026) date literals, the dbo. schema, a number compared with a string) into SQLite.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -29,6 +29,15 @@ Public NotInheritable Class SqlText
                           Function(m)
                               Dim d As Date
                               If Date.TryParseExact(m.Groups(1).Value, "d-MMM-yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
+                                  Return "'" & d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'"
+                              End If
+                              Return m.Value
+                          End Function)
+        ' A date joined into the SQL as text comes in the client's short date form ('01/31/2026', time optional).
+        s = Regex.Replace(s, "'(\d{1,2}/\d{1,2}/\d{4}(?: \d{1,2}:\d{2}(?::\d{2})?(?: ?[AP]M)?)?)'",
+                          Function(m)
+                              Dim d As Date
+                              If Date.TryParse(m.Groups(1).Value, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then
                                   Return "'" & d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'"
                               End If
                               Return m.Value

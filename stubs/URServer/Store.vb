@@ -83,7 +83,7 @@ Public NotInheritable Class Store
             Case TypeCode.Int16, TypeCode.UInt16 : Return "SMALLINT"
             Case TypeCode.Int32, TypeCode.UInt32 : Return "INT"
             Case TypeCode.Int64, TypeCode.UInt64 : Return "INTEGER"
-            Case TypeCode.Single, TypeCode.Double : Return "REAL"
+            Case TypeCode.Single, TypeCode.Double : Return "FLOAT"   ' Mono.Data.Sqlite reads REAL in single precision
             Case TypeCode.Decimal : Return "NUMERIC"
             Case TypeCode.DateTime : Return "DATETIME"
         End Select

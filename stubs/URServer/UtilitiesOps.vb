@@ -231,12 +231,17 @@ Partial Public Module GeneralOps
         Return Store.Fill(CType(c.NewResult(), DataTable), "qRepGrp = @p0 COLLATE NOCASE ORDER BY qRepID", grp)
     End Function
 
-    ''' <summary>The report definitions of a kind (qRepGrp) that the user's roles allow (RoleReportPermission).</summary>
+    ''' <summary>
+    ''' The report definitions of a type that the user's roles allow (RoleReportPermission): "Crystal
+    ''' Report" those whose file is a Crystal report (.rpt), "Excel Report" those whose file is a workbook.
+    ''' </summary>
     Public Function RoleReportPermission_GetByUser(ByVal c As OpCall) As Object
+        Dim files As String = If(c.Str("ReportType").StartsWith("Excel", StringComparison.OrdinalIgnoreCase),
+                                 "(W.RptPath LIKE '%.xls' OR W.RptPath LIKE '%.xlsx' OR W.RptPath LIKE '%.xlsm')", "W.RptPath LIKE '%.rpt'")
         Return Store.Query(CType(c.NewResult(), DataTable),
-            "SELECT W.* FROM ReportWizardCalsavo W WHERE W.qRepGrp = @p1 COLLATE NOCASE AND W.qRepID IN (SELECT P.qRepId FROM RoleReportPermission P " &
+            "SELECT W.* FROM ReportWizardCalsavo W WHERE " & files & " AND W.qRepID IN (SELECT P.qRepId FROM RoleReportPermission P " &
             "INNER JOIN UserRole UR ON UR.qRole = P.qRole WHERE UR.qUserID = @p0 COLLATE NOCASE AND P.IsAllowed = 1) ORDER BY W.qRepID",
-            c.Str("UserId"), c.Str("ReportType"))
+            c.Str("UserId"))
     End Function
 
     Public Function GetLastMonthCloseDate(ByVal c As OpCall) As Object

@@ -4,8 +4,11 @@
 -- and one administrator: user admin, password admin123 (stored as SettingService.HashPassword
 -- stores it: base64 SHA-256 of "admin|admin123").
 
-INSERT INTO aaAAACompanyCalsavo (qCompanyID, CompanyCode, CompanyName, KeyInDate, KeyInBy)
-VALUES ('C001', 'C001', 'UnitReg Company', '2026-01-02 00:00:00', 'admin');
+INSERT INTO aaAAACompanyCalsavo (qCompanyID, CompanyCode, CompanyName, RegisterRef, BizType, Address, qCityID, PostCode,
+    qStateID, qCountryID, Tel, Fax, Email, Website, CompanyLogo, LogoPath, KeyInDate, KeyInBy)
+VALUES ('C001', 'C001', 'UnitReg Company', 'C001', 'Unit Trust', '', '', '', '', 'MY', '', '', '', '',
+    X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082',
+    '', '2026-01-02 00:00:00', 'admin');
 
 INSERT INTO GlobalCalsavo (qCompanyID, Description, MthEndCloseDay, BizDate, LstBizDate, CloseDate, CurrSequence,
     CurrCloseSequence, EODLock, ProcessType, GSTRate, SkipWeekendHoliday, GlobalCurrency, KeyInDate, KeyInBy)
@@ -22,10 +25,10 @@ INSERT INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('MaxWr
 INSERT INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('PasswordExpiryDays', 'Days before a password expires', 2, 2, '90');
 INSERT INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('UseFendarenServerAuthentication', 'Sign in through OnePortfolio', 3, 3, 'False');
 
-INSERT INTO _Users (qUserID, Password, FirstName, LastName, JobTitle, qCompanyID, WrongPasswordCount, Locked, Active,
-    Dormant, Suspend, PasswordExpiry, Reset, CreatedDate, LastKeyInDate, LastKeyInBy)
-VALUES ('admin', 'PNT9h8zQ/xco5QfrgLjB/Y+jrqfozOb9XtPBPCFie4w=', 'System', 'Administrator', 'Administrator', 'C001', 0, 0, 1,
-    0, 0, 0, 0, '2026-01-02 00:00:00', '2026-01-02 00:00:00', 'admin');
+INSERT INTO _Users (qUserID, Password, FirstName, LastName, JobTitle, Email, Tel, Mobile, qCompanyID, WrongPasswordCount, Locked, Active,
+    Dormant, Suspend, PasswordExpiry, Reset, LastPasswordChange, StartDate, EndDate, CreatedDate, LastKeyInDate, LastKeyInBy)
+VALUES ('admin', 'PNT9h8zQ/xco5QfrgLjB/Y+jrqfozOb9XtPBPCFie4w=', 'System', 'Administrator', 'Administrator', 'admin@localhost', '-', '-', 'C001', 0, 0, 1,
+    0, 0, 0, 0, '2026-01-02 00:00:00', '2026-01-02 00:00:00', '9999-01-01 00:00:00', '2026-01-02 00:00:00', '2026-01-02 00:00:00', 'admin');
 
 INSERT INTO Role (qRole, Title, LastKeyInDate, LastKeyInBy) VALUES ('ADMIN', 'Administrator', '2026-01-02 00:00:00', 'admin');
 INSERT INTO UserRole (qUserID, qRole) VALUES ('admin', 'ADMIN');
@@ -53,28 +56,28 @@ CREATE TABLE IF NOT EXISTS _UserRestrictedPassword (Password TEXT PRIMARY KEY);
 -- Processes (Ops Process): the typed UnitPricesTrn, SwitchPadWrk and TransferPad tables name no
 -- column; their columns are those the screens' grids show (UcHomeSwitchingProcess,
 -- UCHomeTransferringProcess) and the enquiry's SQL reads (UCHomeEnquiry).
-CREATE TABLE IF NOT EXISTS UnitPricesTrn (qFundCode TEXT, ValueDate DATETIME, UnitPrice REAL, LastKeyInBy TEXT,
+CREATE TABLE IF NOT EXISTS UnitPricesTrn (qFundCode TEXT, ValueDate DATETIME, UnitPrice FLOAT, LastKeyInBy TEXT,
     LastKeyInDate DATETIME, PRIMARY KEY (qFundCode, ValueDate));
 CREATE TABLE IF NOT EXISTS SwitchPadWrk (qSwitchID TEXT PRIMARY KEY, qAccountCode TEXT, qAgentCode TEXT, AccDate DATETIME,
     ValueDate DATETIME, SettleDate DATETIME, qFundFrom TEXT, UnitFrom NUMERIC, ValueFrom NUMERIC, AccDateTo DATETIME,
-    ValueDateTo DATETIME, SettleDateTo DATETIME, qFundTo TEXT, UnitTo NUMERIC, UPFrCharRate REAL, UPFrCharAmt NUMERIC,
+    ValueDateTo DATETIME, SettleDateTo DATETIME, qFundTo TEXT, UnitTo NUMERIC, UPFrCharRate FLOAT, UPFrCharAmt NUMERIC,
     SwitchFee NUMERIC, SwitchFeeGST NUMERIC, status TEXT, statusTo TEXT, FullSwitch BOOLEAN, TransMode TEXT,
     BreachFlag SMALLINT, BreachDesc TEXT, LastKeyInBy TEXT, LastKeyInDate DATETIME, LastApprovedBy TEXT, LastApprovedDate DATETIME);
 CREATE TABLE IF NOT EXISTS TransferPad (qTranID TEXT PRIMARY KEY, qFundCode TEXT, AccountFrom TEXT, AgentFrom TEXT,
     AccountTo TEXT, AgentTo TEXT, AccDate DATETIME, ValueDate DATETIME, Units NUMERIC, Value NUMERIC, TransferFee NUMERIC,
     TransferFeeGST NUMERIC, status TEXT, ExcludeCost BOOLEAN, FullTransfer BOOLEAN, LastKeyInBy TEXT, LastKeyInDate DATETIME,
-    LastApprovedBy TEXT, LastApprovedDate DATETIME);
+    LastApprovedBy TEXT, LastApprovedDate DATETIME, SettleReconKey TEXT);
 
 -- Company, codes and settings (Ops Company): the batch scripts in their global order (the home
 -- tab names the one of CurrSequence; FormCALSAVOProcessSequence reorders them, Sequence 0 = not
 -- run), the attribute codes the screens look up, and the countries and states of the company and
 -- holiday screens (CountryCalsavo/StateCalsavo have no typed table).
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('SodStart', 'SOD', 1);
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('SodComplete', 'SOD', 2);
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EodStart', 'EOD', 3);
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EodComplete', 'EOD', 4);
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EomStart', 'EOM', 5);
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('EomComplete', 'EOM', 6);
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('SodStart', 'SOD', 1, 'Start of day');
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('SodComplete', 'SOD', 2, 'Start of day complete');
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('EodStart', 'EOD', 3, 'End of day');
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('EodComplete', 'EOD', 4, 'End of day complete');
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('EomStart', 'EOM', 5, 'End of month');
+INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence, Description) VALUES ('EomComplete', 'EOM', 6, 'End of month complete');
 INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('AGCommCalcBasis', 's20');
 INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('DistType', 's20');
 INSERT OR IGNORE INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('FXSource', 's20');
@@ -109,36 +112,12 @@ UPDATE GlobalCalsavo SET Address = '', PostCode = '', City = '', State = '', Cou
     RptPathStr = '', RollCheckDate = '2026-01-02 00:00:00', GSTRegDate = '2026-01-02 00:00:00', GSTRegNo = '',
     CompanyLogo = X'89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082' WHERE qCompanyID = 'C001' AND Address IS NULL;
 
--- Agents and commissions (OpsAgent): two agents of an agency with their month-end accounts, which
--- only the month-end process writes; the Agent Listing enquiry shows them.
-INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10SAG', 'A10 Seed Agency', '2026-01-02 00:00:00', 'admin');
-INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgencyCode, qAgentComCategory, Rank, Upline, Status, qCompanyID, LastKeyInDate, LastKeyInBy)
-VALUES ('A10S1', 'A10 Seed Agent One', 'A10SAG', 'A10SC', 1, NULL, 'A', 'C001', '2026-01-02 00:00:00', 'admin'),
-       ('A10S2', 'A10 Seed Agent Two', 'A10SAG', 'A10SC', 2, 'A10S1', 'A', 'C001', '2026-01-02 00:00:00', 'admin'),
-       ('A10S3', 'A10 Seed Agent Three', 'A10SAG', 'A10SC', 3, 'A10S2', 'A', 'C001', '2026-01-02 00:00:00', 'admin');
-INSERT OR IGNORE INTO ClosingDateHst (ClosingDate) VALUES ('2025-12-31 00:00:00');
-INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
-VALUES ('2025-12-31 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
-       ('2025-12-31 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
--- The Agent Listing test enters agents A10L1 (agency A10SAG) and A10L2 (agency A10LAG); their
--- month-end accounts of a close the payment screen does not list, nothing owed.
-INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10LAG', 'A10 Listing Agency', '2026-01-02 00:00:00', 'admin');
-INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
-VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 0, 0, 30, 0, 30),
-       ('2025-11-30 00:00:00', 'A10L2', 2000, 2000, 60, 0, 0, 60, 0, 60);
-
 -- FormGlobalSetting shows the "OTHER" settings on the tabs of the GLOBAL categories.
 UPDATE _SettingCategory SET SC_Type = 'GLOBAL' WHERE SC_ID = 3 AND SC_Type = 'OTHER';
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('ExcelCopyFromShareFolder', 'Copy Excel reports from the shared folder', 1, 3, 'False');
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('WebUrlCrystalReportWebViewer', 'Crystal report web viewer address', 1, 1, '');
-INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SC', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');
--- Commission categories for the trailer commission and commission chart (fund categories and
--- trailer types take three letters).
-INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('A0F', 'A10 Seed Fund Category');
-INSERT INTO TrailerComTypeCalsavo (qTrailerComType, Description) VALUES ('A0T', 'A10 Seed Trailer Type');
 -- Security (#58 Security Policy): the settings screens read each setting's caption line and line flag.
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
-INSERT INTO AgentGroupCalsavo (qAgentGroupCode, Description) VALUES ('A10SG', 'A10 Seed Agent Group');
 
 -- Income distribution (Ops Process): the withholding tax settings UcHomeIncomeDistributionEvent reads
 -- when it opens (none withheld; S_ST_ID 1 = text, 2 = numeric) and the running number of the
@@ -148,21 +127,14 @@ INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALU
 INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
     ResetByYear, ResetByMth, KeyInDate, KeyInBy)
 VALUES ('EVT', 'Income Distribution Event', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
--- Month end (Ops Process): a second end-of-month step (P14EomStep) before EomComplete, which
--- moves one place on with the closing sequence the seed's completed closing stands at.
-INSERT OR IGNORE INTO ProcessSequenceCalsavo (qScriptID, RootScript, Sequence) VALUES ('P14EomStep', 'EOM', 6);
-UPDATE ProcessSequenceCalsavo SET Sequence = 7 WHERE qScriptID = 'EomComplete' AND Sequence = 6;
-UPDATE GlobalCalsavo SET CurrCloseSequence = 7 WHERE CurrCloseSequence = 6;
 
 -- Transactions (OpsTransaction): running numbers of transfer pads (UCHomeUnitsTransferNew, "TRF")
--- and transaction batches (UCHomeAssignBatchID, "BAT"); the batch reference of switch and
--- transfer pads (UpdateOrderSwitchTransferStatusbyIDArray; orders keep it in SettleReconKey).
+-- and transaction batches (UCHomeAssignBatchID, "BAT"). Orders, switch and transfer pads keep
+-- their batch reference in SettleReconKey (UpdateOrderSwitchTransferStatusbyIDArray).
 INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, FinMth, CurRunNo, RunNoLength, NoOfYear,
     ResetByYear, ResetByMth, KeyInDate, KeyInBy)
 VALUES ('TRF', 'Units Transfer', '', 2026, 1, 0, 6, 0, 0, 0, '2026-01-02 00:00:00', 'admin'),
        ('BAT', 'Transaction Batch', '', 2026, 1, 0, 6, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
-ALTER TABLE SwitchPadWrk ADD COLUMN SettleReconKey TEXT;
-ALTER TABLE TransferPad ADD COLUMN SettleReconKey TEXT;
 
 -- Performance fee and integration (Ops Process): the running number of equalisation runs
 -- (UcHomePerfFeeEqualisation, "PFE"); the creation/cancellation figures uploaded to OnePortfolio
@@ -172,34 +144,12 @@ INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, 
 VALUES ('PFE', 'Performance Fee Equalisation', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
 CREATE TABLE IF NOT EXISTS CrCnUploadOP (qFundCode TEXT, ValueDate DATETIME, CRUnits NUMERIC, CRAmount NUMERIC, CNUnits NUMERIC,
     CNAmount NUMERIC, UploadDate DATETIME, PRIMARY KEY (qFundCode, ValueDate));
--- Commission chart (OpsAgent): an account category for the chart's rows (CreateAvailCommChart).
-INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('A10AC', 'A10 Seed Account CAT');
 -- Global Setting (#48, Ops Company): settings inserted after the caption-line update above get theirs too
 -- (FormGlobalSetting reads S_CaptionLine and S_PutLineAfter of every OTHER setting it shows).
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
 
--- Accounts and clients (OpsAccount): what the account dialog (FormCALSAVOAccount) looks up: an
--- account category, an agent, a bank account, three clients and a value of each attribute it asks;
--- the EPF account openings the upload screen stores (UcHomeCALSAVOAccountUpload) until
--- EPF_LoadAccount opens their accounts, which no typed table holds (columns in the order of the file).
-INSERT INTO AccountCATCalsavo (AccountCAT, Description, Corporate, LastKeyInBy, LastKeyInDate) VALUES ('C11SC', 'C11 Seed Category', 0, 'admin', '2026-01-02 00:00:00');
-INSERT INTO AgentCalsavo (qAgentCode, AgentName, Status, qCompanyID, LastKeyInDate, LastKeyInBy) VALUES ('C11SG', 'C11 Seed Agent', 'A', 'C001', '2026-01-02 00:00:00', 'admin');
-INSERT INTO BankAccountCalsavo (qBankAccount, BankAccName, LastKeyInDate, LastKeyInBy) VALUES ('C11SB', 'C11 Seed Bank Account', '2026-01-02 00:00:00', 'admin');
-INSERT INTO ClientCalsavo (qClientCode, Surname, Firstname, ICNumber, qCompanyID, LastKeyInBy, LastKeyInDate)
-VALUES ('C11S1', 'Lee', 'One', 'IC-C11S1', 'C001', 'admin', '2026-01-02 00:00:00'), ('C11S2', 'Lee', 'Two', 'IC-C11S2', 'C001', 'admin', '2026-01-02 00:00:00'),
-       ('C11S3', 'Lee', 'Three', 'IC-C11S3', 'C001', 'admin', '2026-01-02 00:00:00');
-INSERT INTO AttributeCalsavo (AttributeCode, Attribute, Description, KeyInDate, KeyInBy)
-SELECT Code, '1', 'C11 Seed ' || Code, '2026-01-02 00:00:00', 'admin' FROM (SELECT 'PaymentMode' AS Code UNION SELECT 'NetWorthMill' UNION SELECT 'TimeHorizon'
-    UNION SELECT 'RiskAppetite' UNION SELECT 'CashFlow' UNION SELECT 'SignatoryMethod' UNION SELECT 'IndInsRank' UNION SELECT 'DistChannel');
+-- Accounts and clients (OpsAccount): the EPF account openings the upload screen stores
+-- (UcHomeCALSAVOAccountUpload) until EPF_LoadAccount opens their accounts, which no typed table holds
+-- (columns in the order of the file).
 CREATE TABLE IF NOT EXISTS EPF_AccountOpening_Pending (EPFAccountNo TEXT, MemberName TEXT, ICNumber TEXT, qAgentCode TEXT,
     EPFInvestmentCode TEXT, OpeningDate DATETIME, LoadedBy TEXT, LoadedDate DATETIME);
--- Report e-mail (#36/#15, Ops Report): FormReportEmailDetails takes the e-mail setting of the first stored client
--- (GetDesc on ClientCalsavo WHERE 1 = '1'); no screen sets a client's setting, so the clients seeded above share one.
-INSERT INTO _EmailSetting (qEmailSettingID, EmailFilePath, EmailLine1, EmailLine2, EmailLine3, EmailLine4, EmailLine5, EmailCc, AttachmentPassword,
-    EmailSubject, EmailUser, EmailAddress, EmailPassword, EmailHost, EmailPort)
-VALUES ('R15ES', '', 'Dear client,', '', '', '', '{CompanyDetails}', '', '{ICNumber}', '{ReportName} {DateMonth}', '', 'r15@example.com', '', 'smtp.r15.test', 25);
-UPDATE ClientCalsavo SET qEmailSettingID = 'R15ES' WHERE qEmailSettingID IS NULL;
--- The campaign test (K12) picks these codes in the campaign dialog's lookups.
-INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('K12CAT', 'K12 Seed Account CAT');
-INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description) VALUES ('K12AG', 'K12 Seed Agent Category');
-INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('K12', 'K12 Seed Fund Category');

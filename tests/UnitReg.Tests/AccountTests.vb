@@ -103,6 +103,7 @@ Public Class AccountTests
                    ' The other account: its two purchases at the month-end price.
                    screen.CmbAccountCode.EditValue = "C11V1"
                    Assert.Equal({"C11F:150:180"}, held())
+                   Assert.Equal("150.0000/180.00", screen.gvHoldings.GetRowCellDisplayText(0, "Units") & "/" & screen.gvHoldings.GetRowCellDisplayText(0, "Value"))
                    Assert.Equal({"C11T1", "C11T2"}, Values(screen.gvTransactions, "qTranID"))
                End Sub)
     End Sub
@@ -248,6 +249,10 @@ Public Class AccountTests
                                                          AddHolder(d.BtnAddJoint, "C11S2", "Spouse")
                                                          d.XtraTabControl1.SelectedTabPage = d.XtraTabPageOptional
                                                          AddHolder(d.BtnAdd, "C11S3", "Child")
+                                                         Dim attachment As String = IO.Path.Combine(IO.Path.GetTempPath(), "C11Attachment.txt")
+                                                         IO.File.WriteAllText(attachment, "C11")
+                                                         Ui.WhenModal(Sub(o) OrderTests.TypeFileName(o, attachment))
+                                                         d.BtnBrowse.PerformClick()
                                                      End If
                                                      d.BtnSave.PerformClick()
                                                      If d.Visible Then
@@ -276,10 +281,11 @@ Public Class AccountTests
                                     Dim d As FormCALSAVOAccount = CType(f, FormCALSAVOAccount)
                                     holders = Values(d.GridViewJoint, "qClientCode")
                                     holders.Add(d.CmbClientCode.EditValue & "/" & d.ChkJointFlag.Checked & "/" & d.GridView.DataRowCount)
+                                    holders.AddRange(Values(d.gvAttachments, "FileName"))
                                     d.Close()
                                 End Sub)
                    screen.BtnEdit.PerformClick()
-                   Assert.Equal({"C11S1", "C11S2", "C11S1/True/1"}, holders)
+                   Assert.Equal({"C11S1", "C11S2", "C11S1/True/1", "C11Attachment.txt"}, holders)
                    screen.GridView1.FocusedRowHandle = Values(screen.GridView1, "qAccountCode").IndexOf("C11AC2")
                    Ui.Answer(DialogResult.Yes)
                    screen.BtnDelete.PerformClick()

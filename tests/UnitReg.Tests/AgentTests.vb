@@ -136,6 +136,15 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "OvrRate", 1.5))
+                   ' Edit: the stored relationship opens with its category; a changed rate is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) CInt(r("SubRank")) = 3)
+                   OnModal(Of UnitReg.FormCALSAVOCommissionRelationship)(Sub(d)
+                                        d.TxtRate.Text = If(d.CmbAgentCom.Text = "A10SC", "1.75", "")
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                   uc.BtnEdit.PerformClick()
+                   Assert.True(Has(uc.Grid_Data, "OvrRate", 1.75), String.Join(" / ", Ui.Messages))
                End Sub)
     End Sub
 
@@ -167,6 +176,15 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "AgentName", "Agent A10AGT2"))
+                   ' The Rank column's button opens the agent's rank change.
+                   Dim opened As String = Nothing
+                   Ui.WhenModal(Sub(f)
+                                    opened = f.GetType().Name
+                                    f.DialogResult = DialogResult.Cancel
+                                End Sub)
+                   Dim table As DataGridView = Find(Of DataGridView)(uc.Grid_Data)
+                   GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(table, New Object() {New DataGridViewCellEventArgs(table.Columns("gvColAgentRank").Index, 0)})
+                   Assert.Equal("FormAgentAction", opened)
                    uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qAgentCode").ToString() = "A10AGT1")
                    Ui.Answer(DialogResult.Yes)
                    uc.BtnDelete.PerformClick()
@@ -213,6 +231,15 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.GridControl1).Count)
                    Assert.True(Has(uc.GridControl1, "TrailerRate1", 0.25) AndAlso Has(uc.GridControl1, "qAgentGroupCode", "A10SG"))
+                   ' Edit: the stored trailer opens with its group and fund; a changed rate is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.GridControl1), Function(r) r("qFundCode").ToString() = "A10F2")
+                   OnModal(Of UnitReg.FormCALSAVOAgentFundTrailer)(Sub(d)
+                                        d.TxtTrailerRate1.Text = If(d.CmbAgentGroupCode.Text & d.CmbFundCode.Text = "A10SGA10F2", "0.3", "")
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                   uc.BtnEdit.PerformClick()
+                   Assert.True(Has(uc.GridControl1, "TrailerRate1", 0.3), String.Join(" / ", Ui.Messages))
                End Sub)
     End Sub
 
@@ -240,6 +267,8 @@ Public Class AgentTests
                    Dim listed As String() = CType(uc.GCAgentListing.DataSource, DataTable).Select("qAgentCode LIKE 'A10L*'", "qAgentCode").
                        Select(Function(a) a("qAgentCode").ToString() & ":" & a("AgencyName").ToString() & ":" & String.Join(",", a.GetChildRows("AgentAccHst").Select(Function(h) CDec(h("SaleVolume")).ToString("0")))).ToArray()
                    Assert.Equal({"A10L1:A10 Seed Agency:1000", "A10L2:A10 Listing Agency:2000"}, listed)
+                   ' The transactions level shows its columns, the commission tax among them.
+                   Assert.Equal("Comm Tax", uc.GridViewAgentTrn.Columns("CommGST").Caption)
                End Sub)
     End Sub
 
@@ -276,6 +305,15 @@ Public Class AgentTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "TrailerRate", 0.5) AndAlso Has(uc.Grid_Data, "qTrailerComType", "A0T"))
+                   ' Edit: the stored rate opens with its categories and type; a changed rate is saved with them.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) CInt(r("Rank")) = 2)
+                   OnModal(Of UnitReg.FormCALSAVOTrailerComm)(Sub(d)
+                                        d.TxtTrailerRate.Text = If(d.CmbFundComCat.Text & d.CmbAgentComCat.Text = "A0FA10SC", "0.6", "")
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                   uc.BtnEdit.PerformClick()
+                   Assert.True(Rows(uc.Grid_Data).Any(Function(r) CDec(r("TrailerRate")) = 0.6D AndAlso r("qTrailerComType").ToString() = "A0T"), String.Join(" / ", Ui.Messages))
                End Sub)
     End Sub
 
@@ -285,8 +323,7 @@ Public Class AgentTests
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeMasterAgentHst = TheProgram.Open(Of UnitReg.UcHomeMasterAgentHst)(TheProgram.Main().BBIAgentPair)
                    uc.cmbCloseDate.EditValue = New Date(2025, 12, 31)
-                   uc.CmbAgentCommCat.EditValue = "ALL"
-                   uc.CmbAgentCode.EditValue = "ALL"
+                   Assert.Equal("ALL/ALL", uc.CmbAgentCommCat.Text & "/" & uc.CmbAgentCode.Text)
                    Ui.Answer(DialogResult.Yes)
                    uc.btnGenerate.PerformClick()
                    For Each pair As String() In {New String() {"A10S1", "A10S3"}, New String() {"A10S3", "A10S1"}, New String() {"A10S1", "A10S2"}}
@@ -308,6 +345,15 @@ Public Class AgentTests
                    Assert.Contains("A10S2>A10S3", pairs)
                    Assert.Contains("A10S1>A10S3", pairs)
                    Assert.Contains("A10S3>A10S1", pairs)
+                   ' Edit: the stored pair opens with its agents; a changed override rate is saved.
+                   uc.GridView1.FocusedRowHandle = pairs.IndexOf("A10S1>A10S3")
+                   OnModal(Of UnitReg.FormMasterAgentHst)(Sub(d)
+                                        d.TxtOverrideRate.Text = If(d.CmbAgentCode.Text & ">" & d.CmbSubAgentCode.Text = "A10S1>A10S3", "3.5", "")
+                                        d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
+                                    End Sub)
+                   uc.BtnEdit.PerformClick()
+                   Assert.Equal(3.5D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qAgentCode").ToString() & ">" & r("qSubAgentCode").ToString() = "A10S1>A10S3")("OverrideRate")))
                End Sub)
     End Sub
 
@@ -326,7 +372,7 @@ Public Class AgentTests
                                         Assert.StartsWith(If(CInt(change(1)) = 1, "Promoting", "Demoting"), d.LabelControlMsg.Text)
                                         d.BtnSave.PerformClick()
                                     End Sub)
-                       uc.CmbAgentCode.EditValue = change(0)
+                       DoubleClickRow(uc.Grid_Data, uc.GridView1, "qAgentCode", CStr(change(0)))
                        uc.BtnAction.PerformClick()
                        Assert.True(rankShown > 0)
                    Next

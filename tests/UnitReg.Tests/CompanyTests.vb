@@ -139,6 +139,14 @@ Public Class CompanyTests
                    Assert.Equal({"K12CMA", "K12CMB"}, Listed(s.Grid_Data, "qCampaignCode"))
                    Dim b As DataRow = CType(s.Grid_Data.DataSource, DataTable).Rows(1)
                    Assert.Equal("2026-03-31/K12CAT/K12AG/K12", CDate(b("EndDate")).ToString("yyyy-MM-dd") & "/" & CStr(b("AccountCAT")) & "/" & CStr(b("qAgentComCategory")) & "/" & CStr(b("qFundComCategory")))
+                   ' Edit: the stored campaign opens with its categories; a changed rate is saved with them.
+                   s.GridView1.FocusedRowHandle = 1
+                   InDialog(Of FormCALSAVOCampaign)(s.BtnEdit, Sub(d)
+                                                                   d.TxtCommissionRate.Text = "0.03"
+                                                                   d.BtnSave.PerformClick()
+                                                               End Sub)
+                   b = CType(s.Grid_Data.DataSource, DataTable).Rows(1)
+                   Assert.Equal("0.03/K12CAT/K12AG/K12", CDec(b("CommissionRate")).ToString("0.00") & "/" & CStr(b("AccountCAT")) & "/" & CStr(b("qAgentComCategory")) & "/" & CStr(b("qFundComCategory")))
                End Sub)
     End Sub
 
@@ -167,6 +175,13 @@ Public Class CompanyTests
                    s.TxtSearch.Text = "K12CH"
                    s.BtnSearch.PerformClick()
                    Assert.Equal({"K12CHA", "K12CHB"}, Listed(s.Grid_Data, "qChargeCode"))
+                   ' Edit: the stored code opens with its calculation basis; a changed description is saved with it.
+                   s.GridView1.FocusedRowHandle = 1
+                   InDialog(Of FormCALSAVOChargeCode)(s.BtnEdit, Sub(d)
+                                                                     d.TxtDesc.Text = "Charge renamed"
+                                                                     d.BtnSave.PerformClick()
+                                                                 End Sub)
+                   Assert.Equal({"Charge renamed", "Amount"}, {Listed(s.Grid_Data, "Description")(1), Listed(s.Grid_Data, "CalcBasis")(1)})
                End Sub)
     End Sub
 
@@ -238,6 +253,13 @@ Public Class CompanyTests
                    s.BtnSearch.PerformClick()
                    Assert.Equal({"K12AA", "K12AB"}, Listed(s.Grid_Data, "Attribute"))
                    Assert.Equal("FXSource", Listed(s.Grid_Data, "AttributeCode")(0))
+                   ' Edit: the stored attribute opens with its code; a changed description is saved.
+                   s.GridView1.FocusedRowHandle = 1
+                   InDialog(Of FormCALSAVOAttribute)(s.BtnEdit, Sub(d)
+                                                                    d.TxtDesc.Text = "Source renamed"
+                                                                    d.BtnSave.PerformClick()
+                                                                End Sub)
+                   Assert.Equal({"FXSource", "Source renamed"}, {Listed(s.Grid_Data, "AttributeCode")(1), Listed(s.Grid_Data, "Description")(1)})
                End Sub)
     End Sub
 
@@ -335,6 +357,14 @@ Public Class CompanyTests
                    s.TxtSearch.Text = "K12G"
                    s.BtnSearch.PerformClick()
                    Assert.Equal({"K12GA", "K12GB"}, Listed(s.Grid_Data, "qCompanyID"))
+                   ' Edit: the stored row opens with its country and sequences; a changed description is saved with them.
+                   s.GridView1.FocusedRowHandle = 1
+                   InDialog(Of FormGlobal)(s.BtnEdit, Sub(d)
+                                                          d.TxtDescription.Text = "Global K12GB renamed"
+                                                          d.BtnSave.PerformClick()
+                                                      End Sub)
+                   Dim edited = CalteNia.URServices.UtilitiesService.GetGlobalCalsavo("K12GB")(0)
+                   Assert.Equal("Global K12GB renamed/MY/1", edited.Description & "/" & edited.Country & "/" & edited.CurrSequence)
                    For i As Integer = 1 To 2
                        s.GridView1.FocusedRowHandle = 0
                        Ui.Answer(DialogResult.Yes)

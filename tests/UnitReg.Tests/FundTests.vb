@@ -123,6 +123,10 @@ Public Class FundTests
                    uc.BtnSearch.PerformClick()
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.True(Has(uc.Grid_Data, "bank", "Bank F9K2"))
+                   ' Edit: the stored account opens with its currency; a changed bank name is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qBankAccount").ToString() = "F9K2")
+                   Enter(Of UnitReg.FormCALSAVOBankAccount)(uc.BtnEdit, {"F9K2"}, Sub(d, code) d.TxtBankName.Text = "Edited " & d.CmbCurrencyCode.Text, Function(d) d.BtnSave)
+                   Assert.True(Has(uc.Grid_Data, "bank", "Edited MYR"), String.Join(" / ", Ui.Messages))
                End Sub)
     End Sub
 
@@ -139,6 +143,10 @@ Public Class FundTests
                        End Sub, Function(d) d.BtnSave, Function(d) d.TxtCode)
                    Assert.True(Has(uc.Grid_Data, "qSwitchGroup", "F9W1") AndAlso Has(uc.Grid_Data, "qSwitchGroup", "F9W2"))
                    Assert.Equal(25D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qSwitchGroup").ToString() = "F9W2")("SwitchFee")))
+                   ' The fund dialog's switch group lookup offers them.
+                   Dim fund As New UnitReg.FormCALSAVOFund
+                   fund.LoadCmb(fund.CmbSwitchGroup)
+                   Assert.Contains("F9W2", CType(fund.CmbSwitchGroup.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("qSwitchGroup").ToString()))
                End Sub)
     End Sub
 
@@ -177,6 +185,10 @@ Public Class FundTests
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeCALSAVOTaxRate = TheProgram.Open(Of UnitReg.UcHomeCALSAVOTaxRate)(TheProgram.Main().BBITaxRate)
                    uc.dtpValueDate.EditValue = #1/1/2026#
+                   ' The tax codes the program reads are offered before their first rate.
+                   Dim codes As New UnitReg.FormCALSAVOTaxRate
+                   codes.LoadCmb(codes.CmbTaxCode)
+                   Assert.Equal({"UPF", "USF", "COMM"}, CType(codes.CmbTaxCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("qTaxCode").ToString()))
                    Enter(Of UnitReg.FormCALSAVOTaxRate)(uc.BtnNew, {"F9X1", "F9X2", ""},
                        Sub(d, code)
                            d.CmbTaxCode.EditValue = If(code = "", Nothing, code)
@@ -187,6 +199,10 @@ Public Class FundTests
                    Search(uc, "F9X")
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.Equal(8D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qTaxCode").ToString() = "F9X2")("Rate")))
+                   ' Edit: the stored rate opens with its tax code; a changed rate is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qTaxCode").ToString() = "F9X2")
+                   Enter(Of UnitReg.FormCALSAVOTaxRate)(uc.BtnEdit, {"F9X2"}, Sub(d, code) d.txtTaxRate.Text = If(CStr(d.CmbTaxCode.Text) = code, "9", ""), Function(d) d.BtnSave)
+                   Assert.Equal(9D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qTaxCode").ToString() = "F9X2")("Rate")))
                End Sub)
     End Sub
 
@@ -210,6 +226,10 @@ Public Class FundTests
                    Dim listed As DataRow() = Rows(uc.Grid_Data)
                    Assert.Equal(2, listed.Count)
                    Assert.Equal(3.4D, CDec(listed.First(Function(r) r("qCommodityCurrID").ToString() = "F9SGD")("SellRate")))
+                   ' Edit: the stored rate opens with its currencies and source; a changed sell rate is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(listed, Function(r) r("qCommodityCurrID").ToString() = "F9SGD")
+                   Enter(Of UnitReg.FormCALSAVOCurrencyRate)(uc.BtnEdit, {"F9SGD"}, Sub(d, code) d.txtSellRate.Text = If(d.CmbCommCurr.Text & d.CmbPriceCurr.Text = code & "MYR", "3.5", ""), Function(d) d.BtnSave)
+                   Assert.Equal(3.5D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qCommodityCurrID").ToString() = "F9SGD")("SellRate")))
                End Sub)
     End Sub
 
@@ -229,6 +249,10 @@ Public Class FundTests
                    Search(uc, "F9P")
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
                    Assert.Equal(1.2345D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qFundCode").ToString() = "F9P1")("UnitPrice")))
+                   ' Edit: the stored price opens with its fund; a changed price is saved.
+                   uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qFundCode").ToString() = "F9P2")
+                   Enter(Of UnitReg.FormCALSAVOFundPrice)(uc.BtnEdit, {"F9P2"}, Sub(d, code) d.txtUnitPrice.EditValue = If(d.CmbFund.Text = code, 0.75D, Nothing), Function(d) d.BtnSave)
+                   Assert.Equal(0.75D, CDec(Rows(uc.Grid_Data).First(Function(r) r("qFundCode").ToString() = "F9P2")("UnitPrice")))
                End Sub)
     End Sub
 
@@ -239,10 +263,10 @@ Public Class FundTests
         d.LoadCmb(d.CmbCompany)
         d.CmbCompany.EditValue = "C001"
         d.CmbCurrency.EditValue = "MYR"
-        d.CmbFundCom.EditValue = "F9M1"
+        d.CmbFundCom.EditValue = "F9M"
         d.CmbFundClass.EditValue = "F9C1"
-        d.CmbFundType.EditValue = "F9T1"
-        d.CmbFundStructure.EditValue = "F9S1"
+        d.CmbFundType.EditValue = "T"
+        d.CmbFundStructure.EditValue = "S"
         d.TxtFundTenure.Text = "10"
         d.CmbFXSource.EditValue = "1"
         d.CmbMaxSettLagType.EditValue = "CD"
@@ -254,6 +278,11 @@ Public Class FundTests
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeCALSAVOFund = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFund)(TheProgram.Main().BBIFund)
                    Enter(Of UnitReg.FormCALSAVOFund)(uc.BtnNew, {"F9F1", ""}, AddressOf FillFund, Function(d) d.BtnSave, Function(d) d.TxtCode)
+                   ' A fund without its tenure is refused by the validation.
+                   Enter(Of UnitReg.FormCALSAVOFund)(uc.BtnNew, {""}, Sub(d, code)
+                                                                          FillFund(d, "F9F3")
+                                                                          d.TxtFundTenure.Text = code
+                                                                      End Sub, Function(d) d.BtnSave, Function(d) d.TxtFundTenure)
                    Search(uc, "F9F")
                    uc.GridView1.FocusedRowHandle = 0
                    Enter(Of UnitReg.FormCALSAVOFund)(uc.BtnDuplicate, {"F9F2"}, AddressOf FillFund, Function(d) d.BtnSave)

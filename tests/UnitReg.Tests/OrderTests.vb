@@ -14,6 +14,7 @@ Public Class OrderTests
         For Each code As String In {"O13F1", "O13F2"}
             Dim f As DataRow = funds.NewRow()
             f("qFundCode") = code : f("FundName") = If(code = "O13F1", "Order Fund", "Switch Fund") : f("qCompanyID") = "C001" : f("UnitRounding") = 4 : f("SettlementLag") = 3
+            f("MinInitInvAmt") = 600 : f("MinAccBalance") = 50
             funds.Rows.Add(Required(f))
         Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
@@ -29,6 +30,17 @@ Public Class OrderTests
             accs.Rows.Add(Required(r))
         Next
         URServices.AccountingService.UpdateAccountCalsavo(accs)
+        ' Campaign O13CP (5% upfront, 2% commission) runs for the funds of category O3C (O13F3).
+        funds.Clear()
+        Dim f3 As DataRow = funds.NewRow()
+        f3("qFundCode") = "O13F3" : f3("FundName") = "Campaign Fund" : f3("qCompanyID") = "C001" : f3("UnitRounding") = 4 : f3("qFundComCategory") = "O3C"
+        funds.Rows.Add(Required(f3))
+        URServices.AccountingService.UpdateFundCalsavo(funds)
+        Dim cps As New RS_GeneralService.dsGeneralCALSAVO.CampaignCalsavoDataTable
+        Dim cp As DataRow = cps.NewRow()
+        cp("qCampaignCode") = "O13CP" : cp("qFundComCategory") = "O3C" : cp("StartDate") = UnitReg.g_dtBizDate.AddYears(-1) : cp("EndDate") = UnitReg.g_dtBizDate.AddYears(1) : cp("upfrontRate") = 0.05D : cp("CommissionRate") = 0.02D
+        cps.Rows.Add(Required(cp))
+        URServices.GeneralService.UpdateCampaignCalsavo(cps)
     End Sub
 
     ''' <summary>Gives the columns the typed row requires and the test leaves empty a blank value.</summary>
@@ -52,6 +64,8 @@ Public Class OrderTests
         scr.cmbAgentCode.EditValue = "O13G"
         scr.calcOrderPrice.EditValue = price
         scr.calcGrossProceed.EditValue = gross
+        ' The user leaves the amount: its charges and compliance are asked again.
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
         scr.txtChequeNo.Text = cheque
         scr.btnAddToGrid.PerformClick()
     End Sub
@@ -76,6 +90,10 @@ Public Class OrderTests
                    ' No fund, account or agent: refused.
                    scr.btnAddToGrid.PerformClick()
                    Assert.Contains("Please select the fund, account and agent.", Ui.Messages)
+                   ' A net typed gives back the gross, and the units at the price (no charges here).
+                   scr.calcOrderPrice.EditValue = 2D
+                   scr.calcNetProceed.EditValue = 300D
+                   Assert.Equal(150D, scr.calcOrderUnits.Value)
                    KeyOrder(scr, "O13A1", 2D, 1000D, "O13CHQ1")
                    KeyOrder(scr, "O13A2", 2D, 500D, "O13CHQ1")
                    ' Units follow the amount at the price.
@@ -90,6 +108,8 @@ Public Class OrderTests
                    Assert.Equal(1000D, CDec(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A1")("GrossProceed")))
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("Status"))))
                    Assert.Equal("Order Holder 2", CStr(mine.First(Function(r) CStr(r("qAccountCode")) = "O13A2")("AccountName")))
+                   ' 500 is below the fund's minimum investment: the breach listed is saved with it.
+                   Assert.Equal({"1 Amount 500.00 is below the fund's minimum investment 600.00"}, mine.Select(Function(r) r("BreachFlag") & " " & CStr(r("BreachDesc"))).Where(Function(x) x <> "0 ").ToArray())
                    ' The cheque search (second tab of the left panel) totals the orders paid with it.
                    Dim tabs As TabControl = scr.panelContainer1.Controls.OfType(Of TabControl)().First()
                    tabs.SelectedTab = CType(scr.dpEnquiryMode.Parent, TabPage)
@@ -97,6 +117,12 @@ Public Class OrderTests
                    scr.btnSearch.PerformClick()
                    Assert.Equal(1500D, scr.calcETotalAmount.Value)
                    Assert.Equal(750D, scr.calcETotalUnits.Value)
+                   ' A campaign's parts of the amount: O13CP's 5% upfront and 2% commission of 1000.
+                   tabs.SelectedTab = CType(scr.dpOrderMode.Parent, TabPage)
+                   scr.cmbFundCode.EditValue = "O13F3" : scr.cmbAccountCode.EditValue = "O13A3" : scr.cmbAgentCode.EditValue = "O13G"
+                   scr.calcOrderPrice.EditValue = 2D : scr.calcGrossProceed.EditValue = 1000D
+                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
+                   Assert.Equal("O13CP 50.00 20.00", scr.cmbCampaignCode.EditValue & " " & scr.calcCpgUpfrontAmt.Value.ToString("0.00") & " " & scr.calcCpgCommAmt.Value.ToString("0.00"))
                End Sub)
     End Sub
 
@@ -113,7 +139,9 @@ Public Class OrderTests
                    ' Nothing ticked: refused.
                    scr.btnApprove.PerformClick()
                    Assert.Contains("Please tick the transactions first.", Ui.Messages)
-                   mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")("Select") = True
+                   ' The remark is typed in the row, still being edited when Approve is clicked.
+                   Dim a1 As DataRow = mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")
+                   a1.BeginEdit() : a1("ApprovalRemarks") = "O13 checked" : a1("Select") = True
                    Ui.Answer(DialogResult.Yes)
                    scr.btnApprove.PerformClick()
                    Assert.Contains("1 transaction(s) approved.", Ui.Messages)
@@ -125,7 +153,11 @@ Public Class OrderTests
                    Assert.Empty(mine())
                    scr.cmbSelection.SelectedIndex = 3
                    Assert.Equal("A", CStr(mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")("Status")))
+                   Assert.Equal("O13 checked", CStr(mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")("ApprovalRemarks")))
                    Assert.Equal("X", CStr(mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2")("Status")))
+                   ' The approved order is listed for booking on its value date.
+                   Dim booking As UnitReg.UcHomeBookingProcess = TheProgram.Open(Of UnitReg.UcHomeBookingProcess)(TheProgram.Main().BBIBookingProcess)
+                   Assert.Contains(Ui.Rows(booking.Grid_Data), Function(r) CStr(r("SettleReconKey")) = "O13CHQ2")
                End Sub)
     End Sub
 
@@ -135,6 +167,12 @@ Public Class OrderTests
                    TheProgram.Main()
                    StaticData()
                    Dim scr As UnitReg.UcHomeFundSwitch = TheProgram.Open(Of UnitReg.UcHomeFundSwitch)(TheProgram.Main().BBIFundSwitch)
+                   ' O13A1 holds 120 units of O13F1: switching 100 leaves less than the minimum balance.
+                   Dim held As New RS_TransactionService.dsTransaction.UnitTrnDataTable
+                   Dim h As DataRow = held.NewRow()
+                   h("qTranID") = "O13H1" : h("qTrnCode") = "UP" : h("qAccountCode") = "O13A1" : h("qFundCode") = "O13F1" : h("qAgentCode") = "O13G" : h("TranUnits") = 120D
+                   held.Rows.Add(Required(h))
+                   URServices.TransactionService.UpdateUnitTrn(held)
                    Ui.Reset()
                    ' No account: refused.
                    scr.BtnSave.PerformClick()
@@ -156,6 +194,7 @@ Public Class OrderTests
                    Assert.All(mine, Sub(r) Assert.StartsWith("SW", CStr(r("qSwitchID"))))
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("status"))))
                    Assert.Equal("Order Fund", CStr(mine(0)("FundFromName")))
+                   Assert.Equal("1 Balance left 20 is below the fund's minimum balance 50", mine(0)("BreachFlag") & " " & CStr(mine(0)("BreachDesc")))
                    ' Reopened from the grid and saved again under its ID: changed, not added.
                    Dim id As String = CStr(mine(1)("qSwitchID"))
                    DoubleClickRow(scr.GridControlFundSwitch, scr.GridViewFundSwitch, "qSwitchID", id)
@@ -195,8 +234,8 @@ Public Class OrderTests
                    Dim xl As Object = CreateObject("Excel.Application")
                    Dim wb As Object = xl.Workbooks.Open(file), ws As Object = wb.Worksheets(1)
                    Assert.Equal("Payment Reference", ws.Cells(1, 27).Value)
-                   For Each line As Object() In {New Object() {2, "O13A1", 800}, New Object() {3, "O13A2", 300}, New Object() {4, "", 100}}
-                       For Each cv As Object() In {New Object() {1, line(1)}, New Object() {2, "O13F1"}, New Object() {3, "UP"}, New Object() {4, "O13G"}, New Object() {10, 2}, New Object() {11, line(2)}, New Object() {27, "O13UPL"}}
+                   For Each line As Object() In {New Object() {2, "O13A1", 800, "UP"}, New Object() {3, "O13A2", 300, "UR"}, New Object() {4, "", 100, "UP"}}
+                       For Each cv As Object() In {New Object() {1, line(1)}, New Object() {2, "O13F1"}, New Object() {3, line(3)}, New Object() {4, "O13G"}, New Object() {10, 2}, New Object() {11, line(2)}, New Object() {16, 5}, New Object() {27, "O13UPL"}}
                            If CStr(cv(1)) <> "" Then ws.Cells(CInt(line(0)), CInt(cv(0))).Value = cv(1)
                        Next
                    Next
@@ -206,6 +245,8 @@ Public Class OrderTests
                    scr.btnUpload.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Line 4: account, fund and agent are required."))
                    Assert.Equal({400D, 150D}, Ui.Rows(scr.gcUploaded).Select(Function(r) CDec(r("OrderUnits"))).ToArray())
+                   ' Bank charges of 5, as the order screen takes them: off a buy, on top of a sale.
+                   Assert.Equal({795D, 305D}, Ui.Rows(scr.gcUploaded).Select(Function(r) CDec(r("NetProceed"))).ToArray())
                    scr.BtnUpdate.PerformClick()
                    Assert.Contains("2 order(s) posted.", Ui.Messages)
                    ' Read back: the order screen lists them, waiting for approval.

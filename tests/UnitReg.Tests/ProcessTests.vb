@@ -9,11 +9,11 @@ Public Class ProcessTests
 
     Private Shared ReadOnly ValDate As New Date(2025, 11, 14)
 
-    ''' <summary>Funds P14F1..P14F6 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
+    ''' <summary>Funds P14F1..P14F7 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
     Private Shared Sub StaticData()
         If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "P14F1", "") <> "" Then Return
         Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
-        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5", "P14F6"}
+        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5", "P14F6", "P14F7"}
             Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4, "PerfFeeRate", 20.0, "FundUniverse", If(f = "P14F5", "P14U", ""))
         Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
@@ -27,6 +27,7 @@ Public Class ProcessTests
         Row(prices, "qFundCode", "P14F3", "ValueDate", ValDate, "UnitPrice", 2.0)
         Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate.AddDays(-30), "UnitPrice", 1.0)
         Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate, "UnitPrice", 1.5)
+        Row(prices, "qFundCode", "P14F7", "ValueDate", ValDate, "UnitPrice", 1.2345)
         URServices.TransactionService.UpdateUnitPrices(prices)
     End Sub
 
@@ -71,12 +72,12 @@ Public Class ProcessTests
                    StaticData()
                    Dim orders As New dsTransaction.UnitOrderDataTable
                    Row(orders, "qOrderID", "P14O1", "qTrnCode", "UP", "qFundCode", "P14F1", "qAccountCode", "P14A1", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 1000D, "NetProceed", 1000D, "Status", "A")
-                   Row(orders, "qOrderID", "P14O2", "qTrnCode", "UP", "qFundCode", "P14F1", "qAccountCode", "P14A2", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 250D, "NetProceed", 250D, "Status", "A")
+                   Row(orders, "qOrderID", "P14O2", "qTrnCode", "UP", "qFundCode", "P14F7", "qAccountCode", "P14A2", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 1000D, "NetProceed", 1000D, "Status", "A")
                    Row(orders, "qOrderID", "P14O3", "qTrnCode", "UP", "qFundCode", "P14F2", "qAccountCode", "P14A1", "qAgentCode", "P14G", "TradeDate", ValDate, "ValueDate", ValDate, "GrossProceed", 100D, "NetProceed", 100D, "Status", "A")
                    URServices.TransactionService.UpdateUnitOrder(orders)
 
                    Dim scr As UnitReg.UcHomeBookingProcess = TheProgram.Open(Of UnitReg.UcHomeBookingProcess)(TheProgram.Main().BBIBookingProcess)
-                   scr.cmbFundCode.EditValue = "ALL"
+                   Assert.Equal("ALL", scr.cmbFundCode.Text)
                    scr.dtpValueDate.EditValue = ValDate
                    Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qOrderID")).StartsWith("P14O")))
                    Ui.Reset()
@@ -87,7 +88,8 @@ Public Class ProcessTests
                    Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal("U", rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("Status"))
                    Assert.Equal(2000D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O1")("OrderUnits")))
-                   Assert.Equal(500D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O2")("OrderUnits")))
+                   ' 1000 / 1.2345 at the price as stored, to the fund's 4 places.
+                   Assert.Equal(810.0446D, CDec(rows.First(Function(r) CStr(r("qOrderID")) = "P14O2")("OrderUnits")))
                    Assert.Equal("A", rows.First(Function(r) CStr(r("qOrderID")) = "P14O3")("Status"))
                    Assert.Contains("1 record(s) pending", scr.LblUnprocessed.Text)
                End Sub)
@@ -164,6 +166,7 @@ Public Class ProcessTests
                    Dim nextDay As Date = URServices.UtilitiesService.GetWeekDay(biz, 1, "False")
                    Assert.Equal(nextDay, CDate(scr.LblBizDate.Text))
                    Assert.True(Ui.Rows(scr.Grid_Data).Where(Function(r) CStr(r("RootScript")) = "EOD").All(Function(r) CStr(r("col_Message")) = "100% Completed"))
+                   Assert.Contains("End of day complete", Ui.Values(scr.GridView1, "Description"))
                    scr.CmbProcessType.SelectedIndex = 0
                    scr.BtnStart.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Start Of Day Completed"))
@@ -188,6 +191,7 @@ Public Class ProcessTests
                    Dim close As Date = scr.dtEndOfMonth.Properties.MinValue
                    scr.dtEndOfMonth.EditValue = close
                    Assert.Equal({"EomStart", "P14EomStep"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qScriptID"))))
+                   Assert.Equal({"End of month", "P14 end of month step"}, Ui.Values(scr.GridView1, "Description"))
                    scr.BtnStart.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Month End Batch Process Completed"))
                    ' The screen reads the closing back as the last month close (recorded once both steps ran).
@@ -251,6 +255,15 @@ Public Class ProcessTests
                    Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)
                    Assert.Equal("Reinvest", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("DistMethod"))
                    Assert.Equal("Payout", rows.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("DistMethod"))
+                   ' Edit: the stored method opens with its account and fund; a changed method is saved.
+                   scr.GridView1.FocusedRowHandle = Array.IndexOf(rows, rows.First(Function(r) CStr(r("qAccountCode")) = "P14A2"))
+                   Ui.WhenModal(Sub(f)
+                                    Dim d As UnitReg.FormCalsavoIncomeDistMethod = CType(f, UnitReg.FormCalsavoIncomeDistMethod)
+                                    d.CmbDistMethod.EditValue = If(d.CmbAccountCode.Text & d.CmbFundCode.Text = "P14A2P14F1", "Reinvest", Nothing)
+                                    d.BtnSave.PerformClick()
+                                End Sub)
+                   scr.BtnEdit.PerformClick()
+                   Assert.Equal("Reinvest", Ui.Rows(scr.Grid_Data).First(Function(r) CStr(r("qAccountCode")) = "P14A2")("DistMethod"))
                End Sub)
     End Sub
 
@@ -307,8 +320,11 @@ Public Class ProcessTests
                    Dim listedEvent = Function(id As String) listed().First(Function(r) CStr(r("qEventID")) = id)
                    Assert.Equal({"1", "2"}, listed().Select(Function(r) r("DistNo").ToString()))
                    listedEvent(ids(0))("Select") = True
+                   listedEvent(ids(1))("Select") = True
                    scr.btnGenerate.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done!"))
+                   ' Generated together, each event keeps its own 1000 units and reads processed.
+                   Assert.Equal({"1000:Processed!", "1000:Processed!"}, listed().Select(Function(r) CDec(r("TotalUnits")).ToString("0") & ":" & CStr(r("StatusDesc"))))
                    Assert.Equal("Y", listedEvent(ids(0))("Status"))
                    ' 0.10 a unit: P14A1's 20.00 buys 10 units at 2.00 (RI), P14A2 is paid 80.00 (DV).
                    Dim dist = Transactions("P14F6", "ALL").Where(Function(r) r("qEventID").ToString() = ids(0))
@@ -316,9 +332,10 @@ Public Class ProcessTests
 
                    scr = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
                    listedEvent(ids(0))("Select") = True
+                   listedEvent(ids(1))("Select") = True
                    scr.btnResetStatus.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Reversal Done!"))
-                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains(ids(0) & ": 2 distribution transaction(s) reversed"))
+                   Assert.Contains(scr.ListMessage.Items.Cast(Of Object)(), Function(i) i.ToString().Contains(ids(1) & ": 2 distribution transaction(s) reversed"))
                    listedEvent(ids(1))("Select") = True
                    scr.btnCancel.PerformClick()
                    Assert.Equal({"N", "C"}, listed().Select(Function(r) CStr(r("Status"))))
@@ -372,6 +389,7 @@ Public Class ProcessTests
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Please select the value date range."))
                    scr.dtpStartDate.EditValue = ValDate.AddDays(-10)
                    scr.dtpEndDate.EditValue = ValDate
+                   Assert.Contains("P14U", scr.CmbFundUniverse.Properties.Items.Cast(Of Object)().Select(Function(u) CStr(u)))
                    scr.CmbFundUniverse.Text = "P14U"
                    scr.BtnRefresh.PerformClick()
                    Dim rows As DataRow() = Ui.Rows(scr.Grid_Data)

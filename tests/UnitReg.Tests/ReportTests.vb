@@ -42,7 +42,7 @@ Public Class ReportTests
                                       Ui.Answer(DialogResult.Yes)
                                       d.TxtRptID.Text = id
                                       Leave(d.TxtRptID)
-                                      d.TxtRptID.Text = id
+                                      Assert.Equal(id, d.TxtRptID.Text)
                                       d.TxtRptDesc.Text = desc
                                       d.CmbRptGrp.Text = grp
                                       Dim dt = TryCast(d.GridMain.DataSource, DataTable)
@@ -82,7 +82,7 @@ Public Class ReportTests
                    Ui.Reset()
                    Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
                    MakeReportFiles()
-                   DefineReport("R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt"), True)
+                   DefineReport("R15CR1", "R15 Statement", "Daily", IO.Path.Combine(ShareFolder, "R15Statement.rpt"), True)
                    screen.BtnNew.PerformClick()
                    DefineReport("R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx"))
                    TheProgram.Main().BBIWizard.PerformClick()
@@ -92,7 +92,7 @@ Public Class ReportTests
                    Assert.Contains("R15 Holdings Saved.", Ui.Messages)
                    Dim ids = Values(screen.GridView1, "qRepID")
                    Dim row = screen.GridView1.GetDataRow(ids.IndexOf("R15CR1"))
-                   Assert.Equal("Crystal Report", row("qRepGrp"))
+                   Assert.Equal("Daily", row("qRepGrp"))
                    Assert.Equal("R15Statement.rpt", row("RptPath"))
                    Assert.Equal("AccountCode|@dtEnd", row("ArrParamName"))
                    Assert.Equal("Excel Report", screen.GridView1.GetDataRow(ids.IndexOf("R15XL1"))("qRepGrp"))
@@ -120,7 +120,7 @@ Public Class ReportTests
         Dim screen = TheProgram.Open(Of UcHomeCALSAVOReport)(TheProgram.Main().BBIReportCALSAVO)
         MakeReportFiles()
         Dim ids = Values(screen.GridView1, "qRepID")
-        Dim defs = {{"R15CR1", "R15 Statement", "Crystal Report", IO.Path.Combine(ShareFolder, "R15Statement.rpt")},
+        Dim defs = {{"R15CR1", "R15 Statement", "Daily", IO.Path.Combine(ShareFolder, "R15Statement.rpt")},
                     {"R15XL1", "R15 Holdings", "Excel Report", IO.Path.Combine(UserFolder, "R15Holdings.xlsx")},
                     {"R15XL2", "R15 Balances", "Excel Report", IO.Path.Combine(UserFolder, "R15Balances.xlsx")}}
         For i = 0 To defs.GetLength(0) - 1
@@ -206,7 +206,6 @@ Public Class ReportTests
                    ' (Under Mono the program's C:\xllAddin is the folder C:/xllAddin below the working folder.)
                    Dim addins As String = IO.Path.Combine(Environment.CurrentDirectory, "C:", "xllAddin")
                    If IO.Directory.Exists(addins) Then IO.Directory.Delete(addins, True)
-                   IO.Directory.CreateDirectory(addins)
                    Ui.Answer(DialogResult.Yes)
                    screen.btnDownloadAll.PerformClick()
                    Assert.Equal("Download process complete!!!", Convert.ToString(screen.ListBoxActionLog.Items(screen.ListBoxActionLog.Items.Count - 1)))

@@ -143,6 +143,11 @@ Public Class TransactionTests
                        orders.Rows.Add(Required(r))
                    Next
                    URServices.TransactionService.UpdateUnitOrder(orders)
+                   Dim pads As New dsTransaction.SwitchPadWrkDataTable
+                   Dim p As DataRow = pads.NewRow()
+                   p("qSwitchID") = "T13S1" : p("qAccountCode") = "T13A1" : p("qAgentCode") = "T13G" : p("qFundFrom") = "T13F1" : p("AccDate") = TrnDate : p("AccDateTo") = TrnDate : p("status") = "N" : p("statusTo") = "N"
+                   pads.Rows.Add(p)
+                   URServices.TransactionService.UpdateSwitchPadwrk(pads)
                    Dim scr As UnitReg.UCHomeAssignBatchID = TheProgram.Open(Of UnitReg.UCHomeAssignBatchID)(TheProgram.Main().BBITransactionBatching)
                    scr.dtpAccDate.EditValue = TrnDate
                    scr.cmbFundCode.EditValue = "T13F1"
@@ -163,6 +168,14 @@ Public Class TransactionTests
                    scr.cmbSelection.SelectedIndex = 1
                    Assert.Equal({batch, batch}, Mine(scr.gcBatch, "ID").Select(Function(r) CStr(r("BatchID"))).ToArray())
                    Assert.All(Mine(scr.gcBatch, "ID"), Sub(r) Assert.Equal("A", CStr(r("Status"))))
+                   ' A switch of the date is batched the same way, and its batch ID shows.
+                   scr.cmbType.SelectedIndex = 1
+                   scr.cmbSelection.SelectedIndex = 0
+                   scr.chkCheckAll.Checked = True
+                   Ui.Answer(DialogResult.Yes)
+                   scr.btnAssign.PerformClick()
+                   scr.cmbSelection.SelectedIndex = 1
+                   Assert.Equal({batch}, Mine(scr.gcBatch, "ID").Select(Function(r) CStr(r("BatchID"))).ToArray())
                End Sub)
     End Sub
 

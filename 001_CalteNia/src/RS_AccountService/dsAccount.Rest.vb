@@ -1548,8 +1548,8 @@ Namespace RS_AccountService
             Private Sub InitClass()
                 Me.columnqAccountCode = MyBase.Columns.Add("qAccountCode", GetType(String))
                 Me.columnFileName = MyBase.Columns.Add("FileName", GetType(String))
-                Me.columnUploadType = MyBase.Columns.Add("UploadType", GetType(Integer))
-                Me.columnFileData = MyBase.Columns.Add("FileData", GetType(String))
+                Me.columnUploadType = MyBase.Columns.Add("UploadType", GetType(String))
+                Me.columnFileData = MyBase.Columns.Add("FileData", GetType(Byte()))
                 Me.columnLastKeyInDate = MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 Me.columnLastKeyInBy = MyBase.Columns.Add("LastKeyInBy", GetType(String))
             End Sub

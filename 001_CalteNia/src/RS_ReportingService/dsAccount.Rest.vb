@@ -1721,6 +1721,9 @@ Namespace RS_ReportingService
 
             Private Sub InitClass()
                 Me.columnqFundCode = MyBase.Columns.Add("qFundCode", GetType(String))
+                MyBase.Columns.Add("qHistoryDate", GetType(Date))
+                MyBase.Columns.Add("qAccountCode", GetType(String))
+                MyBase.Columns.Add("qAgentCode", GetType(String))
             End Sub
 
             Public Function NewAccountByFundHstRow() As AccountByFundHstRow

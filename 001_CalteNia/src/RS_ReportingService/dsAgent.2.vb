@@ -376,6 +376,8 @@ Partial Public Class dsAgent
             MyBase.Columns.Add(Me.columnKeyInBy)
             Me.columnKeyInDate = New DataColumn("KeyInDate", GetType(Date), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
+            MyBase.Columns.Add("HistoryDate", GetType(Date))
+            MyBase.Columns.Add("qAccountCode", GetType(String))
             ' The final True makes this unique constraint the primary key, which
             ' FindByCloseDateqAgentCodeqFundCode depends on.
             Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnCloseDate, Me.columnqAgentCode, Me.columnqFundCode}, true))

@@ -599,6 +599,7 @@ Namespace RS_ReportingService
 
             Private Sub InitClass()
                 Me.columnqAgentcode = MyBase.Columns.Add("qAgentcode", GetType(String))
+                MyBase.Columns.Add("CloseDate", GetType(Date))
             End Sub
 
             Public Function NewAgentOverrideHistoryRow() As AgentOverrideHistoryRow
@@ -2138,6 +2139,9 @@ Namespace RS_ReportingService
 
             Private Sub InitClass()
                 Me.columnqAgentCode = MyBase.Columns.Add("qAgentCode", GetType(String))
+                MyBase.Columns.Add("CloseDate", GetType(Date))
+                MyBase.Columns.Add("qFundCode", GetType(String))
+                MyBase.Columns.Add("qAccountCode", GetType(String))
             End Sub
 
             Public Function NewAgentTrailerHstRow() As AgentTrailerHstRow

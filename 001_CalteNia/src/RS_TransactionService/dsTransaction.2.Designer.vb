@@ -178,6 +178,7 @@ Partial Public Class dsTransaction
             MyBase.Columns.Add(Me.columnServiceFee)
             Me.columnFundCurrency = New Global.System.Data.DataColumn("FundCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundCurrency)
+            MyBase.Columns.Add("CommGST", GetType(Decimal))
             Me.columnAgentCode.AllowDBNull = false
             Me.columnAgentCode.MaxLength = 15
             Me.columnAccMonth.ReadOnly = true

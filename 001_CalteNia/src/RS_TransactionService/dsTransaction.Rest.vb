@@ -3006,6 +3006,7 @@ Namespace RS_TransactionService
                 MyBase.Columns.Add("TransMode", GetType(String))
                 MyBase.Columns.Add("BreachFlag", GetType(Short))
                 MyBase.Columns.Add("BreachDesc", GetType(String))
+                MyBase.Columns.Add("SettleReconKey", GetType(String))
                 MyBase.Columns.Add("LastKeyInBy", GetType(String))
                 MyBase.Columns.Add("LastKeyInDate", GetType(Date))
                 MyBase.Columns.Add("LastApprovedBy", GetType(String))
@@ -3394,7 +3395,7 @@ Namespace RS_TransactionService
             End Sub
 
             Private Sub InitClass()
-                Me.columnBreachFlag = MyBase.Columns.Add("BreachFlag", GetType(Boolean))
+                Me.columnBreachFlag = MyBase.Columns.Add("BreachFlag", GetType(Short))
                 Me.columnBreachDesc = MyBase.Columns.Add("BreachDesc", GetType(String))
             End Sub
 
@@ -3421,9 +3422,9 @@ Namespace RS_TransactionService
                 Me.tablespComplianceCheck = CType(Me.Table,spComplianceCheckDataTable)
             End Sub
 
-            Public Property BreachFlag() As Boolean
+            Public Property BreachFlag() As Short
                 Get
-                    Return CType(Me(Me.tablespComplianceCheck.BreachFlagColumn),Boolean)
+                    Return CType(Me(Me.tablespComplianceCheck.BreachFlagColumn),Short)
                 End Get
                 Set
                     Me(Me.tablespComplianceCheck.BreachFlagColumn) = value

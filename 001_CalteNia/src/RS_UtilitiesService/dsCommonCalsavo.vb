@@ -446,6 +446,7 @@ Namespace RS_UtilitiesService
                 MyBase.Columns.Add("qScriptID", GetType(String))
                 MyBase.Columns.Add("RootScript", GetType(String))
                 MyBase.Columns.Add("Sequence", GetType(Integer))
+                MyBase.Columns.Add("Description", GetType(String))
                 Me.PrimaryKey = New DataColumn() {MyBase.Columns("qScriptID")}
             End Sub
 
