@@ -172,9 +172,8 @@ Public Class FormCALSAVORoleManagement
                 For Each idr In dtRoleDtl
                     Dim iState As CheckState = CheckState.Unchecked
                     For Each dr As CalteNia.RS_SettingService.dsCISecurity.v_RolePermissionRow In drRoleDtl
-                        ' The title is taken from the role's permission view rows. A role with no
-                        ' such rows loads with an empty title and fails validation on save until
-                        ' one is typed.
+                        ' The title is taken from the role's permission view rows; a role with no
+                        ' permission has one row, without a ControlDescription.
                         TxtDesc.Text = dr.Title
                         If dr("ControlDescription") IsNot DBNull.Value Then
                             If idr.ControlDescription = dr.ControlDescription.ToString() Then

@@ -46,8 +46,8 @@ CREATE VIEW IF NOT EXISTS v_UserRole AS
     SELECT UR.qUserID, UR.qRole, R.Title FROM UserRole UR INNER JOIN Role R ON R.qRole = UR.qRole;
 
 CREATE VIEW IF NOT EXISTS v_RolePermission AS
-    SELECT RP.qRole, RP.qControlName, R.Title, P.ControlDescription
-    FROM RolePermission RP INNER JOIN Role R ON R.qRole = RP.qRole INNER JOIN Permission P ON P.qControlName = RP.qControlName;
+    SELECT R.qRole, RP.qControlName, R.Title, P.ControlDescription
+    FROM Role R LEFT JOIN RolePermission RP ON RP.qRole = R.qRole LEFT JOIN Permission P ON P.qControlName = RP.qControlName;
 
 -- The typed _UserRestrictedPassword table names no column; SettingService.GetRSTPasswordByName
 -- matches the restricted password here.

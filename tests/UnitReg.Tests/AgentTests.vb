@@ -269,6 +269,8 @@ Public Class AgentTests
                    Assert.Equal({"A10L1:A10 Seed Agency:1000", "A10L2:A10 Listing Agency:2000"}, listed)
                    ' The transactions level shows its columns, the commission tax among them.
                    Assert.Equal("Comm Tax", uc.GridViewAgentTrn.Columns("CommGST").Caption)
+                   ' With a trade in the window (seeded), the level lists it with its fund's currency.
+                   Assert.Equal({"A10LF:USD"}, CType(uc.GCAgentListing.DataSource, DataTable).Select("qAgentCode = 'A10L1'")(0).GetChildRows("AgentTrans").Select(Function(t) t("FundCode").ToString() & ":" & t("FundCurrency").ToString()))
                End Sub)
     End Sub
 

@@ -40,6 +40,14 @@ Public Class EnquiryTests
                    screen.meSQL.Text = "SELECT qPlanCode + ' / ' + ISNULL(Description, '') AS Label FROM PlanCalsavo WHERE qPlanCode LIKE 'E1P%' ORDER BY qPlanCode DESC"
                    screen.btnSQLEnquiry.PerformClick()
                    Assert.Equal({"E1PB / Plan E1PB", "E1PA / Plan E1PA"}, Ui.Rows(screen.GcEnquiry).Select(Function(r) CStr(r("Label"))))
+                   ' Support Data for a fund and account: the workbook saved where the dialog is told holds their stored trailer history.
+                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "E1Support" & Now.Ticks & ".xls")
+                   screen.cmbFundCode.SetMyValue("E1F")
+                   screen.cmbAccountCode.SetMyValue("E1A")
+                   Ui.WhenModal(Sub(f) OrderTests.TypeFileName(f, file))
+                   screen.btnSupportData.PerformClick()
+                   Dim ws As Object = CreateObject("Excel.Application").Workbooks.Open(file).Worksheets("Agent Trailer")
+                   Assert.Equal({"E1G", "E1F", "E1A"}, {ws.Cells(2, 1).Value, ws.Cells(2, 3).Value, ws.Cells(2, 4).Value})
                    Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("test step failed") OrElse m.StartsWith("unexpected"))
                End Sub)
     End Sub

@@ -173,13 +173,15 @@ Public Class SecurityTests
                    roles.TxtSearch.Text = "ADMIN"
                    roles.BtnSearch.PerformClick()
                    roles.GridView1.FocusedRowHandle = Values(roles.GridView1, "qRole").IndexOf("ADMIN")
+                   Dim title As String = Nothing
                    Ui.WhenModal(Sub(f)
                                     Dim d = CType(f, FormCALSAVORoleManagement)
-                                    d.TxtDesc.Text = "Administrator"
+                                    title = d.TxtDesc.Text
                                     d.CmbPermission.SetItemChecked(d.CmbPermission.FindStringExact("BBISecurityPolicy permission"), True)
                                     d.BtnSave.PerformClick()
                                 End Sub)
                    roles.BtnEdit.PerformClick()
+                   Assert.Equal("Administrator", title)
                    NewRole(roles, "U16HR")
                    NewUser(TheProgram.Open(Of UcHomeCALSAVOUserManagement)(main.BBIUser), "U16UH", "secret3", "U16HR title")
 

@@ -18,6 +18,10 @@ INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) 
 INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
 VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 0, 0, 30, 0, 30),
        ('2025-11-30 00:00:00', 'A10L2', 2000, 2000, 60, 0, 0, 60, 0, 60);
+-- A10L1's trade in a fund of its own currency, accounted in the listing's close-date window.
+INSERT INTO FundCalsavo (qFundCode, FundName, FundCurrency, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('A10LF', 'A10 Listing Fund', 'USD', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO UnitTrn (qTranID, AccDate, ValueDate, qTrnCode, qFundCode, qAccountCode, qAgentCode, TransCost, TranUnits, TranrPrice, GrossProceed, NetProceed, BaseCommAmt, ReversalFlag)
+VALUES ('A10LT1', '2025-12-15 00:00:00', '2025-12-15 00:00:00', 'UP', 'A10LF', 'A10LA', 'A10L1', 1000, 800, 1.25, 1000, 1000, 30, 0);
 INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SC', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');
 -- Commission categories for the trailer commission and commission chart (fund categories and
 -- trailer types take three letters).
@@ -54,3 +58,10 @@ UPDATE ClientCalsavo SET qEmailSettingID = 'R15ES' WHERE qEmailSettingID IS NULL
 INSERT INTO AccountCATCalsavo (AccountCAT, Description) VALUES ('K12CAT', 'K12 Seed Account CAT');
 INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description) VALUES ('K12AG', 'K12 Seed Agent Category');
 INSERT INTO FundComCategoryCalsavo (qFundComCategory, Description) VALUES ('K12', 'K12 Seed Fund Category');
+
+-- Support Data (EnquiryTests): a fund and account to pick, and their month-end agent trailer and
+-- account-by-fund history on the business date (2026-01-02), which only the month end writes.
+INSERT INTO FundCalsavo (qFundCode, FundName, FundCurrency, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('E1F', 'E1 Seed Fund', 'MYR', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO AccountCalsavo (qAccountCode, AccountName, qAgentCode, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('E1A', 'E1 Seed Account', 'E1G', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO AgentTrailerHst (qAgentCode, CloseDate, qFundCode, qAccountCode) VALUES ('E1G', '2026-01-02 00:00:00', 'E1F', 'E1A');
+INSERT INTO AccountByFundHst (qFundCode, qHistoryDate, qAccountCode, qAgentCode) VALUES ('E1F', '2026-01-02 00:00:00', 'E1A', 'E1G');
