@@ -42,6 +42,7 @@ Public Class EnquiryTests
                    Assert.Equal({"E1PB / Plan E1PB", "E1PA / Plan E1PA"}, Ui.Rows(screen.GcEnquiry).Select(Function(r) CStr(r("Label"))))
                    ' Support Data for a fund and account: the workbook saved where the dialog is told holds their stored trailer history.
                    Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "E1Support" & Now.Ticks & ".xls")
+                   screen.TcEnquiry.SelectedTabPage = screen.tcpSupport
                    screen.cmbFundCode.SetMyValue("E1F")
                    screen.cmbAccountCode.SetMyValue("E1A")
                    Ui.WhenModal(Sub(f) OrderTests.TypeFileName(f, file))

@@ -101,15 +101,16 @@ Public Class ProcessTests
                    TheProgram.Main()
                    StaticData()
                    Holding("P14H1", "P14A3", "P14F1", 1000, 500)
+                   Holding("P14H5", "P14A2", "P14F1", 2000, 1000)
                    Dim pads As New dsTransaction.SwitchPadWrkDataTable
-                   For Each p As Object() In {New Object() {"P14S1", "P14A3", 400D, 0D}, New Object() {"P14S2", "P14A3", 200D, 10D}, New Object() {"P14S3", "P14A4", 100D, 0D}}
-                       Row(pads, "qSwitchID", p(0), "qAccountCode", p(1), "qAgentCode", "P14G", "qFundFrom", "P14F1", "qFundTo", "P14F3", "UnitFrom", p(2), "SwitchFee", p(3),
+                   For Each p As Object() In {New Object() {"P14S1", "P14A3", 400D, 0D}, New Object() {"P14S2", "P14A3", 200D, 10D}, New Object() {"P14S3", "P14A4", 100D, 0D}, New Object() {"P14S4", "P14A2", 2000D, 0D}}
+                       Row(pads, "qSwitchID", p(0), "qAccountCode", p(1), "qAgentCode", "P14G", "qFundFrom", "P14F1", "qFundTo", If(CStr(p(0)) = "P14S4", "P14F7", "P14F3"), "UnitFrom", p(2), "SwitchFee", p(3),
                            "AccDate", ValDate, "ValueDate", ValDate, "AccDateTo", ValDate, "ValueDateTo", ValDate, "status", "A", "statusTo", "A")
                    Next
                    URServices.TransactionService.UpdateSwitchPadwrk(pads)
 
                    Dim scr As UnitReg.UcHomeSwitchingProcess = TheProgram.Open(Of UnitReg.UcHomeSwitchingProcess)(TheProgram.Main().BBISwitchingProcess)
-                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
+                   Assert.Equal(4, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
@@ -119,6 +120,8 @@ Public Class ProcessTests
                    ' 400 units at 0.50 buy 100 units at 2.00; 200 units less a fee of 10 buy 45.
                    Dim units = Transactions("ALL", "P14A3").Where(Function(r) CStr(r("qTranID")).StartsWith("P14S")).Select(Function(r) CStr(r("qTranID")) & ":" & CDec(r("TranUnits")).ToString("0.##"))
                    Assert.Equal({"P14S1-SO:-400", "P14S2-SO:-200", "P14S1-SI:100", "P14S2-SI:45"}.OrderBy(Function(x) x), units.OrderBy(Function(x) x))
+                   ' 2000 units at 0.50 buy 1000 / 1.2345 units at the price as stored, to the fund's 4 places.
+                   Assert.Equal(810.0446D, CDec(Transactions("P14F7", "P14A2").First(Function(r) CStr(r("qTranID")) = "P14S4-SI")("TranUnits")))
                End Sub)
     End Sub
 
@@ -128,15 +131,16 @@ Public Class ProcessTests
                    TheProgram.Main()
                    StaticData()
                    Holding("P14H2", "P14A1", "P14F3", 500, 1000)
+                   Holding("P14H6", "P14A3", "P14F7", 1000, 1000)
                    Dim pads As New dsTransaction.TransferPadDataTable
-                   For Each p As Object() In {New Object() {"P14T1", "P14A1", "P14A2", 100D}, New Object() {"P14T2", "P14A1", "P14A4", 150D}, New Object() {"P14T3", "P14A4", "P14A2", 50D}}
-                       Row(pads, "qTranID", p(0), "qFundCode", If(CStr(p(0)) = "P14T3", "P14F2", "P14F3"), "AccountFrom", p(1), "AgentFrom", "P14G", "AccountTo", p(2), "AgentTo", "P14G",
+                   For Each p As Object() In {New Object() {"P14T1", "P14A1", "P14A2", 100D}, New Object() {"P14T2", "P14A1", "P14A4", 150D}, New Object() {"P14T3", "P14A4", "P14A2", 50D}, New Object() {"P14T4", "P14A3", "P14A4", 1000D}}
+                       Row(pads, "qTranID", p(0), "qFundCode", If(CStr(p(0)) = "P14T3", "P14F2", If(CStr(p(0)) = "P14T4", "P14F7", "P14F3")), "AccountFrom", p(1), "AgentFrom", "P14G", "AccountTo", p(2), "AgentTo", "P14G",
                            "Units", p(3), "AccDate", ValDate, "ValueDate", ValDate, "status", "A")
                    Next
                    URServices.TransactionService.UpdateTransferPad(pads)
 
                    Dim scr As UnitReg.UCHomeTransferringProcess = TheProgram.Open(Of UnitReg.UCHomeTransferringProcess)(TheProgram.Main().BBITransferringProcess)
-                   Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qTranID")).StartsWith("P14T")))
+                   Assert.Equal(4, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qTranID")).StartsWith("P14T")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    ' The account that holds none of the fund is named; its pad stays listed.
@@ -144,6 +148,9 @@ Public Class ProcessTests
                    Assert.Equal({"P14T3"}, Ui.Rows(scr.Grid_Data).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("P14T")).ToArray())
                    Dim units = Transactions("P14F3", "ALL").Where(Function(r) CStr(r("qTranID")).StartsWith("P14T")).Select(Function(r) CStr(r("qTranID")) & ":" & CStr(r("qAccountCode")) & ":" & CDec(r("TranUnits")).ToString("0.##"))
                    Assert.Equal({"P14T1-TI:P14A2:100", "P14T1-TO:P14A1:-100", "P14T2-TI:P14A4:150", "P14T2-TO:P14A1:-150"}, units.OrderBy(Function(x) x))
+                   ' 1000 units worth 1234.50 at the price as stored (1.2345).
+                   Dim inRow As DataRow = Transactions("P14F7", "P14A4").First(Function(r) CStr(r("qTranID")) = "P14T4-TI")
+                   Assert.Equal("1000:1234.5:1.2345", CDec(inRow("TranUnits")).ToString("0.####") & ":" & CDec(inRow("GrossProceed")).ToString("0.##") & ":" & CDec(inRow("TranrPrice")).ToString())
                End Sub)
     End Sub
 
