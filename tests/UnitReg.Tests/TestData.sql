@@ -18,8 +18,9 @@ INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) 
 INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
 VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 0, 0, 30, 0, 30),
        ('2025-11-30 00:00:00', 'A10L2', 2000, 2000, 60, 0, 0, 60, 0, 60);
--- A10L1's trade in a fund of its own currency, accounted in the listing's close-date window.
+-- A10L1's trade for an account of its own in a fund of its own currency, accounted in the listing's close-date window.
 INSERT INTO FundCalsavo (qFundCode, FundName, FundCurrency, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('A10LF', 'A10 Listing Fund', 'USD', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO AccountCalsavo (qAccountCode, AccountName, qAgentCode, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('A10LA', 'A10 Listing Account', 'A10L1', 'C001', 'admin', '2026-01-02 00:00:00');
 INSERT INTO UnitTrn (qTranID, AccDate, ValueDate, qTrnCode, qFundCode, qAccountCode, qAgentCode, TransCost, TranUnits, TranrPrice, GrossProceed, NetProceed, BaseCommAmt, ReversalFlag)
 VALUES ('A10LT1', '2025-12-15 00:00:00', '2025-12-15 00:00:00', 'UP', 'A10LF', 'A10LA', 'A10L1', 1000, 800, 1.25, 1000, 1000, 30, 0);
 INSERT INTO AgentComCategoryCalsavo (qAgentComCategory, Description, LastKeyInDate, LastKeyInBy) VALUES ('A10SC', 'A10 Seed Agent Category', '2026-01-02 00:00:00', 'admin');
