@@ -21,6 +21,7 @@ last=tests/last-run${BuildTag:+.$BuildTag}.txt
 : > $last
 rc=0
 pid=""
+runs=0
 trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
 run() {   # run ARGS...: one xunit run against a fresh server
     local data
@@ -30,7 +31,10 @@ run() {   # run ARGS...: one xunit run against a fresh server
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
     # The tests' own data (agents, clients, codes the tests pick), on top of the seed.
     python3 -c "import sqlite3,sys; c=sqlite3.connect(sys.argv[1]); c.executescript(open(sys.argv[2]).read()); c.commit()" "$data/URServer.db" tests/UnitReg.Tests/TestData.sql
-    (cd "$bin" && timeout 1200 xvfb-run -a mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
+    # Each run looks for a free display from a number of its own: the last run's Xvfb may not
+    # have let go of its display yet.
+    runs=$((runs + 1))
+    (cd "$bin" && timeout 1200 xvfb-run -a -n $((100 + runs)) mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
     kill $pid 2>/dev/null || true
     wait $pid 2>/dev/null || true
     pid=""
