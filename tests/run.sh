@@ -5,6 +5,9 @@
 # "N passed, N failed" at the end.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+# One X display (Xvfb) for the whole run: starting one per test class now and then left a class
+# with a display it could not open.
+[ -z "${DISPLAY:-}" ] && exec xvfb-run -a bash tests/run.sh "$@"
 # BuildTag=NAME builds into bin.NAME/obj.NAME, PORT picks the servers' port and CLASSES the test
 # classes, so that several runs can go side by side.
 dotnet build UnitReg.sln -c Debug -nologo -v q
@@ -21,7 +24,6 @@ last=tests/last-run${BuildTag:+.$BuildTag}.txt
 : > $last
 rc=0
 pid=""
-runs=0
 trap '[ -n "$pid" ] && kill $pid 2>/dev/null || true' EXIT
 run() {   # run ARGS...: one xunit run against a fresh server
     local data
@@ -31,10 +33,7 @@ run() {   # run ARGS...: one xunit run against a fresh server
     for i in $(seq 1 60); do grep -q "listening" "$data/server.log" 2>/dev/null && break; sleep 1; done
     # The tests' own data (agents, clients, codes the tests pick), on top of the seed.
     python3 -c "import sqlite3,sys; c=sqlite3.connect(sys.argv[1]); c.executescript(open(sys.argv[2]).read()); c.commit()" "$data/URServer.db" tests/UnitReg.Tests/TestData.sql
-    # Each run looks for a free display from a number of its own: the last run's Xvfb may not
-    # have let go of its display yet.
-    runs=$((runs + 1))
-    (cd "$bin" && timeout 1200 xvfb-run -a -n $((100 + runs)) mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
+    (cd "$bin" && timeout 1200 mono "$runner" UnitReg.Tests.dll -parallel none "$@") >> $last 2>&1 || rc=1
     kill $pid 2>/dev/null || true
     wait $pid 2>/dev/null || true
     pid=""
