@@ -94,7 +94,7 @@ Partial Public Module TransactionOps
                                      String.Join(", ", st.Select(Function(s, i) "@p" & (i + 3))) & ")", values.ToArray()))
         Dim price As Double = OrdNum(Store.Scalar("SELECT UnitPrice FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) <= date(@p1) ORDER BY ValueDate DESC LIMIT 1", fund, CDate(c.Arg("v_dtAccDate"))))
         Dim dt As DataTable = CType(c.NewResult(), DataTable)
-        If units > 0 Then dt.Rows.Add(units, Math.Round(units * price, 2, MidpointRounding.AwayFromZero))
+        If units > 0 Then dt.Rows.Add(units, Math.Round(CDec(units) * CDec(price), 2, MidpointRounding.AwayFromZero))
         Return dt
     End Function
 

@@ -89,10 +89,10 @@ Partial Public Module ProcessingOps
     End Function
 
     ''' <summary>The stored unit price of a fund on a value date, or Nothing.</summary>
-    Friend Function Price(ByVal fund As String, ByVal valueDate As Date) As Double?
+    Friend Function Price(ByVal fund As String, ByVal valueDate As Date) As Decimal?
         Dim v As Object = Store.Scalar("SELECT UnitPrice FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1)", fund, valueDate.Date)
-        If v Is Nothing OrElse IsDBNull(v) OrElse CDbl(v) <= 0 Then Return Nothing
-        Return CDbl(v)
+        If v Is Nothing OrElse IsDBNull(v) OrElse CDec(v) <= 0 Then Return Nothing
+        Return CDec(v)
     End Function
 
     Friend Function Rounding(ByVal fund As String, ByVal column As String, ByVal fallback As Integer) As Integer
@@ -101,11 +101,11 @@ Partial Public Module ProcessingOps
     End Function
 
     ''' <summary>Units and cost an account holds in a fund: the sum of its unreversed unit transactions.</summary>
-    Private Function Holding(ByVal account As String, ByVal fund As String, ByRef cost As Double) As Double
+    Private Function Holding(ByVal account As String, ByVal fund As String, ByRef cost As Decimal) As Decimal
         Dim t As DataTable = Store.Query(New DataTable(), "SELECT IFNULL(SUM(TranUnits), 0) AS U, IFNULL(SUM(TransCost), 0) AS C FROM UnitTrn " &
             "WHERE qAccountCode = @p0 COLLATE NOCASE AND qFundCode = @p1 COLLATE NOCASE AND IFNULL(ReversalFlag, 0) = 0", account, fund)
-        cost = CDbl(t.Rows(0)("C"))
-        Return CDbl(t.Rows(0)("U"))
+        cost = CDec(t.Rows(0)("C"))
+        Return CDec(t.Rows(0)("U"))
     End Function
 
     ''' <summary>
@@ -114,8 +114,8 @@ Partial Public Module ProcessingOps
     Friend Sub AddUnitTrn(ByVal fields As Dictionary(Of String, Object))
         Dim dt As DataTable = Store.Query(New DataTable("UnitTrn"), "SELECT * FROM UnitTrn WHERE 1 = 0")
         Dim r As DataRow = dt.NewRow()
-        Dim cost As Double
-        fields("CumUnits") = Holding(CStr(fields("qAccountCode")), CStr(fields("qFundCode")), cost) + CDbl(fields("TranUnits"))
+        Dim cost As Decimal
+        fields("CumUnits") = Holding(CStr(fields("qAccountCode")), CStr(fields("qFundCode")), cost) + CDec(fields("TranUnits"))
         fields("ReversalFlag") = 0
         fields("LastKeyInBy") = "SYSTEM"
         fields("LastKeyInDate") = Now
@@ -141,15 +141,15 @@ Partial Public Module ProcessingOps
             CDate(c.Arg("v_dtValueDate")).Date, c.Str("v_sFundCode"))
         For Each o As DataRow In orders.Rows
             Dim fund As String = CStr(o("qFundCode")), acc As String = CStr(o("qAccountCode"))
-            Dim p As Double? = Price(fund, CDate(o("ValueDate")))
+            Dim p As Decimal? = Price(fund, CDate(o("ValueDate")))
             If p Is Nothing Then
                 warnings.Add("Order " & CStr(o("qOrderID")) & ": no unit price of fund " & fund & " on " & CDate(o("ValueDate")).ToString("dd-MMM-yyyy"))
                 Continue For
             End If
             Dim unitDec As Integer = Rounding(fund, "UnitRounding", 4)
-            Dim cost As Double, held As Double = Holding(acc, fund, cost)
-            Dim units As Double, gross As Double, net As Double, transCost As Double
-            Dim charges As Double = Num(o("UPFrCharAmt")) + Num(o("GSTAmount")) + Num(o("BankChargesAmt"))
+            Dim cost As Decimal, held As Decimal = Holding(acc, fund, cost)
+            Dim units As Decimal, gross As Decimal, net As Decimal, transCost As Decimal
+            Dim charges As Decimal = Num(o("UPFrCharAmt")) + Num(o("GSTAmount")) + Num(o("BankChargesAmt"))
             If UCase(CStr(o("qTrnCode"))) = "UR" Then
                 units = If(Flag(o("FullRedemption")), held, Num(o("OrderUnits")))
                 If units <= 0 OrElse units > held + 0.00001 Then
@@ -200,16 +200,16 @@ Partial Public Module ProcessingOps
             Dim fundFrom As String = CStr(s("qFundFrom")), fundTo As String = CStr(s("qFundTo"))
             Dim outStatus As String = s("status").ToString()
             If outStatus = "A" AndAlso CDate(s("AccDate")).Date <= accDate Then
-                Dim p As Double? = Price(fundFrom, CDate(s("ValueDate")))
-                Dim cost As Double, held As Double = Holding(acc, fundFrom, cost)
-                Dim units As Double = If(Flag(s("FullSwitch")), held, Num(s("UnitFrom")))
+                Dim p As Decimal? = Price(fundFrom, CDate(s("ValueDate")))
+                Dim cost As Decimal, held As Decimal = Holding(acc, fundFrom, cost)
+                Dim units As Decimal = If(Flag(s("FullSwitch")), held, Num(s("UnitFrom")))
                 If p IsNot Nothing AndAlso units = 0 AndAlso Num(s("ValueFrom")) > 0 Then units = Math.Round(Num(s("ValueFrom")) / p.Value, Rounding(fundFrom, "UnitRounding", 4), MidpointRounding.AwayFromZero)
                 If p Is Nothing Then
                     warnings.Add("Switch " & id & ": no unit price of fund " & fundFrom & " on " & CDate(s("ValueDate")).ToString("dd-MMM-yyyy"))
                 ElseIf units <= 0 OrElse units > held + 0.00001 Then
                     warnings.Add("Switch " & id & ": account " & acc & " holds " & held & " units of fund " & fundFrom & ", " & units & " asked")
                 Else
-                    Dim value As Double = Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero)
+                    Dim value As Decimal = Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero)
                     AddUnitTrn(New Dictionary(Of String, Object) From {
                         {"qTranID", id & "-SO"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", s("ValueDate")}, {"PayDate", s("SettleDate")},
                         {"qTrnCode", "SO"}, {"qFundCode", fundFrom}, {"qAccountCode", acc}, {"qAgentCode", s("qAgentCode")},
@@ -220,14 +220,14 @@ Partial Public Module ProcessingOps
                 End If
             End If
             If s("statusTo").ToString() = "A" AndAlso outStatus = "U" AndAlso Not IsDBNull(s("AccDateTo")) AndAlso CDate(s("AccDateTo")).Date <= accDate Then
-                Dim p As Double? = Price(fundTo, CDate(s("ValueDateTo")))
+                Dim p As Decimal? = Price(fundTo, CDate(s("ValueDateTo")))
                 If p Is Nothing Then
                     warnings.Add("Switch " & id & ": no unit price of fund " & fundTo & " on " & CDate(s("ValueDateTo")).ToString("dd-MMM-yyyy"))
                     Continue For
                 End If
-                Dim gross As Double = CDbl(Store.Scalar("SELECT ValueFrom FROM SwitchPadWrk WHERE qSwitchID = @p0", id))
-                Dim net As Double = gross - Num(s("SwitchFee")) - Num(s("SwitchFeeGST")) - Num(s("UPFrCharAmt"))
-                Dim units As Double = Math.Round(net / p.Value, Rounding(fundTo, "UnitRounding", 4), MidpointRounding.AwayFromZero)
+                Dim gross As Decimal = CDec(Store.Scalar("SELECT ValueFrom FROM SwitchPadWrk WHERE qSwitchID = @p0", id))
+                Dim net As Decimal = gross - Num(s("SwitchFee")) - Num(s("SwitchFeeGST")) - Num(s("UPFrCharAmt"))
+                Dim units As Decimal = Math.Round(net / p.Value, Rounding(fundTo, "UnitRounding", 4), MidpointRounding.AwayFromZero)
                 AddUnitTrn(New Dictionary(Of String, Object) From {
                     {"qTranID", id & "-SI"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", s("ValueDateTo")}, {"PayDate", s("SettleDateTo")},
                     {"qTrnCode", "SI"}, {"qFundCode", fundTo}, {"qAccountCode", acc}, {"qAgentCode", s("qAgentCode")},
@@ -252,15 +252,15 @@ Partial Public Module ProcessingOps
         For Each t As DataRow In pads.Rows
             Dim id As String = CStr(t("qTranID")), fund As String = CStr(t("qFundCode"))
             Dim accFrom As String = CStr(t("AccountFrom")), accTo As String = CStr(t("AccountTo"))
-            Dim cost As Double, held As Double = Holding(accFrom, fund, cost)
-            Dim units As Double = If(Flag(t("FullTransfer")), held, Num(t("Units")))
+            Dim cost As Decimal, held As Decimal = Holding(accFrom, fund, cost)
+            Dim units As Decimal = If(Flag(t("FullTransfer")), held, Num(t("Units")))
             If units <= 0 OrElse units > held + 0.00001 Then
                 warnings.Add("Transfer " & id & ": account " & accFrom & " holds " & held & " units of fund " & fund & ", " & units & " asked")
                 Continue For
             End If
-            Dim p As Double? = Price(fund, CDate(t("ValueDate")))
-            Dim value As Double = If(p Is Nothing, Num(t("Value")), Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero))
-            Dim unitCost As Double = If(Flag(t("ExcludeCost")), 0, Math.Round(If(held = 0, 0, cost / held) * units, 2, MidpointRounding.AwayFromZero))
+            Dim p As Decimal? = Price(fund, CDate(t("ValueDate")))
+            Dim value As Decimal = If(p Is Nothing, Num(t("Value")), Math.Round(units * p.Value, 2, MidpointRounding.AwayFromZero))
+            Dim unitCost As Decimal = If(Flag(t("ExcludeCost")), 0, Math.Round(If(held = 0, 0, cost / held) * units, 2, MidpointRounding.AwayFromZero))
             Dim rowPrice As Object = If(p Is Nothing, CObj(DBNull.Value), p.Value)
             AddUnitTrn(New Dictionary(Of String, Object) From {
                 {"qTranID", id & "-TO"}, {"qOrderID", id}, {"AccDate", accDate}, {"ValueDate", t("ValueDate")}, {"qTrnCode", "TO"},
@@ -338,13 +338,13 @@ Partial Public Module ProcessingOps
             "AND date(AccDate) <= date(@p3) AND IFNULL(ReversalFlag, 0) = 0 ORDER BY qAccountCode, qFundCode, AccDate, ValueDate, qTranID",
             c.Str("v_sFundCode"), c.Str("v_sAccountCode"), c.Str("v_sAgentCode"), CDate(c.Arg("v_dtDate")))
         Dim key As String = Nothing
-        Dim units As Double, cost As Double
+        Dim units As Decimal, cost As Decimal
         For Each r As DataRow In trns.Rows
             If key <> CStr(r("qAccountCode")) & "|" & CStr(r("qFundCode")) Then
                 key = CStr(r("qAccountCode")) & "|" & CStr(r("qFundCode"))
                 units = 0 : cost = 0
             End If
-            Dim u As Double = Num(r("TranUnits"))
+            Dim u As Decimal = Num(r("TranUnits"))
             If u < 0 Then r("TransCost") = -Math.Round(If(units = 0, 0, cost / units) * -u, 2, MidpointRounding.AwayFromZero)
             units += u
             cost += Num(r("TransCost"))
@@ -373,13 +373,13 @@ Partial Public Module ProcessingOps
             Dim e As DataRow = ev.Rows(0)
             Dim fund As String = CStr(e("qFundCode"))
             Dim holders As DataTable = TransactionOps.DistHolders(New DataTable(), fund, CDate(e("EntitlementDate")), "%%")
-            Dim perUnit As Double = Num(e("DistributionPerUnit")), price As Double = Num(e("NewUnitPrice"))
-            Dim total As Double = 0
+            Dim perUnit As Decimal = Num(e("DistributionPerUnit")), price As Decimal = Num(e("NewUnitPrice"))
+            Dim total As Decimal = 0
             For Each h As DataRow In holders.Rows
-                Dim held As Double = CDbl(h("Units"))
-                Dim amount As Double = Math.Round(held * perUnit, 2, MidpointRounding.AwayFromZero)
+                Dim held As Decimal = CDec(h("Units"))
+                Dim amount As Decimal = Math.Round(held * perUnit, 2, MidpointRounding.AwayFromZero)
                 Dim reinvest As Boolean = h("DistMethod").ToString().StartsWith("R", StringComparison.OrdinalIgnoreCase) AndAlso price > 0
-                Dim units As Double = If(reinvest, Math.Round(amount / price, Rounding(fund, "UnitRounding", 4), MidpointRounding.AwayFromZero), 0)
+                Dim units As Decimal = If(reinvest, Math.Round(amount / price, Rounding(fund, "UnitRounding", 4), MidpointRounding.AwayFromZero), 0)
                 AddUnitTrn(New Dictionary(Of String, Object) From {
                     {"qTranID", id & "-" & CStr(h("qAccountCode"))}, {"qEventID", id}, {"AccDate", accDate},
                     {"ValueDate", If(reinvest, e("ReInvestDate"), e("PaymentDate"))}, {"PayDate", e("PaymentDate")}, {"qTrnCode", If(reinvest, "RI", "DV")},
@@ -394,8 +394,8 @@ Partial Public Module ProcessingOps
         Return Nothing
     End Function
 
-    Friend Function Num(ByVal v As Object) As Double
-        Return If(v Is Nothing OrElse IsDBNull(v), 0, CDbl(v))
+    Friend Function Num(ByVal v As Object) As Decimal
+        Return If(v Is Nothing OrElse IsDBNull(v), 0, CDec(v))
     End Function
 
     Friend Function Flag(ByVal v As Object) As Boolean
@@ -427,7 +427,7 @@ Partial Public Module TransactionOps
     ''' Generates (again) the equalisation of a fund at a valuation date for each account holding it
     ''' (UploadFlag N; rows generated before and not processed are replaced). The fund's HWM is the
     ''' override, else its highest stored price before the date; the account's HWM the highest HWM its
-    ''' holdings entered at (else the fund's). Per unit, at PerfFeeRate above HurdlePrice
+    ''' holdings entered at (else the fund's). Per unit (to the fund's PriceRounding), at PerfFeeRate above HurdlePrice
     ''' (HWM raised by HurdleRate): the fee payable on the gross price, the equalisation credit paid
     ''' above the hurdle at entry (less what the price has since lost), and the contingent redemption
     ''' of the gain up to the hurdle of holdings that entered below it. Credit and redemption are
@@ -438,33 +438,33 @@ Partial Public Module TransactionOps
         Dim valDate As Date = CDate(c.Arg("v_dtValDate")).Date, accDate As Date = CDate(c.Arg("v_dtAccDate")).Date
         Dim f As DataTable = Store.Query(New DataTable(), "SELECT IFNULL(PerfFeeRate, 0) AS R, IFNULL(HurdleRate, 0) AS H FROM FundCalsavo WHERE qFundCode = @p0 COLLATE NOCASE", fund)
         If f.Rows.Count = 0 Then Throw Rule("No fund " & fund)
-        Dim nav As Double = CDbl(c.Arg("v_dNAVPrice"))
+        Dim nav As Decimal = CDec(c.Arg("v_dNAVPrice"))
         If nav <= 0 Then nav = If(ProcessingOps.Price(fund, valDate), 0)
         If nav <= 0 Then Throw Rule("No unit price of fund " & fund & " on " & valDate.ToString("dd-MMM-yyyy"))
-        Dim gross As Double = CDbl(c.Arg("v_dOvrGrossPerfFeePrice"))
+        Dim gross As Decimal = CDec(c.Arg("v_dOvrGrossPerfFeePrice"))
         If gross <= 0 Then gross = nav
-        Dim fundHWM As Double = CDbl(c.Arg("v_dOvrFundHWM"))
-        If fundHWM <= 0 Then fundHWM = CDbl(Store.Scalar("SELECT IFNULL(MAX(UnitPrice), @p2) FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) < date(@p1)", fund, valDate, nav))
-        Dim rate As Double = CDbl(f.Rows(0)("R")) / 100, hurdleRate As Double = CDbl(f.Rows(0)("H"))
-        Dim hurdle As Double = fundHWM * (1 + hurdleRate / 100)
-        Dim unitDec As Integer = ProcessingOps.Rounding(fund, "UnitRounding", 4)
+        Dim fundHWM As Decimal = CDec(c.Arg("v_dOvrFundHWM"))
+        If fundHWM <= 0 Then fundHWM = CDec(Store.Scalar("SELECT IFNULL(MAX(UnitPrice), @p2) FROM UnitPricesTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) < date(@p1)", fund, valDate, nav))
+        Dim rate As Decimal = CDec(f.Rows(0)("R")) / 100, hurdleRate As Decimal = CDec(f.Rows(0)("H"))
+        Dim unitDec As Integer = ProcessingOps.Rounding(fund, "UnitRounding", 4), priceDec As Integer = ProcessingOps.Rounding(fund, "PriceRounding", 4)
+        Dim hurdle As Decimal = Math.Round(fundHWM * (1 + hurdleRate / 100), priceDec, MidpointRounding.AwayFromZero)
         Dim holders As DataTable = Store.Query(New DataTable(), "SELECT qAccountCode, IFNULL(MAX(qAgentCode), '') AS qAgentCode, SUM(TranUnits) AS Units, " &
             "MAX(CASE WHEN TranUnits > 0 THEN HWM END) AS HWM FROM UnitTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) <= date(@p1) " &
             "AND IFNULL(ReversalFlag, 0) = 0 GROUP BY qAccountCode HAVING SUM(TranUnits) > 0 ORDER BY qAccountCode", fund, valDate)
         Store.Execute("DELETE FROM PerfFeeEqualisationTrn WHERE qFundCode = @p0 COLLATE NOCASE AND date(ValueDate) = date(@p1) AND UploadFlag = 'N'", fund, valDate)
         Dim dt As DataTable = Store.Query(New DataTable("PerfFeeEqualisationTrn"), "SELECT * FROM PerfFeeEqualisationTrn WHERE 1 = 0")
         Dim n As Integer = 0
-        Dim feePerUnit As Double = Math.Max(0, gross - hurdle) * rate
+        Dim feePerUnit As Decimal = Math.Round(Math.Max(0, gross - hurdle) * rate, priceDec, MidpointRounding.AwayFromZero)
         For Each h As DataRow In holders.Rows
             n += 1
-            Dim units As Double = CDbl(h("Units"))
-            Dim accHWM As Double = If(IsDBNull(h("HWM")) OrElse CDbl(h("HWM")) <= 0, fundHWM, CDbl(h("HWM")))
-            Dim issue As Double = Math.Max(0, accHWM - hurdle) * rate
-            Dim loss As Double = Math.Min(issue, Math.Max(0, accHWM - gross) * rate)
-            Dim contRed As Double = Math.Max(0, Math.Min(gross, hurdle) - accHWM) * rate
-            Dim creditAmt As Double = Math.Round((issue - loss) * units, 2, MidpointRounding.AwayFromZero)
-            Dim redeemAmt As Double = Math.Round(contRed * units, 2, MidpointRounding.AwayFromZero)
-            Dim redeemUnits As Double = Math.Round(redeemAmt / nav, unitDec, MidpointRounding.AwayFromZero)
+            Dim units As Decimal = CDec(h("Units"))
+            Dim accHWM As Decimal = If(IsDBNull(h("HWM")) OrElse CDec(h("HWM")) <= 0, fundHWM, CDec(h("HWM")))
+            Dim issue As Decimal = Math.Round(Math.Max(0, accHWM - hurdle) * rate, priceDec, MidpointRounding.AwayFromZero)
+            Dim loss As Decimal = Math.Min(issue, Math.Round(Math.Max(0, accHWM - gross) * rate, priceDec, MidpointRounding.AwayFromZero))
+            Dim contRed As Decimal = Math.Round(Math.Max(0, Math.Min(gross, hurdle) - accHWM) * rate, priceDec, MidpointRounding.AwayFromZero)
+            Dim creditAmt As Decimal = Math.Round((issue - loss) * units, 2, MidpointRounding.AwayFromZero)
+            Dim redeemAmt As Decimal = Math.Round(contRed * units, 2, MidpointRounding.AwayFromZero)
+            Dim redeemUnits As Decimal = Math.Round(redeemAmt / nav, unitDec, MidpointRounding.AwayFromZero)
             Dim r As DataRow = dt.NewRow()
             Dim values As Object() = {master & "-" & n, valDate, accDate, master, h("qAccountCode"), h("qAgentCode"), fund, units, accHWM, fundHWM, nav, gross,
                 rate * 100, hurdleRate, feePerUnit, hurdle, issue, loss, contRed, gross - feePerUnit + issue - loss - contRed, creditAmt,

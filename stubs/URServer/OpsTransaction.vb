@@ -97,7 +97,7 @@ Partial Public Module TransactionOps
         If cancelPrice IsNot Nothing Then
             r("TranrPrice") = cancelPrice.Value
             r("EffectiveCancelPrice") = cancelPrice.Value
-            r("GrossProceed") = -Math.Sign(OrdNum(o("TranUnits"))) * Math.Round(Math.Abs(OrdNum(o("TranUnits"))) * cancelPrice.Value, 2, MidpointRounding.AwayFromZero)
+            r("GrossProceed") = -Math.Sign(OrdNum(o("TranUnits"))) * Math.Round(CDec(Math.Abs(OrdNum(o("TranUnits")))) * CDec(cancelPrice.Value), 2, MidpointRounding.AwayFromZero)
             r("NetProceed") = r("GrossProceed")
             o("EffectiveCancelPrice") = cancelPrice.Value
         End If

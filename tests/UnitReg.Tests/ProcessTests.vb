@@ -9,11 +9,11 @@ Public Class ProcessTests
 
     Private Shared ReadOnly ValDate As New Date(2025, 11, 14)
 
-    ''' <summary>Funds P14F1..P14F7 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
+    ''' <summary>Funds P14F1..P14F8 (P14F2 has no price; P14F5 in universe P14U), accounts P14A1..P14A4, prices on ValDate (P14F4's a month before too).</summary>
     Private Shared Sub StaticData()
         If URServices.UtilitiesService.GetDesc("FundName", "FundCalsavo", "qFundCode", "P14F1", "") <> "" Then Return
         Dim funds As New RS_AccountService.dsAccount.FundCalsavoDataTable
-        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5", "P14F6", "P14F7"}
+        For Each f As String In {"P14F1", "P14F2", "P14F3", "P14F4", "P14F5", "P14F6", "P14F7", "P14F8"}
             Row(funds, "qFundCode", f, "FundName", "Fund " & f, "qCompanyID", "C001", "UnitRounding", 4, "PriceRounding", 4, "PerfFeeRate", 20.0, "FundUniverse", If(f = "P14F5", "P14U", ""))
         Next
         URServices.AccountingService.UpdateFundCalsavo(funds)
@@ -28,6 +28,7 @@ Public Class ProcessTests
         Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate.AddDays(-30), "UnitPrice", 1.0)
         Row(prices, "qFundCode", "P14F4", "ValueDate", ValDate, "UnitPrice", 1.5)
         Row(prices, "qFundCode", "P14F7", "ValueDate", ValDate, "UnitPrice", 1.2345)
+        Row(prices, "qFundCode", "P14F8", "ValueDate", ValDate, "UnitPrice", 0.8765)
         URServices.TransactionService.UpdateUnitPrices(prices)
     End Sub
 
@@ -102,15 +103,16 @@ Public Class ProcessTests
                    StaticData()
                    Holding("P14H1", "P14A3", "P14F1", 1000, 500)
                    Holding("P14H5", "P14A2", "P14F1", 2000, 1000)
+                   Holding("P14H7", "P14A1", "P14F8", 10, 10)
                    Dim pads As New dsTransaction.SwitchPadWrkDataTable
-                   For Each p As Object() In {New Object() {"P14S1", "P14A3", 400D, 0D}, New Object() {"P14S2", "P14A3", 200D, 10D}, New Object() {"P14S3", "P14A4", 100D, 0D}, New Object() {"P14S4", "P14A2", 2000D, 0D}}
-                       Row(pads, "qSwitchID", p(0), "qAccountCode", p(1), "qAgentCode", "P14G", "qFundFrom", "P14F1", "qFundTo", If(CStr(p(0)) = "P14S4", "P14F7", "P14F3"), "UnitFrom", p(2), "SwitchFee", p(3),
+                   For Each p As Object() In {New Object() {"P14S1", "P14A3", 400D, 0D}, New Object() {"P14S2", "P14A3", 200D, 10D}, New Object() {"P14S3", "P14A4", 100D, 0D}, New Object() {"P14S4", "P14A2", 2000D, 0D}, New Object() {"P14S5", "P14A1", 10D, 0D}}
+                       Row(pads, "qSwitchID", p(0), "qAccountCode", p(1), "qAgentCode", "P14G", "qFundFrom", If(CStr(p(0)) = "P14S5", "P14F8", "P14F1"), "qFundTo", If(CStr(p(0)) = "P14S4", "P14F7", "P14F3"), "UnitFrom", p(2), "SwitchFee", p(3),
                            "AccDate", ValDate, "ValueDate", ValDate, "AccDateTo", ValDate, "ValueDateTo", ValDate, "status", "A", "statusTo", "A")
                    Next
                    URServices.TransactionService.UpdateSwitchPadwrk(pads)
 
                    Dim scr As UnitReg.UcHomeSwitchingProcess = TheProgram.Open(Of UnitReg.UcHomeSwitchingProcess)(TheProgram.Main().BBISwitchingProcess)
-                   Assert.Equal(4, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
+                   Assert.Equal(5, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("qSwitchID")).StartsWith("P14S")))
                    Ui.Reset()
                    scr.BtnProcess.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Process Done."))
@@ -122,6 +124,8 @@ Public Class ProcessTests
                    Assert.Equal({"P14S1-SO:-400", "P14S2-SO:-200", "P14S1-SI:100", "P14S2-SI:45"}.OrderBy(Function(x) x), units.OrderBy(Function(x) x))
                    ' 2000 units at 0.50 buy 1000 / 1.2345 units at the price as stored, to the fund's 4 places.
                    Assert.Equal(810.0446D, CDec(Transactions("P14F7", "P14A2").First(Function(r) CStr(r("qTranID")) = "P14S4-SI")("TranUnits")))
+                   ' 10 units at 0.8765 are 8.765, a half rounded up to 8.77; they buy 8.77 / 2.00 units.
+                   Assert.Equal({"P14S5-SI:8.77:4.385", "P14S5-SO:8.77:-10"}, Transactions("ALL", "P14A1").Where(Function(r) CStr(r("qTranID")).StartsWith("P14S5")).Select(Function(r) CStr(r("qTranID")) & ":" & CDec(r("GrossProceed")) & ":" & CDec(r("TranUnits"))).OrderBy(Function(x) x))
                End Sub)
     End Sub
 
@@ -376,6 +380,8 @@ Public Class ProcessTests
                    Assert.Equal(16.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A2")("EqualCreditUnit")))
                    Assert.Equal(26.6667D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A3")("ContRedeemUnit")))
                    Assert.Equal(100D, CDec(done.First(Function(r) CStr(r("qAccountCode")) = "P14A1")("PerfFeePayableAmt")))
+                   ' The per-unit figures are listed to the fund's 4 price places: 20% of 0.20 is 0.04.
+                   Assert.Equal(0.04, CDbl(done.First(Function(r) CStr(r("qAccountCode")) = "P14A3")("ContRedemption")))
                    scr.BtnReverse.PerformClick()
                    Assert.Equal(3, Ui.Rows(scr.Grid_Data).Count(Function(r) CStr(r("UploadFlag")) = "R"))
                End Sub)
