@@ -237,12 +237,21 @@ Partial Public Class UcHomeOrderScreen
     End Sub
 
     Private Sub calcNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles calcNetProceed.EditValueChanged
-        ' By amount, a net typed gives back the gross through the charges of CalcOthers (a buy adds
-        ' them, a sell takes them off); the gross then carries the units and the rates. The net
-        ' CalcOthers sets gives back the same gross, which raises nothing.
-        If bCalc And RGInvestMode.SelectedIndex = 0 Then
-            Dim dCharges As Double = dUpFrontAmount + dCpgUpFrontAmt + dUpfrontRebate + dBankCharges + dUpfrontGST
-            calcGrossProceed.Value = CDec(Math.Round(CalcValue(calcNetProceed) + If(cmbTrnCode.SelectedIndex = 0, dCharges, -dCharges), 2, MidpointRounding.AwayFromZero))
+        ' By amount, a net typed gives the gross whose charges leave it: the upfront share of the gross
+        ' is the upfront and campaign rates shown (on the gross, or by the fund's method 1 on the
+        ' amount after charges: rate / (1 + rate)) with their tax, the rebate (taxed), bank charges and
+        ' fixed tax come on top; a buy takes them off, a sell adds them. The charges and units of that
+        ' gross are then asked as when the gross is left.
+        If bCalc And reCalOnOff And RGInvestMode.SelectedIndex = 0 Then
+            Dim iSign As Integer = If(cmbTrnCode.SelectedIndex = 0, -1, 1)
+            Dim sTax As String = If(cmbTrnCode.SelectedIndex = 0, "UPF", "USF")
+            Dim dTax As Double = URServices.UtilitiesService.g_dGSTRate(sTax, dtpValueDate.EditValue)
+            Dim dRate As Double = CalcValue(calcUpfChargeRate) + Val(txtCpgUpFrontRate.Text.Replace("%", "")) / 100
+            GetUpFrCalMethod()
+            If iUpfrCalMethod <> 0 Then dRate = dRate / (1 + dRate)
+            Dim dFixed As Double = dUpfrontRebate * (1 + dTax) + dBankCharges + URServices.UtilitiesService.g_dGSTFixAmt(sTax, dtpValueDate.EditValue)
+            calcGrossProceed.Value = CDec(Math.Round((CalcValue(calcNetProceed) - iSign * dFixed) / (1 + iSign * dRate * (1 + dTax)), 2, MidpointRounding.AwayFromZero))
+            calcAmount_LostFocus(calcGrossProceed, e)
         End If
     End Sub
 

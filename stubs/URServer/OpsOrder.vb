@@ -251,19 +251,29 @@ Partial Public Module GeneralOps
     ''' <summary>
     ''' The charges of an order on the gross amount: the campaign parts at the stored campaign's
     ''' upfront and commission rates, the upfront charge at the rate sent when v_bOvr (no charge code
-    ''' is stored: "0"), GST from the tax rates (UPF/USF, COMM) of the value date on each total.
-    ''' A sale ("S") carries its upfront charges only.
+    ''' is stored: "0"), the base commission at the commission chart's rate (in percent) for the
+    ''' fund's, agent's and account's categories and the agent's rank, GST from the tax rates
+    ''' (UPF/USF, COMM) of the value date on each total. A sale ("S") carries the upfront charge sent
+    ''' only (no campaign part, no commission) and its GST.
     ''' </summary>
     Public Function GetUnitOrderChargesDetails(ByVal c As OpCall) As Object
         Dim cp As DataTable = Store.Query(New DataTable(), "SELECT * FROM CampaignCalsavo WHERE qCampaignCode = @p0 COLLATE NOCASE", c.Str("v_sCampaign"))
         Dim gross As Double = CDbl(c.Arg("v_dGrossProceed"))
         Dim sell As Boolean = c.Str("v_sTranType") = "S"
         Dim rate As Double = If(CBool(c.Arg("v_bOvr")), CDbl(c.Arg("v_dOvrUpfrontRate")), 0)
-        Dim cpgRate As Double = If(cp.Rows.Count > 0, TransactionOps_Num(cp.Rows(0)("upfrontRate")), 0)
+        Dim cpgRate As Double = If(cp.Rows.Count > 0 AndAlso Not sell, TransactionOps_Num(cp.Rows(0)("upfrontRate")), 0)
         Dim cpgCommRate As Double = If(cp.Rows.Count > 0 AndAlso Not sell, TransactionOps_Num(cp.Rows(0)("CommissionRate")), 0)
+        Dim ch As DataTable = Store.Query(New DataTable(), "SELECT H.CommRate FROM FundCalsavo F, AgentCalsavo G, AccountCalsavo A " &
+            "LEFT JOIN CommChartCalsavo H ON H.qFundComCategory = F.qFundComCategory AND H.qAgentComCategory = G.qAgentComCategory AND H.AccountCAT = A.AccountCAT AND H.Rank = G.Rank " &
+            "WHERE F.qFundCode = @p0 AND G.qAgentCode = @p1 AND A.qAccountCode = @p2", c.Str("v_sFund"), c.Str("v_sAgent"), c.Str("v_sAccountCode"))
+        Dim noChart As Boolean = Not sell AndAlso (ch.Rows.Count = 0 OrElse IsDBNull(ch.Rows(0)("CommRate")))
+        Dim commRate As Double = If(sell OrElse noChart, 0, TransactionOps_Num(ch.Rows(0)("CommRate")) / 100)
         Dim upf As Double = Math.Round(gross * rate, 2, MidpointRounding.AwayFromZero)
         Dim cpgUpf As Double = Math.Round(gross * cpgRate, 2, MidpointRounding.AwayFromZero)
         Dim cpgComm As Double = Math.Round(gross * cpgCommRate, 2, MidpointRounding.AwayFromZero)
+        Dim comm As Double = Math.Round(gross * commRate, 2, MidpointRounding.AwayFromZero)
+        Dim err As String = If(cp.Rows.Count = 0 AndAlso Not CBool(c.Arg("v_bOvr")), "No campaign " & c.Str("v_sCampaign") & " for fund " & c.Str("v_sFund"), "")
+        If noChart Then err &= If(err = "", "", "; ") & "No commission chart rate for fund " & c.Str("v_sFund") & ", agent " & c.Str("v_sAgent") & " and account " & c.Str("v_sAccountCode")
         Dim d As Date = CDate(c.Arg("v_dtValueDate"))
         Dim dt As New DataTable("Charges")
         For Each n As String In {"ErrMsg", "ChargeCode"}
@@ -272,8 +282,7 @@ Partial Public Module GeneralOps
         For Each n As String In {"UpFrontAmount", "CpgUpFrontAmt", "UpfrontGST", "CommGST", "UpfrontRate", "CpgUpfrontRate", "CommAmount", "CpgCommAmt", "CommRate", "CpgCommRate"}
             dt.Columns.Add(n, GetType(Double))
         Next
-        dt.Rows.Add(If(cp.Rows.Count = 0 AndAlso Not CBool(c.Arg("v_bOvr")), "No campaign " & c.Str("v_sCampaign") & " for fund " & c.Str("v_sFund"), ""), "0",
-                    upf, cpgUpf, Gst(If(sell, "USF", "UPF"), d, upf + cpgUpf), Gst("COMM", d, cpgComm), rate, cpgRate, 0, cpgComm, 0, cpgCommRate)
+        dt.Rows.Add(err, "0", upf, cpgUpf, Gst(If(sell, "USF", "UPF"), d, upf + cpgUpf), Gst("COMM", d, comm + cpgComm), rate, cpgRate, comm, cpgComm, commRate, cpgCommRate)
         Return dt
     End Function
 

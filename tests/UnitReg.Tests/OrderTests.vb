@@ -123,6 +123,22 @@ Public Class OrderTests
                    scr.calcOrderPrice.EditValue = 2D : scr.calcGrossProceed.EditValue = 1000D
                    GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
                    Assert.Equal("O13CP 50.00 20.00", scr.cmbCampaignCode.EditValue & " " & scr.calcCpgUpfrontAmt.Value.ToString("0.00") & " " & scr.calcCpgCommAmt.Value.ToString("0.00"))
+                   ' O13G and O13A3 have no commission chart row: the warning says so.
+                   Assert.Contains("No commission chart rate for fund O13F3, agent O13G and account O13A3", Ui.Messages)
+                   ' A net typed: the gross whose 5% campaign upfront and its 6% tax leave it, with its units.
+                   scr.calcNetProceed.EditValue = 1894D
+                   Assert.Equal("2000.00 1000.0000 100.00 6.00 1894.00", String.Join(" ", {scr.calcGrossProceed, scr.calcOrderUnits, scr.calcCpgUpfrontAmt, scr.CalcUpfrontGSTAmt, scr.calcNetProceed}.Select(Function(c) c.Value.ToString(If(c Is scr.calcOrderUnits, "0.0000", "0.00")))))
+                   ' A sale of 1950 units at 1.25 keeps no campaign upfront, so no upfront tax: net is the gross.
+                   scr.cmbTrnCode.SelectedIndex = 1 : scr.RGInvestMode.SelectedIndex = 1
+                   scr.calcOrderPrice.EditValue = 1.25D : scr.calcOrderUnits.EditValue = 1950D
+                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcOrderUnits.Controls(0), New Object() {EventArgs.Empty})
+                   Assert.Equal("0.00 2437.50", scr.CalcUpfrontGSTAmt.Value.ToString("0.00") & " " & scr.calcNetProceed.Value.ToString("0.00"))
+                   ' O30G's chart row (2.5%): base commission on 1000 and the 6% tax of all commission (25 + 20).
+                   scr.cmbTrnCode.SelectedIndex = 0 : scr.RGInvestMode.SelectedIndex = 0
+                   scr.cmbAccountCode.EditValue = "O30A" : scr.cmbAgentCode.EditValue = "O30G"
+                   scr.calcOrderPrice.EditValue = 2D : scr.calcGrossProceed.EditValue = 1000D
+                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
+                   Assert.Equal("2.50% 25.00 2.70", scr.txtBaseCommRate.Text & " " & scr.calcBaseCommAmt.Value.ToString("0.00") & " " & scr.CalcGSTCommAmt.Value.ToString("0.00"))
                End Sub)
     End Sub
 

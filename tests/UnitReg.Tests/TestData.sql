@@ -66,3 +66,13 @@ INSERT INTO FundCalsavo (qFundCode, FundName, FundCurrency, qCompanyID, LastKeyI
 INSERT INTO AccountCalsavo (qAccountCode, AccountName, qAgentCode, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('E1A', 'E1 Seed Account', 'E1G', 'C001', 'admin', '2026-01-02 00:00:00');
 INSERT INTO AgentTrailerHst (qAgentCode, CloseDate, qFundCode, qAccountCode) VALUES ('E1G', '2026-01-02 00:00:00', 'E1F', 'E1A');
 INSERT INTO AccountByFundHst (qFundCode, qHistoryDate, qAccountCode, qAgentCode) VALUES ('E1F', '2026-01-02 00:00:00', 'E1A', 'E1G');
+
+-- Order charges (OrderTests): upfront tax 6% on a buy, 8% on a sale, 6% on commission; agent O30G
+-- (category O30GC, rank 1) and account O30A (category O30AC), whose chart row in the campaign
+-- fund's category O3C has 2.5%.
+INSERT INTO aaAAATaxRateCalsavo (qTaxCode, EffectiveDate, Rate, Fix, KeyInDate, KeyInBy)
+VALUES ('UPF', '2025-01-01 00:00:00', 0.06, 0, '2025-01-01 00:00:00', 'admin'), ('USF', '2025-01-01 00:00:00', 0.08, 0, '2025-01-01 00:00:00', 'admin'),
+       ('COMM', '2025-01-01 00:00:00', 0.06, 0, '2025-01-01 00:00:00', 'admin');
+INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgentComCategory, Rank, Status, qCompanyID, LastKeyInDate, LastKeyInBy) VALUES ('O30G', 'O30 Chart Agent', 'O30GC', 1, 'A', 'C001', '2026-01-02 00:00:00', 'admin');
+INSERT INTO AccountCalsavo (qAccountCode, AccountName, AccountCAT, qAgentCode, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('O30A', 'O30 Chart Account', 'O30AC', 'O30G', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO CommChartCalsavo (qFundComCategory, qAgentComCategory, AccountCAT, Rank, CommRate, LastKeyInBy, LastKeyInDate) VALUES ('O3C', 'O30GC', 'O30AC', 1, 2.5, 'admin', '2026-01-02 00:00:00');
