@@ -268,8 +268,10 @@ Partial Public Module GeneralOps
             "WHERE F.qFundCode = @p0 AND G.qAgentCode = @p1 AND A.qAccountCode = @p2", c.Str("v_sFund"), c.Str("v_sAgent"), c.Str("v_sAccountCode"))
         Dim noChart As Boolean = Not sell AndAlso (ch.Rows.Count = 0 OrElse IsDBNull(ch.Rows(0)("CommRate")))
         Dim commRate As Double = If(sell OrElse noChart, 0, TransactionOps_Num(ch.Rows(0)("CommRate")) / 100)
-        Dim upf As Double = Math.Round(gross * rate, 2, MidpointRounding.AwayFromZero)
-        Dim cpgUpf As Double = Math.Round(gross * cpgRate, 2, MidpointRounding.AwayFromZero)
+        ' The fund's upfront method 1 charges the rate on the amount left after the charges.
+        Dim upfBase As Double = gross / If(TransactionOps_Num(Store.Scalar("SELECT UpFrontCalcMethod FROM FundCalsavo WHERE qFundCode = @p0 COLLATE NOCASE", c.Str("v_sFund"))) <> 0, 1 + rate + cpgRate, 1)
+        Dim upf As Double = Math.Round(upfBase * rate, 2, MidpointRounding.AwayFromZero)
+        Dim cpgUpf As Double = Math.Round(upfBase * cpgRate, 2, MidpointRounding.AwayFromZero)
         Dim cpgComm As Double = Math.Round(gross * cpgCommRate, 2, MidpointRounding.AwayFromZero)
         Dim comm As Double = Math.Round(gross * commRate, 2, MidpointRounding.AwayFromZero)
         Dim err As String = If(cp.Rows.Count = 0 AndAlso Not CBool(c.Arg("v_bOvr")), "No campaign " & c.Str("v_sCampaign") & " for fund " & c.Str("v_sFund"), "")
