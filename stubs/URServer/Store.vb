@@ -212,12 +212,42 @@ Public NotInheritable Class Store
     Public Shared Function Query(Of T As DataTable)(ByVal dt As T, ByVal sql As String, ByVal values() As Object, ByVal addColumns As Boolean) As T
         SyncLock _lock
             Using cmd As SqliteCommand = Command(sql, values), da As New SqliteDataAdapter(cmd)
+                If addColumns Then AddFractionalColumns(dt, cmd)
                 da.MissingSchemaAction = If(addColumns, MissingSchemaAction.Add, MissingSchemaAction.Ignore)
                 da.Fill(dt)
             End Using
         End SyncLock
         Return dt
     End Function
+
+    ''' <summary>
+    ''' The adapter types a column without a declared type (SUM(...), a computed value) from its
+    ''' first row, and a whole first value (Int64) cuts the fractional ones after it. Where a row of
+    ''' such a column holds a fractional value, the query's columns dt lacks are added first, in
+    ''' their order, that one as Double and the others as the adapter types them.
+    ''' </summary>
+    Private Shared Sub AddFractionalColumns(ByVal dt As DataTable, ByVal cmd As SqliteCommand)
+        Dim names As New List(Of String), types As New List(Of Type)
+        Dim fractional As Boolean = False
+        Using r As SqliteDataReader = cmd.ExecuteReader()
+            While r.Read()
+                For i As Integer = 0 To r.FieldCount - 1
+                    If names.Count = i Then
+                        names.Add(r.GetName(i))
+                        types.Add(r.GetFieldType(i))
+                    End If
+                    If types(i) Is GetType(Long) AndAlso TypeOf r.GetValue(i) Is Double Then
+                        types(i) = GetType(Double)
+                        fractional = True
+                    End If
+                Next
+            End While
+        End Using
+        If Not fractional Then Return
+        For i As Integer = 0 To names.Count - 1
+            If Not dt.Columns.Contains(names(i)) Then dt.Columns.Add(names(i), types(i))
+        Next
+    End Sub
 
     ''' <summary>SELECT * FROM the table of dt [WHERE where].</summary>
     Public Shared Function Fill(Of T As DataTable)(ByVal dt As T, ByVal where As String, ByVal ParamArray values() As Object) As T

@@ -38,7 +38,7 @@ Public Class AccountTests
         Stored(New CalteNia.RS_TransactionService.dsTransaction.UnitTrnDataTable, {"qTranID", "qTrnCode", "qAccountCode", "qFundCode", "qAgentCode", "AccDate", "TranUnits", "TransCost", "ReversalFlag"},
                {"C11T1", "UP", "C11V1", "C11F", "C11SG", #12/10/2025#, 100D, 110D, 0}, {"C11T2", "UP", "C11V1", "C11F", "C11SG", #12/20/2025#, 50D, 60D, 0},
                {"C11T3", "UP", "C11V2", "C11F", "C11SG", #12/20/2025#, 30D, 33D, 0}, {"C11T4", "UP", "C11V2", "C11F", "C11SG", #12/21/2025#, 40D, 44D, 1},
-               {"C11T5", "UP", "C11V2", "C11F", "C11SG", #1/2/2026#, 10D, 12D, 0})
+               {"C11T5", "UP", "C11V2", "C11F", "C11SG", #1/2/2026#, 10D, 12D, 0}, {"C11T6", "UP", "C11V1", "C11G", "C11SG", #1/2/2026#, 2000.125D, 1800.5D, 0})
         Dim prices As New DataTable("UnitPricesTrn")
         prices.Columns.Add("qFundCode")
         prices.Columns.Add("ValueDate", GetType(Date))
@@ -100,11 +100,12 @@ Public Class AccountTests
                    ' Held now: the December purchase and today's, not the reversed one.
                    Assert.Equal({"C11F:40:48"}, held())
                    Assert.Equal({"C11T3", "C11T4", "C11T5"}, Values(screen.gvTransactions, "qTranID"))
-                   ' The other account: its two purchases at the month-end price.
+                   ' The other account: its two purchases at the month-end price, and a fractional holding after a whole one.
                    screen.CmbAccountCode.EditValue = "C11V1"
-                   Assert.Equal({"C11F:150:180"}, held())
+                   Assert.Equal({"C11F:150:180", "C11G:2000.125:0"}, held())
                    Assert.Equal("150.0000/180.00", screen.gvHoldings.GetRowCellDisplayText(0, "Units") & "/" & screen.gvHoldings.GetRowCellDisplayText(0, "Value"))
-                   Assert.Equal({"C11T1", "C11T2"}, Values(screen.gvTransactions, "qTranID"))
+                   Assert.Equal("2,000.1250/1,800.50", screen.gvHoldings.GetRowCellDisplayText(1, "Units") & "/" & screen.gvHoldings.GetRowCellDisplayText(1, "Cost"))
+                   Assert.Equal({"C11T1", "C11T2", "C11T6"}, Values(screen.gvTransactions, "qTranID"))
                End Sub)
     End Sub
 
