@@ -775,7 +775,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.Tag = c
                 dc.Name = If(c.Name, c.FieldName)
                 dc.HeaderText = c.GetCaption()
-                dc.DataPropertyName = If(table Is Nothing OrElse table.Columns.Contains(c.FieldName), c.FieldName, "")
+                dc.DataPropertyName = If(c.UnboundType = UnboundColumnType.Bound AndAlso (table Is Nothing OrElse table.Columns.Contains(c.FieldName)), c.FieldName, "")
                 dc.Width = Math.Max(c.Width, Math.Max(c.MinWidth, 5))
                 dc.MinimumWidth = Math.Max(2, c.MinWidth)
                 dc.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly
