@@ -23,7 +23,9 @@ Namespace DevExpress.XtraGrid
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .AutoGenerateColumns = False, .RowHeadersWidth = 24,
             .BackgroundColor = SystemColors.Window, .ReadOnly = False}
         Friend ReadOnly Footer As New Label With {.Dock = DockStyle.Bottom, .AutoSize = False, .Height = 20, .Visible = False, .TextAlign = ContentAlignment.MiddleLeft}
-        Private _view As GridView, _ds As Object
+        ''' <summary>The levels of the focused row (see ShowDetails): a tab per level, each a grid showing its view.</summary>
+        Friend ReadOnly Details As New TabControl With {.Dock = DockStyle.Bottom, .Height = 180, .Visible = False}
+        Private _view As GridView, _ds As Object, _detailsOpen As Boolean
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
         Public ReadOnly Property LevelTree As New GridLevelNode
@@ -32,8 +34,9 @@ Namespace DevExpress.XtraGrid
         Public Property UseEmbeddedNavigator As Boolean
         Public Property DataMember As String
         Public Sub New()
-            Controls.Add(Grid) : Controls.Add(Footer)
+            Controls.Add(Grid) : Controls.Add(Footer) : Controls.Add(Details)
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler Grid.CurrentCellChanged, Sub() If _detailsOpen Then ShowDetails()
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.KeyDown, Sub(s, e) OnKeyDown(e)
             AddHandler Grid.MouseClick, Sub(s, e) OnMouseClick(e)
@@ -119,6 +122,34 @@ Namespace DevExpress.XtraGrid
             Using dlg As New PrintPreviewDialog With {.Document = doc}
                 dlg.ShowDialog(FindForm())
             End Using
+        End Sub
+        ''' <summary>A double-click opens the levels of the focused row beneath the grid, as a master row expands.</summary>
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            ShowDetails()
+        End Sub
+        ''' <summary>
+        ''' Shows, beneath the grid, a tab per level whose relation the focused row's table has
+        ''' (first node of each relation name), listing the row's child rows in the level's view.
+        ''' </summary>
+        Private Sub ShowDetails()
+            Dim row = TryCast(_view?.GetFocusedRow(), DataRowView)
+            Dim shown As New List(Of String)
+            For Each n In If(row Is Nothing, New List(Of GridLevelNode), LevelTree.Nodes)
+                Dim lv = TryCast(n.LevelTemplate, GridView)
+                If lv Is Nothing OrElse shown.Contains(n.RelationName) OrElse Not row.Row.Table.ChildRelations.Contains(n.RelationName) Then Continue For
+                shown.Add(n.RelationName)
+                If Not Details.TabPages.ContainsKey(n.RelationName) Then
+                    Details.TabPages.Add(n.RelationName, If(String.IsNullOrEmpty(lv.ViewCaption), n.RelationName, lv.ViewCaption))
+                    Details.TabPages(n.RelationName).Controls.Add(New GridControl With {.Dock = DockStyle.Fill, .MainView = lv})
+                End If
+                DirectCast(Details.TabPages(n.RelationName).Controls(0), GridControl).DataSource = row.CreateChildView(n.RelationName)
+            Next
+            For Each p In Details.TabPages.Cast(Of TabPage)().Where(Function(x) Not shown.Contains(x.Name)).ToList()
+                Details.TabPages.Remove(p)
+            Next
+            _detailsOpen = shown.Count > 0
+            Details.Visible = _detailsOpen
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -681,9 +712,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             container?.Add(Me)
         End Sub
 
+        ''' <summary>The DataGridView that shows this view: its grid's, while it is the grid's main view.</summary>
         Private ReadOnly Property Dgv As DataGridView
             Get
-                Return _grid?.Grid
+                Return If(_grid IsNot Nothing AndAlso _grid.MainView Is Me, _grid.Grid, Nothing)
             End Get
         End Property
 
@@ -695,21 +727,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If v Is _grid Then Return
                 _grid = v
                 If v Is Nothing Then Return
-                If v.MainView IsNot Me Then v.MainView = Me
+                ' A view joined to a grid leaves the grid its main view: only the view the grid
+                ' shows (Dgv) takes the DataGridView's events.
                 Dim g = v.Grid
-                AddHandler g.DoubleClick, Sub(s, e) RaiseEvent DoubleClick(Me, e)
-                AddHandler g.Click, Sub(s, e) RaiseEvent Click(Me, e)
-                AddHandler g.KeyDown, Sub(s, e) RaiseEvent KeyDown(Me, e)
-                AddHandler g.CurrentCellChanged, Sub() CheckFocusedRow()
-                AddHandler g.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, e)
-                AddHandler g.CellFormatting, AddressOf FormatCell
-                AddHandler g.CellValueChanged, AddressOf GridCellValueChanged
-                AddHandler g.CurrentCellDirtyStateChanged, Sub() If g.IsCurrentCellDirty AndAlso TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                AddHandler g.RowPostPaint, AddressOf PaintIndicator
+                AddHandler g.DoubleClick, Sub(s, e) If s Is Dgv Then RaiseEvent DoubleClick(Me, e)
+                AddHandler g.Click, Sub(s, e) If s Is Dgv Then RaiseEvent Click(Me, e)
+                AddHandler g.KeyDown, Sub(s, e) If s Is Dgv Then RaiseEvent KeyDown(Me, e)
+                AddHandler g.CurrentCellChanged, Sub(s, e) If s Is Dgv Then CheckFocusedRow()
+                AddHandler g.SelectionChanged, Sub(s, e) If s Is Dgv Then RaiseEvent SelectionChanged(Me, e)
+                AddHandler g.CellFormatting, Sub(s, e) If s Is Dgv Then FormatCell(s, e)
+                AddHandler g.CellValueChanged, Sub(s, e) If s Is Dgv Then GridCellValueChanged(s, e)
+                AddHandler g.CurrentCellDirtyStateChanged, Sub(s, e) If s Is Dgv AndAlso g.IsCurrentCellDirty AndAlso TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                AddHandler g.RowPostPaint, Sub(s, e) If s Is Dgv Then PaintIndicator(s, e)
                 AddHandler g.DataError, Sub(s, e) e.ThrowException = False
-                AddHandler g.CellContentClick, AddressOf GridCellContentClick
-                AddHandler g.DataBindingComplete, Sub() AfterBinding()
-                If _grid.DataSource IsNot Nothing Then Bind()
+                AddHandler g.CellContentClick, Sub(s, e) If s Is Dgv Then GridCellContentClick(s, e)
+                AddHandler g.DataBindingComplete, Sub(s, e) If s Is Dgv Then AfterBinding()
+                If Dgv IsNot Nothing AndAlso _grid.DataSource IsNot Nothing Then Bind()
             End Set
         End Property
 
@@ -760,6 +793,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub BuildColumns()
             Dim g = Dgv
             If g Is Nothing Then Return
+            ' No current cell stays behind in the columns removed: it goes back to the first column (Mono's
+            ' DataGridView paints from the column it scrolled to for it, which a rebuild may not reach yet).
+            If g.CurrentCell IsNot Nothing Then g.CurrentCell = g.CurrentRow.Cells(0)
+            g.CurrentCell = Nothing
             g.Columns.Clear()
             Dim table = SourceTable()
             For Each c In VisibleColumnsInOrder()

@@ -3408,6 +3408,14 @@ Namespace RS_AccountService
             Private Sub InitClass()
                 Me.columnBankAccountNo = MyBase.Columns.Add("BankAccountNo", GetType(String))
                 Me.columnAccountCode = MyBase.Columns.Add("AccountCode", GetType(String))
+                ' The account's and client's names and contacts, as the listing's client level shows them.
+                MyBase.Columns.Add("AccName", GetType(String))
+                MyBase.Columns.Add("Surname", GetType(String))
+                MyBase.Columns.Add("Firstname", GetType(String))
+                MyBase.Columns.Add("OtherName", GetType(String))
+                MyBase.Columns.Add("Mobile", GetType(String))
+                MyBase.Columns.Add("Email", GetType(String))
+                MyBase.Columns.Add("MailingAddress", GetType(String))
             End Sub
 
             Public Function Newv_AccountClientRow() As v_AccountClientRow
