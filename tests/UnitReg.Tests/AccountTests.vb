@@ -28,8 +28,8 @@ Public Class AccountTests
     End Sub
 
     ''' <summary>
-    ''' Two accounts holding fund C11F as the booking process leaves them: unit transactions of
-    ''' December (one reversed) and of the business date, and the fund's unit price at the month end.
+    ''' Two accounts holding fund C11F (C11V1 also C11G) as the booking process leaves them: unit transactions
+    ''' of December (one reversed) and of the business date, and the funds' unit prices at the month end.
     ''' </summary>
     Private Shared Sub Holdings()
         If CalteNia.URServices.AccountingService.GetAccountbyAccountCode("C11V1").Rows.Count > 0 Then Return
@@ -38,12 +38,12 @@ Public Class AccountTests
         Stored(New CalteNia.RS_TransactionService.dsTransaction.UnitTrnDataTable, {"qTranID", "qTrnCode", "qAccountCode", "qFundCode", "qAgentCode", "AccDate", "TranUnits", "TransCost", "ReversalFlag"},
                {"C11T1", "UP", "C11V1", "C11F", "C11SG", #12/10/2025#, 100D, 110D, 0}, {"C11T2", "UP", "C11V1", "C11F", "C11SG", #12/20/2025#, 50D, 60D, 0},
                {"C11T3", "UP", "C11V2", "C11F", "C11SG", #12/20/2025#, 30D, 33D, 0}, {"C11T4", "UP", "C11V2", "C11F", "C11SG", #12/21/2025#, 40D, 44D, 1},
-               {"C11T5", "UP", "C11V2", "C11F", "C11SG", #1/2/2026#, 10D, 12D, 0}, {"C11T6", "UP", "C11V1", "C11G", "C11SG", #1/2/2026#, 2000.125D, 1800.5D, 0})
+               {"C11T5", "UP", "C11V2", "C11F", "C11SG", #1/2/2026#, 10D, 12D, 0}, {"C11T6", "UP", "C11V1", "C11G", "C11SG", #12/15/2025#, 2000.125D, 1800.5D, 0})
         Dim prices As New DataTable("UnitPricesTrn")
         prices.Columns.Add("qFundCode")
         prices.Columns.Add("ValueDate", GetType(Date))
         prices.Columns.Add("UnitPrice", GetType(Decimal))
-        Stored(prices, {"qFundCode", "ValueDate", "UnitPrice"}, {"C11F", #12/31/2025#, 1.2D})
+        Stored(prices, {"qFundCode", "ValueDate", "UnitPrice"}, {"C11F", #12/31/2025#, 1.2D}, {"C11G", #12/31/2025#, 2D})
     End Sub
 
     ' #20 Account Listing
@@ -56,7 +56,12 @@ Public Class AccountTests
                    Dim accounts As DataTable = CType(screen.GCAccListing.DataSource, DataTable)
                    Dim held As String() = accounts.Select("qAccountCode LIKE 'C11V*'").SelectMany(Function(a) a.GetChildRows("AccByFundHst")).
                        Select(Function(h) CStr(h("AccountCode")) & ":" & CDec(h("Units")) & ":" & CDec(h("Value")) & ":" & CDate(h("CloseDate")).ToString("yyyyMMdd")).ToArray()
-                   Assert.Equal({"C11V1:150:180:20251231", "C11V2:30:36:20251231"}, held)
+                   Assert.Equal({"C11V1:150:180:20251231", "C11V1:2000.125:4000.25:20251231", "C11V2:30:36:20251231"}, held)
+                   ' Double-clicked, C11V1 opens its levels: its holdings in the level's formats, and its client.
+                   Ui.DoubleClickRow(screen.GCAccListing, screen.GridViewAccountCalsavo, "qAccountCode", "C11V1")
+                   Dim fh As DevExpress.XtraGrid.Views.Grid.GridView = screen.GridViewAccountByFundHst
+                   Assert.Equal({"C11F:150.00:180", "C11G:2,000.13:4000.25", "Holder One Lee"}, Enumerable.Range(0, fh.RowCount).Select(Function(h) fh.GetRowCellValue(h, "FundCode") & ":" & fh.GetRowCellDisplayText(h, "Units") & ":" & CDec(fh.GetRowCellValue(h, "Value"))).
+                       Concat(Values(screen.GridViewClientCalsavo, "AccName").Select(Function(n, h) n & " " & screen.GridViewClientCalsavo.GetRowCellValue(h, "Surname"))))
                End Sub)
     End Sub
 
@@ -102,10 +107,10 @@ Public Class AccountTests
                    Assert.Equal({"C11T3", "C11T4", "C11T5"}, Values(screen.gvTransactions, "qTranID"))
                    ' The other account: its two purchases at the month-end price, and a fractional holding after a whole one.
                    screen.CmbAccountCode.EditValue = "C11V1"
-                   Assert.Equal({"C11F:150:180", "C11G:2000.125:0"}, held())
+                   Assert.Equal({"C11F:150:180", "C11G:2000.125:4000.25"}, held())
                    Assert.Equal("150.0000/180.00", screen.gvHoldings.GetRowCellDisplayText(0, "Units") & "/" & screen.gvHoldings.GetRowCellDisplayText(0, "Value"))
                    Assert.Equal("2,000.1250/1,800.50", screen.gvHoldings.GetRowCellDisplayText(1, "Units") & "/" & screen.gvHoldings.GetRowCellDisplayText(1, "Cost"))
-                   Assert.Equal({"C11T1", "C11T2", "C11T6"}, Values(screen.gvTransactions, "qTranID"))
+                   Assert.Equal({"C11T1", "C11T6", "C11T2"}, Values(screen.gvTransactions, "qTranID"))
                End Sub)
     End Sub
 

@@ -271,6 +271,9 @@ Public Class AgentTests
                    Assert.Equal("Comm Tax", uc.GridViewAgentTrn.Columns("CommGST").Caption)
                    ' With a trade in the window (seeded), the level lists it with its fund's currency.
                    Assert.Equal({"A10LF:USD"}, CType(uc.GCAgentListing.DataSource, DataTable).Select("qAgentCode = 'A10L1'")(0).GetChildRows("AgentTrans").Select(Function(t) t("FundCode").ToString() & ":" & t("FundCurrency").ToString()))
+                   ' Double-clicked in the agents' view, A10L1 opens its levels: its trade and its trailer commission.
+                   Ui.DoubleClickRow(uc.GCAgentListing, uc.GridViewAgentCalsavo, "qAgentCode", "A10L1")
+                   Assert.Equal({"A10LF", "5.00"}, Values(uc.GridViewAgentTrn, "FundCode").Concat({uc.GridViewAgentTrailerHst.GetRowCellDisplayText(0, "TrailerComm")}))
                End Sub)
     End Sub
 

@@ -155,12 +155,19 @@ Public Class OrderTests
                    ' Nothing ticked: refused.
                    scr.btnApprove.PerformClick()
                    Assert.Contains("Please tick the transactions first.", Ui.Messages)
-                   ' The remark is typed in the row, still being edited when Approve is clicked.
+                   ' The row is ticked and its remark typed in its cell, still being edited when Approve is clicked.
+                   Dim grid As DataGridView = Ui.Find(Of DataGridView)(scr.gcTrnList)
                    Dim a1 As DataRow = mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")
-                   a1.BeginEdit() : a1("ApprovalRemarks") = "O13 checked" : a1("Select") = True
+                   Dim cells As DataGridViewCellCollection = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is a1).Cells
+                   cells(0).Value = True
+                   grid.CurrentCell = cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = "ApprovalRemarks")
+                   grid.BeginEdit(True) : grid.EditingControl.Text = "O13 checked"
                    Ui.Answer(DialogResult.Yes)
                    scr.btnApprove.PerformClick()
                    Assert.Contains("1 transaction(s) approved.", Ui.Messages)
+                   ' The reloaded grid paints, and the program stays open.
+                   Application.DoEvents()
+                   Assert.DoesNotContain("Confirm Logout?", Ui.Messages)
                    mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2")("Select") = True
                    Ui.Answer(DialogResult.Yes)
                    scr.btnReject.PerformClick()

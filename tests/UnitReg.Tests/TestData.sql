@@ -13,10 +13,10 @@ INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, Ba
 VALUES ('2025-12-31 00:00:00', 'A10S1', 10000, 10000, 300, 20, 0, 320, 0, 0),
        ('2025-12-31 00:00:00', 'A10S2', 5000, 5000, 150, 0, 0, 150, 0, 0);
 -- The Agent Listing test enters agents A10L1 (agency A10SAG) and A10L2 (agency A10LAG); their
--- month-end accounts of a close the payment screen does not list, nothing owed.
+-- month-end accounts of a close the payment screen does not list (A10L1's with trailer commission), nothing owed.
 INSERT INTO AgencyCalsavo (qAgencyCode, AgencyName, LastKeyInDate, LastKeyInBy) VALUES ('A10LAG', 'A10 Listing Agency', '2026-01-02 00:00:00', 'admin');
 INSERT INTO AgentAccountHst (closeDate, qAgentCode, SaleVolume, SaleVolwComm, BaseComm, TrailerComm, OverrideSaleComm, TotalCommEarn, CommGST, CommPaid)
-VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 0, 0, 30, 0, 30),
+VALUES ('2025-11-30 00:00:00', 'A10L1', 1000, 1000, 30, 5, 0, 35, 0, 35),
        ('2025-11-30 00:00:00', 'A10L2', 2000, 2000, 60, 0, 0, 60, 0, 60);
 -- A10L1's trade for an account of its own in a fund of its own currency, accounted in the listing's close-date window.
 INSERT INTO FundCalsavo (qFundCode, FundName, FundCurrency, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('A10LF', 'A10 Listing Fund', 'USD', 'C001', 'admin', '2026-01-02 00:00:00');
