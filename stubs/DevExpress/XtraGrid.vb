@@ -678,6 +678,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event SelectionChanged As EventHandler
 
         Private _grid As GridControl, _filter As String = "", _view As DataView, _bound As Boolean, _prevFocus As Integer = GridControl.InvalidRowHandle
+        Private _filtered As DataView, _ownFilter As String, _shownFilter As String
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
         Public ReadOnly Property OptionsView As New GridOptionsView
@@ -737,7 +738,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 AddHandler g.SelectionChanged, Sub(s, e) If s Is Dgv Then RaiseEvent SelectionChanged(Me, e)
                 AddHandler g.CellFormatting, Sub(s, e) If s Is Dgv Then FormatCell(s, e)
                 AddHandler g.CellValueChanged, Sub(s, e) If s Is Dgv Then GridCellValueChanged(s, e)
-                AddHandler g.CurrentCellDirtyStateChanged, Sub(s, e) If s Is Dgv AndAlso g.IsCurrentCellDirty AndAlso TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                ' A check box's click is stored at once (Mono raises no CurrentCellDirtyStateChanged).
+                AddHandler g.CellContentClick, Sub(s, e) If s Is Dgv AndAlso g.IsCurrentCellInEditMode AndAlso TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
                 AddHandler g.RowPostPaint, Sub(s, e) If s Is Dgv Then PaintIndicator(s, e)
                 AddHandler g.DataError, Sub(s, e) e.ThrowException = False
                 AddHandler g.CellContentClick, Sub(s, e) If s Is Dgv Then GridCellContentClick(s, e)
@@ -754,19 +756,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        ''' <summary>Binds the grid to the control's DataSource (a DataTable gets a DataView of its own, for ActiveFilterString).</summary>
+        ''' <summary>Binds the grid to the control's DataSource (a DataTable through its DefaultView, as WinForms binding does).</summary>
         Friend Sub Bind()
             If _grid Is Nothing Then Return
             Dim src = _grid.DataSource
             If TypeOf src Is DataSet AndAlso DirectCast(src, DataSet).Tables.Count > 0 Then
                 src = If(String.IsNullOrEmpty(_grid.DataMember), DirectCast(src, DataSet).Tables(0), DirectCast(src, DataSet).Tables(_grid.DataMember))
             End If
-            If TypeOf src Is DataView Then
-                _view = DirectCast(src, DataView)
-            Else
-                _view = If(TypeOf src Is DataTable, New DataView(DirectCast(src, DataTable)), Nothing)
-                If _view IsNot Nothing Then _view.RowFilter = _filter
-            End If
+            _view = If(TryCast(src, DataView), TryCast(src, DataTable)?.DefaultView)
+            ApplyFilter()
             If Columns.Count = 0 AndAlso src IsNot Nothing Then PopulateColumns()
             _bound = False
             BuildColumns()
@@ -802,7 +800,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each c In VisibleColumnsInOrder()
                 Dim dc As DataGridViewColumn
                 If TypeOf c.ColumnEdit Is RepositoryItemCheckEdit OrElse (table IsNot Nothing AndAlso table.Columns.Contains(c.FieldName) AndAlso table.Columns(c.FieldName).DataType Is GetType(Boolean) AndAlso c.ColumnEdit Is Nothing) Then
-                    dc = New DataGridViewCheckBoxColumn()
+                    Dim ce = If(TryCast(c.ColumnEdit, RepositoryItemCheckEdit), New RepositoryItemCheckEdit)
+                    dc = New DataGridViewCheckBoxColumn With {.CellTemplate = New CheckCell, .TrueValue = ce.ValueChecked, .FalseValue = ce.ValueUnchecked}
                 ElseIf TypeOf c.ColumnEdit Is RepositoryItemButtonEdit AndAlso Not TypeOf c.ColumnEdit Is RepositoryItemPopupBase Then
                     Dim be = DirectCast(c.ColumnEdit, RepositoryItemButtonEdit)
                     dc = New DataGridViewButtonColumn With {.Text = If(be.Buttons.FirstOrDefault()?.Caption, "..."), .UseColumnTextForButtonValue = String.IsNullOrEmpty(c.FieldName) OrElse be.TextEditStyle = XtraEditors.Controls.TextEditStyles.HideTextEditor}
@@ -831,6 +830,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Appearance.EvenRow.Options.UseBackColor AndAlso OptionsView.EnableAppearanceEvenRow Then g.AlternatingRowsDefaultCellStyle.BackColor = Appearance.EvenRow.BackColor
             If Appearance.SelectedRow.Options.UseBackColor Then g.DefaultCellStyle.SelectionBackColor = Appearance.SelectedRow.BackColor
         End Sub
+        ''' <summary>A check cell ticked for its TrueValue and storing TrueValue / FalseValue (Mono's ticks only Booleans and stores a Boolean).</summary>
+        Private Class CheckCell : Inherits DataGridViewCheckBoxCell
+            Protected Overrides Function GetValue(rowIndex As Integer) As Object
+                Return RepositoryItemLookUpEditBase.SameKey(MyBase.GetValue(rowIndex), TrueValue)
+            End Function
+            Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+                Return If(CBool(formattedValue), TrueValue, FalseValue)
+            End Function
+        End Class
         Private Function SourceTable() As DataTable
             If _view IsNot Nothing Then Return _view.Table
             Return TryCast(_grid?.DataSource, DataTable)
@@ -1210,16 +1218,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
             Set(v As String)
                 _filter = If(v, "")
-                If _view IsNot Nothing Then
-                    Try
-                        _view.RowFilter = _filter
-                    Catch ex As Exception
-                        _view.RowFilter = ""
-                    End Try
-                    AfterBinding()
-                End If
+                If _view IsNot Nothing Then ApplyFilter() : AfterBinding()
             End Set
         End Property
+        ''' <summary>The view's RowFilter: its own (as the program sets it) narrowed by ActiveFilterString.</summary>
+        Private Sub ApplyFilter()
+            If _view Is Nothing Then Return
+            If _view IsNot _filtered OrElse _view.RowFilter <> _shownFilter Then _ownFilter = _view.RowFilter
+            Dim f = If(_filter = "" OrElse _ownFilter = "", _ownFilter & _filter, "(" & _ownFilter & ") AND (" & _filter & ")")
+            Try
+                If _view.RowFilter <> f Then _view.RowFilter = f
+            Catch ex As Exception
+                _view.RowFilter = _ownFilter
+            End Try
+            _filtered = _view : _shownFilter = _view.RowFilter
+        End Sub
         Public ReadOnly Property FilterPanelText As String
             Get
                 Return _filter
@@ -1295,8 +1308,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub UpdateCurrentRow()
             Dgv?.EndEdit()
         End Sub
+        ''' <summary>The edited value goes into the data row (its row edit ended: a row copied then keeps it).</summary>
         Public Sub PostEditor()
-            Dgv?.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If Dgv?.CommitEdit(DataGridViewDataErrorContexts.Commit) AndAlso Dgv.DataSource IsNot Nothing Then CType(Dgv.BindingContext(Dgv.DataSource, Dgv.DataMember), CurrencyManager).EndCurrentEdit()
         End Sub
     End Class
 End Namespace

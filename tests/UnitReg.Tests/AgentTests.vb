@@ -454,7 +454,7 @@ Public Class AgentTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
-                   Dim refused As String = Nothing
+                   Dim refused As String = Nothing, available As List(Of String) = Nothing
                    OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)
                                         d.CmbMode.SelectedIndex = 1
                                         WizardNext(d)
@@ -465,12 +465,14 @@ Public Class AgentTests
                                             d.GridViewAgent.FocusedRowHandle = Enumerable.Range(0, d.GridViewAgent.RowCount).First(Function(h) d.GridViewAgent.GetRowCellDisplayText(h, "qAgentCode") = code)
                                             d.btnAgentAdd.PerformClick()
                                         Next
+                                        available = Values(d.GridViewAgent, "qAgentCode")
                                         WizardNext(d)
                                         WizardNext(d)
                                         If d.Visible Then d.Close()
                                     End Sub)
                    main.BBIAgentGroupAssign.PerformClick()
                    Assert.Equal("This value is not valid", refused)
+                   Assert.Empty(available.Intersect({"A10S1", "A10S2"}))
                    Assert.Contains("Agent Group Changes Saved.", Ui.Messages)
                    Dim assigned As List(Of String) = Nothing
                    OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)

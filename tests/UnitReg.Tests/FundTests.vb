@@ -159,6 +159,7 @@ Public Class FundTests
                    Dim uc As UnitReg.UcHomeCALSAVOFundGrp = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundGrp)(TheProgram.Main().BBIFundGrp)
                    CodeAndDescriptionListing(Of UnitReg.FormCALSAVOFundGrp)(uc, "F9G", "Description")
                    ' Fund F9F9 is assigned to the focused group, then read back in the assignment.
+                   Dim available As List(Of String) = Nothing
                    uc.GridView1.FocusedRowHandle = Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("qFundGrpCode").ToString() = "F9G1")
                    Ui.WhenModal(Sub(f)
                                     Dim d As UnitReg.FormFundGrpAssign = CType(f, UnitReg.FormFundGrpAssign)
@@ -166,9 +167,11 @@ Public Class FundTests
                                         If d.GridViewFund.GetRowCellDisplayText(i, "qFundCode") = "F9F9" Then d.GridViewFund.FocusedRowHandle = i
                                     Next
                                     d.btnFundAdd.PerformClick()
+                                    available = Values(d.GridViewFund, "qFundCode")
                                     d.BeginInvoke(New MethodInvoker(Sub() d.BtnSave.PerformClick()))
                                 End Sub)
                    uc.BtnAssign.PerformClick()
+                   Assert.DoesNotContain("F9F9", available)
                    Dim assigned As DataTable = Nothing
                    Ui.WhenModal(Sub(f)
                                     assigned = CType(CType(f, UnitReg.FormFundGrpAssign).gcFundListSelected.DataSource, DataTable)

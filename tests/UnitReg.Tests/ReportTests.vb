@@ -96,6 +96,15 @@ Public Class ReportTests
                    Assert.Equal("R15Statement.rpt", row("RptPath"))
                    Assert.Equal("AccountCode|@dtEnd", row("ArrParamName"))
                    Assert.Equal("Excel Report", screen.GridView1.GetDataRow(ids.IndexOf("R15XL1"))("qRepGrp"))
+                   ' R15CR1's stored ticks show: unticking its second parameter saves it "False".
+                   Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                    Dim d = CType(f, FormWizard)
+                                                    ClickCell(d.GridMain, CType(d.GridMain.DataSource, DataTable).Rows(1), "Visible")
+                                                    d.BtnSave.PerformClick()
+                                                    d.Close()
+                                                End Sub))
+                   DoubleClickRow(screen.Grid_Data, screen.GridView1, "qRepID", "R15CR1")
+                   Assert.Equal("True|False", screen.GridView1.GetDataRow(Values(screen.GridView1, "qRepID").IndexOf("R15CR1"))("Visible"))
                    ' Edit (double-click): the wizard opens on the definition; then Delete after confirmation.
                    Ui.WhenModal(Sub(f) Later(f, Sub()
                                                     Dim d = CType(f, FormWizard)

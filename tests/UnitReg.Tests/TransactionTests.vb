@@ -78,12 +78,16 @@ Public Class TransactionTests
                    ' Nothing ticked: refused.
                    scr.btnReverse.PerformClick()
                    Assert.Contains("Please tick the transactions first.", Ui.Messages)
-                   Mine(scr.gcReversal, "TranID").First(Function(r) CStr(r("TranID")) = "T13R1")("sCheck") = "Y"
+                   Ui.ClickCell(scr.gcReversal, Mine(scr.gcReversal, "TranID").First(Function(r) CStr(r("TranID")) = "T13R1"), "sCheck")
                    Ui.Answer(DialogResult.Yes)
                    scr.btnReverse.PerformClick()
                    Assert.Contains("1 transaction(s) reversed.", Ui.Messages)
                    Dim r2 As DataRow = Mine(scr.gcReversal, "TranID").First(Function(r) CStr(r("TranID")) = "T13R2")
-                   r2("sCheck") = "Y" : r2("EffectiveCancelPrice") = 0.5D
+                   ' The cancel price typed in its cell, then the row ticked.
+                   Dim grid As DataGridView = Ui.Find(Of DataGridView)(scr.gcReversal)
+                   grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is r2).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = "EffectiveCancelPrice")
+                   grid.BeginEdit(True) : grid.EditingControl.Text = "0.5"
+                   Ui.ClickCell(scr.gcReversal, r2, "sCheck")
                    Ui.Answer(DialogResult.Yes)
                    scr.btnCancelTrn.PerformClick()
                    Assert.Contains("1 transaction(s) cancelled.", Ui.Messages)
