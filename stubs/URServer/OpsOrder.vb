@@ -129,14 +129,19 @@ Partial Public Module TransactionOps
 
     ''' <summary>
     ''' The unsettled (SettleFlag 0), unreversed unit transactions of v_sTrnCode ("DR|DI") of an
-    ''' account/fund/agent ("%%": any) paid by v_dtDate, with the names of account, fund and agent.
+    ''' account/fund/agent ("%%": any) paid by v_dtDate, with the names of account, fund and agent,
+    ''' the account's client and the agent's agency. The bank account is the trade's own (from its
+    ''' order), else the account's (AccountCalsavo.BankAccountNo, which the order screen proposes);
+    ''' the leading BankAccountNo fills the typed column, the one of T.* after it is left out.
     ''' </summary>
     Public Function GetUnsettleUnitTrn(ByVal c As OpCall) As Object
         Dim codes As String() = c.Str("v_sTrnCode").Split("|"c)
         Dim values As New List(Of Object) From {LikeAll(c.Str("v_sAccount")), LikeAll(c.Str("v_sFund")), LikeAll(c.Str("v_sAgent")), CDate(c.Arg("v_dtDate"))}
         values.AddRange(codes)
-        Return QueryFull(c, "SELECT T.*, A.AccountName, F.FundName, G.AgentName, G.Rank FROM UnitTrn T LEFT JOIN AccountCalsavo A ON A.qAccountCode = T.qAccountCode " &
-            "LEFT JOIN FundCalsavo F ON F.qFundCode = T.qFundCode LEFT JOIN AgentCalsavo G ON G.qAgentCode = T.qAgentCode " &
+        Return QueryFull(c, "SELECT IFNULL(NULLIF(T.BankAccountNo, ''), A.BankAccountNo) AS BankAccountNo, T.*, A.AccountName, B.bank AS BankName, C.Salutation, C.Surname, " &
+            "C.qJalraNexype, C.Firstname, C.OtherName, F.FundName, N.AgencyName, G.AgentName, G.Rank FROM UnitTrn T LEFT JOIN AccountCalsavo A ON A.qAccountCode = T.qAccountCode " &
+            "LEFT JOIN ClientCalsavo C ON C.qClientCode = A.qClientCode LEFT JOIN BankAccountCalsavo B ON B.qBankAccount = IFNULL(NULLIF(T.BankAccountNo, ''), A.BankAccountNo) " &
+            "LEFT JOIN FundCalsavo F ON F.qFundCode = T.qFundCode LEFT JOIN AgentCalsavo G ON G.qAgentCode = T.qAgentCode LEFT JOIN AgencyCalsavo N ON N.qAgencyCode = G.qAgencyCode " &
             "WHERE IFNULL(T.SettleFlag, 0) = 0 AND IFNULL(T.ReversalFlag, 0) = 0 AND T.qAccountCode LIKE @p0 AND T.qFundCode LIKE @p1 AND T.qAgentCode LIKE @p2 " &
             "AND date(T.PayDate) <= date(@p3) AND T.qTrnCode IN (" & String.Join(", ", codes.Select(Function(x, i) "@p" & (i + 4))) & ") ORDER BY T.qTranID", values.ToArray())
     End Function

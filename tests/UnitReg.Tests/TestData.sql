@@ -76,3 +76,6 @@ VALUES ('UPF', '2025-01-01 00:00:00', 0.06, 0, '2025-01-01 00:00:00', 'admin'), 
 INSERT INTO AgentCalsavo (qAgentCode, AgentName, qAgentComCategory, Rank, Status, qCompanyID, LastKeyInDate, LastKeyInBy) VALUES ('O30G', 'O30 Chart Agent', 'O30GC', 1, 'A', 'C001', '2026-01-02 00:00:00', 'admin');
 INSERT INTO AccountCalsavo (qAccountCode, AccountName, AccountCAT, qAgentCode, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('O30A', 'O30 Chart Account', 'O30AC', 'O30G', 'C001', 'admin', '2026-01-02 00:00:00');
 INSERT INTO CommChartCalsavo (qFundComCategory, qAgentComCategory, AccountCAT, Rank, CommRate, LastKeyInBy, LastKeyInDate) VALUES ('O3C', 'O30GC', 'O30AC', 1, 2.5, 'admin', '2026-01-02 00:00:00');
+-- Settlement (OrderTests): the client and bank account that the settlement test gives account O13A3.
+INSERT INTO ClientCalsavo (qClientCode, Salutation, Surname, Firstname, ICNumber, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('O33C', 'Ms', 'Tan', 'Mei Ling', 'IC-O33C', 'C001', 'admin', '2026-01-02 00:00:00');
+INSERT INTO BankAccountCalsavo (qBankAccount, BankAccName, bank, LastKeyInDate, LastKeyInBy) VALUES ('O33B', 'Tan Mei Ling', 'O33 Seed Bank', '2026-01-02 00:00:00', 'admin');
