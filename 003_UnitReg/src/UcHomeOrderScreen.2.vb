@@ -133,8 +133,6 @@ Partial Public Class UcHomeOrderScreen
             CalcUpfrontGSTAmt.Value = CDec(dUpfrontGST)
             CalcGSTCommAmt.Value = CDec(dCommGST)
 
-            ' The net set here is not one typed: reCalOnOff off keeps it from giving back a gross.
-            Dim bOn As Boolean = reCalOnOff : reCalOnOff = False
             If cmbTrnCode.SelectedIndex = 0 Then
                 ' Buys subtract every charge from gross. For example, gross 1000, upfront 50 and
                 ' GST 3 give net 947. Sells add the same terms, so keep both term lists identical.
@@ -142,7 +140,6 @@ Partial Public Class UcHomeOrderScreen
             Else
                 calcNetProceed.Value = CDec(dGrossProceed + dUpFrontAmount + dCpgUpFrontAmt + dUpfrontRebate + dBankCharges + dUpfrontGST)
             End If
-            reCalOnOff = bOn
 
             ' The rebate is part of the upfront total, and the same sum drives the actual rate and
             ' the upfront GST.

@@ -236,13 +236,20 @@ Partial Public Class UcHomeOrderScreen
         End If
     End Sub
 
+    Private bNetTyped As Boolean
+
     Private Sub calcNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles calcNetProceed.EditValueChanged
-        ' By amount, a net typed gives the gross whose charges leave it: the upfront share of the gross
-        ' is the upfront and campaign rates shown (on the gross, or by the fund's method 1 on the
-        ' amount after charges: rate / (1 + rate)) with their tax, the rebate (taxed), bank charges and
-        ' fixed tax come on top; a buy takes them off, a sell adds them. The charges and units of that
-        ' gross are then asked as when the gross is left.
-        If bCalc And reCalOnOff And RGInvestMode.SelectedIndex = 0 Then
+        ' A net being typed (a change per key) stands as typed until the box is left.
+        If calcNetProceed.Focused Then bNetTyped = True
+    End Sub
+
+    Private Sub calcNetProceed_LostFocus(sender As Object, e As EventArgs) Handles calcNetProceed.LostFocus
+        ' By amount, leaving a net typed gives the gross whose charges leave it: the upfront share of
+        ' the gross is the upfront and campaign rates shown (on the gross, or by the fund's method 1 on
+        ' the amount after charges: rate / (1 + rate)) with their tax, the rebate (taxed), bank charges
+        ' and fixed tax come on top; a buy takes them off, a sell adds them. The charges and units of
+        ' that gross are then asked as when the gross is left.
+        If bNetTyped And bCalc And RGInvestMode.SelectedIndex = 0 Then
             Dim iSign As Integer = If(cmbTrnCode.SelectedIndex = 0, -1, 1)
             Dim sTax As String = If(cmbTrnCode.SelectedIndex = 0, "UPF", "USF")
             Dim dTax As Double = URServices.UtilitiesService.g_dGSTRate(sTax, dtpValueDate.EditValue)
@@ -253,6 +260,7 @@ Partial Public Class UcHomeOrderScreen
             calcGrossProceed.Value = CDec(Math.Round((CalcValue(calcNetProceed) - iSign * dFixed) / (1 + iSign * dRate * (1 + dTax)), 2, MidpointRounding.AwayFromZero))
             calcAmount_LostFocus(calcGrossProceed, e)
         End If
+        bNetTyped = False
     End Sub
 
     Private Sub calcUpfChargeRate_EditValueChanged(sender As Object, e As EventArgs) Handles calcUpfChargeRate.EditValueChanged

@@ -90,9 +90,9 @@ Public Class OrderTests
                    ' No fund, account or agent: refused.
                    scr.btnAddToGrid.PerformClick()
                    Assert.Contains("Please select the fund, account and agent.", Ui.Messages)
-                   ' A net typed gives back the gross, and the units at the price (no charges here).
+                   ' A net typed and left gives back the gross, and the units at the price (no charges here).
                    scr.calcOrderPrice.EditValue = 2D
-                   scr.calcNetProceed.EditValue = 300D
+                   Ui.TypeKeys(scr.calcNetProceed, "300") : Ui.Tab(scr.calcNetProceed)
                    Assert.Equal(150D, scr.calcOrderUnits.Value)
                    KeyOrder(scr, "O13A1", 2D, 1000D, "O13CHQ1")
                    KeyOrder(scr, "O13A2", 2D, 500D, "O13CHQ1")
@@ -120,14 +120,17 @@ Public Class OrderTests
                    ' A campaign's parts of the amount: O13CP's 5% upfront and 2% commission of 1000.
                    tabs.SelectedTab = CType(scr.dpOrderMode.Parent, TabPage)
                    scr.cmbFundCode.EditValue = "O13F3" : scr.cmbAccountCode.EditValue = "O13A3" : scr.cmbAgentCode.EditValue = "O13G"
-                   scr.calcOrderPrice.EditValue = 2D : scr.calcGrossProceed.EditValue = 1000D
+                   scr.calcOrderPrice.EditValue = 1.25D : scr.calcGrossProceed.EditValue = 1000D
                    GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
                    Assert.Equal("O13CP 50.00 20.00", scr.cmbCampaignCode.EditValue & " " & scr.calcCpgUpfrontAmt.Value.ToString("0.00") & " " & scr.calcCpgCommAmt.Value.ToString("0.00"))
                    ' O13G and O13A3 have no commission chart row: the warning says so.
                    Assert.Contains("No commission chart rate for fund O13F3, agent O13G and account O13A3", Ui.Messages)
-                   ' A net typed: the gross whose 5% campaign upfront and its 6% tax leave it, with its units.
-                   scr.calcNetProceed.EditValue = 1894D
-                   Assert.Equal("2000.00 1000.0000 100.00 6.00 1894.00", String.Join(" ", {scr.calcGrossProceed, scr.calcOrderUnits, scr.calcCpgUpfrontAmt, scr.CalcUpfrontGSTAmt, scr.calcNetProceed}.Select(Function(c) c.Value.ToString(If(c Is scr.calcOrderUnits, "0.0000", "0.00")))))
+                   ' A net typed a key at a time stands as typed; left, it gives the gross whose 5% campaign
+                   ' upfront and its 6% tax leave it, with its units at 1.25.
+                   Ui.TypeKeys(scr.calcNetProceed, "1894")
+                   Assert.Equal("1894", scr.calcNetProceed.Text)
+                   Ui.Tab(scr.calcNetProceed)
+                   Assert.Equal("2000.00 1600.0000 100.00 6.00 1894.00", String.Join(" ", {scr.calcGrossProceed, scr.calcOrderUnits, scr.calcCpgUpfrontAmt, scr.CalcUpfrontGSTAmt, scr.calcNetProceed}.Select(Function(c) c.Value.ToString(If(c Is scr.calcOrderUnits, "0.0000", "0.00")))))
                    ' A sale of 1950 units at 1.25 keeps no campaign upfront, so no upfront tax: net is the gross.
                    scr.cmbTrnCode.SelectedIndex = 1 : scr.RGInvestMode.SelectedIndex = 1
                    scr.calcOrderPrice.EditValue = 1.25D : scr.calcOrderUnits.EditValue = 1950D
@@ -294,10 +297,17 @@ Public Class OrderTests
                        trn.Rows.Add(Required(r))
                    Next
                    URServices.TransactionService.UpdateUnitTrn(trn)
+                   ' Account O13A3 belongs to client O33C (Ms Mei Ling Tan) with bank account O33B (TestData.sql).
+                   Dim acc As RS_AccountService.dsAccount.AccountCalsavoDataTable = URServices.AccountingService.GetAccountbyAccountCode("O13A3")
+                   acc.Rows(0)("qClientCode") = "O33C" : acc.Rows(0)("BankAccountNo") = "O33B"
+                   URServices.AccountingService.UpdateAccountCalsavo(acc)
                    Dim scr As UnitReg.UcRPSimpleSettlement = TheProgram.Open(Of UnitReg.UcRPSimpleSettlement)(TheProgram.Main().BBISettlementTrn)
                    scr.cmbAccountCode.EditValue = "O13A3"
                    scr.btnListTran.PerformClick()
                    Assert.Equal(2, Ui.Rows(scr.gcUnsettleTran).Count(Function(r) CStr(r("qTranID")).StartsWith("O13T")))
+                   ' Each trade shows its client's first name and surname.
+                   Assert.Equal({"Mei Ling Tan", "Mei Ling Tan"}, Enumerable.Range(0, scr.GridView1.RowCount).Where(Function(h) CStr(scr.GridView1.GetRowCellValue(h, "qTranID")).StartsWith("O13T")).
+                       Select(Function(h) scr.GridView1.GetRowCellValue(h, "Firstname") & " " & scr.GridView1.GetRowCellValue(h, "Surname")))
                    Ui.Reset()
                    ' Nothing ticked: refused.
                    scr.btnSaveSett.PerformClick()

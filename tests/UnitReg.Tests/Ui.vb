@@ -192,6 +192,40 @@ Public Module Ui
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Find(Of DataGridView)(grid), New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Types the text into an editor a key at a time, as the keyboard does: the editor takes the
+    ''' focus, each key goes through KeyPress and lands at the caret (over the selection), and what
+    ''' each key raises is handled before the next.
+    ''' </summary>
+    Public Sub TypeKeys(ByVal editor As Control, ByVal text As String)
+        Dim tb As TextBox = Find(Of TextBox)(editor)
+        If Not tb.Focus() Then Throw New InvalidOperationException(editor.Name & " takes no focus")
+        Application.DoEvents()
+        For Each ch As Char In text
+            Dim e As New KeyPressEventArgs(ch)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {e})
+            If Not e.Handled Then tb.SelectedText = ch
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>Leaves the focused editor for the next control, as the Tab key does.</summary>
+    Public Sub Tab(ByVal editor As Control)
+        editor.FindForm().SelectNextControl(Find(Of TextBox)(editor), True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a grid's cell (the data row's, the field's column) with the mouse, scrolled to it first: a check box toggles.</summary>
+    Public Sub ClickCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As DataRow, ByVal field As String)
+        Dim dgv As DataGridView = Find(Of DataGridView)(grid)
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = field)
+        Dim b As Drawing.Rectangle = dgv.GetCellDisplayRectangle(dgv.CurrentCell.ColumnIndex, dgv.CurrentCell.RowIndex, False)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, b.X + b.Width \ 2, b.Y + b.Height \ 2, 0)
+        For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, New Object() {click})
+        Next
+    End Sub
+
     ''' <summary>The first control of type T below the parent (the tab page a screen opened on, ...).</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control) As T
         For Each c As Control In parent.Controls
