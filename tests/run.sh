@@ -6,8 +6,9 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 # One X display (Xvfb) for the whole run: starting one per test class now and then left a class
-# with a display it could not open.
-[ -z "${DISPLAY:-}" ] && exec xvfb-run -a bash tests/run.sh "$@"
+# with a display it could not open. -noreset keeps it up between classes (Xvfb otherwise resets
+# when its last client leaves, and a class starting during that reset cannot open it).
+[ -z "${DISPLAY:-}" ] && exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash tests/run.sh "$@"
 # BuildTag=NAME builds into bin.NAME/obj.NAME, PORT picks the servers' port and CLASSES the test
 # classes, so that several runs can go side by side.
 dotnet build UnitReg.sln -c Debug -nologo -v q
