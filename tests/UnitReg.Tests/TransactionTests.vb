@@ -84,8 +84,7 @@ Public Class TransactionTests
                    Assert.Contains("1 transaction(s) reversed.", Ui.Messages)
                    Dim r2 As DataRow = Mine(scr.gcReversal, "TranID").First(Function(r) CStr(r("TranID")) = "T13R2")
                    ' The cancel price typed in its cell, then the row ticked.
-                   Dim grid As DataGridView = Ui.Find(Of DataGridView)(scr.gcReversal)
-                   grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is r2).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = "EffectiveCancelPrice")
+                   Dim grid As DataGridView = Ui.GoToCell(scr.gcReversal, r2, "EffectiveCancelPrice")
                    grid.BeginEdit(True) : grid.EditingControl.Text = "0.5"
                    Ui.ClickCell(scr.gcReversal, r2, "sCheck")
                    Ui.Answer(DialogResult.Yes)

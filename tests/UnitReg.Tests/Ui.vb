@@ -217,14 +217,20 @@ Public Module Ui
 
     ''' <summary>Clicks a grid's cell (the data row's, the field's column) with the mouse, scrolled to it first: a check box toggles.</summary>
     Public Sub ClickCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As DataRow, ByVal field As String)
-        Dim dgv As DataGridView = Find(Of DataGridView)(grid)
-        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = field)
+        Dim dgv As DataGridView = GoToCell(grid, row, field)
         Dim b As Drawing.Rectangle = dgv.GetCellDisplayRectangle(dgv.CurrentCell.ColumnIndex, dgv.CurrentCell.RowIndex, False)
         Dim click As New MouseEventArgs(MouseButtons.Left, 1, b.X + b.Width \ 2, b.Y + b.Height \ 2, 0)
         For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, New Object() {click})
         Next
     End Sub
+
+    ''' <summary>Makes the data row's cell of the field the grid's current cell (scrolled to it); returns the DataGridView.</summary>
+    Public Function GoToCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As DataRow, ByVal field As String) As DataGridView
+        Dim dgv As DataGridView = Find(Of DataGridView)(grid)
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = field)
+        Return dgv
+    End Function
 
     ''' <summary>The first control of type T below the parent (the tab page a screen opened on, ...).</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control) As T
