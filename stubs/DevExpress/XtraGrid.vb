@@ -1308,9 +1308,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub UpdateCurrentRow()
             Dgv?.EndEdit()
         End Sub
-        ''' <summary>The edited value goes into the data row (its row edit ended: a row copied then keeps it).</summary>
+        ''' <summary>The edited value goes into the data row (its row edit ended: a row copied then keeps it); with nothing edited the row stays as it is.</summary>
         Public Sub PostEditor()
-            If Dgv?.CommitEdit(DataGridViewDataErrorContexts.Commit) AndAlso Dgv.DataSource IsNot Nothing Then CType(Dgv.BindingContext(Dgv.DataSource, Dgv.DataMember), CurrencyManager).EndCurrentEdit()
+            If Not If(Dgv?.CommitEdit(DataGridViewDataErrorContexts.Commit), False) OrElse Dgv.DataSource Is Nothing Then Return
+            Dim cm = CType(Dgv.BindingContext(Dgv.DataSource, Dgv.DataMember), CurrencyManager)
+            Dim r = If(cm.Position >= 0, TryCast(cm.Current, DataRowView)?.Row, Nothing)
+            If r Is Nothing OrElse r.RowState = DataRowState.Detached OrElse r.HasVersion(DataRowVersion.Proposed) AndAlso
+                r.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not Equals(r(c, DataRowVersion.Proposed), r(c, DataRowVersion.Current))) Then cm.EndCurrentEdit()
         End Sub
     End Class
 End Namespace

@@ -68,10 +68,15 @@ Public Class TransactionTests
                    scr.dtpStartDate.EditValue = TrnDate
                    scr.dtpEndDate.EditValue = TrnDate
                    Assert.Equal(3, Mine(scr.gcEdit, "qTranID").Length)
-                   For Each r As DataRow In Mine(scr.gcEdit, "qTranID").Where(Function(x) CStr(x("qTranID")) <> "T13R1")
-                       r("Remarks") = "T13 edited"
-                   Next
+                   ' Nothing edited: nothing saved. Then a remark typed in two rows' cells.
+                   Ui.GoToCell(scr.gcEdit, Mine(scr.gcEdit, "qTranID")(0), "Remarks")
                    Ui.Reset()
+                   scr.btnSaveEdit.PerformClick()
+                   Assert.Contains("No changes to save.", Ui.Messages)
+                   For Each r As DataRow In Mine(scr.gcEdit, "qTranID").Where(Function(x) CStr(x("qTranID")) <> "T13R1")
+                       Dim cell As DataGridView = Ui.GoToCell(scr.gcEdit, r, "Remarks")
+                       cell.BeginEdit(True) : cell.EditingControl.Text = "T13 edited"
+                   Next
                    scr.btnSaveEdit.PerformClick()
                    Assert.Contains("Transactions saved.", Ui.Messages)
                    scr.xtcReversal.SelectedTabPage = scr.xtpReversal
