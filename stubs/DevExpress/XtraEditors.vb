@@ -581,8 +581,8 @@ Namespace DevExpress.XtraEditors
                 Next
             End If
             Combo.SelectedIndex = i
-            ' A value the list does not hold (or not yet) shows as given.
-            If i < 0 AndAlso Combo.DropDownStyle = ComboBoxStyle.DropDown Then Combo.Text = If(v Is Nothing, Properties.NullText, Properties.GetDisplayText(v))
+            ' A value the list does not hold shows no text (it stays the value); before there is a list it shows as given.
+            If i < 0 AndAlso Combo.DropDownStyle = ComboBoxStyle.DropDown Then Combo.Text = If(v Is Nothing, Properties.NullText, If(Properties.DataSource Is Nothing, Properties.GetDisplayText(v), ""))
             _shown = Combo.Text
         End Sub
         Protected Overrides ReadOnly Property TextSetsValue As Boolean

@@ -195,14 +195,19 @@ Public Module Ui
     ''' <summary>
     ''' Types the text into an editor a key at a time, as the keyboard does: the editor takes the
     ''' focus, each key goes through KeyPress and lands at the caret (over the selection), and what
-    ''' each key raises is handled before the next.
+    ''' each key raises is handled before the next. A lookup's ComboBox (Mono hides its text box)
+    ''' takes the keys itself; vbCr is the Enter key (KeyDown).
     ''' </summary>
     Public Sub TypeKeys(ByVal editor As Control, ByVal text As String)
-        Dim tb As TextBox = Find(Of TextBox)(editor)
+        Dim tb As Object = If(CType(Find(Of TextBox)(editor), Control), Find(Of ComboBox)(editor))
         If Not tb.Focus() Then Throw New InvalidOperationException(editor.Name & " takes no focus")
         Application.DoEvents()
         For Each ch As Char In text
             Dim e As New KeyPressEventArgs(ch)
+            If ch = vbCr Then
+                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New KeyEventArgs(Keys.Enter)})
+                Continue For
+            End If
             GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {e})
             If Not e.Handled Then tb.SelectedText = ch
             Application.DoEvents()
