@@ -163,7 +163,7 @@ Namespace DevExpress.XtraWizard
         Public Event SelectedPageChanged As EventHandler
         Private ReadOnly _title As New Label With {.Dock = DockStyle.Top, .Height = 44, .Font = New Font(SystemFonts.DefaultFont.FontFamily, 10, FontStyle.Bold)}
         Private ReadOnly _bar As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
-        Private ReadOnly _cancel As New Button With {.Text = "Cancel"}, _next As New Button With {.Text = "Next >"}, _back As New Button With {.Text = "< Back"}
+        Private ReadOnly _cancel As New Button With {.Text = "Cancel", .AutoSize = True}, _next As New Button With {.Text = "Next >", .AutoSize = True}, _back As New Button With {.Text = "< Back", .AutoSize = True} ' AutoSize: scaled to 20 high, Mono draws no text
         Private _index As Integer = -1
         Public ReadOnly Property Pages As New WizardPageCollection
         Public ReadOnly Property Appearance As New WizardAppearances
@@ -230,6 +230,7 @@ Namespace DevExpress.XtraWizard
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Dim i = Math.Max(_index, 0) : _index = -1 : SetPage(i, Direction.Forward, False) ' again, now that all pages and their texts are in
         End Sub
     End Class
     Public Class WizardPageCollection : Inherits Collections.ObjectModel.Collection(Of BaseWizardPage)

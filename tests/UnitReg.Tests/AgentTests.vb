@@ -454,8 +454,9 @@ Public Class AgentTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim main As UnitReg.FormUnitRegMain = TheProgram.Main()
-                   Dim refused As String = Nothing, available As List(Of String) = Nothing
+                   Dim refused As String = Nothing, available As List(Of String) = Nothing, buttons As String = Nothing
                    OnModal(Of UnitReg.FormCALSAVOAgentGroupAssign)(Sub(d)
+                                        buttons = String.Join("|", AllControls(d.WizardControl1).OfType(Of Button)().Where(Function(b) TypeOf b.Parent Is FlowLayoutPanel).Select(Function(b) b.Text))
                                         d.CmbMode.SelectedIndex = 1
                                         WizardNext(d)
                                         refused = d.CmbAgentGroupCode.ErrorText
@@ -471,6 +472,7 @@ Public Class AgentTests
                                         If d.Visible Then d.Close()
                                     End Sub)
                    main.BBIAgentGroupAssign.PerformClick()
+                   Assert.Equal("Cancel|Next >|< Back", buttons)
                    Assert.Equal("This value is not valid", refused)
                    Assert.Empty(available.Intersect({"A10S1", "A10S2"}))
                    Assert.Contains("Agent Group Changes Saved.", Ui.Messages)
