@@ -400,7 +400,8 @@ Public Class AgentTests
                    uc.btnGenerate.PerformClick()
                    Assert.Equal({0, 1, 2, 3, 4}, Rows(uc.Grid_Data).Where(Function(r) r("AccountCAT").ToString() = "A10AC").Select(Function(r) CInt(r("Rank"))).OrderBy(Function(k) k).ToArray())
                    For Each rank As Integer In {1, 2}
-                       uc.GridView1.SetRowCellValue(Array.FindIndex(Rows(uc.Grid_Data), Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate", rank * 1.25D)
+                       Dim cell As DataGridView = Ui.GoToCell(uc.Grid_Data, Rows(uc.Grid_Data).First(Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate")
+                       cell.BeginEdit(True) : cell.EditingControl.Text = CStr(rank * 1.25D)
                    Next
                    uc.BtnSave.PerformClick()
                    Assert.Contains("Data Successfully Saved.", Ui.Messages)
@@ -423,7 +424,7 @@ Public Class AgentTests
                    Dim outstanding As Func(Of String, Decimal) = Function(a) CDec(Rows(uc.Grid_Data).First(Function(r) r("AgentCode").ToString() = a)("Outstanding"))
                    Assert.True(outstanding("A10S1") = 320D AndAlso outstanding("A10S2") = 150D)
                    For Each r As DataRow In Rows(uc.Grid_Data)
-                       r("Select") = True
+                       Ui.ClickCell(uc.Grid_Data, r, "Select")
                    Next
                    uc.dtPaymentDate.EditValue = Nothing
                    uc.BtnPay.PerformClick()
@@ -433,7 +434,7 @@ Public Class AgentTests
                    uc.BtnPay.PerformClick()
                    Assert.True(outstanding("A10S1") = 0D AndAlso outstanding("A10S2") = 0D)
                    Assert.Equal({"A10S1:320:P", "A10S2:150:P"}, Rows(uc.Grid_Payment).Select(Function(r) r("qAgentCode").ToString() & ":" & CDec(r("PaymentAmount")).ToString("0") & ":" & r("Status").ToString()).ToArray())
-                   Rows(uc.Grid_Payment).First(Function(r) r("qAgentCode").ToString() = "A10S1")("Select") = True
+                   Ui.ClickCell(uc.Grid_Payment, Rows(uc.Grid_Payment).First(Function(r) r("qAgentCode").ToString() = "A10S1"), "Select")
                    Ui.Answer(DialogResult.Yes)
                    uc.BtnReverse.PerformClick()
                    Assert.Equal("R", Rows(uc.Grid_Payment).First(Function(r) r("qAgentCode").ToString() = "A10S1")("Status"))

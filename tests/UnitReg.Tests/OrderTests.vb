@@ -62,11 +62,11 @@ Public Class OrderTests
         scr.cmbFundCode.EditValue = "O13F1"
         scr.cmbAccountCode.EditValue = acc
         scr.cmbAgentCode.EditValue = "O13G"
-        scr.calcOrderPrice.EditValue = price
-        scr.calcGrossProceed.EditValue = gross
+        Ui.TypeKeys(scr.calcOrderPrice, price.ToString())
+        Ui.TypeKeys(scr.calcGrossProceed, gross.ToString())
         ' The user leaves the amount: its charges and compliance are asked again.
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
-        scr.txtChequeNo.Text = cheque
+        Ui.Tab(scr.calcGrossProceed)
+        scr.txtChequeNo.SelectAll() : Ui.TypeKeys(scr.txtChequeNo, cheque)
         scr.btnAddToGrid.PerformClick()
     End Sub
 
@@ -91,7 +91,7 @@ Public Class OrderTests
                    scr.btnAddToGrid.PerformClick()
                    Assert.Contains("Please select the fund, account and agent.", Ui.Messages)
                    ' A net typed and left gives back the gross, and the units at the price (no charges here).
-                   scr.calcOrderPrice.EditValue = 2D
+                   Ui.TypeKeys(scr.calcOrderPrice, "2")
                    Ui.TypeKeys(scr.calcNetProceed, "300") : Ui.Tab(scr.calcNetProceed)
                    Assert.Equal(150D, scr.calcOrderUnits.Value)
                    KeyOrder(scr, "O13A1", 2D, 1000D, "O13CHQ1")
@@ -113,15 +113,14 @@ Public Class OrderTests
                    ' The cheque search (second tab of the left panel) totals the orders paid with it.
                    Dim tabs As TabControl = scr.panelContainer1.Controls.OfType(Of TabControl)().First()
                    tabs.SelectedTab = CType(scr.dpEnquiryMode.Parent, TabPage)
-                   scr.txtEChequeNo.Text = "O13CHQ1"
+                   scr.txtEChequeNo.SelectAll() : Ui.TypeKeys(scr.txtEChequeNo, "O13CHQ1")
                    scr.btnSearch.PerformClick()
                    Assert.Equal(1500D, scr.calcETotalAmount.Value)
                    Assert.Equal(750D, scr.calcETotalUnits.Value)
                    ' A campaign's parts of the amount: O13CP's 5% upfront and 2% commission of 1000.
                    tabs.SelectedTab = CType(scr.dpOrderMode.Parent, TabPage)
                    scr.cmbFundCode.EditValue = "O13F3" : scr.cmbAccountCode.EditValue = "O13A3" : scr.cmbAgentCode.EditValue = "O13G"
-                   scr.calcOrderPrice.EditValue = 1.25D : scr.calcGrossProceed.EditValue = 1000D
-                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
+                   Ui.TypeKeys(scr.calcOrderPrice, "1.25") : Ui.TypeKeys(scr.calcGrossProceed, "1000") : Ui.Tab(scr.calcGrossProceed)
                    Assert.Equal("O13CP 50.00 20.00", scr.cmbCampaignCode.EditValue & " " & scr.calcCpgUpfrontAmt.Value.ToString("0.00") & " " & scr.calcCpgCommAmt.Value.ToString("0.00"))
                    ' O13G and O13A3 have no commission chart row: the warning says so.
                    Assert.Contains("No commission chart rate for fund O13F3, agent O13G and account O13A3", Ui.Messages)
@@ -133,14 +132,12 @@ Public Class OrderTests
                    Assert.Equal("2000.00 1600.0000 100.00 6.00 1894.00", String.Join(" ", {scr.calcGrossProceed, scr.calcOrderUnits, scr.calcCpgUpfrontAmt, scr.CalcUpfrontGSTAmt, scr.calcNetProceed}.Select(Function(c) c.Value.ToString(If(c Is scr.calcOrderUnits, "0.0000", "0.00")))))
                    ' A sale of 1950 units at 1.25 keeps no campaign upfront, so no upfront tax: net is the gross.
                    scr.cmbTrnCode.SelectedIndex = 1 : scr.RGInvestMode.SelectedIndex = 1
-                   scr.calcOrderPrice.EditValue = 1.25D : scr.calcOrderUnits.EditValue = 1950D
-                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcOrderUnits.Controls(0), New Object() {EventArgs.Empty})
+                   Ui.TypeKeys(scr.calcOrderPrice, "1.25") : Ui.TypeKeys(scr.calcOrderUnits, "1950") : Ui.Tab(scr.calcOrderUnits)
                    Assert.Equal("0.00 2437.50", scr.CalcUpfrontGSTAmt.Value.ToString("0.00") & " " & scr.calcNetProceed.Value.ToString("0.00"))
                    ' O30G's chart row (2.5%): base commission on 1000 and the 6% tax of all commission (25 + 20).
                    scr.cmbTrnCode.SelectedIndex = 0 : scr.RGInvestMode.SelectedIndex = 0
                    scr.cmbAccountCode.EditValue = "O30A" : scr.cmbAgentCode.EditValue = "O30G"
-                   scr.calcOrderPrice.EditValue = 2D : scr.calcGrossProceed.EditValue = 1000D
-                   GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(scr.calcGrossProceed.Controls(0), New Object() {EventArgs.Empty})
+                   Ui.TypeKeys(scr.calcOrderPrice, "2") : Ui.TypeKeys(scr.calcGrossProceed, "1000") : Ui.Tab(scr.calcGrossProceed)
                    Assert.Equal("2.50% 25.00 2.70", scr.txtBaseCommRate.Text & " " & scr.calcBaseCommAmt.Value.ToString("0.00") & " " & scr.CalcGSTCommAmt.Value.ToString("0.00"))
                End Sub)
     End Sub
@@ -159,11 +156,9 @@ Public Class OrderTests
                    scr.btnApprove.PerformClick()
                    Assert.Contains("Please tick the transactions first.", Ui.Messages)
                    ' The row is ticked and its remark typed in its cell, still being edited when Approve is clicked.
-                   Dim grid As DataGridView = Ui.Find(Of DataGridView)(scr.gcTrnList)
                    Dim a1 As DataRow = mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")
-                   Dim cells As DataGridViewCellCollection = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DataRowView).Row Is a1).Cells
-                   cells(0).Value = True
-                   grid.CurrentCell = cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = "ApprovalRemarks")
+                   Ui.ClickCell(scr.gcTrnList, a1, "Select")
+                   Dim grid As DataGridView = Ui.GoToCell(scr.gcTrnList, a1, "ApprovalRemarks")
                    grid.BeginEdit(True) : grid.EditingControl.Text = "O13 checked"
                    Ui.Answer(DialogResult.Yes)
                    scr.btnApprove.PerformClick()
@@ -171,7 +166,7 @@ Public Class OrderTests
                    ' The reloaded grid paints, and the program stays open.
                    Application.DoEvents()
                    Assert.DoesNotContain("Confirm Logout?", Ui.Messages)
-                   mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2")("Select") = True
+                   Ui.ClickCell(scr.gcTrnList, mine().First(Function(r) CStr(r("AccountFrom")) = "O13A2"), "Select")
                    Ui.Answer(DialogResult.Yes)
                    scr.btnReject.PerformClick()
                    Assert.Contains("1 transaction(s) rejected.", Ui.Messages)
@@ -193,29 +188,36 @@ Public Class OrderTests
                    TheProgram.Main()
                    StaticData()
                    Dim scr As UnitReg.UcHomeFundSwitch = TheProgram.Open(Of UnitReg.UcHomeFundSwitch)(TheProgram.Main().BBIFundSwitch)
-                   ' O13A1 holds 120 units of O13F1: switching 100 leaves less than the minimum balance.
+                   ' O13A1 holds 120 units of O13F1 (switching 100 leaves less than the minimum balance), O13A3 100;
+                   ' O13F1 is priced at 2.00, so the holdings have a value and the units can be typed.
                    Dim held As New RS_TransactionService.dsTransaction.UnitTrnDataTable
-                   Dim h As DataRow = held.NewRow()
-                   h("qTranID") = "O13H1" : h("qTrnCode") = "UP" : h("qAccountCode") = "O13A1" : h("qFundCode") = "O13F1" : h("qAgentCode") = "O13G" : h("TranUnits") = 120D
-                   held.Rows.Add(Required(h))
+                   For Each acc As String In {"O13A1", "O13A3"}
+                       Dim h As DataRow = held.NewRow()
+                       h("qTranID") = "O13H" & acc.Last() : h("qTrnCode") = "UP" : h("qAccountCode") = acc : h("qFundCode") = "O13F1" : h("qAgentCode") = "O13G" : h("TranUnits") = If(acc = "O13A1", 120D, 100D)
+                       held.Rows.Add(Required(h))
+                   Next
                    URServices.TransactionService.UpdateUnitTrn(held)
+                   Dim prices As New RS_TransactionService.dsTransaction.UnitPricesTrnDataTable
+                   prices.Columns.Add("qFundCode", GetType(String)) : prices.Columns.Add("ValueDate", GetType(Date)) : prices.Columns.Add("UnitPrice", GetType(Double))
+                   prices.Rows.Add("O13F1", UnitReg.g_dtBizDate, 2.0)
+                   URServices.TransactionService.UpdateUnitPrices(prices)
                    Ui.Reset()
                    ' No account: refused.
                    scr.BtnSave.PerformClick()
                    Assert.Contains("Please select the account, the agent and the funds to switch from and to.", Ui.Messages)
-                   For Each sw As Object() In {New Object() {"O13A1", 100D}, New Object() {"O13A2", 40D}}
+                   For Each sw As Object() In {New Object() {"O13A1", 100D}, New Object() {"O13A3", 40D}}
                        scr.CmbAccCode.EditValue = sw(0)
                        scr.CmbAgentCode.EditValue = "O13G"
                        scr.cmbFundFrom.EditValue = "O13F1"
                        scr.CmbFundTo.EditValue = "O13F2"
-                       scr.CalcEditUnitFrom.EditValue = sw(1)
-                       scr.CalcEditSwitchFee.EditValue = 5D
+                       Ui.TypeKeys(scr.CalcEditUnitFrom, CStr(sw(1)))
+                       Ui.TypeKeys(scr.CalcEditSwitchFee, "5")
                        scr.BtnSave.PerformClick()
                    Next
                    Assert.Equal(2, Ui.Messages.Where(Function(m) m = "Fund switch saved.").Count())
                    ' Read back: the switch pads of the day, waiting for approval, with the fund names.
                    Dim mine As DataRow() = Ui.Rows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
-                   Assert.Equal({"O13A1", "O13A2"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
+                   Assert.Equal({"O13A1", "O13A3"}, mine.Select(Function(r) CStr(r("qAccountCode"))).ToArray())
                    Assert.Equal({100D, 40D}, mine.Select(Function(r) CDec(r("UnitFrom"))).ToArray())
                    Assert.All(mine, Sub(r) Assert.StartsWith("SW", CStr(r("qSwitchID"))))
                    Assert.All(mine, Sub(r) Assert.Equal("N", CStr(r("status"))))
@@ -225,8 +227,8 @@ Public Class OrderTests
                    Dim id As String = CStr(mine(1)("qSwitchID"))
                    DoubleClickRow(scr.GridControlFundSwitch, scr.GridViewFundSwitch, "qSwitchID", id)
                    Assert.Equal(id, scr.LblSwitchID.Text)
-                   Assert.Equal("O13A2", scr.CmbAccCode.Text)
-                   scr.CalcEditUnitFrom.EditValue = 50D
+                   Assert.Equal("O13A3", scr.CmbAccCode.Text)
+                   Ui.TypeKeys(scr.CalcEditUnitFrom, "50")
                    scr.BtnSave.PerformClick()
                    mine = Ui.Rows(scr.GridControlFundSwitch).Where(Function(r) CStr(r("qFundTo")) = "O13F2").ToArray()
                    Assert.Equal({100D, 50D}, mine.Select(Function(r) CDec(r("UnitFrom"))).ToArray())
@@ -267,7 +269,7 @@ Public Class OrderTests
                    Next
                    wb.SaveAs(file)
                    ' Upload: the line without an account is refused, the others are shown for review.
-                   scr.ButtonEditPath.Text = file
+                   Ui.TypeKeys(scr.ButtonEditPath, file)
                    scr.btnUpload.PerformClick()
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Line 4: account, fund and agent are required."))
                    Assert.Equal({400D, 150D}, Ui.Rows(scr.gcUploaded).Select(Function(r) CDec(r("OrderUnits"))).ToArray())
@@ -312,9 +314,9 @@ Public Class OrderTests
                    ' Nothing ticked: refused.
                    scr.btnSaveSett.PerformClick()
                    Assert.Contains("No Selection detected", Ui.Messages)
-                   ' Tick both rows in the grid.
-                   For h As Integer = 0 To scr.GridView1.RowCount - 1
-                       If CStr(scr.GridView1.GetRowCellValue(h, "qTranID")).StartsWith("O13T") Then scr.GridView1.SetRowCellValue(h, "Selection", True)
+                   ' Tick both rows in the grid: a click on each row's check box.
+                   For Each r As DataRow In Ui.Rows(scr.gcUnsettleTran).Where(Function(x) CStr(x("qTranID")).StartsWith("O13T")).ToArray()
+                       Ui.ClickCell(scr.gcUnsettleTran, r, "Selection")
                    Next
                    scr.btnSaveSett.PerformClick()
                    ' Read back: settled trades leave the unsettled listing and carry the flag.
@@ -325,7 +327,7 @@ Public Class OrderTests
                    scr.btnListTran.PerformClick()
                    Dim settled As Func(Of String()) = Function() Ui.Rows(scr.gcUnsettleTran).Select(Function(r) CStr(r("qTranID"))).Where(Function(id) id.StartsWith("O13T")).ToArray()
                    Assert.Equal({"O13T1", "O13T2"}, settled())
-                   scr.GridViewReversal.SetRowCellValue(Array.IndexOf(settled(), "O13T1"), "Selection", True)
+                   Ui.ClickCell(scr.gcUnsettleTran, Ui.Rows(scr.gcUnsettleTran).First(Function(r) CStr(r("qTranID")) = "O13T1"), "Selection")
                    scr.btnSaveSett.PerformClick()
                    Assert.Contains("Reversed 1 records.", Ui.Messages)
                    Assert.Equal({"O13T2"}, settled())

@@ -48,9 +48,11 @@ Public Class ReportTests
                                       Dim dt = TryCast(d.GridMain.DataSource, DataTable)
                                       If dt IsNot Nothing Then
                                           For Each r As DataRow In dt.Rows
-                                              r("ArrCaption") = r("ArrParamName").ToString().TrimStart("@"c)
-                                              r("ArrCtlType") = "TEXTBOX"
-                                              r("Visible") = "True"
+                                              For Each typed In {("ArrCaption", r("ArrParamName").ToString().TrimStart("@"c)), ("ArrCtlType", "TEXTBOX")}
+                                                  Dim cell As DataGridView = GoToCell(d.GridMain, r, typed.Item1)
+                                                  cell.BeginEdit(True) : cell.EditingControl.Text = typed.Item2
+                                              Next
+                                              ClickCell(d.GridMain, r, "Visible")
                                           Next
                                       End If
                                       d.BtnSave.PerformClick()
