@@ -400,8 +400,7 @@ Public Class AgentTests
                    uc.btnGenerate.PerformClick()
                    Assert.Equal({0, 1, 2, 3, 4}, Rows(uc.Grid_Data).Where(Function(r) r("AccountCAT").ToString() = "A10AC").Select(Function(r) CInt(r("Rank"))).OrderBy(Function(k) k).ToArray())
                    For Each rank As Integer In {1, 2}
-                       Dim cell As DataGridView = Ui.GoToCell(uc.Grid_Data, Rows(uc.Grid_Data).First(Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate")
-                       cell.BeginEdit(True) : cell.EditingControl.Text = CStr(rank * 1.25D)
+                       Ui.TypeCell(uc.Grid_Data, Rows(uc.Grid_Data).First(Function(r) r("AccountCAT").ToString() = "A10AC" AndAlso CInt(r("Rank")) = rank), "CommRate", CStr(rank * 1.25D))
                    Next
                    uc.BtnSave.PerformClick()
                    Assert.Contains("Data Successfully Saved.", Ui.Messages)

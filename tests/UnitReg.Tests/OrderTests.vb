@@ -158,8 +158,7 @@ Public Class OrderTests
                    ' The row is ticked and its remark typed in its cell, still being edited when Approve is clicked.
                    Dim a1 As DataRow = mine().First(Function(r) CStr(r("AccountFrom")) = "O13A1")
                    Ui.ClickCell(scr.gcTrnList, a1, "Select")
-                   Dim grid As DataGridView = Ui.GoToCell(scr.gcTrnList, a1, "ApprovalRemarks")
-                   grid.BeginEdit(True) : grid.EditingControl.Text = "O13 checked"
+                   Ui.TypeCell(scr.gcTrnList, a1, "ApprovalRemarks", "O13 checked")
                    Ui.Answer(DialogResult.Yes)
                    scr.btnApprove.PerformClick()
                    Assert.Contains("1 transaction(s) approved.", Ui.Messages)

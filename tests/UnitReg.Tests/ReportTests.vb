@@ -48,10 +48,8 @@ Public Class ReportTests
                                       Dim dt = TryCast(d.GridMain.DataSource, DataTable)
                                       If dt IsNot Nothing Then
                                           For Each r As DataRow In dt.Rows
-                                              For Each typed In {("ArrCaption", r("ArrParamName").ToString().TrimStart("@"c)), ("ArrCtlType", "TEXTBOX")}
-                                                  Dim cell As DataGridView = GoToCell(d.GridMain, r, typed.Item1)
-                                                  cell.BeginEdit(True) : cell.EditingControl.Text = typed.Item2
-                                              Next
+                                              TypeCell(d.GridMain, r, "ArrCaption", r("ArrParamName").ToString().TrimStart("@"c))
+                                              TypeCell(d.GridMain, r, "ArrCtlType", "TEXTBOX")
                                               ClickCell(d.GridMain, r, "Visible")
                                           Next
                                       End If

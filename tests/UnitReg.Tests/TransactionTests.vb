@@ -74,8 +74,7 @@ Public Class TransactionTests
                    scr.btnSaveEdit.PerformClick()
                    Assert.Contains("No changes to save.", Ui.Messages)
                    For Each r As DataRow In Mine(scr.gcEdit, "qTranID").Where(Function(x) CStr(x("qTranID")) <> "T13R1")
-                       Dim cell As DataGridView = Ui.GoToCell(scr.gcEdit, r, "Remarks")
-                       cell.BeginEdit(True) : cell.EditingControl.Text = "T13 edited"
+                       Ui.TypeCell(scr.gcEdit, r, "Remarks", "T13 edited")
                    Next
                    scr.btnSaveEdit.PerformClick()
                    Assert.Contains("Transactions saved.", Ui.Messages)
@@ -89,8 +88,7 @@ Public Class TransactionTests
                    Assert.Contains("1 transaction(s) reversed.", Ui.Messages)
                    Dim r2 As DataRow = Mine(scr.gcReversal, "TranID").First(Function(r) CStr(r("TranID")) = "T13R2")
                    ' The cancel price typed in its cell, then the row ticked.
-                   Dim grid As DataGridView = Ui.GoToCell(scr.gcReversal, r2, "EffectiveCancelPrice")
-                   grid.BeginEdit(True) : grid.EditingControl.Text = "0.5"
+                   Ui.TypeCell(scr.gcReversal, r2, "EffectiveCancelPrice", "0.5")
                    Ui.ClickCell(scr.gcReversal, r2, "sCheck")
                    Ui.Answer(DialogResult.Yes)
                    scr.btnCancelTrn.PerformClick()

@@ -203,11 +203,11 @@ Public Module Ui
         If Not tb.Focus() Then Throw New InvalidOperationException(editor.Name & " takes no focus")
         Application.DoEvents()
         For Each ch As Char In text
-            Dim e As New KeyPressEventArgs(ch)
             If ch = vbCr Then
                 GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New KeyEventArgs(Keys.Enter)})
                 Continue For
             End If
+            Dim e As New KeyPressEventArgs(ch)
             GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {e})
             If Not e.Handled Then tb.SelectedText = ch
             Application.DoEvents()
@@ -228,6 +228,12 @@ Public Module Ui
         For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, New Object() {click})
         Next
+    End Sub
+
+    ''' <summary>Types the text into a grid's cell (the data row's, the field's column): its editor opened, the text in it, left open.</summary>
+    Public Sub TypeCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As DataRow, ByVal field As String, ByVal text As String)
+        Dim dgv As DataGridView = GoToCell(grid, row, field)
+        dgv.BeginEdit(True) : dgv.EditingControl.Text = text
     End Sub
 
     ''' <summary>Makes the data row's cell of the field the grid's current cell (scrolled to it); returns the DataGridView.</summary>
