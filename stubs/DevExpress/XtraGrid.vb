@@ -738,6 +738,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 AddHandler g.SelectionChanged, Sub(s, e) If s Is Dgv Then RaiseEvent SelectionChanged(Me, e)
                 AddHandler g.CellFormatting, Sub(s, e) If s Is Dgv Then FormatCell(s, e)
                 AddHandler g.CellValueChanged, Sub(s, e) If s Is Dgv Then GridCellValueChanged(s, e)
+                ' An editor left with its value unchanged (Mono writes it back all the same) leaves its row unchanged.
+                AddHandler g.CellEndEdit, Sub(s, e) If s Is Dgv AndAlso e.RowIndex >= 0 Then KeepUnchanged(TryCast(g.Rows(e.RowIndex).DataBoundItem, DataRowView)?.Row)
                 ' A check box's click is stored at once (Mono raises no CurrentCellDirtyStateChanged).
                 AddHandler g.CellContentClick, Sub(s, e) If s Is Dgv AndAlso g.IsCurrentCellInEditMode AndAlso TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
                 AddHandler g.RowPostPaint, Sub(s, e) If s Is Dgv Then PaintIndicator(s, e)
@@ -1308,14 +1310,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub UpdateCurrentRow()
             Dgv?.EndEdit()
         End Sub
-        ''' <summary>The edited value goes into the data row (its row edit ended: a row copied then keeps it); with nothing edited the row stays as it is.</summary>
+        ''' <summary>An open editor's value the user changed goes into the data row (its row edit ended: a row copied then keeps it); with nothing changed the row stays as it is.</summary>
         Public Sub PostEditor()
-            If Not If(Dgv?.CommitEdit(DataGridViewDataErrorContexts.Commit), False) OrElse Dgv.DataSource Is Nothing Then Return
+            If Dgv?.DataSource Is Nothing OrElse EditorChanged() AndAlso Not Dgv.CommitEdit(DataGridViewDataErrorContexts.Commit) Then Return
             Dim cm = CType(Dgv.BindingContext(Dgv.DataSource, Dgv.DataMember), CurrencyManager)
             Dim r = If(cm.Position >= 0, TryCast(cm.Current, DataRowView)?.Row, Nothing)
             If r Is Nothing OrElse r.RowState = DataRowState.Detached OrElse r.HasVersion(DataRowVersion.Proposed) AndAlso
                 r.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not Equals(r(c, DataRowVersion.Proposed), r(c, DataRowVersion.Current))) Then cm.EndCurrentEdit()
         End Sub
+        Private Shared Sub KeepUnchanged(r As DataRow)
+            If r?.RowState = DataRowState.Modified AndAlso Not r.HasVersion(DataRowVersion.Proposed) AndAlso
+                r.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(r(c, DataRowVersion.Original), r(c, DataRowVersion.Current))) Then r.RejectChanges()
+        End Sub
+        ''' <summary>Whether the current cell's open editor holds a value other than the cell's (Mono keeps no dirty flag for a typed cell).</summary>
+        Private Function EditorChanged() As Boolean
+            If Not Dgv.IsCurrentCellInEditMode Then Return False
+            Dim ed = TryCast(Dgv.EditingControl, IDataGridViewEditingControl)
+            If ed Is Nothing Then Return If(TryCast(Dgv.CurrentCell, IDataGridViewEditingCell)?.EditingCellValueChanged, False)
+            Return Not Equals(ed.GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting), Dgv.CurrentCell.FormattedValue)
+        End Function
     End Class
 End Namespace
 

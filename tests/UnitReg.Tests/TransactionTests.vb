@@ -68,8 +68,8 @@ Public Class TransactionTests
                    scr.dtpStartDate.EditValue = TrnDate
                    scr.dtpEndDate.EditValue = TrnDate
                    Assert.Equal(3, Mine(scr.gcEdit, "qTranID").Length)
-                   ' Nothing edited: nothing saved. Then a remark typed in two rows' cells.
-                   Ui.GoToCell(scr.gcEdit, Mine(scr.gcEdit, "qTranID")(0), "Remarks")
+                   ' A row clicked, nothing edited: nothing saved. Then a remark typed in two rows' cells.
+                   Ui.ClickCell(scr.gcEdit, Mine(scr.gcEdit, "qTranID")(1), "Remarks")
                    Ui.Reset()
                    scr.btnSaveEdit.PerformClick()
                    Assert.Contains("No changes to save.", Ui.Messages)
