@@ -1315,13 +1315,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Dgv?.DataSource Is Nothing OrElse EditorChanged() AndAlso Not Dgv.CommitEdit(DataGridViewDataErrorContexts.Commit) Then Return
             Dim cm = CType(Dgv.BindingContext(Dgv.DataSource, Dgv.DataMember), CurrencyManager)
             Dim r = If(cm.Position >= 0, TryCast(cm.Current, DataRowView)?.Row, Nothing)
-            If r Is Nothing OrElse r.RowState = DataRowState.Detached OrElse r.HasVersion(DataRowVersion.Proposed) AndAlso
-                r.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not Equals(r(c, DataRowVersion.Proposed), r(c, DataRowVersion.Current))) Then cm.EndCurrentEdit()
+            If r Is Nothing OrElse r.RowState = DataRowState.Detached OrElse r.HasVersion(DataRowVersion.Proposed) AndAlso Differs(r, DataRowVersion.Proposed) Then cm.EndCurrentEdit()
         End Sub
+        ''' <summary>A row marked Modified that holds its original values again is unchanged.</summary>
         Private Shared Sub KeepUnchanged(r As DataRow)
-            If r?.RowState = DataRowState.Modified AndAlso Not r.HasVersion(DataRowVersion.Proposed) AndAlso
-                r.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(r(c, DataRowVersion.Original), r(c, DataRowVersion.Current))) Then r.RejectChanges()
+            If r?.RowState = DataRowState.Modified AndAlso Not r.HasVersion(DataRowVersion.Proposed) AndAlso Not Differs(r, DataRowVersion.Original) Then r.RejectChanges()
         End Sub
+        ''' <summary>Whether a value of the row's version differs from its current one.</summary>
+        Private Shared Function Differs(r As DataRow, version As DataRowVersion) As Boolean
+            Return r.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not Equals(r(c, version), r(c, DataRowVersion.Current)))
+        End Function
         ''' <summary>Whether the current cell's open editor holds a value other than the cell's (Mono keeps no dirty flag for a typed cell).</summary>
         Private Function EditorChanged() As Boolean
             If Not Dgv.IsCurrentCellInEditMode Then Return False
