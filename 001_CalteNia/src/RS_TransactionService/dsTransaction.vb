@@ -35,7 +35,7 @@ Partial Public Class dsTransaction
     
     Private tablepGetCrCnSumbyValueDate As pGetCrCnSumbyValueDateDataTable
     
-    Private _schemaSerializationMode As System.Data.SchemaSerializationMode
+    Private _schemaSerializationMode As System.Data.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
     
     ''' <summary>
     ''' Hidden from the property grid; Content visibility lets designer serialization reach the
