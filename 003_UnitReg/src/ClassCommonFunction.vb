@@ -30,9 +30,9 @@ Public Class ClassCommonFunction
         v_iMaxDay = DateTime.DaysInMonth(v_iYear, v_iMonth)
         ' A g_MonthClosingDay of 31 in February 2024 gives 29 February.
         If g_MonthClosingDay > v_iMaxDay Then
-            GetLastOrNextMonthCloseDate = CDate(v_iMaxDay.ToString & "-" & v_iMonth.ToString & "-" & v_iYear.ToString)
+            GetLastOrNextMonthCloseDate = New Date(v_iYear, v_iMonth, v_iMaxDay)
         Else
-            GetLastOrNextMonthCloseDate = CDate(g_MonthClosingDay.ToString & "-" & v_iMonth.ToString & "-" & v_iYear.ToString)
+            GetLastOrNextMonthCloseDate = New Date(v_iYear, v_iMonth, CInt(g_MonthClosingDay))
         End If
     End Function
 
