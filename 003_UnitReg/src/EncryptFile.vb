@@ -9,7 +9,7 @@ Public Class EncryptFile
     ''' </summary>
     Private Sub EncryptFile(ByVal inputFileName As String, ByVal outputFileName As String, ByVal password As String)
         Dim fsInput As New FileStream(inputFileName, FileMode.Open, FileAccess.Read)
-        Dim fsEncrypted As New FileStream(outputFileName, FileMode.OpenOrCreate, FileAccess.Write)
+        Dim fsEncrypted As New FileStream(outputFileName, FileMode.Create, FileAccess.Write)
 
         Dim RMCrypto As New RijndaelManaged()
 
@@ -46,7 +46,8 @@ Public Class EncryptFile
     Private Sub DecryptFile(ByVal inputFileName As String, ByVal outputFileName As String, ByVal password As String)
 
         Dim fsInput As New FileStream(inputFileName, FileMode.Open, FileAccess.Read)
-        Dim fsDecrypted As New FileStream(outputFileName, FileMode.OpenOrCreate, FileAccess.Write)
+        Dim fsDecrypted As New FileStream(outputFileName, FileMode.Create, FileAccess.Write)
+        Try
         Dim RMCrypto As New RijndaelManaged()
 
         Dim pdb As New Rfc2898DeriveBytes(password, System.Text.Encoding.ASCII.GetBytes("Salt text"))
@@ -67,8 +68,10 @@ Public Class EncryptFile
 
         cryptoStream.Flush()
         cryptoStream.Close()
-        fsInput.Close()
-        fsDecrypted.Close()
+        Finally
+            fsInput.Close()
+            fsDecrypted.Close()
+        End Try
     End Sub
 
     ' Encrypt a byte array into a byte array using a password and a salt
@@ -117,7 +120,13 @@ Public Class EncryptFile
         ' 20 input bytes encrypt to 32.
         Dim bytesDecrypted(inputBytes.Length - 1) As Byte
 
-        csDecr.Read(bytesDecrypted, 0, bytesDecrypted.Length)
+        Dim totalRead As Integer = 0
+        Dim n As Integer = csDecr.Read(bytesDecrypted, 0, bytesDecrypted.Length)
+        While n <> 0
+            totalRead += n
+            n = csDecr.Read(bytesDecrypted, totalRead, bytesDecrypted.Length - totalRead)
+        End While
+        ReDim Preserve bytesDecrypted(totalRead - 1)
         msDecr.Close()
         csDecr.Close()
         Return bytesDecrypted
