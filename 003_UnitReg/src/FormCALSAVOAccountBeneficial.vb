@@ -82,8 +82,9 @@ Public Class FormCALSAVOAccountBeneficial
                 sender.ShowPopup()
             ElseIf e.Button.Kind = ButtonPredefines.Plus Then
                 If sender.Name = "CmbClientCode" Then
-                    Dim FClt As New FormCALSAVOClient(0)
-                    FClt.ShowDialog()
+                    Using FClt As New FormCALSAVOClient(0)
+                        FClt.ShowDialog()
+                    End Using
                 End If
             End If
         Catch ex As Exception
