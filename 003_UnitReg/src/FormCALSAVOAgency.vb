@@ -32,8 +32,8 @@ Public Class FormCALSAVOAgency
                 End If
 
 
-                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 URServices.AgentService.UpdateAgencyCalsavo(v_dtb)
+                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
 
