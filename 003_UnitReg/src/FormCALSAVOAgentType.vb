@@ -33,8 +33,8 @@ Public Class FormCALSAVOAgentType
                     Next
                 End If
 
-                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 URServices.AgentService.UpdateAgentTypeCalsavo(dtAgentTypeCALSAVO)
+                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
         Catch ex As Exception
