@@ -208,9 +208,9 @@ Public Class FormCALSAVOAttribute
                     TxtAttribute.Properties.MaxLength = Strings.Right(loTable(0).Item("AttributeCodeType").ToString, Len(loTable(0).Item("AttributeCodeType").ToString) - 1)
                 ElseIf Strings.Left(loTable(0).Item("AttributeCodeType").ToString, 1) = "f" Then
                     TxtAttribute.Properties.Mask.MaskType = MaskType.RegEx
-                    ' For an "f" type the whole stored value, leading "f" included, becomes the
-                    ' regular-expression mask.
-                    TxtAttribute.Properties.Mask.EditMask = loTable(0).Item("AttributeCodeType").ToString
+                    ' For an "f" type the rest of the stored value, after the leading "f", becomes
+                    ' the regular-expression mask.
+                    TxtAttribute.Properties.Mask.EditMask = Strings.Mid(loTable(0).Item("AttributeCodeType").ToString, 2)
                     TxtAttribute.Properties.MaxLength = 50
                 Else
                     TxtAttribute.Properties.Mask.MaskType = MaskType.None
