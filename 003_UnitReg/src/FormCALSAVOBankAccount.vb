@@ -129,8 +129,8 @@ Public Class FormCALSAVOBankAccount
 
                     Next
                 End If
-                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 URServices.AccountingService.UpdateBankAccountCalsavo(BankAccountDT)
+                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
         Catch ex As Exception
