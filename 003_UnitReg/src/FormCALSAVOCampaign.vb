@@ -52,14 +52,17 @@ Public Class FormCALSAVOCampaign
                 ' refreshed afterwards; the next dropdown press reloads it.
                 Select Case sender.Name
                     Case "CmbAccountCat"
-                        Dim ofrm = New FormCALSAVOAccountCAT
-                        ofrm.ShowDialog()
+                        Using ofrm = New FormCALSAVOAccountCAT
+                            ofrm.ShowDialog()
+                        End Using
                     Case "CmbAgentCom"
-                        Dim ofrm = New FormCALSAVOAgentCommissionCategory
-                        ofrm.ShowDialog()
+                        Using ofrm = New FormCALSAVOAgentCommissionCategory
+                            ofrm.ShowDialog()
+                        End Using
                     Case "CmbFundCom"
-                        Dim ofrm = New FormCALSAVOFundCommissionCategory
-                        ofrm.ShowDialog()
+                        Using ofrm = New FormCALSAVOFundCommissionCategory
+                            ofrm.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
@@ -104,8 +107,8 @@ Public Class FormCALSAVOCampaign
                 ' An empty code means a new record; otherwise the stored record is edited.
                 If m_Code = "" Then
                     oCampaignSDFDA = URServices.GeneralService.GetCampaignSdfbyCampaignCode(TxtCode.Text)
-                    ' Only an exact count of one is treated as a duplicate.
-                    If oCampaignSDFDA.Rows.Count = 1 Then
+                    ' Any stored row with this code is treated as a duplicate.
+                    If oCampaignSDFDA.Rows.Count > 0 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return
                     End If
