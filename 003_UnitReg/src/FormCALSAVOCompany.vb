@@ -143,8 +143,8 @@ Public Class FormCALSAVOCompany
                         End With
                     Next
                 End If
-                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 URServices.UtilitiesService.UpdatecompanyCalsavo(v_dtCompanysdf)
+                MessageBox.Show("Data Successfully Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
         Catch ex As Exception
@@ -210,15 +210,17 @@ Public Class FormCALSAVOCompany
             Dim numBytes As Long = fInfo.Length
 
             ' Open FileStream to read file
-            Dim fStream As New System.IO.FileStream(sPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Using fStream As New System.IO.FileStream(sPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
 
-            ' Use BinaryReader to read file stream into byte array.
-            Dim br As New System.IO.BinaryReader(fStream)
+                ' Use BinaryReader to read file stream into byte array.
+                Using br As New System.IO.BinaryReader(fStream)
 
-            ' When you use BinaryReader, you need to supply number of bytes to read from file.
-            ' In this case we want to read entire file. So supplying total number of bytes.
-            data = br.ReadBytes(CInt(numBytes))
+                    ' When you use BinaryReader, you need to supply number of bytes to read from file.
+                    ' In this case we want to read entire file. So supplying total number of bytes.
+                    data = br.ReadBytes(CInt(numBytes))
+                End Using
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
