@@ -137,7 +137,7 @@ Public Class FormCALSAVOCurrencyRate
 
                 ' A match on date, pair and source means the rate is already stored, so nothing is
                 ' sent.
-                If oDTSDFCurrency.Rows.Count = 1 Then
+                If oDTSDFCurrency.Rows.Count >= 1 Then
                     MessageBox.Show(CmbCommCurr.EditValue & "-" & CmbPriceCurr.EditValue & " (Source " & CmbFXSource.EditValue.ToString & ") for date " & dtpValueDate.DateTime.Date.ToString("dd-MMM-yyyy") & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
