@@ -86,43 +86,54 @@ Partial Public Class FormCALSAVOFund
                     Case "CmbCurrency"
                         Dim frmChild As New FormCALSAVOCurrency
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbCompany"
                         Dim frmChild As New FormCALSAVOCompany
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbFundCom"
                         Dim frmChild As New FormCALSAVOFundCommissionCategory
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbFundClass"
                         Dim frmChild As New FormCALSAVOFundClass
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbFundType"
                         Dim frmChild As New FormCALSAVOFundType
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbFundStructure"
                         Dim frmChild As New FormCALSAVOFundStructure
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     ' These five lookups all open the same counterparty screen.
                     Case "CmbFundManager", "CmbFundTrustee", "CmbFundCustodian", "CmbFundSubCustodian", "CmbFeederManager"
                         Dim frmChild As New FormCALSAVOCounterParty
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbBankAccount"
                         Dim frmChild As New FormCALSAVOBankAccount
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
 
                     Case "CmbBenchmark"
                         Dim frmChild As New FormCALSAVOBenchMark
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
 
                     Case "CmbSwitchGroup"
                         Dim frmChild As New FormCALSAVOSwitchGroup
                         frmChild.setCode("")
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbFXSource"
                         Dim frmChild As New FormCALSAVOAttribute
                         ' The FX source screen is opened with this control's Tag. If Tag is
                         ' Nothing, ToString throws and the error goes to the exception policy.
                         frmChild.setCode(sender.Tag.ToString, "")
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
 
                 End Select
 
