@@ -247,9 +247,9 @@ Partial Public Class FormCALSAVOFund
     End Sub
 
     Private Sub CmbSwitchFlag_EditValueChanged(sender As Object, e As EventArgs) Handles CmbSwitchFlag.EditValueChanged
-        ' Disabling the group box does not clear it, so a group picked earlier is still saved when
-        ' item 1 is chosen.
+        ' Choosing item 1 clears and disables the group box, so no earlier group is saved with it.
         If CmbSwitchFlag.SelectedIndex = 1 Then
+            CmbSwitchGroup.EditValue = Nothing
             CmbSwitchGroup.Enabled = False
         Else
             CmbSwitchGroup.Enabled = True
