@@ -118,7 +118,7 @@ Public Class FormCALSAVOTaxRate
                 'check existing record
                 dta = URServices.GeneralService.GetTaxRateDateByTaxCodeNEffectiveDate(CDate(dtpEffectiveDate.EditValue), CmbTaxCode.EditValue)
                 ' A matching row for this code and date stops the save and leaves the form open.
-                If dta.Rows.Count = 1 Then
+                If dta.Rows.Count >= 1 Then
                     MessageBox.Show("Tax Code: " & CmbTaxCode.EditValue & "- Effective Date: " & dtpEffectiveDate.DateTime.Date.ToString("dd-MMM-yyyy") & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
