@@ -238,6 +238,8 @@ Partial Class FormGlobal
         Me.txtMthEndDay.TabIndex = 13
         ConditionValidationRule5.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.Between
         ConditionValidationRule5.ErrorText = "This value is not valid"
+        ConditionValidationRule5.Value1 = 1
+        ConditionValidationRule5.Value2 = 31
         Me.dvpData.SetValidationRule(Me.txtMthEndDay, ConditionValidationRule5)
         '
         'dtBizDate
