@@ -89,14 +89,16 @@ Public Class FormGlobal
             Dim numBytes As Long = fInfo.Length
 
             'Open FileStream to read file
-            Dim fStream As New System.IO.FileStream(sPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Using fStream As New System.IO.FileStream(sPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-            'Use BinaryReader to read file stream into byte array.
-            Dim br As New System.IO.BinaryReader(fStream)
+                'Use BinaryReader to read file stream into byte array.
+                Using br As New System.IO.BinaryReader(fStream)
 
-            'When you use BinaryReader, you need to supply number of bytes to read from file.
-            'In this case we want to read entire file. So supplying total number of bytes.
-            data = br.ReadBytes(CType(numBytes, Integer))
+                    'When you use BinaryReader, you need to supply number of bytes to read from file.
+                    'In this case we want to read entire file. So supplying total number of bytes.
+                    data = br.ReadBytes(CType(numBytes, Integer))
+                End Using
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -212,7 +214,7 @@ Public Class FormGlobal
                 ' "[Loaded]" is set on load when the stored record is shown. While the text stays
                 ' that way the saved logo is kept; any other text is taken as a file path and read
                 ' as the new logo.
-                If btnCompanyLogo.Text <> "[Loaded]" Then
+                If btnCompanyLogo.Text <> "[Loaded]" AndAlso btnCompanyLogo.Text <> "" Then
                     Dim readfiledata() As Byte
                     readfiledata = ReadFile(btnCompanyLogo.Text)
                     .CompanyLogo = readfiledata
@@ -300,12 +302,13 @@ Public Class FormGlobal
 
     Private Sub txtMthEndDay_Validating(sender As Object, e As ComponentModel.CancelEventArgs) Handles txtMthEndDay.Validating
         Try
-            ' The month-end day must be 1 to 31. Non-numeric text makes CInt throw, and that goes
-            ' to the policy instead of cancelling.
+            ' The month-end day must be 1 to 31. Non-numeric text makes CInt throw, and that
+            ' cancels as well before going to the policy.
             If CInt(txtMthEndDay.Text) < 1 Or CInt(txtMthEndDay.Text) > 31 Then
                 e.Cancel = True
             End If
         Catch ex As Exception
+            e.Cancel = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
