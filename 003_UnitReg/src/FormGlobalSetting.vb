@@ -111,9 +111,11 @@ Public Class FormGlobalSetting
                         Try
                             ' SaveSetting writes the date with the same format string, so a value
                             ' that loads here can be saved and loaded again. If parsing fails,
-                            ' only a message is shown and the editor keeps its default date.
+                            ' a message is shown, the editor keeps its default date, and the
+                            ' stored text is kept in Tag so SaveSetting leaves it unless edited.
                             CType(tempobj, DevExpress.XtraEditors.DateEdit).DateTime = DateTime.ParseExact(ds(i).S_Value, ValmeLor.MdlGlobal.g_DefaultDateFormatString, New System.Globalization.CultureInfo(ValmeLor.MdlGlobal.g_DefaultLocalization))
                         Catch ex As Exception
+                            tempobj.Tag = ds(i).S_Value
                             MessageBox.Show("Error in loading the date format")
                         End Try
                     Case SettingType.FileName
@@ -179,7 +181,7 @@ Public Class FormGlobalSetting
 
                 xtraTabPage.Controls.Add(tempobj)
 
-                memoHeight = 2
+                If ds(i).S_ST_ID <> SettingType.Memo Then memoHeight = 2
                 ' Each row advances by 8 plus 2 plus the title height. With a one-line title of
                 ' height 20, the row moves from 10 to 40.
                 SetValue(xtraTabPage.Tag, 1, GetValue(xtraTabPage.Tag.ToString(), 1) + 8 + memoHeight + lblSettingTitle.Height)
@@ -237,7 +239,9 @@ Public Class FormGlobalSetting
                     Case SettingType.CheckBox
                         ds(i).S_Value = CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.CheckEdit).Checked
                     Case SettingType.CalendarDate
-                        ds(i).S_Value = Format(CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.DateEdit).DateTime, ValmeLor.MdlGlobal.g_DefaultDateFormatString)
+                        If CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.DateEdit).Tag Is Nothing OrElse CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.DateEdit).IsModified Then
+                            ds(i).S_Value = CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.DateEdit).DateTime.ToString(ValmeLor.MdlGlobal.g_DefaultDateFormatString, New System.Globalization.CultureInfo(ValmeLor.MdlGlobal.g_DefaultLocalization))
+                        End If
                     Case SettingType.FileName
                         ds(i).S_Value = CType(xtraTabPage.Controls(s), DevExpress.XtraEditors.ButtonEdit).Text
                     Case SettingType.Password
@@ -252,11 +256,10 @@ Public Class FormGlobalSetting
             CalteNia.URServices.SettingService.UpdateSetting(ds)
 
         Catch ex As Exception
-            ' The cursor is reset before the policy runs in case it rethrows.
+            ' The cursor is reset and the exception rethrown, so the caller's policy reports it
+            ' once and no success message is shown for a save that did not happen.
             Me.Cursor = Cursors.Default
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
-                Throw
-            End If
+            Throw
         End Try
 
     End Sub
