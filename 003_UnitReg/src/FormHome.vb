@@ -61,11 +61,13 @@ Public Class FormHome
     Private Sub XtcHome_CloseButtonClick(sender As Object, e As EventArgs) Handles XtcHome.CloseButtonClick
         Try
             ' Only the home page carries this Name, so it can never be closed. The handler acts on
-            ' the selected page.
-            If CType(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Name = "UnitRegHome" Then Exit Sub
+            ' the page whose close button was clicked.
+            Dim page As DevExpress.XtraTab.XtraTabPage = CType(CType(e, DevExpress.XtraTab.ViewInfo.ClosePageButtonEventArgs).Page, DevExpress.XtraTab.XtraTabPage)
+            If page.Name = "UnitRegHome" Then Exit Sub
             Dim res As Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("Confirm to close this Tab?", "Close Tab", Windows.Forms.MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If res = Windows.Forms.DialogResult.Yes Then
-                XtcHome.TabPages.Remove(CType(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage)
+                XtcHome.TabPages.Remove(page)
+                page.Dispose()
             End If
             Return
         Catch ex As Exception

@@ -21,14 +21,6 @@ Namespace DevExpress.XtraTab
         End Sub
     End Class
 
-    Public Class ClosePageButtonEventArgs : Inherits EventArgs
-        Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
-        Public Sub New(page As XtraTabPage)
-            Me.Page = page
-        End Sub
-    End Class
-
     Public Class TabPageChangedEventArgs : Inherits EventArgs
         Public ReadOnly Property Page As XtraTabPage
         Public ReadOnly Property PrevPage As XtraTabPage
@@ -37,8 +29,20 @@ Namespace DevExpress.XtraTab
         End Sub
     End Class
     Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
+End Namespace
 
-    ''' <summary>Tabs with close buttons (drawn "x" in the headers per ClosePageButtonShowMode); a click on one selects its page and raises CloseButtonClick.</summary>
+Namespace DevExpress.XtraTab.ViewInfo
+    Public Class ClosePageButtonEventArgs : Inherits EventArgs
+        Public ReadOnly Property Page As XtraTabPage
+        Public ReadOnly Property PrevPage As XtraTabPage
+        Public Sub New(page As XtraTabPage)
+            Me.Page = page
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraTab
+    ''' <summary>Tabs with close buttons (drawn "x" in the headers per ClosePageButtonShowMode); a click on one raises CloseButtonClick for its page and leaves the selection as it is, as the real control does.</summary>
     Public Class XtraTabControl : Inherits TabControl
         Implements ISupportInitialize
         Public Event CloseButtonClick As EventHandler
@@ -86,13 +90,20 @@ Namespace DevExpress.XtraTab
             TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, If(sel, New Font(Font, FontStyle.Bold), Font), New Rectangle(r.X + 2, r.Y, r.Width - 16, r.Height), ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
             If HasCloseButton(e.Index) Then TextRenderer.DrawText(e.Graphics, "x", Font, CloseRect(e.Index), Color.DimGray, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         End Sub
+        ''' <summary>A press on a close button does not select its tab (Mono's TabControl selects on MouseDown).</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            For i = 0 To TabPages.Count - 1
+                If HasCloseButton(i) AndAlso e.Button = MouseButtons.Left AndAlso CloseRect(i).Contains(e.Location) Then Return
+            Next
+            MyBase.OnMouseDown(e)
+        End Sub
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
             For i = 0 To TabPages.Count - 1
                 Dim hit = (HasCloseButton(i) AndAlso e.Button = MouseButtons.Left AndAlso CloseRect(i).Contains(e.Location)) OrElse (e.Button = MouseButtons.Middle AndAlso _mode <> ClosePageButtonShowMode.Default AndAlso GetTabRect(i).Contains(e.Location))
                 If hit Then
-                    SelectedIndex = i
-                    RaiseEvent CloseButtonClick(Me, New ClosePageButtonEventArgs(TryCast(TabPages(i), XtraTabPage)))
+                    If e.Button = MouseButtons.Middle Then SelectedIndex = i
+                    RaiseEvent CloseButtonClick(Me, New ViewInfo.ClosePageButtonEventArgs(TryCast(TabPages(i), XtraTabPage)))
                     Return
                 End If
             Next
