@@ -209,9 +209,9 @@ Public Class FormMasterAgentHst
 
     Private Sub CmbAgentCode_EditValueChanged(sender As Object, e As EventArgs) Handles CmbAgentCode.EditValueChanged, CmbSubAgentCode.EditValueChanged, CmbLstLinkAgentCode.EditValueChanged
         Try
-            ' Ranks are looked up only for a new pairing. In edit mode they come from the stored
-            ' row in Load and must not be replaced by a fresh lookup.
-            If m_AgentCode = "" Then
+            ' Ranks are looked up for a new pairing. In edit mode they come from the stored row in
+            ' Load, except the last linked agent's rank, which follows that combo when it changes.
+            If m_AgentCode = "" OrElse UCase(sender.name) = "CMBLSTLINKAGENTCODE" Then
                 Dim Rank As Integer = 0
 
                 Rank = URServices.UtilitiesService.GetDesc("Rank", "AgentCalsavo", "qAgentCode", sender.editvalue, "")
