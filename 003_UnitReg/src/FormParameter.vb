@@ -325,7 +325,7 @@ Public Class FormParameter
         Dim s0DecDesc As String = ""
         Dim up As Double = 0
 
-        If v_iNoDec <> 2 Then
+        If v_iNoDec > 0 Then
             ' For example, 3 gives 1000, so the suffix is ".000"; 0 or a negative count adds no
             ' decimals.
             up = 10 ^ v_iNoDec
