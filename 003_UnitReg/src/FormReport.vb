@@ -52,7 +52,9 @@ Public Class FormReport
 
                 If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm to close this Tab?", "Close Tab", MessageBoxButtons.YesNo, MessageBoxIcon.Question) =
                          Windows.Forms.DialogResult.Yes Then
-                    XtcReport.TabPages.Remove(DirectCast(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage)
+                    Dim ClosedPage As DevExpress.XtraTab.XtraTabPage = DirectCast(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage
+                    XtcReport.TabPages.Remove(ClosedPage)
+                    ClosedPage.Dispose()
                 End If
             End If
         Catch ex As Exception
