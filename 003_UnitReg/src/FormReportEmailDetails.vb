@@ -120,7 +120,7 @@ Partial Public Class FormReportEmailDetails
 
 
         Dim _sDate As Date = Date.Now
-        DateTime.TryParse(reportDate, _sDate)
+        If Not DateTime.TryParse(reportDate, _sDate) Then _sDate = Date.Now
         Dim strSubject As String = ""
         Dim strBody As String = ""
         Dim strFooter As String = ""
@@ -402,7 +402,7 @@ Partial Public Class FormReportEmailDetails
                 ' Closes any splash left open before showing a new one.
                 SplashScreenManager.CloseForm(False)
                 SplashScreenManager.ShowForm(FormUnitRegMain, GetType(FormProcessing), False, False, False)
-                Dim odoc = New ReportDocument
+                Using odoc = New ReportDocument
                 ' A separate document is loaded from the same path, so the caller's document keeps
                 ' its own parameters.
                 odoc.Load(_reportDocument.FilePath)
@@ -455,6 +455,7 @@ Partial Public Class FormReportEmailDetails
                 cblClients.DataSource = dt
                 cblClients.ValueMember = "qClientCode"
                 cblClients.DisplayMember = "DisplayName"
+                End Using
             Else
                 ' Unchecking reloads the plain all-clients list, whatever chkIncludeJointHolder
                 ' shows.
@@ -492,7 +493,7 @@ Partial Public Class FormReportEmailDetails
                 Exit Sub
             End If
 
-            Dim saveFileDialog As New SaveFileDialog()
+            Using saveFileDialog As New SaveFileDialog()
             saveFileDialog.Filter = "Zip file|*.zip"
             saveFileDialog.Title = "Save reports zip file"
             saveFileDialog.FileName = "clientReports.zip"
@@ -542,7 +543,7 @@ Partial Public Class FormReportEmailDetails
                         ' The archive is disposed before the file stream by the Using order. That
                         ' writes the zip directory while the stream is still open.
                         Using archive As ZipArchive = New ZipArchive(fileStream, ZipArchiveMode.Create, True)
-                            Dim odoc = New ReportDocument
+                            Using odoc = New ReportDocument
                             odoc.Load(_reportDocument.FilePath)
                             Dim oDs As dsAccount.AccountCalsavoDataTable = URServices.AccountingService.GetAccountCalsavoList()
                             For Each clientObj As Object In cblClients.CheckedItems
@@ -569,16 +570,19 @@ Partial Public Class FormReportEmailDetails
                                     filePrefix = clientCode
                                 End If
                                 Dim fileName = v_gReportName & " - " & filePrefix
-                                Dim oStream As Stream = odoc.ExportToStream(ExportFormatType.PortableDocFormat)
+                                Using oStream As Stream = odoc.ExportToStream(ExportFormatType.PortableDocFormat)
                                 Using zipStream As Stream = archive.CreateEntry(fileName & ".pdf", CompressionLevel.Fastest).Open()
                                     oStream.CopyTo(zipStream)
                                 End Using
+                                End Using
                             Next
+                            End Using
                         End Using
                     End Using
 
                     MsgBox("File downloaded to " & saveFileDialog.FileName & " successfully", MsgBoxStyle.Information, "Download Success")
             End Select
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -665,9 +669,10 @@ Partial Public Class FormReportEmailDetails
     ''' </summary>
     Private Sub txtSelectedFile_EditValueChanged(sender As Object, e As EventArgs) Handles txtSelectedFile.ButtonClick
         Try
-            Dim ofd = New OpenFileDialog()
+            Using ofd = New OpenFileDialog()
             ofd.ShowDialog()
             txtSelectedFile.Text = ofd.FileName
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -678,9 +683,10 @@ Partial Public Class FormReportEmailDetails
     ''' </summary>
     Private Sub txtSelectedFile2_EditValueChanged(sender As Object, e As EventArgs) Handles txtSelectedFile2.ButtonClick
         Try
-            Dim ofd = New OpenFileDialog()
+            Using ofd = New OpenFileDialog()
             ofd.ShowDialog()
             txtSelectedFile2.Text = ofd.FileName
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -14,6 +14,7 @@ Imports CrystalDecisions.Shared
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Private Shared ReadOnly ParamPattern As New Regex("\{\?([^}]+)\}")
         Private Shared ReadOnly FieldPattern As New Regex("\{([A-Za-z_][\w ]*)\.([^}]+)\}")
 
@@ -48,6 +49,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
             For Each m As Match In FieldPattern.Matches(_template)
                 AddTable(m.Groups(1).Value)
             Next
+        End Sub
+
+        ''' <summary>Drops the loaded report: its template, parameters, tables and data.</summary>
+        Public Sub Close()
+            _template = ""
+            _data = Nothing
+            ParameterFields.Clear()
+            Database.Tables.Clear()
         End Sub
 
         Private Function AddParameter(ByVal name As String) As ParameterField
