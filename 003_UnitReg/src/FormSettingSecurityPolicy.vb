@@ -141,7 +141,7 @@ Public Class FormSettingSecurityPolicy
                 ' within a category.
                 tempControl.Name = "Ctrl" & dataSetting.Item(rowData).S_Name
                 tempTab.Controls.Add(tempControl)
-                tempHeight = 2
+                If dataSetting.Item(rowData).S_ST_ID <> 7 Then tempHeight = 2
 
                 'atur posisi
                 SetValue(tempTab.Tag, 1, GetValue(tempTab.Tag.ToString, 1) + 8 + tempHeight + tempLabel.Height)
@@ -208,12 +208,13 @@ Public Class FormSettingSecurityPolicy
 
     Private Sub BrowseHandler(sender As Object, e As System.EventArgs)
         Try
-            Dim ofd As New OpenFileDialog
-            ofd.ShowDialog()
-            ' FileName is empty when the dialog is cancelled, so the box keeps its text.
-            If ofd.FileName <> "" Then
-                CType(sender, ButtonEdit).Text = ofd.FileName
-            End If
+            Using ofd As New OpenFileDialog
+                ofd.ShowDialog()
+                ' FileName is empty when the dialog is cancelled, so the box keeps its text.
+                If ofd.FileName <> "" Then
+                    CType(sender, ButtonEdit).Text = ofd.FileName
+                End If
+            End Using
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -239,13 +240,14 @@ Public Class FormSettingSecurityPolicy
 
     Private Sub FolderBrowserHandler(sender As Object, e As System.EventArgs)
         Try
-            Dim ofd As New FolderBrowserDialog
-            ofd.ShowDialog()
-            If ofd.SelectedPath <> "" Then
-                ' A trailing backslash is added so the stored folder can be joined directly with a
-                ' file name.
-                CType(sender, ButtonEdit).Text = ofd.SelectedPath & "\"
-            End If
+            Using ofd As New FolderBrowserDialog
+                ofd.ShowDialog()
+                If ofd.SelectedPath <> "" Then
+                    ' A trailing backslash is added so the stored folder can be joined directly with a
+                    ' file name.
+                    CType(sender, ButtonEdit).Text = ofd.SelectedPath & "\"
+                End If
+            End Using
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -286,7 +288,7 @@ Public Class FormSettingSecurityPolicy
                             End If
                         End If
                     Case 4 ' /DATE
-                        dataSetting.Item(idxRow).S_Value = Format(CType(tempTab.Controls(ctrlName), DateEdit).DateTime, g_DefaultDateFormatString)
+                        dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), DateEdit).DateTime.ToString(g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
                     Case 5 '/ File BROWSER
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), ButtonEdit).Text
                     Case 6 'EMAIL
