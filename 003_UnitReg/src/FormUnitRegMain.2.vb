@@ -92,8 +92,9 @@ Partial Public Class FormUnitRegMain
     Private Sub BBIProcessSequence_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIProcessSequence.ItemClick
         ' This screen opens modally through ShowDialog rather than as a tab. The ribbon window
         ' stays blocked until the dialog closes.
-        Dim _FrmProcessSeq As New FormCALSAVOProcessSequence
-        _FrmProcessSeq.ShowDialog()
+        Using _FrmProcessSeq As New FormCALSAVOProcessSequence
+            _FrmProcessSeq.ShowDialog()
+        End Using
     End Sub
 
     Private Sub BBIIntegration_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIIntegration.ItemClick
