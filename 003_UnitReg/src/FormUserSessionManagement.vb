@@ -9,6 +9,11 @@ Public Class FormUserSessionManagement
     ''' </summary>
     Dim unboundValues As New System.Collections.Generic.Dictionary(Of Integer, Object)()
 
+    ''' <summary>
+    ''' Incremented on each load, so lookups started for an earlier list are ignored when they finish.
+    ''' </summary>
+    Dim loadGeneration As Integer = 0
+
     Private Sub btnRemoveSession_Click(sender As Object, e As EventArgs) Handles btnRemoveSession.Click
         ' Only the first selected row is acted on, even when several are selected.
         If GridUserSession.GetSelectedRows.Length = 0 Then Exit Sub
@@ -32,6 +37,7 @@ Public Class FormUserSessionManagement
         ' Cleared before rebinding because the keys are row indexes into the old list and would
         ' attach names to the wrong rows.
         unboundValues.Clear()
+        loadGeneration += 1
         GridControlUserSession.DataSource = RetrieveResult
     End Sub
 
@@ -48,7 +54,7 @@ Public Class FormUserSessionManagement
                 unboundValues.Add(e.ListSourceRowIndex, "Loading...")
                 Dim worker As GetDataDelegate = New GetDataDelegate(AddressOf Me.GetData)
                 ' Resolves on a thread-pool thread so the DNS wait does not block the form.
-                worker.BeginInvoke(e.ListSourceRowIndex, AddressOf DataLoaded, Nothing)
+                worker.BeginInvoke(e.ListSourceRowIndex, AddressOf DataLoaded, loadGeneration)
             End If
             Dim value As Object = unboundValues(e.ListSourceRowIndex)
             e.Value = value
@@ -56,7 +62,7 @@ Public Class FormUserSessionManagement
     End Sub
 
     Private Function GetData(ByVal index As Integer) As KeyValuePair(Of Integer, Object)
-        Dim res As String = GridUserSession.GetListSourceRowCellValue(index, "clientIPAddress")
+        Dim res As String = Me.Invoke(New Func(Of Object)(Function() GridUserSession.GetListSourceRowCellValue(index, "clientIPAddress")))
 
         Dim AsdasdRes = resolveHostName(res)
         Return New KeyValuePair(Of Integer, Object)(index, AsdasdRes)
@@ -64,8 +70,12 @@ Public Class FormUserSessionManagement
 
     Private Sub DataLoaded(ByVal r As IAsyncResult)
         Dim res As KeyValuePair(Of Integer, Object) = TryCast(TryCast(r, System.Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, GetDataDelegate).EndInvoke(r)
-        unboundValues(res.Key) = res.Value
-        UpdateGrid()
+        Me.BeginInvoke(New Action(Sub()
+                                      If CInt(r.AsyncState) = loadGeneration Then
+                                          unboundValues(res.Key) = res.Value
+                                          UpdateGrid()
+                                      End If
+                                  End Sub))
     End Sub
 
     ''' <summary>
