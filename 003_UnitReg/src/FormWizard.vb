@@ -79,9 +79,11 @@ Public Class FormWizard
         ' Column names must equal the grid columns' FieldName values, or those columns show empty.
         ' Every array must be at least as long as sArrayParamName.
         sDT = QuickDTColumn(sDT, "ArrParamName|ArrCaption|ArrCtlType|ArrDefValue|SubSearchInfo|Visible")
-        For i = 0 To sArrayParamName.Length - 1
-            sDT.Rows.Add(sArrayParamName(i), sArrayCaption(i), sArrayCtlType(i), sArrayDefValue(i), sArraySubSearch(i), sArrayParamVisible(i))
-        Next
+        If sArrayParamName IsNot Nothing Then
+            For i = 0 To sArrayParamName.Length - 1
+                sDT.Rows.Add(sArrayParamName(i), sArrayCaption(i), sArrayCtlType(i), sArrayDefValue(i), sArraySubSearch(i), sArrayParamVisible(i))
+            Next
+        End If
 
         GridMain.DataSource = sDT
         GridMain.DefaultView.RefreshData()
@@ -306,8 +308,8 @@ Public Class FormWizard
                 ' The column positions 0 to 5 must match the column order built in ArrayToTable.
                 ' Each array must already hold at least as many slots as the grid has rows,
                 ' because values are written by index and the arrays are not resized here.
-                sArrayParamName(i) = (v_DT.Columns(0).Table.Rows(i).ItemArray(0))
-                sArrayCaption(i) = (v_DT.Columns(1).Table.Rows(i).ItemArray(1))
+                sArrayParamName(i) = (IIf(IsDBNull(v_DT.Columns(0).Table.Rows(i).ItemArray(0)), "", v_DT.Columns(0).Table.Rows(i).ItemArray(0)))
+                sArrayCaption(i) = (IIf(IsDBNull(v_DT.Columns(1).Table.Rows(i).ItemArray(1)), "", v_DT.Columns(1).Table.Rows(i).ItemArray(1)))
                 sArrayCtlType(i) = (IIf(IsDBNull(v_DT.Columns(2).Table.Rows(i).ItemArray(2)), "", v_DT.Columns(2).Table.Rows(i).ItemArray(2)))
                 sArrayDefValue(i) = (IIf(IsDBNull(v_DT.Columns(3).Table.Rows(i).ItemArray(3)), "", v_DT.Columns(3).Table.Rows(i).ItemArray(3)))
                 sArraySubSearch(i) = (IIf(IsDBNull(v_DT.Columns(4).Table.Rows(i).ItemArray(4)), "", v_DT.Columns(4).Table.Rows(i).ItemArray(4)))
@@ -315,6 +317,7 @@ Public Class FormWizard
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' No value may contain "|". One extra separator would shift every later field out of line
@@ -332,6 +335,7 @@ Public Class FormWizard
 #Region "RESULT OBJECTS"
     Private Sub GetParamName()
         Dim obj As New ReportDocument
+        Try
         Dim ReportPath As String
         ' Needs a file picked in this session. After a definition is loaded from the lookup,
         ' FileName still holds the dialog's earlier value.
@@ -418,19 +422,19 @@ Public Class FormWizard
                         ReDim Preserve sArrayCaption(i)
                         sArrayCaption(i) = .ParameterFields.Item(i).Name
 
-                        ReDim sArrayCtlType(i)
+                        ReDim Preserve sArrayCtlType(i)
                         sArrayCtlType(i) = ""
 
-                        ReDim sArrayDefValue(i)
+                        ReDim Preserve sArrayDefValue(i)
                         sArrayDefValue(i) = ""
 
-                        ReDim sArrayParamType(i)
+                        ReDim Preserve sArrayParamType(i)
                         sArrayParamType(i) = ""
 
-                        ReDim sArraySubSearch(i)
+                        ReDim Preserve sArraySubSearch(i)
                         sArraySubSearch(i) = ""
 
-                        ReDim sArrayParamVisible(i)
+                        ReDim Preserve sArrayParamVisible(i)
                         ' Stored as the text "False", which is the chkVisible unchecked value.
                         sArrayParamVisible(i) = False
                     End If
@@ -438,8 +442,12 @@ Public Class FormWizard
 
             Next
         End With
-        obj = Nothing
         ArrayToTable()
+        Finally
+            obj.Close()
+            obj.Dispose()
+            obj = Nothing
+        End Try
     End Sub
     Sub ReferralTable(ByVal v_Obj As Object)
         ' The Reference value is what gets stored in SubSearchInfo. The description is only shown
