@@ -85,6 +85,7 @@ Public Class UCHomeCALSAVOAccountCAT
         Try
             form = New FormCALSAVOAccountCAT
             form.ShowDialog()
+            form.Dispose()
             ' The grid reloads whether the dialog saved or was cancelled, because its result is
             ' not checked.
             Call LoadGrid()
@@ -96,11 +97,13 @@ Public Class UCHomeCALSAVOAccountCAT
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Dim form As FormCALSAVOAccountCAT
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             form = New FormCALSAVOAccountCAT
             Dim strCode As String
             strCode = GridView1.GetFocusedRowCellValue("AccountCAT")
             form.setCode(strCode)
             form.ShowDialog()
+            form.Dispose()
             Call LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -116,6 +119,7 @@ Public Class UCHomeCALSAVOAccountCAT
                 strCode = GridView1.GetFocusedRowCellValue("AccountCAT")
                 form.setCode(strCode)
                 form.ShowDialog()
+                form.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception
