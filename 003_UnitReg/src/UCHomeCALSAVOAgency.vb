@@ -71,6 +71,7 @@ Public Class UCHomeCALSAVOAgency
         Try
             With New FormCALSAVOAgency
                 .ShowDialog()
+                .Dispose()
             End With
             ' The grid is reloaded whatever the dialog result, since it is not checked.
             LoadGrid()
@@ -89,6 +90,7 @@ Public Class UCHomeCALSAVOAgency
                     ' The form gets the code of the focused row to edit.
                     .setCode(code)
                     .ShowDialog()
+                    .Dispose()
                 End With
                 LoadGrid()
             End If
@@ -109,6 +111,7 @@ Public Class UCHomeCALSAVOAgency
                     Dim code As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qAgencyCode")
                     .setCode(code)
                     .ShowDialog()
+                    .Dispose()
                 End With
                 LoadGrid()
             End If
