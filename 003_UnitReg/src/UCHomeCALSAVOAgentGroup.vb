@@ -103,6 +103,7 @@ Public Class UcHomeCALSAVOAgentGroup
         Try
             Dim display As New FormCALSAVOAgentGroup
             display.ShowDialog()
+            display.Dispose()
             ' The grid reloads however the dialog was closed, so cancelled edits just re-query.
             LoadGrid()
 
@@ -120,6 +121,7 @@ Public Class UcHomeCALSAVOAgentGroup
                 Dim strCode As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qAgentGroupCode")
                 display.setCode(strCode)
                 display.ShowDialog()
+                display.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -136,6 +138,7 @@ Public Class UcHomeCALSAVOAgentGroup
                 Dim strCode As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qAgentGroupCode")
                 display.setCode(strCode)
                 display.ShowDialog()
+                display.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
