@@ -82,6 +82,7 @@ Public Class UCHomeCALSAVOAgentType
         Try
             Dim Frm As New FormCALSAVOAgentType
             Frm.ShowDialog()
+            Frm.Dispose()
 
             ' Reloads whatever the dialog result, since the form may have saved.
             LoadGrid()
@@ -99,6 +100,7 @@ Public Class UCHomeCALSAVOAgentType
                 Dim Code As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qAgentType")
                 Frm.setCode(Code)
                 Frm.ShowDialog()
+                Frm.Dispose()
 
                 LoadGrid()
             End If
@@ -116,6 +118,7 @@ Public Class UCHomeCALSAVOAgentType
                 Dim Code As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qAgentType")
                 Frm.setCode(Code)
                 Frm.ShowDialog()
+                Frm.Dispose()
 
                 LoadGrid()
             End If
