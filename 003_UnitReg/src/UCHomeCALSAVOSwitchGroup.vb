@@ -47,8 +47,9 @@ Public Class UCHomeCALSAVOSwitchGroup
 
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles BtnNew.Click
         Try
-            Dim frm As New FormCALSAVOSwitchGroup
-            frm.ShowDialog()
+            Using frm As New FormCALSAVOSwitchGroup
+                frm.ShowDialog()
+            End Using
             Call LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -59,12 +60,13 @@ Public Class UCHomeCALSAVOSwitchGroup
         Try
             ' Negative handles mean no data row is focused, as with an empty grid or a group row.
             If GridView1.FocusedRowHandle > -1 Then
-                Dim frm As New FormCALSAVOSwitchGroup
-                ' Must match the returned table's column, the same name as gvColSwitchGroup's
-                ' FieldName.
-                Dim spCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)("qSwitchGroup"))
-                frm.setCode(spCode)
-                frm.ShowDialog()
+                Using frm As New FormCALSAVOSwitchGroup
+                    ' Must match the returned table's column, the same name as gvColSwitchGroup's
+                    ' FieldName.
+                    Dim spCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)("qSwitchGroup"))
+                    frm.setCode(spCode)
+                    frm.ShowDialog()
+                End Using
                 Call LoadGrid()
             End If
         Catch ex As Exception
@@ -75,10 +77,11 @@ Public Class UCHomeCALSAVOSwitchGroup
     Private Sub Grid_Data_DoubleClick(sender As Object, e As EventArgs) Handles Grid_Data.DoubleClick
         Try
             If GridView1.FocusedRowHandle > -1 Then
-                Dim frm As New FormCALSAVOSwitchGroup
-                Dim spCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)("qSwitchGroup"))
-                frm.setCode(spCode)
-                frm.ShowDialog()
+                Using frm As New FormCALSAVOSwitchGroup
+                    Dim spCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)("qSwitchGroup"))
+                    frm.setCode(spCode)
+                    frm.ShowDialog()
+                End Using
                 Call LoadGrid()
             End If
         Catch ex As Exception
