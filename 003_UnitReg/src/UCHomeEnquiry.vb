@@ -274,13 +274,13 @@ Public Class UCHomeEnquiry
         Dim strTemp As String = ""
         Dim AllListItems As New ArrayList
         Dim iSQLCriteriaType As Integer 'To indicate the current condition to add into bigger sql. =1 Ada And, =2 Ada Or, =3 contoh single tajuk Like
-        If strQueryMain.Contains("And") Then
-            AllListItems.AddRange(strQueryMain.Split(New String() {"And"}, StringSplitOptions.None))
+        If strQueryMain.Contains(" And ") Then
+            AllListItems.AddRange(strQueryMain.Split(New String() {" And "}, StringSplitOptions.None))
             For i = 1 To AllListItems.Count - 1 Step 1
                 AllListItems(i) = " And " + AllListItems(i)
             Next
-        ElseIf strQueryMain.Contains("Or") Then
-            AllListItems.AddRange(strQueryMain.Split(New String() {"Or"}, StringSplitOptions.None))
+        ElseIf strQueryMain.Contains(" Or ") Then
+            AllListItems.AddRange(strQueryMain.Split(New String() {" Or "}, StringSplitOptions.None))
             For i = 1 To AllListItems.Count - 1 Step 1
                 AllListItems(i) = " Or " + AllListItems(i)
             Next
@@ -289,9 +289,9 @@ Public Class UCHomeEnquiry
         End If
         Dim strSQL As String = "" 'Ruang SQL Final
         For i = 0 To AllListItems.Count - 1 Step 1
-            If AllListItems(i).ToString.Contains("And") Then
+            If AllListItems(i).ToString.Contains(" And ") Then
                 iSQLCriteriaType = 1
-            ElseIf AllListItems(i).ToString.Contains("Or") Then
+            ElseIf AllListItems(i).ToString.Contains(" Or ") Then
                 iSQLCriteriaType = 2
             Else
                 iSQLCriteriaType = 3
@@ -339,7 +339,7 @@ Public Class UCHomeEnquiry
             If AllListItems(i).Contains("Not") And AllListItems(i).Contains("null") Then
                 AllListItems(i) = AllListItems(i).Substring(AllListItems(i).IndexOf("["), AllListItems(i).IndexOf("]") - AllListItems(i).IndexOf("[") + 1) + " IS NOT NULL"
             End If
-            If AllListItems(i).ToString.Contains("Or") Or AllListItems(i).ToString.Contains("And") Then
+            If AllListItems(i).ToString.Contains(" Or ") Or AllListItems(i).ToString.Contains(" And ") Then
                 iSQLCriteriaType = 3
             End If
             If iSQLCriteriaType = 1 Then
@@ -370,8 +370,8 @@ Public Class UCHomeEnquiry
             If obj.FileName <> "" Then
                 L_sFileName = obj.FileName
                 meMsg.Text = ""
-                Dim L_StartDate = deStartDate.DateTime
-                Dim L_EndDate = deEndDate.DateTime
+                Dim L_StartDate = deStartDate.DateTime.ToString("dd-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture)
+                Dim L_EndDate = deEndDate.DateTime.ToString("dd-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 Dim L_FundCode As String = If(cmbFundCode.Text = "ALL", "%%", cmbFundCode.Text.Replace("'", "''"))
                 Dim L_AccountCode As String = If(cmbAccountCode.Text = "ALL", "%%", cmbAccountCode.Text.Replace("'", "''"))
                 Dim L_AgentCode As String = If(cmbAgentCode.Text = "ALL", "%%", cmbAgentCode.Text.Replace("'", "''"))
@@ -500,14 +500,17 @@ Public Class UCHomeEnquiry
                 releaseObject(Workbook)
                 Excel.Quit()
                 releaseObject(Excel)
+                Excel = Nothing
                 MessageBox.Show("Support Data File is successfully saved: " + L_sFileName, "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
-            releaseObject(Excel)
+            If Excel IsNot Nothing Then Excel.DisplayAlerts = False
         End Try
-        Excel.Quit()
-        releaseObject(Excel)
+        If Excel IsNot Nothing Then
+            Excel.Quit()
+            releaseObject(Excel)
+        End If
     End Sub
     Private Sub btnSupportStatic_Click(sender As Object, e As EventArgs) Handles btnSupportStatic.Click
         ExportSupportStatic()
@@ -617,14 +620,17 @@ Public Class UCHomeEnquiry
                 releaseObject(Workbook)
                 Excel.Quit()
                 releaseObject(Excel)
+                Excel = Nothing
                 MessageBox.Show("Support Static File is successfully saved: " + L_sFileName, "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
-            releaseObject(Excel)
+            If Excel IsNot Nothing Then Excel.DisplayAlerts = False
         End Try
-        Excel.Quit()
-        releaseObject(Excel)
+        If Excel IsNot Nothing Then
+            Excel.Quit()
+            releaseObject(Excel)
+        End If
     End Sub
     Public Sub releaseObject(ByVal obj As Object)
         Try
