@@ -56,6 +56,7 @@ Public Class UcHomeAccountListing
 
             GCAccListing.DataSource = vAccDT
 
+            GCAccListing.LevelTree.Nodes.Clear()
             GCAccListing.LevelTree.Nodes.Add("AccByFundHst", GridViewAccountByFundHst)
             GridViewAccountByFundHst.ViewCaption = "Account By Fund History"
             GridViewAccountByFundHst.PopulateColumns(vAccByFundHstDT)
@@ -143,6 +144,9 @@ Public Class UcHomeAccountListing
             If dlg.FileName <> "" Then
                 GCAccListing.ExportToXls(dlg.FileName)
             End If
+            dlg.Dispose()
+            compositeLink.Dispose()
+            v_PrintingSystem.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
