@@ -177,21 +177,25 @@ Public Class UcHomeAgentListing
         ' A DataTable can belong to only one DataSet, and relation names must be unique within
         ' one, so reloading needs a fresh DataSet.
         DS = New DataSet
+        GCAgentListing.LevelTree.Nodes.Clear()
         LoadAgentAccount()
     End Sub
     Private Sub BtnExcel_Click(sender As Object, e As EventArgs) Handles BtnExcel.Click
         Try
             Dim GVArray() As DevExpress.XtraGrid.Views.Grid.GridView = {GridViewAgentCalsavo, GridViewAgentAccHst, GridViewAgentOverride, GridViewAgentTrn}
-            Dim pps As New DevExpress.XtraPrinting.PrintingSystemBase
-            Dim Links As New DevExpress.XtraPrintingLinks.CompositeLinkBase
+            Using pps As New DevExpress.XtraPrinting.PrintingSystemBase
+            Using Links As New DevExpress.XtraPrintingLinks.CompositeLinkBase
             Links.PrintingSystemBase = pps
-            Dim fs As New SaveFileDialog
+            Using fs As New SaveFileDialog
             fs.Filter = "Excel SpreadSheet (*.xls)|*.xls"
             fs.ShowDialog()
             ' A cancelled dialog leaves FileName empty, so nothing is exported.
             If fs.FileName <> "" Then
                 GCAgentListing.ExportToXls(fs.FileName)
             End If
+            End Using
+            End Using
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
