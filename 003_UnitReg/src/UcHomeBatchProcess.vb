@@ -61,15 +61,15 @@ Public Class UcHomeBatchProcess
 
     Public Sub UpdateProgress(v_iRow As Integer, v_iValue As Integer, v_sMsg As String, v_sErrMsg As String, v_sStatusMsg As String)
         Try
-            If v_iValue = -1 Then
-                Me.Cursor = Cursors.Default
-            End If
             ' Controls may only be touched on the UI thread; Invoke blocks the calling thread
             ' until the update has run there.
             If Me.InvokeRequired Then
                 Dim d As New SetUpdatePgr(AddressOf UpdateProgress)
                 Me.Invoke(d, New Object() {v_iRow, v_iValue, v_sMsg, v_sErrMsg, v_sStatusMsg})
             Else
+                If v_iValue = -1 Then
+                    Me.Cursor = Cursors.Default
+                End If
                 ' A value of -1 only restores the cursor and leaves the progress cell unchanged.
                 If v_iValue >= 0 Then
                     GridView1.SetRowCellValue(v_iRow, "col_Status", v_iValue)
