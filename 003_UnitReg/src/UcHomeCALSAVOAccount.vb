@@ -101,6 +101,7 @@ Public Class UcHomeCALSAVOAccount
             Dim newFrm As New FormCALSAVOAccount
 
             newFrm.ShowDialog()
+            newFrm.Dispose()
             ' Runs once the modal form closes, whether the user saved or cancelled.
             LoadGrid()
         Catch ex As Exception
@@ -112,10 +113,12 @@ Public Class UcHomeCALSAVOAccount
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim newFrm As New FormCALSAVOAccount
             Dim code As String = CStr(GridView1.GetFocusedRowCellValue("qAccountCode"))
             newFrm.setCode(code)
             newFrm.ShowDialog()
+            newFrm.Dispose()
             LoadGrid()
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -130,6 +133,7 @@ Public Class UcHomeCALSAVOAccount
                 Dim code As String = CStr(GridView1.GetFocusedRowCellValue("qAccountCode"))
                 newFrm.setCode(code)
                 newFrm.ShowDialog()
+                newFrm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -162,11 +166,13 @@ Public Class UcHomeCALSAVOAccount
 
     Private Sub BtnDuplicate_Click(sender As Object, e As EventArgs) Handles BtnDuplicate.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim newFrm As New FormCALSAVOAccount
             Dim code As String = CStr(GridView1.GetFocusedRowCellValue("qAccountCode"))
             newFrm.setCode(code)
             newFrm.setMode("Dup")
             newFrm.ShowDialog()
+            newFrm.Dispose()
             LoadGrid()
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
