@@ -110,7 +110,7 @@ Public Class UcHomeCALSAVOAccountUpload
                     dt.Columns.Add(column.FieldName, column.ColumnType)
                 Next
 
-                For rowIndex As Integer = 0 To GridViewEPFAccount.RowCount - 1
+                For rowIndex As Integer = 0 To GridViewEPFAccount.DataRowCount - 1
 
                     Dim dr(dt.Columns.Count - 1) As Object
 
