@@ -67,9 +67,10 @@ Public Class UcHomeCALSAVOAgent
 
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles BtnNew.Click
         Try
-            Dim frm As New FormCALSAVOAgent
+            Using frm As New FormCALSAVOAgent
 
-            frm.ShowDialog()
+                frm.ShowDialog()
+            End Using
             LoadGrid()
 
         Catch ex As Exception
@@ -79,10 +80,12 @@ Public Class UcHomeCALSAVOAgent
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
-            Dim frm As New FormCALSAVOAgent
-            Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
-            frm.setCode(aCode)
-            frm.ShowDialog()
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
+            Using frm As New FormCALSAVOAgent
+                Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
+                frm.setCode(aCode)
+                frm.ShowDialog()
+            End Using
             LoadGrid()
 
         Catch ex As Exception
@@ -92,11 +95,13 @@ Public Class UcHomeCALSAVOAgent
 
     Private Sub BtnDuplicate_Click(sender As Object, e As EventArgs) Handles BtnDuplicate.Click
         Try
-            Dim frm As New FormCALSAVOAgent
-            Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
-            frm.setCode(aCode)
-            frm.setMode("Dup")
-            frm.ShowDialog()
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
+            Using frm As New FormCALSAVOAgent
+                Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
+                frm.setCode(aCode)
+                frm.setMode("Dup")
+                frm.ShowDialog()
+            End Using
             LoadGrid()
 
         Catch ex As Exception
@@ -109,10 +114,11 @@ Public Class UcHomeCALSAVOAgent
             ' A negative handle means no data row is focused, so a double click on empty space or
             ' a group row opens nothing.
             If GridView1.FocusedRowHandle > -1 Then
-                Dim frm As New FormCALSAVOAgent
-                Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
-                frm.setCode(aCode)
-                frm.ShowDialog()
+                Using frm As New FormCALSAVOAgent
+                    Dim aCode As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentCode"))
+                    frm.setCode(aCode)
+                    frm.ShowDialog()
+                End Using
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -137,11 +143,12 @@ Public Class UcHomeCALSAVOAgent
 
     Private Sub RBtnEditChange_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RBtnEditChange.ButtonClick
         Try
-            Dim frm As New FormAgentAction
-            ' With no bound table there is no focused agent code to pass on.
-            If Me.GridView1.DataSource Is Nothing Then Exit Sub
-            frm.LoadAgentRank(CStr(GridView1.GetFocusedRowCellValue("qAgentCode")))
-            frm.ShowDialog()
+            Using frm As New FormAgentAction
+                ' With no bound table there is no focused agent code to pass on.
+                If Me.GridView1.DataSource Is Nothing Then Exit Sub
+                frm.LoadAgentRank(CStr(GridView1.GetFocusedRowCellValue("qAgentCode")))
+                frm.ShowDialog()
+            End Using
             LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
