@@ -67,6 +67,7 @@ Public Class UcHomeCALSAVOAgentCommisionCategory
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles BtnNew.Click
         Dim frm As New FormCALSAVOAgentCommissionCategory
         frm.ShowDialog()
+        frm.Dispose()
         ' The list is reloaded whether or not the dialog saved anything.
         LoadGrid()
     End Sub
@@ -79,6 +80,7 @@ Public Class UcHomeCALSAVOAgentCommisionCategory
                 vCode = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentComCategory"))
                 frm.setCode(vCode)
                 frm.ShowDialog()
+                frm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -96,6 +98,7 @@ Public Class UcHomeCALSAVOAgentCommisionCategory
                 vCode = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qAgentComCategory"))
                 frm.setCode(vCode)
                 frm.ShowDialog()
+                frm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
