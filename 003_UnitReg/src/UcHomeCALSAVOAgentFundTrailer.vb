@@ -87,6 +87,7 @@ Public Class UcHomeCALSAVOAgentFundTrailer
         Try
             Dim formCalsavoAgentFundTrailer As New FormCALSAVOAgentFundTrailer
             formCalsavoAgentFundTrailer.ShowDialog()
+            formCalsavoAgentFundTrailer.Dispose()
             ' The grid is reloaded whatever the dialog result, since the form may have saved.
             LoadGrid()
         Catch ex As Exception
@@ -96,6 +97,7 @@ Public Class UcHomeCALSAVOAgentFundTrailer
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
 
             Dim formCalsavoAgentFundTrailer As New FormCALSAVOAgentFundTrailer
             Dim code As String = GridView1.GetFocusedRowCellValue("qAgentGroupCode")
@@ -104,6 +106,7 @@ Public Class UcHomeCALSAVOAgentFundTrailer
             formCalsavoAgentFundTrailer.setCode(code, calsavoCode)
 
             formCalsavoAgentFundTrailer.ShowDialog()
+            formCalsavoAgentFundTrailer.Dispose()
             LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -121,6 +124,7 @@ Public Class UcHomeCALSAVOAgentFundTrailer
                 formCalsavoAgentFundTrailer.setCode(code, calsavoCode)
 
                 formCalsavoAgentFundTrailer.ShowDialog()
+                formCalsavoAgentFundTrailer.Dispose()
                 LoadGrid()
             End If
 
