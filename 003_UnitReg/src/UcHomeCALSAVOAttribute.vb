@@ -67,6 +67,7 @@ Public Class UcHomeCALSAVOAttribute
         Try
             Dim frmTmp As New FormCALSAVOAttribute
             frmTmp.ShowDialog()
+            frmTmp.Dispose()
             LoadGrid()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
@@ -77,11 +78,13 @@ Public Class UcHomeCALSAVOAttribute
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.GetDataRow(GridView1.FocusedRowHandle) Is Nothing Then Exit Sub
             Dim oFrm As New FormCALSAVOAttribute
             Dim pKey As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("AttributeCode")
             Dim pKey2 As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("Attribute")
             oFrm.setCode(pKey, pKey2)
             oFrm.ShowDialog()
+            oFrm.Dispose()
 
             LoadGrid()
         Catch ex As Exception
@@ -99,6 +102,7 @@ Public Class UcHomeCALSAVOAttribute
                 Dim pKey2 As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("Attribute")
                 oFrm.setCode(pKey, pKey2)
                 oFrm.ShowDialog()
+                oFrm.Dispose()
 
                 LoadGrid()
             End If
