@@ -84,6 +84,7 @@ Public Class UcHomeCALSAVOCounterParty
         Try
             Dim frmTemp As New FormCALSAVOCounterParty
             frmTemp.ShowDialog()
+            frmTemp.Dispose()
             ' Reloads whatever the dialog result, so a cancelled dialog still costs one service
             ' call.
             LoadGrid()
@@ -101,6 +102,7 @@ Public Class UcHomeCALSAVOCounterParty
                 Dim strTemp As String = Me.GridView1.GetDataRow(Me.GridView1.FocusedRowHandle).Item("qCPCode")
                 frmTemp.setCode(strTemp)
                 frmTemp.ShowDialog()
+                frmTemp.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -120,6 +122,7 @@ Public Class UcHomeCALSAVOCounterParty
                 Dim strTemp As String = Me.GridView1.GetDataRow(Me.GridView1.FocusedRowHandle).Item("qCPCode")
                 frmTemp.setCode(strTemp)
                 frmTemp.ShowDialog()
+                frmTemp.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
