@@ -104,6 +104,7 @@ Public Class UcHomeCALSAVOCurrencyRate
 
             newFormCALSAVOCurrencyRate.setCode(CDate(dtpValueDate.EditValue), "", "", 0)
             newFormCALSAVOCurrencyRate.ShowDialog()
+            newFormCALSAVOCurrencyRate.Dispose()
             LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -114,6 +115,7 @@ Public Class UcHomeCALSAVOCurrencyRate
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle <= -1 Then Exit Sub
             Dim newFormCALSAVOCurrencyRate As New FormCALSAVOCurrencyRate
             Dim CurrDate As Date, CommodityCurr As String, PriceCurr As String, FXSource As Integer
 
@@ -124,6 +126,7 @@ Public Class UcHomeCALSAVOCurrencyRate
 
             newFormCALSAVOCurrencyRate.setCode(CurrDate, CommodityCurr, PriceCurr, FXSource)
             newFormCALSAVOCurrencyRate.ShowDialog()
+            newFormCALSAVOCurrencyRate.Dispose()
             LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -144,6 +147,7 @@ Public Class UcHomeCALSAVOCurrencyRate
 
                 newFormCALSAVOCurrencyRate.setCode(CurrDate, CommodityCurr, PriceCurr, FXSource)
                 newFormCALSAVOCurrencyRate.ShowDialog()
+                newFormCALSAVOCurrencyRate.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
