@@ -48,6 +48,7 @@ Public Class UcHomeCALSAVOFund
 
             Dim screen As New FormCALSAVOFund
             screen.ShowDialog()
+            screen.Dispose()
             ' ShowDialog blocks until the form closes, so the reload sees whatever it saved; it
             ' also reloads after a cancel.
             Call LoadGrid()
@@ -57,12 +58,14 @@ Public Class UcHomeCALSAVOFund
     End Sub
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim screen As New FormCALSAVOFund
             Dim FundCode As String = ""
             FundCode = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qFundCode")
 
             screen.setCode(FundCode)
             screen.ShowDialog()
+            screen.Dispose()
             Call LoadGrid()
 
         Catch ex As Exception
@@ -72,6 +75,7 @@ Public Class UcHomeCALSAVOFund
 
     Private Sub BtnDuplicate_Click(sender As Object, e As EventArgs) Handles BtnDuplicate.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim screen As New FormCALSAVOFund
             Dim FundCode As String = ""
             FundCode = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qFundCode")
@@ -80,6 +84,7 @@ Public Class UcHomeCALSAVOFund
             ' "Dup" opens the selected fund as a copy rather than for editing.
             screen.setMode("Dup")
             screen.ShowDialog()
+            screen.Dispose()
             Call LoadGrid()
 
         Catch ex As Exception
@@ -100,6 +105,7 @@ Public Class UcHomeCALSAVOFund
 
                 screen.setCode(FundCode)
                 screen.ShowDialog()
+                screen.Dispose()
                 Call LoadGrid()
             End If
 
