@@ -21,6 +21,8 @@ Public Class UcHomeCALSAVOHoliday
         WeekHoliday = 4
     End Enum
 
+    Private ReadOnly m_DayFonts As New System.Collections.Generic.List(Of System.Drawing.Font)
+
     Public Sub New()
 
         ' This call is required by the designer.
@@ -49,8 +51,23 @@ Public Class UcHomeCALSAVOHoliday
     ''' holidays for a previous selection.
     ''' </summary>
     Private Sub Button_EditValueChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles CmbCountry.EditValueChanging, CmbState.EditValueChanging, cmbYear.EditValueChanging
-        PnlDay.Controls.Clear()
+        ClearDayPanel()
     End Sub
+
+    Private Sub ClearDayPanel()
+        For iIdx As Integer = PnlDay.Controls.Count - 1 To 0 Step -1
+            PnlDay.Controls(iIdx).Dispose()
+        Next
+        For Each fnt As System.Drawing.Font In m_DayFonts
+            fnt.Dispose()
+        Next
+        m_DayFonts.Clear()
+    End Sub
+
+    Private Function TrackFont(v_Font As System.Drawing.Font) As System.Drawing.Font
+        m_DayFonts.Add(v_Font)
+        Return v_Font
+    End Function
 
     Private Sub LoadCMB(v_ObjCmb As DevExpress.XtraEditors.LookUpEdit, Optional v_sKey As String = Nothing)
         Try
@@ -76,13 +93,13 @@ Public Class UcHomeCALSAVOHoliday
     Private Sub CmbControl_ButtonPressed(ByVal sender As Object, ByVal e As ButtonPressedEventArgs)
         Try
             If e.Button.Kind = ButtonPredefines.Combo Then
-                PnlDay.Controls.Clear()
+                ClearDayPanel()
             End If
 
             ' The list is only fetched when the Close-kind button is pressed. The Combo button
             ' alone just clears the grid.
             If e.Button.Kind = ButtonPredefines.Close Then
-                PnlDay.Controls.Clear()
+                ClearDayPanel()
                 ' State needs a country first, because LoadCMB reads CmbCountry.EditValue for the
                 ' state filter.
                 If UCase(sender.Name) = "CMBSTATE" Then
@@ -107,7 +124,7 @@ Public Class UcHomeCALSAVOHoliday
         Try
             ' The typed text is passed as the key, so the reloaded list is narrowed to match it.
             If sender.Text IsNot Nothing Then
-                PnlDay.Controls.Clear()
+                ClearDayPanel()
 
                 If UCase(sender.Name) = "CMBSTATE" Then
                     If CmbCountry.EditValue = Nothing Then
@@ -129,7 +146,7 @@ Public Class UcHomeCALSAVOHoliday
     Sub CreateStructure()
         Try
             Me.Cursor = Cursors.WaitCursor
-            PnlDay.Controls.Clear()
+            ClearDayPanel()
             Dim iYear As Integer = CInt(cmbYear.EditValue)
             Dim TargetDate As Date
             Dim iRowCount As Integer = 1
@@ -151,7 +168,7 @@ Public Class UcHomeCALSAVOHoliday
                         lbWeekLbl.Height = 20
                         lbWeekLbl.Width = 30
                         lbWeekLbl.AutoSize = False
-                        lbWeekLbl.Font = New System.Drawing.Font("Tahoma", 7, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                        lbWeekLbl.Font = TrackFont(New System.Drawing.Font("Tahoma", 7, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte)))
                         lbWeekLbl.TextAlign = ContentAlignment.MiddleCenter
                         lbWeekLbl.Left = (j - 1) * 35 + 100 + 300 * (iRowCount - 1)
                         lbWeekLbl.Top = 30 + 198 * ((Math.Ceiling(iLoop / 4)) - 1)
@@ -165,7 +182,7 @@ Public Class UcHomeCALSAVOHoliday
                 lbLbl.Height = 20
                 lbLbl.Width = 240
                 lbLbl.AutoSize = False
-                lbLbl.Font = New System.Drawing.Font("Tahoma", 8, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                lbLbl.Font = TrackFont(New System.Drawing.Font("Tahoma", 8, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte)))
                 lbLbl.TextAlign = ContentAlignment.MiddleCenter
 
                 ' Each month block is 300 px wide. Inside a block, the month name sits at +10, the
@@ -181,7 +198,7 @@ Public Class UcHomeCALSAVOHoliday
                     Pic.Text = i
                     Pic.ButtonStyle = BorderStyles.Simple
                     Pic.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.True
-                    Pic.Font = New System.Drawing.Font("Tahoma", 8, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                    Pic.Font = TrackFont(New System.Drawing.Font("Tahoma", 8, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte)))
 
                     ' This name format must match what LoadGridDate, LoadSingleGridDate and
                     ' Pic_MouseClick build or parse.
@@ -376,9 +393,9 @@ Public Class UcHomeCALSAVOHoliday
 
     Private Sub BtnUpload_Click(sender As Object, e As EventArgs) Handles BtnUpload.Click
         Try
-            Dim wb As New Workbook()
+            Using wb As New Workbook()
             '.xls;*.xlsx
-            Dim fileDialog As New OpenFileDialog() With {.Filter = "Excel Files|*.xls;*.xlsx;*.xlsm"}
+            Using fileDialog As New OpenFileDialog() With {.Filter = "Excel Files|*.xls;*.xlsx;*.xlsm"}
             Dim filePath As String
             If fileDialog.ShowDialog() = DialogResult.OK Then
                 filePath = fileDialog.FileName
@@ -428,6 +445,8 @@ Public Class UcHomeCALSAVOHoliday
             Else
                 MessageBox.Show("Upload cancelled.")
             End If
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("An error occured: " & ex.Message)
@@ -453,17 +472,23 @@ Public Class UcHomeCALSAVOHoliday
 
                 Dim currentDate As Date = startOfYear
                 ' Deletes day by day, so a full year means 365 or 366 service calls. An error on
-                ' any single day is ignored and the loop continues with the next day.
+                ' any single day is shown after the loop, which continues with the next day.
+                Dim exFailed As Exception = Nothing
                 While currentDate <= endOfYear
                     Try
                         URServices.UtilitiesService.DeletePublicHoliday(selectedCountry, selectedState, currentDate)
 
                     Catch ex As Exception
+                        exFailed = ex
                     End Try
                     currentDate = currentDate.AddDays(1)
                 End While
 
-                MessageBox.Show("All public holidays for " & selectedYear & " deleted.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                If exFailed IsNot Nothing Then
+                    MessageBox.Show("An error occurred: " & exFailed.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Else
+                    MessageBox.Show("All public holidays for " & selectedYear & " deleted.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
 
                 Me.BtnSearch_Click(Nothing, EventArgs.Empty)
             End If
