@@ -78,6 +78,7 @@ Public Class UcHomeCALSAVOPlan
         Try
             Dim oForm As New FormCALSAVOPlan
             oForm.ShowDialog()
+            oForm.Dispose()
 
             ' The grid is reloaded after every dialog close, whether the user saved or cancelled.
             LoadGrid()
@@ -98,6 +99,7 @@ Public Class UcHomeCALSAVOPlan
                 oForm.setCode(szPlanCode)
 
                 oForm.ShowDialog()
+                oForm.Dispose()
 
                 LoadGrid()
             End If
@@ -117,6 +119,7 @@ Public Class UcHomeCALSAVOPlan
                 oForm.setCode(szPlanCode)
 
                 oForm.ShowDialog()
+                oForm.Dispose()
 
                 LoadGrid()
             End If
