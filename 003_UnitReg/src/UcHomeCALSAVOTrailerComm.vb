@@ -58,7 +58,7 @@ Public Class UcHomeCALSAVOTrailerComm
                     ' The row is matched on fund category, agent category, rank and effective date
                     ' together. Single quotes in the text values are doubled so they stay inside
                     ' their string literals.
-                    URServices.UtilitiesService.DeleteTableRow("TrailerCommCalsavo", "qFundComCategory", FundCommCat, "qAgentComCategory='" & Replace(AgentCommCat, "'", "''") & "' AND Rank='" & Replace(Rank, "'", "''") & "' AND EffectiveDate = '" & EffectiveDate.ToString("dd-MMM-yyyy") & "'")
+                    URServices.UtilitiesService.DeleteTableRow("TrailerCommCalsavo", "qFundComCategory", FundCommCat, "qAgentComCategory='" & Replace(AgentCommCat, "'", "''") & "' AND Rank='" & Replace(Rank, "'", "''") & "' AND EffectiveDate = '" & EffectiveDate.ToString("dd-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'")
                     LoadGrid()
                 End If
             End If
@@ -72,6 +72,7 @@ Public Class UcHomeCALSAVOTrailerComm
         Try
             Dim FrmCalsavoTrailerComm As New FormCALSAVOTrailerComm
             FrmCalsavoTrailerComm.ShowDialog()
+            FrmCalsavoTrailerComm.Dispose()
             ' The grid reloads whatever the dialog result, so any saved change shows at once.
             LoadGrid()
         Catch ex As Exception
@@ -81,6 +82,7 @@ Public Class UcHomeCALSAVOTrailerComm
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim FrmCalsavoTrailerComm As New FormCALSAVOTrailerComm
 
             Dim FundCommCat As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qFundComCategory")
@@ -90,6 +92,7 @@ Public Class UcHomeCALSAVOTrailerComm
             ' These four values are the same ones the delete uses to pick out a single row.
             FrmCalsavoTrailerComm.setCode(FundCommCat, AgentCommCat, Rank, EffectiveDate)
             FrmCalsavoTrailerComm.ShowDialog()
+            FrmCalsavoTrailerComm.Dispose()
             LoadGrid()
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -106,6 +109,7 @@ Public Class UcHomeCALSAVOTrailerComm
                 Dim EffectiveDate As Date = CDate(CStr(GridView1.GetFocusedRowCellValue("EffectiveDate")))
                 FrmCalsavoTrailerComm.setCode(FundCommCat, AgentCommCat, Rank, EffectiveDate)
                 FrmCalsavoTrailerComm.ShowDialog()
+                FrmCalsavoTrailerComm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
