@@ -94,6 +94,7 @@ Public Class UcHomeCALSAVOTrailerCommissionType
         Try
             Dim fp As New FormCALSAVOTrailerCommissionType
             fp.ShowDialog()
+            fp.Dispose()
             ' The grid is reloaded whatever the dialog returns, so any saved change appears.
             Call LoadGrid()
 
@@ -107,6 +108,7 @@ Public Class UcHomeCALSAVOTrailerCommissionType
 
     Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim fp As New FormCALSAVOTrailerCommissionType
             Dim Code As String
 
@@ -115,6 +117,7 @@ Public Class UcHomeCALSAVOTrailerCommissionType
             ' The code is set before ShowDialog, which blocks until the dialog closes.
             fp.setCode(Code)
             fp.ShowDialog()
+            fp.Dispose()
             Call LoadGrid()
 
         Catch ex As Exception
@@ -134,6 +137,7 @@ Public Class UcHomeCALSAVOTrailerCommissionType
                 Code = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qTrailerComType")
                 fp.setCode(Code)
                 fp.ShowDialog()
+                fp.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception
