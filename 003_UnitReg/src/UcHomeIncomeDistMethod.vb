@@ -38,6 +38,7 @@ Public Class UcHomeIncomeDistMethod
         Try
             Dim sScreen As New FormCalsavoIncomeDistMethod
             sScreen.ShowDialog()
+            sScreen.Dispose()
             ' The grid reloads however the dialog closes, so any saved change shows.
             LoadGrid()
 
@@ -49,6 +50,7 @@ Public Class UcHomeIncomeDistMethod
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim x As New FormCalsavoIncomeDistMethod
             Dim sAccountCode, sFundCode As String
 
@@ -59,6 +61,7 @@ Public Class UcHomeIncomeDistMethod
             x.setCode(sAccountCode, sFundCode)
 
             x.ShowDialog()
+            x.Dispose()
             LoadGrid()
 
         Catch ex As Exception
@@ -100,6 +103,7 @@ Public Class UcHomeIncomeDistMethod
                 x.setCode(sAccountCode, sFundCode)
 
                 x.ShowDialog()
+                x.Dispose()
                 LoadGrid()
             End If
 
