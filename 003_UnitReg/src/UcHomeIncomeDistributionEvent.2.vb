@@ -74,6 +74,8 @@ Partial Public Class UcHomeIncomeDistributionEvent
             calcNonAllowExp.Value = 0
             calcNonTaxInc.Value = 0
             calcForTaxation.Value = 0
+            calcLocTaxation.Value = 0
+            calcNetDist.Value = 0
             txtStatus.Text = ""
             calcReInvestAmt.Value = 0
             calcTotUnits.Value = 0
