@@ -177,6 +177,7 @@ Partial Public Class UcHomeIncomeDistributionEvent
             xtcEvent.SelectedTabPage = xtpDeclareEvent
             bCalc = True
         Catch ex As Exception
+            bCalc = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
@@ -211,6 +212,8 @@ Partial Public Class UcHomeIncomeDistributionEvent
             MsgBox(ex1.Message(), MsgBoxStyle.Critical, "Error")
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        Finally
+            ControlsEnable(New Object() {btnGenerate, btnResetStatus, btnList}, True)
         End Try
     End Sub
 
