@@ -34,12 +34,13 @@ Partial Public Class UcHomeIncomeDistributionEvent
 
     Private Sub calcTotDist_EditValueChanged(sender As Object, e As EventArgs) Handles calcTotDist.EditValueChanged, CalcWTHTax.EditValueChanged, calcWTHTaxUnit.EditValueChanged
         Try
-            ' Shared by three editors. A zero rate leaves the previous withholding amount as it
-            ' was rather than clearing it.
+            ' Shared by three editors. A zero rate sets the withholding amount to zero.
             If CalcWTHTax.Value <> 0 Then
                 ' Taxable income is rounded first, then the product is rounded again: 1000.005 →
                 ' 1000.01, × 0.1 = 100.001 → 100.00.
                 CalcWTHTaxAmt.Value = Math.Round(Math.Round(calcTaxIncome.Value, 2, MidpointRounding.AwayFromZero) * CalcWTHTax.Value, 2, MidpointRounding.AwayFromZero)
+            Else
+                CalcWTHTaxAmt.Value = 0
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
