@@ -114,6 +114,7 @@ Partial Public Class UcHomeOrderScreen
 
 
         Catch ex As Exception
+            reCalOnOff = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
