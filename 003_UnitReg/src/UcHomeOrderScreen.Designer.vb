@@ -420,7 +420,7 @@ Partial Class UcHomeOrderScreen
         Me.gccOrderID.Name = "gccOrderID"
         Me.gccOrderID.OptionsColumn.AllowEdit = False
         Me.gccOrderID.OptionsColumn.ReadOnly = True
-        Me.gccOrderID.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "qOrderID", "Total:")})
+        Me.gccOrderID.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "qOrderID", "Total: {0}")})
         Me.gccOrderID.Visible = True
         Me.gccOrderID.VisibleIndex = 2
         Me.gccOrderID.Width = 87
