@@ -30,7 +30,7 @@ Public Class UcReportCrystalReportViewer
             arrObj = f.GetParamObj 'get criteria user input
             If Not IsNothing(ov_sParam) Then
                 p = Split(ov_sParam, "|")
-                For i = 0 To UBound(arrObj) - 1
+                For i = 0 To UBound(arrObj)
                     arrObj(i).editValue = p(i)
                 Next
             End If
