@@ -76,7 +76,7 @@ Public Class UcReportExcelReport
                     Dim size As Integer
 
                     If Not File.Exists(Path.Combine(ReportPath, xltFilename)) Then
-                        Dim fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", xltFilename)
+                        Using fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", xltFilename)
                         Buffer = New Byte(2047) {}
                         Using write As New FileStream(Path.Combine(ReportPath, xltFilename), IO.FileMode.CreateNew, FileAccess.ReadWrite)
                                 Do
@@ -91,10 +91,11 @@ Public Class UcReportExcelReport
                                 ListBoxActionLog.Items.Add(xltFilename & " downloaded to " & Path.Combine(ReportPath, xltFilename))
                                 ListBoxActionLog.Update()
                             End Using
+                        End Using
                     End If
 
                     If Not File.Exists(Path.Combine(ReportPath, "Fendaren.xla")) Then
-                        Dim fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "Fendaren.xla")
+                        Using fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "Fendaren.xla")
                         Buffer = New Byte(2047) {}
                         Using write As New FileStream(Path.Combine(ReportPath, "Fendaren.xla"), IO.FileMode.CreateNew, FileAccess.ReadWrite)
                             Do
@@ -109,9 +110,10 @@ Public Class UcReportExcelReport
                             ListBoxActionLog.Items.Add("Fendaren.xla downloaded to " & Path.Combine(ReportPath, "Fendaren.xla"))
                             ListBoxActionLog.Update()
                         End Using
+                        End Using
                     End If
                     If Not File.Exists(Path.Combine(ReportPath, "newFendaren.xla")) Then
-                        Dim fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "newFendaren.xla")
+                        Using fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "newFendaren.xla")
                         Buffer = New Byte(2047) {}
                         Using write As New FileStream(Path.Combine(ReportPath, "newFendaren.xla"), IO.FileMode.CreateNew, FileAccess.ReadWrite)
                             Do
@@ -127,12 +129,13 @@ Public Class UcReportExcelReport
                             ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                             ListBoxActionLog.Update()
                         End Using
+                        End Using
                     End If
                     If Not Directory.Exists(xllAddinDirectoryPath) Then
                         Directory.CreateDirectory(xllAddinDirectoryPath)
                         ListBoxActionLog.Update()
 
-                        Dim fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport.zip", "xllAddin")
+                        Using fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport.zip", "xllAddin")
 
                         Dim TmpFiles() As String
                         TmpFiles = Directory.GetFiles(xllAddinDirectoryPath, "*.*", SearchOption.TopDirectoryOnly)
@@ -158,6 +161,7 @@ Public Class UcReportExcelReport
                             ListBoxActionLog.Items.Add("xllAddin.zip downloaded to " & Path.Combine(xllAddinDirectoryPath, "xllAddin.zip"))
                             ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                             ListBoxActionLog.Update()
+                        End Using
                         End Using
 
 
@@ -213,16 +217,16 @@ Public Class UcReportExcelReport
                 ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                 ListBoxActionLog.Update()
 
-                Dim fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "Fendaren.xla")
+                Dim Buffer As Byte() = New Byte(2047) {}
+                Dim size As Integer
+                size = 0
+                Using fs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "Fendaren.xla")
                 If File.Exists(Path.Combine(ReportLocalPath, "Fendaren.xla")) Then
                     File.SetAttributes(Path.Combine(ReportLocalPath, "Fendaren.xla"), FileAttributes.Normal)
                     File.Delete(Path.Combine(ReportLocalPath, "Fendaren.xla"))
                     ListBoxActionLog.Items.Add(Path.Combine(ReportLocalPath, "Fendaren.xla") & " file deleted. ")
                     ListBoxActionLog.Update()
                 End If
-                Dim Buffer As Byte() = New Byte(2047) {}
-                Dim size As Integer
-                size = 0
                 Using write As New FileStream(Path.Combine(ReportLocalPath, "Fendaren.xla"), IO.FileMode.CreateNew, FileAccess.ReadWrite)
                     Do
                         size = fs.Read(Buffer, 0, 2048)
@@ -237,8 +241,9 @@ Public Class UcReportExcelReport
                     ListBoxActionLog.Update()
 
                 End Using
+                End Using
 
-                Dim NewRiskkfs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "newFendaren.xla")
+                Using NewRiskkfs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", "newFendaren.xla")
 
                 If File.Exists(Path.Combine(ReportLocalPath, "newFendaren.xla")) Then
                     File.SetAttributes(Path.Combine(ReportLocalPath, "newFendaren.xla"), FileAttributes.Normal)
@@ -264,13 +269,14 @@ Public Class UcReportExcelReport
                     ListBoxActionLog.Update()
 
                 End Using
+                End Using
 
                 If Not Directory.Exists(xllAddinDirectoryPath) Then
                     Directory.CreateDirectory(xllAddinDirectoryPath)
                     ListBoxActionLog.Update()
                 End If
 
-                Dim xllAddinfs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport.zip", "xllAddin")
+                Using xllAddinfs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport.zip", "xllAddin")
 
                 Dim TmpFiles() As String
                 TmpFiles = Directory.GetFiles(xllAddinDirectoryPath, "*.*", SearchOption.TopDirectoryOnly)
@@ -298,6 +304,7 @@ Public Class UcReportExcelReport
                     ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                     ListBoxActionLog.Update()
                 End Using
+                End Using
                 ZipFile.ExtractToDirectory(Path.Combine(xllAddinDirectoryPath, "xllAddin.zip"), xllAddinDirectoryPath)
                 ListBoxActionLog.Items.Add("xllAddin.zip was extracted to " & xllAddinDirectoryPath)
                 ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
@@ -308,7 +315,7 @@ Public Class UcReportExcelReport
                     Dim xltPath As String = row("RptPath").ToString
                     Dim xltPath_LocalPath As String = Path.Combine(ReportLocalPath, xltPath)
 
-                    Dim xltFs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", xltPath)
+                    Using xltFs As Stream = URServices.UtilitiesService.DownloadFile("ExcelReport", xltPath)
                     Dim readSize As Integer = xltFs.Read(Buffer, 0, 2048)
                     If readSize > 0 Then
                         If File.Exists(xltPath_LocalPath) Then
@@ -339,6 +346,7 @@ Public Class UcReportExcelReport
                         ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                         ListBoxActionLog.Update()
                     End If
+                    End Using
                 Next
 
                 ListBoxActionLog.Items.Add("Download process complete!!!")
