@@ -20,7 +20,7 @@ Public Class FormCALSAVOAccountCAT
 
                     ' A row already stored under the typed code stops the save before anything is
                     ' written, so new entries cannot overwrite existing ones.
-                    If AccountCatData.Rows.Count = 1 Then
+                    If AccountCatData.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     Else

@@ -41,7 +41,7 @@ Public Class FormCALSAVOAgentCommissionCategory
                     tbl = CalteNia.URServices.AgentService.GetAgentComCategorybyAgentComCat(TxtCode.Text)
                     ' A matching row means the code is taken; the form stays open so it can be
                     ' changed.
-                    If tbl.Rows.Count = 1 Then
+                    If tbl.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text + " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

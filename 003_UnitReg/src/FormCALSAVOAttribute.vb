@@ -89,8 +89,8 @@ Public Class FormCALSAVOAttribute
                 If m_Attri = "" Then
                     loTable = URServices.GeneralService.GetDataByAttriCodeByAttri(CmbAttributeCode.EditValue, TxtAttribute.Text)
 
-                    ' Only exactly one match counts as a duplicate.
-                    If loTable.Rows.Count = 1 Then
+                    ' Any match counts as a duplicate.
+                    If loTable.Rows.Count >= 1 Then
                         MessageBox.Show(CmbAttributeCode.EditValue & " - " & TxtAttribute.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

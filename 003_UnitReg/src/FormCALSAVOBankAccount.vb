@@ -84,7 +84,7 @@ Public Class FormCALSAVOBankAccount
                 ' number cannot be changed here.
                 If m_Code = "" Then
                     BankAccountDT = URServices.AccountingService.GetBankAccountsdfbyBankAcc(TxtCode.Text)
-                    If BankAccountDT.Rows.Count = 1 Then
+                    If BankAccountDT.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return
                     End If

@@ -18,9 +18,9 @@ Public Class FormCALSAVOBenchMark
                 Dim careers = New CalteNia.RS_GeneralService.dsGeneralCALSAVO.BenchMarkCalsavoDataTable
                 If m_Code = "" Then
                     careers = URServices.GeneralService.GetBenchmarkbyBenchmark(TxtCode.Text)
-                    ' A single matching row means the code is taken. Otherwise the new row is
+                    ' A matching row means the code is taken. Otherwise the new row is
                     ' added to this same table, so one update call inserts it.
-                    If careers.Rows.Count = 1 Then
+                    If careers.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

@@ -39,7 +39,7 @@ Public Class FormCALSAVOChargeCode
                 If m_Code = "" Then
                     dsChargeCodeCALSAVO = URServices.GeneralService.GetChargeCodeSdfbyChargeCode(TxtCode.Text)
                     ' A matching row means the code is taken, so the save stops here.
-                    If dsChargeCodeCALSAVO.Rows.Count() = 1 Then
+                    If dsChargeCodeCALSAVO.Rows.Count() >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

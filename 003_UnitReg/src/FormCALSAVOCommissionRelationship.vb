@@ -77,9 +77,9 @@ Public Class FormCALSAVOCommissionRelationship
                 If m_Code = "" Then
                     ' To save new Data
                     dtRelationship = URServices.AgentService.GetCommRalationshipbyMstSubRankAgentCom(CmbMasterRank.SelectedIndex, CmbSubRank.SelectedIndex, CmbAgentCom.EditValue)
-                    ' Save is refused only when the lookup returns exactly one row for this
-                    ' category and rank pair.
-                    If dtRelationship.Rows.Count = 1 Then
+                    ' Save is refused when the lookup returns any row for this category and
+                    ' rank pair.
+                    If dtRelationship.Rows.Count >= 1 Then
                         MessageBox.Show(CmbAgentCom.EditValue & "- Master Rank: " & CmbMasterRank.SelectedIndex & " - Sub Rank: " & CmbSubRank.SelectedIndex & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

@@ -77,7 +77,7 @@ Public Class FormCALSAVOCompany
                     v_dtCompanysdf = URServices.UtilitiesService.GetCompanysdfbyCompanyID(TxtCompanyID.Text)
                     ' A new ID is refused when the lookup finds a row. Otherwise a new row is
                     ' added to the table that came back and is sent to the service.
-                    If v_dtCompanysdf.Rows.Count = 1 Then
+                    If v_dtCompanysdf.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCompanyID.Text + " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     Else

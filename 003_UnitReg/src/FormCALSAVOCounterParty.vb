@@ -50,7 +50,7 @@ Public Class FormCALSAVOCounterParty
                     sCounterParties = URServices.GeneralService.GetCounterPartybyCPCode(TxtCode.Text)
 
                     ' A row found for the typed code blocks the add, and the form stays open.
-                    If sCounterParties.Rows.Count = 1 Then
+                    If sCounterParties.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

@@ -38,7 +38,7 @@ Public Class FormCALSAVOCurrency
             If m_Code = "" Then
                 currencyCalsavo = GeneralService.GetCurrencyByCode(TxtCode.Text)
                 ' A code already on file blocks the add and leaves the dialog open.
-                If (currencyCalsavo.Rows.Count = 1) Then
+                If (currencyCalsavo.Rows.Count >= 1) Then
                     MessageBox.Show(TxtCode.Text + " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If

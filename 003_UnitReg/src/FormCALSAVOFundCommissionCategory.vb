@@ -46,8 +46,8 @@ Public Class FormCALSAVOFundCommissionCategory
 
                 If m_Code = "" Then
                     dt = AccountingService.GetFundCommCatbyFundComCat(TxtCode.Text)
-                    ' A code is refused only when the lookup returns exactly one row.
-                    If dt.Rows.Count = 1 Then
+                    ' A code is refused when the lookup returns any row.
+                    If dt.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     Else

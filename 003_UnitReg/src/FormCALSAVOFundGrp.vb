@@ -38,7 +38,7 @@ Public Class FormCALSAVOFundGrp
                 Dim DataTab As RS_AccountService.dsAccount.FundGrpCalsavoDataTable
                 If m_Code = "" Then
                     DataTab = URServices.AccountingService.GetFundGrpSdfbyFundGrpCode(TxtCode.Text)
-                    If DataTab.Rows.Count = 1 Then
+                    If DataTab.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return
                     End If

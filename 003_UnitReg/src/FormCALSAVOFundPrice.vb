@@ -55,7 +55,7 @@ Public Class FormCALSAVOFundPrice
                 Dim dtValue As Date = If(m_FundCode <> "", m_Date, dtpValueDate.DateTime.Date)
                 Dim dt As RS_TransactionService.dsTransaction.UnitPricesTrnDataTable = URServices.TransactionService.GetUnitPricesTrnbyFundValuedate(sFund, dtValue)
                 If m_FundCode = "" Then
-                    If dt.Rows.Count = 1 Then
+                    If dt.Rows.Count >= 1 Then
                         MessageBox.Show("Fund: " & sFund & " - Value Date: " & dtValue.ToString("dd-MMM-yyyy") & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

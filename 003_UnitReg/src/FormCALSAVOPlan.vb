@@ -20,7 +20,7 @@ Public Class FormCALSAVOPlan
 
                 If m_Code = "" Then
                     m_dtTable = URServices.GeneralService.GetPlanSdfbyPlanCode(TxtCode.Text)
-                    If m_dtTable.Rows.Count = 1 Then
+                    If m_dtTable.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

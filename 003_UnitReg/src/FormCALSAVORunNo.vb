@@ -65,7 +65,7 @@ Public Class FormCALSAVORunNo
                     ' A new row is added to this lookup result, so the save call carries only that
                     ' row.
                     olistSave = URServices.GeneralService.GetRunningNoPrefbyPrefix(TxtCode.Text)
-                    If olistSave.Rows.Count = 1 Then
+                    If olistSave.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return
                     End If

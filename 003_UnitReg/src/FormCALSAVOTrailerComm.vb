@@ -84,7 +84,7 @@ Public Class FormCALSAVOTrailerComm
 
                 If m_FundCommCat = "" Then
                     dtTrailerComm = URServices.AgentService.GetTrailerCommByFundNAgentCommCat(CmbFundComCat.EditValue, CmbAgentComCat.EditValue, CmbRank.Text, dtEffectiveDate.EditValue)
-                    If dtTrailerComm.Rows.Count = 1 Then
+                    If dtTrailerComm.Rows.Count >= 1 Then
                         MessageBox.Show(CmbFundComCat.EditValue & " - " & CmbAgentComCat.EditValue & " - Rank: " & CmbRank.Text & " - " & CDate(dtEffectiveDate.EditValue).ToString("dd-MMM-yyyy") & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If

@@ -19,9 +19,9 @@ Public Class FormCALSAVOTrailerCommissionType
 
                 If m_Code = "" Then
                     tblTrailerComType = URServices.AccountingService.GetTrailerComTypebyType(TxtCode.Text)
-                    ' One matching row means the code is taken, and the save stops before anything
+                    ' A matching row means the code is taken, and the save stops before anything
                     ' is sent.
-                    If tblTrailerComType.Rows.Count = 1 Then
+                    If tblTrailerComType.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text + " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     Else

@@ -23,7 +23,7 @@ Public Class FormCALSAVOTransactionCode
                 If m_Code = "" Then
                     oTransSet = URServices.TransactionService.GetTrnCodeSdfbyTrnCode(TxtCode.Text)
                     ' An existing row for the typed code blocks the insert.
-                    If oTransSet.Rows.Count = 1 Then
+                    If oTransSet.Rows.Count >= 1 Then
                         MessageBox.Show(TxtCode.Text & " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     Else

@@ -164,7 +164,7 @@ Public Class FormGlobal
                 tbl_Global = CalteNia.URServices.UtilitiesService.GetGlobalCalsavo(TxtCode.Text)
                 ' A new ID that already exists is refused, so a save never adds a duplicate
                 ' record.
-                If tbl_Global.Rows.Count = 1 Then
+                If tbl_Global.Rows.Count >= 1 Then
                     MessageBox.Show(TxtCode.Text + " already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 Else

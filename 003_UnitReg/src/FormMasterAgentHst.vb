@@ -133,7 +133,7 @@ Public Class FormMasterAgentHst
         If m_AgentCode = "" Then
             dt = URServices.AgentService.GetMasterAgentHst(cmbCloseDate.EditValue, CmbAgentCode.EditValue, CmbSubAgentCode.EditValue)
 
-            If dt.Rows.Count = 1 Then
+            If dt.Rows.Count >= 1 Then
                 MessageBox.Show(String.Format("Close Date : {0}{3}Entitled Agent Code : {1}{3}Base Agent Code : {2}{3}", cmbCloseDate.EditValue, CmbAgentCode.EditValue, CmbSubAgentCode.EditValue, vbCrLf) & "already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             Else
