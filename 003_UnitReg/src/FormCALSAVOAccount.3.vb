@@ -56,22 +56,28 @@ Partial Public Class FormCALSAVOAccount
                     Case "CmbAccountCAT"
                         Dim frmChild As New FormCALSAVOAccountCAT
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbClientCode", "CmbClientAddressCode"
                         Dim frmChild As New FormCALSAVOClient(0)
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbAgentCode"
                         Dim frmChild As New FormCALSAVOAgent
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbBankAccount1", "CmbBankAccount2", "CmbIncDistBankAcc1", "CmbIncDistBankAcc2"
                         Dim frmChild As New FormCALSAVOBankAccount
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case "CmbCompanyID"
                         Dim frmChild As New FormCALSAVOCompany
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                     Case Else
                         Dim frmChild As New FormCALSAVOAttribute
                         frmChild.setCode(sender.Tag.ToString, "")
                         frmChild.ShowDialog()
+                        frmChild.Dispose()
                 End Select
                 LoadCmb(sender, "")
             End If
@@ -190,6 +196,7 @@ Partial Public Class FormCALSAVOAccount
                 dt.Rows.Add(nr)
             End If
         End If
+        f.Dispose()
     End Sub
 
     ''' <summary>The first joint holder is the account's primary and address client.</summary>

@@ -107,9 +107,11 @@ Partial Public Class FormCALSAVOAgent
                 If sender.Name = "CmbAgentCom" Then
                     Dim frm As New FormCALSAVOAgentCommissionCategory
                     frm.ShowDialog()
+                    frm.Dispose()
                 Else
                     Dim frm As New FormCALSAVOBankAccount
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
             End If
         Catch ex As Exception

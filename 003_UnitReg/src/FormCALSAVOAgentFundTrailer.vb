@@ -54,9 +54,11 @@ Public Class FormCALSAVOAgentFundTrailer
                         ' afterwards.
                         Dim frm As New FormCALSAVOAgentGroup
                         frm.ShowDialog()
+                        frm.Dispose()
                     Case "CMBFUNDCODE"
                         Dim frm As New FormCALSAVOFund
                         frm.ShowDialog()
+                        frm.Dispose()
                 End Select
             End If
         Catch ex As Exception

@@ -58,9 +58,11 @@ Public Class FormCALSAVOAgentGroupAssign
                         ' appear on the next drop-down load.
                         Dim ObjForm As New FormCALSAVOAgent
                         ObjForm.ShowDialog()
+                        ObjForm.Dispose()
                     Case "CMBAGENTGROUPCODE"
                         Dim ObjForm As New FormCALSAVOAgentGroup
                         ObjForm.ShowDialog()
+                        ObjForm.Dispose()
                 End Select
             End If
         Catch ex As Exception

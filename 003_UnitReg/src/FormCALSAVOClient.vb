@@ -48,6 +48,7 @@ Public Class FormCALSAVOClient
                 If sender.Name = "CmbJalraNexype" Then
                     Dim FType As New FormCALSAVOJalraNexype
                     FType.ShowDialog()
+                    FType.Dispose()
                     LoadCmb(sender, "")
                 End If
             End If

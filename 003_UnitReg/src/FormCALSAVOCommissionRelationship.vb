@@ -40,6 +40,7 @@ Public Class FormCALSAVOCommissionRelationship
                 If sender.Name = "CmbAgentCom" Then
                     Dim frm As New FormCALSAVOAgentCommissionCategory
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
             End If
         Catch ex As Exception

@@ -48,12 +48,15 @@ Public Class FormCALSAVOTrailerComm
                     Case "CmbFundComCat"
                         Dim frm As New FormCALSAVOFundCommissionCategory
                         frm.ShowDialog()
+                        frm.Dispose()
                     Case "CmbAgentComCat"
                         Dim frm As New FormCALSAVOAgentCommissionCategory
                         frm.ShowDialog()
+                        frm.Dispose()
                     Case "CmbTrailerComType"
                         Dim frm As New FormCALSAVOTrailerCommissionType
                         frm.ShowDialog()
+                        frm.Dispose()
                 End Select
             End If
         Catch ex As Exception

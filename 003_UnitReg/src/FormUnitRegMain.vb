@@ -299,6 +299,7 @@ Partial Public Class FormUnitRegMain
         ' ShowDialog is modal, so the main window and its MDI children don't respond until this
         ' dialog is closed.
         FormWizard.ShowDialog()
+        FormWizard.Dispose()
     End Sub
 
     Private Sub BBIFundPrice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIFundPrice.ItemClick
@@ -332,6 +333,7 @@ Partial Public Class FormUnitRegMain
             ' dialog are reported through ModExceptionHandler instead of reaching the event loop.
             Dim childform As New FormGlobalSetting
             childform.ShowDialog()
+            childform.Dispose()
         Catch ex As Exception
             ModExceptionHandler.HandledException(ex, "")
         End Try
@@ -367,6 +369,7 @@ Partial Public Class FormUnitRegMain
         ' children.
         Dim formAgentGroupAssign As New FormCALSAVOAgentGroupAssign
         formAgentGroupAssign.ShowDialog()
+        formAgentGroupAssign.Dispose()
     End Sub
 
     Private Sub BBIAgentFundTrailer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIAgentFundTrailer.ItemClick
@@ -387,6 +390,7 @@ Partial Public Class FormUnitRegMain
         Try
             Dim childform As New FormSettingSecurityPolicy
             childform.ShowDialog()
+            childform.Dispose()
         Catch ex As Exception
             ModExceptionHandler.HandledException(ex, "")
         End Try
@@ -493,6 +497,7 @@ Partial Public Class FormUnitRegMain
             Dim FormChangePwd As New FormHomeChangePassword
             FormChangePwd.Set_UserID(CalteNia.SecurityManager.CurrentUser.qUserID)
             FormChangePwd.ShowDialog()
+            FormChangePwd.Dispose()
 
         Catch ex As Exception
             ModExceptionHandler.HandledException(ex, "")

@@ -77,8 +77,13 @@ Public Class UCRRReportPreview
         Try
             Dim f As New FormReportEmailDetails(arrObj, sRptDesc, reportDocument)
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             HandledException(ex, "")
         End Try
+    End Sub
+
+    Private Sub UCRRReportPreview_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If reportDocument IsNot Nothing Then reportDocument.Dispose()
     End Sub
 End Class

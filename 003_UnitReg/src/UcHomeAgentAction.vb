@@ -44,6 +44,7 @@ Public Class UcHomeAgentAction
             Dim frm As New FormAgentAction
             frm.LoadAgentRank(CStr(CmbAgentCode.EditValue))
             frm.ShowDialog()
+            frm.Dispose()
             LoadGrid()
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

@@ -63,6 +63,7 @@ Public Class UcHomeCALSAVOBankAccount
             ' ShowDialog blocks until the editor closes, and the grid reloads whether or not the
             ' editor saved anything.
             frm.ShowDialog()
+            frm.Dispose()
             Call LoadGrid()
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -76,6 +77,7 @@ Public Class UcHomeCALSAVOBankAccount
                 ' The editor gets only the key, not the row.
                 frm.setCode(code)
                 frm.ShowDialog()
+                frm.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception
@@ -89,6 +91,7 @@ Public Class UcHomeCALSAVOBankAccount
                 Dim code As String = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qBankAccount")
                 frm.setCode(code)
                 frm.ShowDialog()
+                frm.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception

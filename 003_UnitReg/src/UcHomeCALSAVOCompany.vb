@@ -96,6 +96,7 @@ Public Class UcHomeCALSAVOCompany
             ' ShowDialog blocks until the form closes, so the reload below sees whatever the form
             ' saved. The grid reloads even when nothing was saved.
             oForm.ShowDialog()
+            oForm.Dispose()
 
             'Refresh the grid
             LoadGrid()
@@ -118,6 +119,7 @@ Public Class UcHomeCALSAVOCompany
                 Dim getID As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qCompanyID")
                 oForm.setCode(getID)
                 oForm.ShowDialog()
+                oForm.Dispose()
 
                 'Refresh the grid
                 LoadGrid()
@@ -142,6 +144,7 @@ Public Class UcHomeCALSAVOCompany
                 Dim getID As String = GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("qCompanyID")
                 oForm.setCode(getID)
                 oForm.ShowDialog()
+                oForm.Dispose()
 
                 'Refresh the grid
                 LoadGrid()

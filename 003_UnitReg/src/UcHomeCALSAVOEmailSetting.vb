@@ -74,6 +74,7 @@ Public Class UcHomeCALSAVOEmailSetting
         Try
             Dim FSetting As New FormEmailSetting
             Call FSetting.ShowDialog()
+            Call FSetting.Dispose()
             ' The reload runs however the dialog was closed, because its result is not checked.
             Call LoadGrid()
         Catch ex As Exception
@@ -92,6 +93,7 @@ Public Class UcHomeCALSAVOEmailSetting
                 ' ShowDialog is modal, so the grid reloads only after the edit form closes.
                 Call FSetting.SetEmailSettngCode(EmailSettngCode)
                 Call FSetting.ShowDialog()
+                Call FSetting.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception
@@ -112,6 +114,7 @@ Public Class UcHomeCALSAVOEmailSetting
                 EmailSettngCode = GridView1.GetDataRow(GridView1.FocusedRowHandle)("qEmailSettingID")
                 Call FSetting.SetEmailSettngCode(EmailSettngCode)
                 Call FSetting.ShowDialog()
+                Call FSetting.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception

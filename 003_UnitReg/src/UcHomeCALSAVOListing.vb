@@ -84,6 +84,7 @@ Public Class UcHomeCALSAVOListing
         Dim frm As Form = Dialog(v_Row)
         ' ShowDialog blocks until the dialog closes; the grid reloads whatever it returns.
         frm.ShowDialog()
+        frm.Dispose()
         Call LoadGrid()
     End Sub
 

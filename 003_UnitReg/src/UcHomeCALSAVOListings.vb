@@ -111,6 +111,7 @@ Public Class UcHomeCALSAVOFundGrp
                 Dim frm As New FormFundGrpAssign
                 frm.setCode(CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)(m_Key)))
                 frm.ShowDialog()
+                frm.Dispose()
             End If
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

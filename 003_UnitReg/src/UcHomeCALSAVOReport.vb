@@ -39,6 +39,7 @@ Public Class UcHomeCALSAVOReport
         Try
             Dim oForm As New FormWizard
             oForm.ShowDialog()
+            oForm.Dispose()
             LoadGrid()
         Catch ex As Exception
             HandledException(ex, "")
@@ -53,6 +54,7 @@ Public Class UcHomeCALSAVOReport
                 Dim oForm As New FormWizard
                 AddHandler oForm.Shown, Sub() oForm.AutoOpen(sRepID)
                 oForm.ShowDialog()
+                oForm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception

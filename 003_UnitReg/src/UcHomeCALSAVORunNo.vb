@@ -78,6 +78,7 @@ Public Class UcHomeCALSAVORunNo
             Dim NewForm As New FormCALSAVORunNo
 
             NewForm.ShowDialog()
+            NewForm.Dispose()
             ' The grid is reloaded whether or not the dialog saved anything.
             LoadGrid()
 
@@ -96,6 +97,7 @@ Public Class UcHomeCALSAVORunNo
                 ' form that BtnNew shows.
                 EditForm.setCode(Code)
                 EditForm.ShowDialog()
+                EditForm.Dispose()
                 LoadGrid()
             End If
 
@@ -115,6 +117,7 @@ Public Class UcHomeCALSAVORunNo
                 Dim Code As String = CStr(GridView1.GetDataRow(GridView1.FocusedRowHandle)("qPrefix"))
                 EditForm.setCode(Code)
                 EditForm.ShowDialog()
+                EditForm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception

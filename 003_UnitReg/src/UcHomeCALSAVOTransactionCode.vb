@@ -78,6 +78,7 @@ Public Class UcHomeCALSAVOTransactionCode
         Try
             Dim pForm As New FormCALSAVOTransactionCode()
             pForm.ShowDialog()
+            pForm.Dispose()
             ' The grid reloads whatever the dialog result, so a cancelled dialog still refreshes
             ' the list.
             LoadGrid()
@@ -97,6 +98,7 @@ Public Class UcHomeCALSAVOTransactionCode
                 pForm.setCode(pCode)
 
                 pForm.ShowDialog()
+                pForm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -115,6 +117,7 @@ Public Class UcHomeCALSAVOTransactionCode
                 pForm.setCode(pCode)
 
                 pForm.ShowDialog()
+                pForm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception

@@ -192,6 +192,7 @@ Partial Public Class UcHomeExternalUploadTrn
         Dim newFrm As New FormCALSAVOAccount
         newFrm.setCode(CStr(code))
         newFrm.ShowDialog()
+        newFrm.Dispose()
         LoadAccGrid()
     End Sub
 

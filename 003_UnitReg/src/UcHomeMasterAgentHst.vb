@@ -159,6 +159,7 @@ Public Class UcHomeMasterAgentHst
         Try
             Dim mfrmMasterAgentPair As New FormMasterAgentHst
             mfrmMasterAgentPair.ShowDialog()
+            mfrmMasterAgentPair.Dispose()
             ' The grid reloads whether the dialog was saved or cancelled.
             LoadGrid()
         Catch ex As Exception
@@ -177,6 +178,7 @@ Public Class UcHomeMasterAgentHst
                 Dim sSubAgent As String = GridView1.GetFocusedRowCellValue("qSubAgentCode")
                 mfrmMasterAgentPair.setCode(dtCurr, sAgentCode, sSubAgent)
                 mfrmMasterAgentPair.ShowDialog()
+                mfrmMasterAgentPair.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -195,6 +197,7 @@ Public Class UcHomeMasterAgentHst
                 Dim sSubAgent As String = GridView1.GetFocusedRowCellValue("qSubAgentCode")
                 mfrmMasterAgentPair.setCode(dtCurr, sAgentCode, sSubAgent)
                 mfrmMasterAgentPair.ShowDialog()
+                mfrmMasterAgentPair.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception

@@ -111,7 +111,9 @@ Public Class UcReportCrystalReport
             If MessageBox.Show("Confirm to close this Tab?", "Close Tab", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' The close button is shown only on the active tab's header, so the selected page
                 ' is the one whose button was clicked.
-                XtcReport.TabPages.Remove(CType(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage)
+                Dim ClosedPage As DevExpress.XtraTab.XtraTabPage = CType(sender, DevExpress.XtraTab.XtraTabControl).SelectedTabPage
+                XtcReport.TabPages.Remove(ClosedPage)
+                ClosedPage.Dispose()
             End If
         Catch ex As Exception
             HandledException(ex, "")
