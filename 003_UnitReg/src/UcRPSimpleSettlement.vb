@@ -328,6 +328,7 @@ Public Class UcRPSimpleSettlement
                 LoadSettlementView()
             End If
         Catch ex As Exception
+            ChangeControls(True)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
