@@ -263,6 +263,23 @@ Public Class CompanyTests
                End Sub)
     End Sub
 
+    ''' <summary>A code of the "f" type ("f[0-9]{3}"): three digits typed stand and are saved.</summary>
+    <Fact>
+    Public Sub AttributeOfAFormatCodeTakesWhatItsMaskAllows()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim s = TheProgram.Open(Of UcHomeCALSAVOAttribute)(TheProgram.Main().BBIAttribute)
+                   InDialog(Of FormCALSAVOAttribute)(s.BtnNew, Sub(d)
+                                                                   d.LoadCmb(d.CmbAttributeCode)
+                                                                   Ui.TypeKeys(d.CmbAttributeCode, "K12Fmt" & vbCr)
+                                                                   Ui.TypeKeys(d.TxtAttribute, "123")
+                                                                   Ui.TypeKeys(d.TxtDesc, "Three digits")
+                                                                   d.BtnSave.PerformClick()
+                                                               End Sub)
+                   Assert.Equal(1, CalteNia.URServices.GeneralService.GetDataByAttriCodeByAttri("K12Fmt", "123").Rows.Count)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub HolidaysAreMarkedOnTheCalendarByCountryStateAndYear()
         Dim s As UcHomeCALSAVOHoliday = Nothing
@@ -347,10 +364,12 @@ Public Class CompanyTests
                                                              d.CmbEODLock.EditValue = "False"
                                                              d.CmbProcessType.Text = "0"
                                                              d.cmbGlobalCurrency.EditValue = "MYR"
-                                                             d.btnCompanyLogo.Text = Logo()
+                                                             ' K12GA is saved without a logo.
+                                                             If id <> "K12GA" Then d.btnCompanyLogo.Text = Logo()
                                                              d.BtnSave.PerformClick()
                                                          End Sub)
                    Next
+                   Assert.Equal("Data Successfully Saved.", Ui.Messages.First())
                    Assert.Contains("K12GA already exist in the system!", Ui.Messages.Last())
                    Dim home As UcHomeMain = Ui.Find(Of UcHomeMain)(TheProgram.Main().MdiChildren.First(Function(f) TypeOf f Is FormHome))
                    Assert.Equal("Global K12GB", home.lblCompanyName.Text)

@@ -20,6 +20,10 @@ Public Class CoreTests
             Assert.Equal(#1/31/2025#, UnitReg.ClassCommonFunction.GetLastOrNextMonthCloseDate(#12/15/2024#, 1))
             Assert.Equal(#12/31/2023#, UnitReg.ClassCommonFunction.GetLastOrNextMonthCloseDate(#1/15/2024#, -1))
             Assert.Equal(#2/29/2024#, UnitReg.ClassCommonFunction.GetLastOrNextMonthCloseDate(#3/10/2024#, -1))
+            ' A machine that writes the month first (US settings) gets the same dates.
+            Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+            UnitReg.MdlGlobalVariable.g_MonthClosingDay = 5
+            Assert.Equal(#1/5/2025#, UnitReg.ClassCommonFunction.GetLastOrNextMonthCloseDate(#12/15/2024#, 1))
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try

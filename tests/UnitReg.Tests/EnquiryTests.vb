@@ -40,13 +40,21 @@ Public Class EnquiryTests
                    screen.meSQL.Text = "SELECT qPlanCode + ' / ' + ISNULL(Description, '') AS Label FROM PlanCalsavo WHERE qPlanCode LIKE 'E1P%' ORDER BY qPlanCode DESC"
                    screen.btnSQLEnquiry.PerformClick()
                    Assert.Equal({"E1PB / Plan E1PB", "E1PA / Plan E1PA"}, Ui.Rows(screen.GcEnquiry).Select(Function(r) CStr(r("Label"))))
-                   ' Support Data for a fund and account: the workbook saved where the dialog is told holds their stored trailer history.
+                   ' Support Data for a fund and account from 2 January, on a machine that writes the day first: the workbook
+                   ' saved where the dialog is told holds their stored trailer history.
                    Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "E1Support" & Now.Ticks & ".xls")
                    screen.TcEnquiry.SelectedTabPage = screen.tcpSupport
                    screen.cmbFundCode.SetMyValue("E1F")
                    screen.cmbAccountCode.SetMyValue("E1A")
+                   screen.deStartDate.DateTime = #1/2/2026#
                    Ui.WhenModal(Sub(f) OrderTests.TypeFileName(f, file))
-                   screen.btnSupportData.PerformClick()
+                   Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                   Try
+                       screen.btnSupportData.PerformClick()
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
                    Dim ws As Object = CreateObject("Excel.Application").Workbooks.Open(file).Worksheets("Agent Trailer")
                    Assert.Equal({"E1G", "E1F", "E1A"}, {ws.Cells(2, 1).Value, ws.Cells(2, 3).Value, ws.Cells(2, 4).Value})
                    Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("test step failed") OrElse m.StartsWith("unexpected"))

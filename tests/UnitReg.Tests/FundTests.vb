@@ -295,4 +295,16 @@ Public Class FundTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FundEditAndDuplicateOnAnEmptyListDoNothing()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim uc As UnitReg.UcHomeCALSAVOFund = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFund)(TheProgram.Main().BBIFund)
+                   Search(uc, "F9NONE")
+                   uc.BtnEdit.PerformClick()
+                   uc.BtnDuplicate.PerformClick()
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
 End Class

@@ -101,6 +101,8 @@ Public Class OrderTests
                    Assert.Equal(500D, CDec(Ui.Rows(scr.gcOrderList)(0)("OrderUnits")))
                    scr.btnSave.PerformClick()
                    Assert.Contains("Orders saved.", Ui.Messages)
+                   ' The footer counts the orders listed.
+                   Assert.Contains("Total: " & scr.gvOrderList.RowCount, Ui.Find(Of Label)(scr.gcOrderList).Text)
                    ' Read back: the listing of the business date shows them, waiting for approval.
                    Dim mine As DataRow() = Ui.Rows(scr.gcOrderList).Where(Function(r) CStr(r("SettleReconKey")) = "O13CHQ1").ToArray()
                    Assert.Equal(2, mine.Length)

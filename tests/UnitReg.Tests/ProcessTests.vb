@@ -354,6 +354,30 @@ Public Class ProcessTests
     End Sub
 
     <Fact>
+    Public Sub IncomeDistributionNewEventTakesNoTaxationOfTheEventBefore()
+        Ui.Run(Sub()
+                   TheProgram.Main()
+                   StaticData()
+                   Dim scr As UnitReg.UcHomeIncomeDistributionEvent = TheProgram.Open(Of UnitReg.UcHomeIncomeDistributionEvent)(TheProgram.Main().BBIIDEvent)
+                   Ui.Reset()
+                   scr.xtcEvent.SelectedTabPage = scr.xtpDeclareEvent
+                   ' The first event bears local taxation of 5.00, the next none.
+                   For Each tax As Decimal In {5D, 0D}
+                       scr.chkNewEvent.Checked = True
+                       scr.cmbDistType.EditValue = "I"
+                       scr.LoadCmb(scr.cmbFundCode, "P14F8")
+                       scr.cmbFundCode.EditValue = "P14F8"
+                       scr.calcGDistPerUnnit.Value = 0.1D
+                       scr.calcDistPerUnit.Value = 0.1D
+                       If tax <> 0 Then scr.calcLocTaxation.Value = tax
+                       scr.btnSave.PerformClick()
+                   Next
+                   Dim ids As String() = Ui.Messages.Where(Function(m) m.StartsWith("New Income Distribution Event ID created: ")).Select(Function(m) m.Split(" "c).Last()).ToArray()
+                   Assert.Equal({5D, 0D}, ids.Select(Function(id) URServices.TransactionService.GetIncomeDistEventbyID(id)(0).LocalTaxation))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PerfFeeEqualisationIsGeneratedCancelledProcessedAndReversed()
         Ui.Run(Sub()
                    TheProgram.Main()

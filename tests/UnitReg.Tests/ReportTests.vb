@@ -132,6 +132,19 @@ Public Class ReportTests
                    Assert.Contains("Confirm Delete R15XL1?", Ui.Messages)
                    Assert.DoesNotContain("R15XL1", Values(screen.GridView1, "qRepID"))
                    Assert.Contains("R15CR1", Values(screen.GridView1, "qRepID"))
+                   ' A Crystal report without parameters is picked without an error: no parameter rows, Save ready.
+                   IO.File.WriteAllText(IO.Path.Combine(ShareFolder, "R15Plain.rpt"), "R15 plain report" & vbLf)
+                   Ui.Reset()
+                   Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                    Dim d = CType(f, FormWizard)
+                                                    Ui.WhenModal(Sub(fd) PickFile(fd, IO.Path.Combine(ShareFolder, "R15Plain.rpt")))
+                                                    d.TxtRptPath.PerformButtonClick(d.TxtRptPath.Properties.Buttons(0))
+                                                    Assert.Equal(0, CType(d.GridMain.DataSource, DataTable).Rows.Count)
+                                                    Assert.True(d.BtnSave.Enabled)
+                                                    d.Close()
+                                                End Sub))
+                   screen.BtnNew.PerformClick()
+                   Assert.Empty(Ui.Messages)
                End Sub)
     End Sub
 

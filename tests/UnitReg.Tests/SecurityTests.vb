@@ -234,6 +234,31 @@ Public Class SecurityTests
                End Sub)
     End Sub
 
+    ''' <summary>On a machine of another culture (Thai, Buddhist years) a date setting saved unchanged loads as the same date.</summary>
+    <Fact>
+    Public Sub SecurityPolicyDateStaysTheSameUnderAnotherCulture()
+        Ui.Run(Sub()
+                   Ui.Reset()
+                   Dim main = TheProgram.Main()
+                   Dim shown As New List(Of Date)
+                   Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+                   Try
+                       For Each save As Boolean In {True, False}
+                           Ui.WhenModal(Sub(f)
+                                            Dim d = CType(f, FormSettingSecurityPolicy)
+                                            shown.Add(CType(d.TabMain.Controls("TabCategory2").Controls("CtrlU16PolicyStart"), DevExpress.XtraEditors.DateEdit).DateTime)
+                                            If save Then d.btnSave.PerformClick() Else d.Close()
+                                        End Sub)
+                           main.BBISecurityPolicy.PerformClick()
+                       Next
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+                   Assert.Equal({#1/2/2026#, #1/2/2026#}, shown.ToArray())
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub UserSessionManagementRemovesASession()
         Ui.Run(Sub()

@@ -30,6 +30,13 @@ Public Class ShellTests
                    Ui.ClickCloseButton(home.XtcHome, home.XtcHome.SelectedIndex)
                    Assert.Contains("Confirm to close this Tab?", Ui.Messages)
                    Assert.Equal(0, tabs())
+                   ' The close button of a tab that is not the selected one closes that tab.
+                   main.BBISwitchGroup.PerformClick()
+                   main.BBICurrency.PerformClick()
+                   Ui.Answer(DialogResult.Yes)
+                   Ui.ClickCloseButton(home.XtcHome, home.XtcHome.TabPages.Cast(Of TabPage)().ToList().FindIndex(Function(p) p.Text = "Switch Group"))
+                   Assert.Equal(0, tabs())
+                   Assert.Equal("Currency CALSAVO", home.XtcHome.SelectedTabPage.Text)
                End Sub)
     End Sub
 

@@ -79,3 +79,7 @@ INSERT INTO CommChartCalsavo (qFundComCategory, qAgentComCategory, AccountCAT, R
 -- Settlement (OrderTests): the client and bank account that the settlement test gives account O13A3.
 INSERT INTO ClientCalsavo (qClientCode, Salutation, Surname, Firstname, ICNumber, qCompanyID, LastKeyInBy, LastKeyInDate) VALUES ('O33C', 'Ms', 'Tan', 'Mei Ling', 'IC-O33C', 'C001', 'admin', '2026-01-02 00:00:00');
 INSERT INTO BankAccountCalsavo (qBankAccount, BankAccName, bank, LastKeyInDate, LastKeyInBy) VALUES ('O33B', 'Tan Mei Ling', 'O33 Seed Bank', '2026-01-02 00:00:00', 'admin');
+-- Attribute code of the "f" (format) type: the rest of its type is the mask (CompanyTests, K12);
+-- a date setting of the security policy (SecurityTests, U16).
+INSERT INTO AttributeCodeCalsavo (AttributeCode, AttributeCodeType) VALUES ('K12Fmt', 'f[0-9]{3}');
+INSERT INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value, S_CaptionLine, S_PutLineAfter) VALUES ('U16PolicyStart', 'Policy start date', 2, 4, '2026-01-02', '', 0);
