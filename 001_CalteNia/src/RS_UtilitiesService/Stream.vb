@@ -6,7 +6,7 @@ Namespace RS_UtilitiesService
     
     ''' <summary>
     ''' The service's System.IO.Stream as its schema shows it (RemoteFileInfo.FileByteStream);
-    ''' MarshalByRefObject in Reference.2.vb names it as its derived type.
+    ''' MarshalByRefObject in Reference.Email.vb names it as its derived type.
     ''' </summary>
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/System.IO")>  _
