@@ -1,5 +1,5 @@
 ' Part of the stand-in for the application server (URServer): AccountingService operations of the
-' account and client screens (issue 11) whose names the generic rule does not read.
+' account and client screens whose names the generic rule does not read.
 Partial Public Module AccountOps
 
     ''' <summary>The attachments stored for an account.</summary>

@@ -1,5 +1,5 @@
 ' Part of the stand-in for the application server (URServer): the operations of the report and
-' e-mail screens (issue 15). Report files sent by FormWizard (UploadFile) are kept in the data
+' e-mail screens. Report files sent by FormWizard (UploadFile) are kept in the data
 ' folder under files/<FileOption>, where UcReportExcelReport downloads them (DownloadFile). Mail is
 ' not sent out: SendMailListWithGenerateCrystalReport records each mail it would send to the SMTP
 ' server of the client's e-mail setting in _EmailNotification (Status Pending); Email_RefreshEmailStatus

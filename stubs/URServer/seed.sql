@@ -116,7 +116,7 @@ UPDATE GlobalCalsavo SET Address = '', PostCode = '', City = '', State = '', Cou
 UPDATE _SettingCategory SET SC_Type = 'GLOBAL' WHERE SC_ID = 3 AND SC_Type = 'OTHER';
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('ExcelCopyFromShareFolder', 'Copy Excel reports from the shared folder', 1, 3, 'False');
 INSERT OR IGNORE INTO _Setting (S_Name, S_Title, S_SC_ID, S_ST_ID, S_Value) VALUES ('WebUrlCrystalReportWebViewer', 'Crystal report web viewer address', 1, 1, '');
--- Security (#58 Security Policy): the settings screens read each setting's caption line and line flag.
+-- Security (Security Policy): the settings screens read each setting's caption line and line flag.
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
 
 -- Income distribution (Ops Process): the withholding tax settings UcHomeIncomeDistributionEvent reads
@@ -144,7 +144,7 @@ INSERT INTO aaAAARunningNoPrefCalsavo (qPrefix, PrcModDesc, PrefixSep, FinYear, 
 VALUES ('PFE', 'Performance Fee Equalisation', '', 2026, 1, 0, 4, 0, 0, 0, '2026-01-02 00:00:00', 'admin');
 CREATE TABLE IF NOT EXISTS CrCnUploadOP (qFundCode TEXT, ValueDate DATETIME, CRUnits NUMERIC, CRAmount NUMERIC, CNUnits NUMERIC,
     CNAmount NUMERIC, UploadDate DATETIME, PRIMARY KEY (qFundCode, ValueDate));
--- Global Setting (#48, Ops Company): settings inserted after the caption-line update above get theirs too
+-- Global Setting (Ops Company): settings inserted after the caption-line update above get theirs too
 -- (FormGlobalSetting reads S_CaptionLine and S_PutLineAfter of every OTHER setting it shows).
 UPDATE _Setting SET S_CaptionLine = '', S_PutLineAfter = 0 WHERE S_CaptionLine IS NULL;
 

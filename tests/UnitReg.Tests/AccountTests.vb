@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports UnitReg
 Imports Xunit
 
-' Jobs of the accounts and clients group (issue 11), run through the program's own screens.
+' Jobs of the accounts and clients group, run through the program's own screens.
 Public Class AccountTests
 
 
@@ -46,7 +46,7 @@ Public Class AccountTests
         Stored(prices, {"qFundCode", "ValueDate", "UnitPrice"}, {"C11F", #12/31/2025#, 1.2D}, {"C11G", #12/31/2025#, 2D})
     End Sub
 
-    ' #20 Account Listing
+    ' Account Listing
     <Fact>
     Public Sub HoldingsAreListedForStoredAccounts()
         Ui.Run(Sub()
@@ -65,7 +65,7 @@ Public Class AccountTests
                End Sub)
     End Sub
 
-    ' #69 Account Upload
+    ' Account Upload
     <Fact>
     Public Sub UploadedAccountOpeningsBecomeAccounts()
         Ui.Run(Sub()
@@ -92,7 +92,7 @@ Public Class AccountTests
                End Sub)
     End Sub
 
-    ' #50 Client View
+    ' Client View
     <Fact>
     Public Sub ClientViewShowsOneAccountsHoldingsAndTransactions()
         Ui.Run(Sub()
@@ -114,7 +114,7 @@ Public Class AccountTests
                End Sub)
     End Sub
 
-    ' #44 Account CAT
+    ' Account CAT
     <Fact>
     Public Sub AccountCategoriesAreSavedAndListed()
         Ui.Run(Sub()
@@ -141,7 +141,7 @@ Public Class AccountTests
                End Sub)
     End Sub
 
-    ' #26 Client Type
+    ' Client Type
     <Fact>
     Public Sub ClientTypesAreSavedAndListed()
         Ui.Run(Sub()
@@ -198,7 +198,7 @@ Public Class AccountTests
                  End Sub)
     End Sub
 
-    ' #25 Client
+    ' Client
     <Fact>
     Public Sub ClientsAreSavedAndListed()
         Ui.Run(Sub()
@@ -227,7 +227,7 @@ Public Class AccountTests
         button.PerformClick()
     End Sub
 
-    ' #19 Account
+    ' Account
     <Fact>
     Public Sub AccountsAreOpenedWithHoldersCopiedAndDeleted()
         Ui.Run(Sub()

@@ -1,4 +1,4 @@
-' Jobs of issue 10 (agents and commissions), each through its own screen from the ribbon.
+' Jobs of the agents and commissions, each through its own screen from the ribbon.
 Imports System.Windows.Forms
 Imports Xunit
 

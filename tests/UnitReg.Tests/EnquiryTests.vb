@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
-' #74 Enquiry: of three plans stored through the program, the two a filter names are found by picking
+' Enquiry: of three plans stored through the program, the two a filter names are found by picking
 ' their table with the filter and by the free SQL box (answered from the stored tables); a wrong script is refused.
 Public Class EnquiryTests
     <Fact>

@@ -1,4 +1,4 @@
-' Jobs of issue 9 (fund and money static data), each through its own screen from the ribbon.
+' Jobs of the fund and money static data, each through its own screen from the ribbon.
 Imports System.Windows.Forms
 Imports Xunit
 

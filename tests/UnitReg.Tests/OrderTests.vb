@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports CalteNia
 Imports Xunit
 
-' The orders and transactions (issue 13) through their screens: order screen, multi approval,
+' The orders and transactions through their screens: order screen, multi approval,
 ' fund switch, external upload, settlement.
 ' Funds, accounts and agents are made through the program's services (keys O13...).
 Public Class OrderTests

@@ -3,7 +3,7 @@ Imports CalteNia
 Imports CalteNia.RS_TransactionService
 Imports Xunit
 
-' The processes (issue 14) through their screens: booking, switching, transferring, batch, month end.
+' The processes through their screens: booking, switching, transferring, batch, month end.
 ' Funds, accounts, prices, holdings, orders and pads are made through the program's services.
 Public Class ProcessTests
 

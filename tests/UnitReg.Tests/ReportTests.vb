@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports UnitReg
 Imports Xunit
 
-''' <summary>Reports and e-mail (issue 15): e-mail settings, report definitions, Crystal and Excel reports, e-mail log.</summary>
+''' <summary>Reports and e-mail: e-mail settings, report definitions, Crystal and Excel reports, e-mail log.</summary>
 Public Class ReportTests
 
     ''' <summary>The shared report folder (GlobalCalsavo's report path as the program loads it) and the user's own folder.</summary>
@@ -75,7 +75,7 @@ Public Class ReportTests
         Next
     End Sub
 
-    ' #14 Report CALSAVO and #42 Report Wizard
+    ' Report CALSAVO and Report Wizard
     <Fact>
     Public Sub ReportDefinitionsAreMadeInTheWizardAndListed()
         Ui.Run(Sub()
@@ -181,7 +181,7 @@ Public Class ReportTests
         CalteNia.URServices.SettingService.UpdateSetting(settings)
     End Sub
 
-    ' #36 Crystal Report
+    ' Crystal Report
     <Fact>
     Public Sub CrystalReportAsksItsParametersAndShowsThePreview()
         Ui.Run(Sub()
@@ -215,7 +215,7 @@ Public Class ReportTests
                End Sub)
     End Sub
 
-    ' #37 Excel Report
+    ' Excel Report
     <Fact>
     Public Sub ExcelReportIsDownloadedFromTheServerAndOpened()
         Ui.Run(Sub()
@@ -273,7 +273,7 @@ Public Class ReportTests
         CalteNia.URServices.AccountingService.UpdateAccountCalsavo(accounts)
     End Sub
 
-    ' #79 Email Activity Log (the mails are sent from the Crystal report preview through FormReportEmailDetails)
+    ' Email Activity Log (the mails are sent from the Crystal report preview through FormReportEmailDetails)
     <Fact>
     Public Sub EmailLogListsTheSentMailsAndRefreshesTheirStatus()
         Ui.Run(Sub()
@@ -352,7 +352,7 @@ Public Class ReportTests
         Return Values(screen.GridView1, "qEmailSettingID")(Values(screen.GridView1, "EmailSubject").IndexOf("R15 Statement {ReportName}"))
     End Function
 
-    ' #71 Email Setting
+    ' Email Setting
     <Fact>
     Public Sub EmailSettingsAreSavedAndListed()
         Ui.Run(Sub()

@@ -3,7 +3,7 @@ Imports CalteNia
 Imports CalteNia.RS_TransactionService
 Imports Xunit
 
-' The transactions (issue 13, part B) through their screens: edit and reversal, units transfer,
+' The transactions through their screens: edit and reversal, units transfer,
 ' transaction batching. Stored transactions and orders are made through the program's services
 ' on a date of their own (keys T13...).
 Public Class TransactionTests
