@@ -782,9 +782,9 @@ Partial Class UcHomeOrderScreen
         Me.dtpActualSettle.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.dtpActualSettle.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.dtpActualSettle.Size = New System.Drawing.Size(129, 22)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeChargesLayout()
+        Me.InitializeOrderListLayout()
+        Me.InitializeColumnsDockLayout()
     End Sub
 
 End Class
