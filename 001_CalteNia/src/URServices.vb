@@ -23,7 +23,7 @@ Public Class URServices
     Public Shared SettingService As RS_SettingService.SettingServiceClient
     Public Shared ReportingService As RS_ReportingService.ReportingServiceClient
 
-    Private Shared C As ClientCredentials = New ClientCredentials
+    Private Shared credentials As ClientCredentials = New ClientCredentials
 
     Public Shared BaseQueryString As String = ""
 
@@ -49,7 +49,7 @@ Public Class URServices
             End If
 
 
-            Dim wsHttpbinding As New CustomBinding()
+            Dim serviceBinding As New CustomBinding()
 
             ' Mono's WCF can build neither TransactionFlowBindingElement with the default protocol
             ' ("Mono does not support DTC") nor secure-conversation channels ("channel type
@@ -57,7 +57,7 @@ Public Class URServices
             ' not running on Mono.
             Dim onMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
             Dim transactionFlowBindingElement As New TransactionFlowBindingElement()
-            If Not onMono Then wsHttpbinding.Elements.Add(transactionFlowBindingElement)
+            If Not onMono Then serviceBinding.Elements.Add(transactionFlowBindingElement)
 
             Dim WSS11SasSLbinding As SymmetricSecurityBindingElement = SecurityBindingElement.CreateUserNameForSslBindingElement()
 
@@ -75,18 +75,18 @@ Public Class URServices
 
             ' CustomBinding needs this order: transaction flow, security, encoding, then transport
             ' last.
-            If Not onMono Then wsHttpbinding.Elements.Add(customSecure)
+            If Not onMono Then serviceBinding.Elements.Add(customSecure)
 
             'Set service calls timeout
-            wsHttpbinding.CloseTimeout = TimeSpan.FromMinutes(ServiceTimeout)
-            wsHttpbinding.SendTimeout = TimeSpan.FromMinutes(ServiceTimeout)
-            wsHttpbinding.OpenTimeout = TimeSpan.FromMinutes(ServiceTimeout)
-            wsHttpbinding.ReceiveTimeout = TimeSpan.FromMinutes(ServiceTimeout)
+            serviceBinding.CloseTimeout = TimeSpan.FromMinutes(ServiceTimeout)
+            serviceBinding.SendTimeout = TimeSpan.FromMinutes(ServiceTimeout)
+            serviceBinding.OpenTimeout = TimeSpan.FromMinutes(ServiceTimeout)
+            serviceBinding.ReceiveTimeout = TimeSpan.FromMinutes(ServiceTimeout)
 
             'Compression
             Dim gz As New GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement())
             ' Gzip wraps binary encoding, so the server must use the same encoder stack.
-            wsHttpbinding.Elements.Add(gz)  'Compression
+            serviceBinding.Elements.Add(gz)  'Compression
 
             Dim basicHttpbinding As HttpBindingBase
             Dim httpTransportBindingElement As New HttpTransportBindingElement()
@@ -104,7 +104,7 @@ Public Class URServices
             ' 67108864 = 64 × 1024 × 1024, a 64 MiB limit on each received message.
             httpTransportBindingElement.MaxReceivedMessageSize = 67108864
 
-            wsHttpbinding.Elements.Add(httpTransportBindingElement)
+            serviceBinding.Elements.Add(httpTransportBindingElement)
 
             basicHttpbinding.MaxReceivedMessageSize = 67108864
 
@@ -114,35 +114,35 @@ Public Class URServices
             basicHttpbinding.OpenTimeout = TimeSpan.FromMinutes(ServiceTimeout)
             basicHttpbinding.ReceiveTimeout = TimeSpan.FromMinutes(ServiceTimeout)
 
-            C.ServiceCertificate.Authentication.CertificateValidationMode = System.ServiceModel.Security.X509CertificateValidationMode.Custom
-            C.ServiceCertificate.Authentication.CustomCertificateValidator = New MyX509Validator()
+            credentials.ServiceCertificate.Authentication.CertificateValidationMode = System.ServiceModel.Security.X509CertificateValidationMode.Custom
+            credentials.ServiceCertificate.Authentication.CustomCertificateValidator = New MyX509Validator()
 
             ' The service certificate must match this fixed DNS identity for the connection to
             ' open.
-            AccountingService = New RS_AccountService.AccountServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/AccountService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            AccountingService = New RS_AccountService.AccountServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/AccountService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(AccountingService.Endpoint)
 
 
-            AgentService = New RS_AgentService.AgentServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/AgentService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            AgentService = New RS_AgentService.AgentServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/AgentService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(AgentService.Endpoint)
 
 
-            UtilitiesService = New RS_UtilitiesService.UtilitiesServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/UtilitiesService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            UtilitiesService = New RS_UtilitiesService.UtilitiesServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/UtilitiesService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(UtilitiesService.Endpoint)
 
 
-            TransactionService = New RS_TransactionService.TransactionServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/TransactionService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            TransactionService = New RS_TransactionService.TransactionServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/TransactionService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(TransactionService.Endpoint)
 
 
-            GeneralService = New RS_GeneralService.GeneralServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/GeneralService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            GeneralService = New RS_GeneralService.GeneralServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/GeneralService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(GeneralService.Endpoint)
 
 
-            ProcessService = New RS_ProcessingService.ProcessingServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/ProcessingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            ProcessService = New RS_ProcessingService.ProcessingServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/ProcessingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(ProcessService.Endpoint)
 
-            ReportingService = New RS_ReportingService.ReportingServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/ReportingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            ReportingService = New RS_ReportingService.ReportingServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/ReportingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(ReportingService.Endpoint)
 
             ' SecurityService alone uses the basic binding, without message security, gzip or the
@@ -150,7 +150,7 @@ Public Class URServices
             SecurityService = New RS_SecurityService.SecurityServiceClient(basicHttpbinding, New EndpointAddress(BaseWebServiceAddress + "/SecurityService.svc"))
 
 
-            SettingService = New RS_SettingService.SettingServiceClient(wsHttpbinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/SettingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
+            SettingService = New RS_SettingService.SettingServiceClient(serviceBinding, New EndpointAddress(New Uri(BaseWebServiceAddress + "/SettingService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(SettingService.Endpoint)
 
             If onMono Then
@@ -226,9 +226,9 @@ Public Class URServices
         End Try
 
         ' Behaviors is keyed by type, so this Add throws if a ClientCredentials is still present.
-        ' The same C instance goes on every endpoint, so its validator settings apply to all of
-        ' them.
-        EP.Behaviors.Add(C)
+        ' The same credentials instance goes on every endpoint, so its validator settings apply to
+        ' all of them.
+        EP.Behaviors.Add(credentials)
         EP.Behaviors.Add(New HeaderBehaviorExtension)
 
     End Sub

@@ -240,7 +240,7 @@ Partial Public Class FormReportEmailDetails
                 clientEmailContent.reportParams = reportParamsList.ToArray
                 Dim attachmentFileName = v_gReportName & " - " & clientEmailContent.clientCode
 
-                Dim dicEmailPw = GenerateICNumberPasswordPrefix_ALRORA(rowView.Item("ComRegNo").ToString, rowView.Item("Nationality").ToString, rowView.Item("ICNumber").ToString, rowView.Item("FirstName").ToString)
+                Dim passwordPrefix = GenerateICNumberPasswordPrefix_ALRORA(rowView.Item("ComRegNo").ToString, rowView.Item("Nationality").ToString, rowView.Item("ICNumber").ToString, rowView.Item("FirstName").ToString)
                 ' The template is read from GetEmailSetting()(0), not from
                 ' emailAttachmentPassworPrefix. The tooltip password matches what is sent only
                 ' when both setting rows agree.
@@ -248,7 +248,7 @@ Partial Public Class FormReportEmailDetails
                 ' Example: a template "{ICNumber}{DateOfBirth}", prefix "5678" and a birth date of
                 ' 5 March 1980 give "567805Mar1980". The month abbreviation follows the current
                 ' culture.
-                clientEmailContent.attachmentPassword = attachmentPassword.Replace("{ICNumber}", dicEmailPw).Replace("{DateOfBirth}", dob.ToString("ddMMMyyyy"))
+                clientEmailContent.attachmentPassword = attachmentPassword.Replace("{ICNumber}", passwordPrefix).Replace("{DateOfBirth}", dob.ToString("ddMMMyyyy"))
                 clientEmailContent.emailSubject = TxtSubject.Text
                 clientEmailContent.emailCc = txtEmailCc.Text.Trim
                 Dim strEmailBody = URServices.GeneralService.PopulateEmailBody("", MmEditBody.Text.Replace(Environment.NewLine, " <br />"), txtFooter.Text.Replace(Environment.NewLine, "<br />"))
@@ -290,29 +290,23 @@ Partial Public Class FormReportEmailDetails
     Private Function GenerateICNumberPasswordPrefix_ALRORA(comRegNo As String, Nationality As String, ICNumber As String, FirstName As String) As String
         Dim ICNumberprefix As String = comRegNo
         If String.IsNullOrEmpty(comRegNo) OrElse comRegNo.ToUpper.Equals("N/A") Then
-            If Nationality.ToString.ToLower.Contains("malaysia") Then
+            If Nationality.ToLower.Contains("malaysia") Then
                 ICNumberprefix = ICNumber
                 ICNumberprefix = Regex.Replace(ICNumberprefix, "[^a-zA-Z0-9]", "")
                 If ICNumberprefix.Length > 4 Then
                     ICNumberprefix = ICNumberprefix.Substring(ICNumberprefix.Length - 4)
-                Else
-                    ICNumberprefix = ICNumberprefix
                 End If
             Else
-                ICNumberprefix = FirstName.ToString.ToUpper
+                ICNumberprefix = FirstName.ToUpper
                 ICNumberprefix = Regex.Replace(ICNumberprefix, "[^a-zA-Z0-9]", "")
                 If ICNumberprefix.Length > 4 Then
                     ICNumberprefix = ICNumberprefix.Substring(0, 4)
-                Else
-                    ICNumberprefix = ICNumberprefix
                 End If
             End If
         Else
             ICNumberprefix = Regex.Replace(ICNumberprefix, "[^a-zA-Z0-9]", "")
             If ICNumberprefix.Length > 4 Then
                 ICNumberprefix = ICNumberprefix.Substring(ICNumberprefix.Length - 4)
-            Else
-                ICNumberprefix = ICNumberprefix
             End If
         End If
         Return ICNumberprefix

@@ -56,16 +56,14 @@ Public Class FormUserSessionManagement
                 ' Resolves on a thread-pool thread so the DNS wait does not block the form.
                 worker.BeginInvoke(e.ListSourceRowIndex, AddressOf DataLoaded, loadGeneration)
             End If
-            Dim value As Object = unboundValues(e.ListSourceRowIndex)
-            e.Value = value
+            e.Value = unboundValues(e.ListSourceRowIndex)
         End If
     End Sub
 
     Private Function GetData(ByVal index As Integer) As KeyValuePair(Of Integer, Object)
-        Dim res As String = Me.Invoke(New Func(Of Object)(Function() GridUserSession.GetListSourceRowCellValue(index, "clientIPAddress")))
+        Dim ipAddress As String = Me.Invoke(New Func(Of Object)(Function() GridUserSession.GetListSourceRowCellValue(index, "clientIPAddress")))
 
-        Dim AsdasdRes = resolveHostName(res)
-        Return New KeyValuePair(Of Integer, Object)(index, AsdasdRes)
+        Return New KeyValuePair(Of Integer, Object)(index, resolveHostName(ipAddress))
     End Function
 
     Private Sub DataLoaded(ByVal r As IAsyncResult)

@@ -25,11 +25,11 @@ Partial Public Class UcHomeFundSwitch
 
             If cmbFundFrom.Text <> "" And CmbAccCode.Text <> "" And CmbAgentCode.Text <> "" Then
                 Dim iCalsavoUnitRounding As Int32 = CInt(CalteNia.URServices.UtilitiesService.GetDesc("UnitRounding", "FundCalsavo", "qFundCode", cmbFundFrom.Text, ""))
-                Dim dsTrsctn As New CalteNia.RS_TransactionService.dsTransaction.sp_GetCurrentUnitnValueForRedeemptionDataTable
-                dsTrsctn = CalteNia.URServices.TransactionService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbAccCode.Text, cmbFundFrom.Text, "N|A", LblSwitchID.Text, CmbAgentCode.Text)
+                Dim dtRedeemable As New CalteNia.RS_TransactionService.dsTransaction.sp_GetCurrentUnitnValueForRedeemptionDataTable
+                dtRedeemable = CalteNia.URServices.TransactionService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbAccCode.Text, cmbFundFrom.Text, "N|A", LblSwitchID.Text, CmbAgentCode.Text)
                 ' Exit Sub leaves TotalUnit, TotalValue, label visibility and the editors' Enabled
                 ' state as the previous load set them.
-                If dsTrsctn.Rows.Count < 1 Then
+                If dtRedeemable.Rows.Count < 1 Then
                     LblAvailableUnit.Text = "No Units Available."
                     LblAvailableValue.Text = "No Units Available."
                     Exit Sub
@@ -37,13 +37,13 @@ Partial Public Class UcHomeFundSwitch
 
                 ' A zero in either total counts as no holding, even if the other total is not
                 ' zero.
-                If dsTrsctn(0).TotalUnits = 0 Or dsTrsctn(0).TotalValues = 0 Then
+                If dtRedeemable(0).TotalUnits = 0 Or dtRedeemable(0).TotalValues = 0 Then
                     LblAvailableUnit.Text = "No Units Available."
                     LblAvailableValue.Text = "No Units Available."
                     Exit Sub
                 End If
-                TotalUnit = dsTrsctn(0).TotalUnits
-                TotalValue = dsTrsctn(0).TotalValues
+                TotalUnit = dtRedeemable(0).TotalUnits
+                TotalValue = dtRedeemable(0).TotalValues
                 ' Units use the From fund's own number of digits and value always uses 2. With 4
                 ' digits, 1234.56789 shows as 1,234.5679.
                 LblAvailableUnit.Text = "Total Units Available: " & FormatNumber(TotalUnit, iCalsavoUnitRounding)
@@ -184,13 +184,13 @@ Partial Public Class UcHomeFundSwitch
 
             If cmbFundFrom.Text <> "" And CmbAccCode.Text <> "" And CmbAgentCode.Text <> "" Then
 
-                Dim dsTrsctn As New CalteNia.RS_TransactionService.dsTransaction.spComplianceCheckDataTable
-                dsTrsctn = CalteNia.URServices.TransactionService.ComplianceCheck(cmbFundFrom.Text, CmbAccCode.Text, CmbAgentCode.Text, "SO", CDate(dtpValueDate.EditValue), 0, CalcEditUnitFrom.Value)
+                Dim dtCompliance As New CalteNia.RS_TransactionService.dsTransaction.spComplianceCheckDataTable
+                dtCompliance = CalteNia.URServices.TransactionService.ComplianceCheck(cmbFundFrom.Text, CmbAccCode.Text, CmbAgentCode.Text, "SO", CDate(dtpValueDate.EditValue), 0, CalcEditUnitFrom.Value)
                 ' With no rows, iBreachFlag and sBreachDesc keep their previous values, so
                 ' PopulateBreachDesc shows the last result again.
-                If dsTrsctn.Rows.Count > 0 Then
-                    iBreachFlag = CInt(dsTrsctn(0).BreachFlag)
-                    sBreachDesc = CStr(dsTrsctn(0).BreachDesc)
+                If dtCompliance.Rows.Count > 0 Then
+                    iBreachFlag = CInt(dtCompliance(0).BreachFlag)
+                    sBreachDesc = dtCompliance(0).BreachDesc
                 End If
                 PopulateBreachDesc()
             End If
