@@ -55,14 +55,14 @@ Public Class FormSettingSecurityPolicy
                 tempTab = TabMain.Controls("TabCategory" & dataSetting.Item(rowData).S_SC_ID)
 
                 Select Case dataSetting.Item(rowData).S_ST_ID
-                    Case 1 '/STRING
+                    Case SettingType.Text '/STRING
                         tempControl = New TextEdit
                         CType(tempControl, TextEdit).Text = dataSetting.Item(rowData).S_Value
-                    Case 2 'NUMERIC
+                    Case SettingType.Numeric 'NUMERIC
                         tempControl = New TextEdit
                         CType(tempControl, TextEdit).Text = dataSetting.Item(rowData).S_Value
                         CType(tempControl, TextEdit).Properties.Mask.MaskType = Mask.MaskType.Numeric
-                    Case 3 'BOOLEAN
+                    Case SettingType.CheckBox 'BOOLEAN
                         tempControl = New CheckEdit
                         ' S_Value must be text that converts to Boolean, such as "True" or
                         ' "False".
@@ -74,7 +74,7 @@ Public Class FormSettingSecurityPolicy
                         If dataSetting.Item(rowData).S_Name = "DataEncryption" Then
                             bEncryptionState = dataSetting.Item(rowData).S_Value
                         End If
-                    Case 4 ' /DATE
+                    Case SettingType.CalendarDate ' /DATE
                         tempControl = New DateEdit
                         Try
                             ' The value must match g_DefaultDateFormatString in the
@@ -84,23 +84,23 @@ Public Class FormSettingSecurityPolicy
                         Catch ex As Exception
                             System.Windows.Forms.MessageBox.Show("Error in loading the date format")
                         End Try
-                    Case 5 '/ File BROWSER
+                    Case SettingType.FileName '/ File BROWSER
                         tempControl = New ButtonEdit
                         CType(tempControl, ButtonEdit).Text = dataSetting.Item(rowData).S_Value
                         AddHandler CType(tempControl, ButtonEdit).ButtonClick, AddressOf BrowseHandler
 
-                    Case 6 'EMAIL
+                    Case SettingType.Email 'EMAIL
                         tempControl = New TextEdit
                         CType(tempControl, TextEdit).Text = dataSetting.Item(rowData).S_Value
-                    Case 7 'MEMO 
+                    Case SettingType.Memo 'MEMO 
                         tempControl = New MemoEdit
                         CType(tempControl, MemoEdit).Text = dataSetting.Item(rowData).S_Value
                         tempHeight = tempControl.Height - 20
-                    Case 8 '/ Folder BROWSER
+                    Case SettingType.FolderName '/ Folder BROWSER
                         tempControl = New ButtonEdit
                         CType(tempControl, ButtonEdit).Text = dataSetting.Item(rowData).S_Value
                         AddHandler CType(tempControl, ButtonEdit).ButtonClick, AddressOf FolderBrowserHandler
-                    Case 9 'Password 
+                    Case SettingType.Password 'Password 
                         tempControl = New TextEdit
                         CType(tempControl, TextEdit).Properties.PasswordChar = "*"
                         tempControl.Text = dataSetting.Item(rowData).S_Value
@@ -141,7 +141,7 @@ Public Class FormSettingSecurityPolicy
                 ' within a category.
                 tempControl.Name = "Ctrl" & dataSetting.Item(rowData).S_Name
                 tempTab.Controls.Add(tempControl)
-                If dataSetting.Item(rowData).S_ST_ID <> 7 Then tempHeight = 2
+                If dataSetting.Item(rowData).S_ST_ID <> SettingType.Memo Then tempHeight = 2
 
                 'atur posisi
                 SetValue(tempTab.Tag, 1, GetValue(tempTab.Tag.ToString, 1) + 8 + tempHeight + tempLabel.Height)
@@ -269,11 +269,11 @@ Public Class FormSettingSecurityPolicy
                 tempTab = TabMain.Controls("TabCategory" & dataSetting.Item(idxRow).S_SC_ID)
 
                 Select Case dataSetting.Item(idxRow).S_ST_ID
-                    Case 1 '/STRING
+                    Case SettingType.Text '/STRING
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), TextEdit).Text
-                    Case 2 'NUMERIC
+                    Case SettingType.Numeric 'NUMERIC
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), TextEdit).Text
-                    Case 3 'BOOLEAN
+                    Case SettingType.CheckBox 'BOOLEAN
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), CheckEdit).Checked
                         If dataSetting.Item(idxRow).S_Name = "DataEncryption" Then
                             'jika setting encryption True and false 
@@ -287,17 +287,17 @@ Public Class FormSettingSecurityPolicy
                                 End If
                             End If
                         End If
-                    Case 4 ' /DATE
+                    Case SettingType.CalendarDate ' /DATE
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), DateEdit).DateTime.ToString(g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
-                    Case 5 '/ File BROWSER
+                    Case SettingType.FileName '/ File BROWSER
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), ButtonEdit).Text
-                    Case 6 'EMAIL
+                    Case SettingType.Email 'EMAIL
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), TextEdit).Text
-                    Case 7 'MEMO 
+                    Case SettingType.Memo 'MEMO 
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), MemoEdit).EditValue.ToString
-                    Case 8 '/ Folder BROWSER
+                    Case SettingType.FolderName '/ Folder BROWSER
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), ButtonEdit).Text
-                    Case 9
+                    Case SettingType.Password
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), TextEdit).EditValue.ToString
                 End Select
             Next
