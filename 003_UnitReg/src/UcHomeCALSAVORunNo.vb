@@ -1,5 +1,4 @@
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
-Imports ValmeLor.authUlt
 Imports CalteNia
 
 Public Class UcHomeCALSAVORunNo

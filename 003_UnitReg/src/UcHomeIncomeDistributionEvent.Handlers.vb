@@ -6,7 +6,6 @@ Imports DevExpress.XtraEditors.Controls
 Imports CalteNia
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
-Imports UnitReg.RiskKCommLib
 Imports DevExpress.XtraEditors.Repository
 Imports System.Linq
 Imports DevExpress.XtraRichEdit.Commands

@@ -6,10 +6,8 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.BandedGrid
 Imports DevExpress.XtraGrid.Views.Grid
-Imports RKLib.ExportData
 Imports Microsoft.Practices.EnterpriseLibrary.Common
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
-Imports FendarenLib
 Imports FendarenWinLib
 Imports FendarenWinLib.FendarenGlobalLib
 Imports CalteNia

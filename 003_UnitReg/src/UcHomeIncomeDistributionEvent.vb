@@ -4,7 +4,6 @@ Imports System.Math
 Imports DevExpress.XtraEditors
 Imports System.Transactions
 Imports DevExpress.XtraEditors.DXErrorProvider
-Imports FendarenLib
 Imports DevExpress
 Imports FendarenControls
 

@@ -1,5 +1,4 @@
 Imports CalteNia
-Imports CalteNia.RS_ZALSAZOUnitService
 Imports System.Transactions
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
 

@@ -2,10 +2,6 @@ Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors.Filtering.Templates
 Imports DevExpress.XtraEditors.Mask
 Imports DevExpress.XtraEditors.Repository
-Imports UnitReg.AppGlobal
-Imports WizardDemo
-Imports UnitReg.RefCodeExt
-Imports UnitReg.StatusExt
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class UcHomeMultiApproval
