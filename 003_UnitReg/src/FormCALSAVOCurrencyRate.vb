@@ -80,12 +80,14 @@ Public Class FormCALSAVOCurrencyRate
                     Case "CmbCommCurr", "CmbPriceCurr"
                         Dim oFormCharge As New FormCALSAVOCurrency
                         oFormCharge.ShowDialog()
+                        oFormCharge.Dispose()
                     Case "CmbFXSource"
                         Dim oFormAttr As New FormCALSAVOAttribute
                         ' The Tag set in the designer is passed as the attribute code, so the two
                         ' must stay in step.
                         oFormAttr.setCode(sender.Tag.ToString, "")
                         oFormAttr.ShowDialog()
+                        oFormAttr.Dispose()
                 End Select
             End If
         Catch ex As Exception

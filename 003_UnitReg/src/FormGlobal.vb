@@ -57,6 +57,7 @@ Public Class FormGlobal
                         Case "CmbAgentCode"
                             Dim f As New FormCALSAVOAgent
                             f.ShowDialog()
+                            f.Dispose()
                     End Select
             End Select
         Catch ex As Exception

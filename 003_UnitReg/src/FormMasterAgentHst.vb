@@ -75,6 +75,7 @@ Public Class FormMasterAgentHst
                         Dim frmCALSAVOAgentCode As New FormCALSAVOAgent()
                         With frmCALSAVOAgentCode
                             .ShowDialog()
+                            .Dispose()
                         End With
                 End Select
             End If

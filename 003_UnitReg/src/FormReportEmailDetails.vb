@@ -592,6 +592,7 @@ Partial Public Class FormReportEmailDetails
             Dim strBody = URServices.GeneralService.PopulateEmailBody("", MmEditBody.Text.Replace(Environment.NewLine, " <br />"), txtFooter.Text.Replace(Environment.NewLine, "<br />"))
             Dim previewEmail = New FormEmailTemplateDisplay(strBody)
             previewEmail.ShowDialog()
+            previewEmail.Dispose()
         Catch ex As Exception
             ModExceptionHandler.HandledException(ex, "")
         End Try

@@ -96,12 +96,15 @@ Public Class UCHomeEnquiry
                     Case "cmbFundCode"
                         Dim obj As New FormCALSAVOFund
                         obj.ShowDialog()
+                        obj.Dispose()
                     Case "cmbAgentCode"
                         Dim obj As New FormCALSAVOAgent
                         obj.ShowDialog()
+                        obj.Dispose()
                     Case "cmbAccountCode"
                         Dim obj As New FormCALSAVOAccount
                         obj.ShowDialog()
+                        obj.Dispose()
                 End Select
             End If
             Exit Sub

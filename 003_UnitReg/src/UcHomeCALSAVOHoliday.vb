@@ -385,6 +385,7 @@ Public Class UcHomeCALSAVOHoliday
                 MyForm.ShowDialog()
                 ' Only the clicked day is reloaded, not the whole year.
                 LoadSingleGridDate(MyForm.TargetDate)
+                MyForm.Dispose()
             End If
         Catch ex As FaultException
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

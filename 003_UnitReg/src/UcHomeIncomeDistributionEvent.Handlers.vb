@@ -29,8 +29,8 @@ Partial Public Class UcHomeIncomeDistributionEvent
                 sender.ShowPopup()
             ElseIf e.Button.Kind = ButtonPredefines.Plus Then
                 Select Case sender.Name
-                    Case "cmbFundCode" : Dim frm_Fund As New FormCALSAVOFund() : frm_Fund.ShowDialog()
-                    Case "cmbDistType" : Dim frmfm As New FormCALSAVOAttribute : frmfm.setCode("DistType", "") : frmfm.ShowDialog()
+                    Case "cmbFundCode" : Dim frm_Fund As New FormCALSAVOFund() : frm_Fund.ShowDialog() : frm_Fund.Dispose()
+                    Case "cmbDistType" : Dim frmfm As New FormCALSAVOAttribute : frmfm.setCode("DistType", "") : frmfm.ShowDialog() : frmfm.Dispose()
                 End Select
             End If
         Catch ex As Exception
