@@ -79,9 +79,11 @@ Public Class FormSettingSecurityPolicy
                         Try
                             ' The value must match g_DefaultDateFormatString in the
                             ' g_DefaultLocalization culture. If it doesn't, the box keeps its
-                            ' default date. Save writes back in the same format string.
+                            ' default date and the stored text is kept in Tag, so Save leaves it
+                            ' unless edited. Save writes back in the same format string.
                             CType(tempControl, DateEdit).DateTime = Date.ParseExact(dataSetting.Item(rowData).S_Value, g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
                         Catch ex As Exception
+                            tempControl.Tag = dataSetting.Item(rowData).S_Value
                             System.Windows.Forms.MessageBox.Show("Error in loading the date format")
                         End Try
                     Case SettingType.FileName '/ File BROWSER
@@ -288,7 +290,9 @@ Public Class FormSettingSecurityPolicy
                             End If
                         End If
                     Case SettingType.CalendarDate ' /DATE
-                        dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), DateEdit).DateTime.ToString(g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
+                        If tempTab.Controls(ctrlName).Tag Is Nothing OrElse CType(tempTab.Controls(ctrlName), DateEdit).IsModified Then
+                            dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), DateEdit).DateTime.ToString(g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
+                        End If
                     Case SettingType.FileName '/ File BROWSER
                         dataSetting.Item(idxRow).S_Value = CType(tempTab.Controls(ctrlName), ButtonEdit).Text
                     Case SettingType.Email 'EMAIL
