@@ -201,10 +201,7 @@ Partial Public Class UcHomeIncomeDistributionEvent
                     Next
                 End If
                 MsgBox("Process Done!", MsgBoxStyle.Information, "Generate Income Distribution")
-                ControlsEnable(New Object() {btnGenerate, btnResetStatus, btnList}, True)
                 ListEvent(dtpGenExDate.EditValue)
-            Else
-                ControlsEnable(New Object() {btnGenerate, btnResetStatus, btnList}, True)
             End If
         Catch ex As SqlException
             Dim ex1 As SqlException = If(TypeOf ex Is SqlException, DirectCast(ex, SqlException), Nothing)
