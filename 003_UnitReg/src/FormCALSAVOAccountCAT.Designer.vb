@@ -20,6 +20,8 @@ Partial Class FormCALSAVOAccountCAT
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim ConditionValidationRule2 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Me.PcHeader = New DevExpress.XtraEditors.PanelControl()
         Me.LblTitle = New DevExpress.XtraEditors.LabelControl()
         Me.PicLogo = New DevExpress.XtraEditors.PictureEdit()
@@ -129,6 +131,9 @@ Partial Class FormCALSAVOAccountCAT
         Me.TxtCode.Properties.MaxLength = 8
         Me.TxtCode.Size = New System.Drawing.Size(199, 22)
         Me.TxtCode.TabIndex = 8
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtCode, ConditionValidationRule1)
         '
         'LblCode
         '
@@ -158,6 +163,9 @@ Partial Class FormCALSAVOAccountCAT
         Me.TxtDesc.Properties.MaxLength = 50
         Me.TxtDesc.Size = New System.Drawing.Size(199, 22)
         Me.TxtDesc.TabIndex = 9
+        ConditionValidationRule2.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule2.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtDesc, ConditionValidationRule2)
         '
         'BtnSave
         '

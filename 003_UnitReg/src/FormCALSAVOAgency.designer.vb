@@ -20,6 +20,8 @@ Partial Class FormCALSAVOAgency
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim ConditionValidationRule2 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Me.LblTitle = New DevExpress.XtraEditors.LabelControl()
         Me.PicLogo = New DevExpress.XtraEditors.PictureEdit()
         Me.PcHeader = New DevExpress.XtraEditors.PanelControl()
@@ -129,6 +131,9 @@ Partial Class FormCALSAVOAgency
         Me.TxtType.Properties.MaxLength = 50
         Me.TxtType.Size = New System.Drawing.Size(199, 22)
         Me.TxtType.TabIndex = 8
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtType, ConditionValidationRule1)
         '
         'LblType
         '
@@ -158,6 +163,9 @@ Partial Class FormCALSAVOAgency
         Me.TxtDesc.Properties.MaxLength = 50
         Me.TxtDesc.Size = New System.Drawing.Size(199, 22)
         Me.TxtDesc.TabIndex = 9
+        ConditionValidationRule2.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule2.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtDesc, ConditionValidationRule2)
         '
         'BtnSave
         '

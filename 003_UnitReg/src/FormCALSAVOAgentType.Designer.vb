@@ -20,6 +20,8 @@ Partial Class FormCALSAVOAgentType
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim ConditionValidationRule2 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Me.PcHeader = New DevExpress.XtraEditors.PanelControl()
         Me.LblTitle = New DevExpress.XtraEditors.LabelControl()
         Me.PicLogo = New DevExpress.XtraEditors.PictureEdit()
@@ -100,6 +102,9 @@ Partial Class FormCALSAVOAgentType
         Me.TxtType.Properties.MaxLength = 9
         Me.TxtType.Size = New System.Drawing.Size(116, 20)
         Me.TxtType.TabIndex = 8
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtType, ConditionValidationRule1)
         '
         'LblType
         '
@@ -129,6 +134,9 @@ Partial Class FormCALSAVOAgentType
         Me.TxtDesc.Properties.MaxLength = 50
         Me.TxtDesc.Size = New System.Drawing.Size(171, 20)
         Me.TxtDesc.TabIndex = 9
+        ConditionValidationRule2.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule2.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtDesc, ConditionValidationRule2)
         '
         'BtnSave
         '

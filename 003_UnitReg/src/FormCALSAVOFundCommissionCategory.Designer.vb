@@ -20,6 +20,8 @@ Partial Class FormCALSAVOFundCommissionCategory
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim ConditionValidationRule2 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormCALSAVOFundCommissionCategory))
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.TxtCode = New DevExpress.XtraEditors.TextEdit()
@@ -66,6 +68,9 @@ Partial Class FormCALSAVOFundCommissionCategory
         Me.TxtCode.Properties.MaxLength = 3
         Me.TxtCode.Size = New System.Drawing.Size(138, 22)
         Me.TxtCode.TabIndex = 8
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtCode, ConditionValidationRule1)
         '
         'LblCode
         '
@@ -95,6 +100,9 @@ Partial Class FormCALSAVOFundCommissionCategory
         Me.TxtDesc.Properties.MaxLength = 250
         Me.TxtDesc.Size = New System.Drawing.Size(199, 22)
         Me.TxtDesc.TabIndex = 9
+        ConditionValidationRule2.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule2.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtDesc, ConditionValidationRule2)
         '
         'BtnSave
         '

@@ -20,6 +20,8 @@ Partial Class FormCALSAVORunNo
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
+        Dim ConditionValidationRule2 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormCALSAVORunNo))
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
@@ -262,6 +264,9 @@ Partial Class FormCALSAVORunNo
         Me.TxtCode.Properties.MaxLength = 3
         Me.TxtCode.Size = New System.Drawing.Size(86, 20)
         Me.TxtCode.TabIndex = 8
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule1.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtCode, ConditionValidationRule1)
         '
         'LblCode
         '
@@ -291,6 +296,9 @@ Partial Class FormCALSAVORunNo
         Me.TxtDesc.Properties.MaxLength = 50
         Me.TxtDesc.Size = New System.Drawing.Size(171, 20)
         Me.TxtDesc.TabIndex = 9
+        ConditionValidationRule2.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
+        ConditionValidationRule2.ErrorText = "This value is not valid"
+        Me.dvpData.SetValidationRule(Me.TxtDesc, ConditionValidationRule2)
         '
         'BtnSave
         '

@@ -120,7 +120,8 @@ Public Class AccountTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim screen As UCHomeCALSAVOAccountCAT = TheProgram.Open(Of UCHomeCALSAVOAccountCAT)(TheProgram.Main().BBIAccountCAT)
-                   For Each code As String In {"C11CA", "C11CB", "C11CA"}
+                   ' The second C11CA is refused as a duplicate, and the blank code by the form's rules.
+                   For Each code As String In {"C11CA", "C11CB", "C11CA", ""}
                        Ui.WhenModal(Sub(f)
                                         Dim d As FormCALSAVOAccountCAT = CType(f, FormCALSAVOAccountCAT)
                                         d.TxtCode.Text = code

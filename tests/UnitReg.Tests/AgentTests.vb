@@ -15,14 +15,17 @@ Public Class AgentTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim uc As UnitReg.UCHomeCALSAVOAgency = TheProgram.Open(Of UnitReg.UCHomeCALSAVOAgency)(TheProgram.Main().BBIAgency)
-                   For Each code As String In {"A10AG1", "A10AG2"}
+                   ' A blank code is refused: the form stays open until the user closes it.
+                   For Each code As String In {"A10AG1", "A10AG2", ""}
                        OnModal(Of UnitReg.FormCALSAVOAgency)(Sub(d)
                                         d.TxtType.Text = code
                                         d.TxtDesc.Text = "Agency " & code
                                         d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
                                     End Sub)
                        uc.BtnNew.PerformClick()
                    Next
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    uc.TxtSearch.Text = "A10AG"
                    uc.BtnSearch.PerformClick()
                    Assert.True(Has(uc.Grid_Data, "qAgencyCode", "A10AG1") AndAlso Has(uc.Grid_Data, "AgencyName", "Agency A10AG2"))
@@ -34,14 +37,17 @@ Public Class AgentTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim uc As UnitReg.UCHomeCALSAVOAgentType = TheProgram.Open(Of UnitReg.UCHomeCALSAVOAgentType)(TheProgram.Main().BBIAgentType)
-                   For Each code As String In {"A10T1", "A10T2"}
+                   ' A blank type is refused: the form stays open until the user closes it.
+                   For Each code As String In {"A10T1", "A10T2", ""}
                        OnModal(Of UnitReg.FormCALSAVOAgentType)(Sub(d)
                                         d.TxtType.Text = code
                                         d.TxtDesc.Text = "Type " & code
                                         d.BtnSave.PerformClick()
+                                        If d.Visible Then d.Close()
                                     End Sub)
                        uc.BtnNew.PerformClick()
                    Next
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m.Contains("Data Successfully Saved.")).Count())
                    uc.TxtSearch.Text = "A10T"
                    uc.BtnSearch.PerformClick()
                    Assert.True(Has(uc.Grid_Data, "qAgentType", "A10T1") AndAlso Has(uc.Grid_Data, "Description", "Type A10T2"))

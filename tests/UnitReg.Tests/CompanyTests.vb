@@ -212,7 +212,8 @@ Public Class CompanyTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim s = TheProgram.Open(Of UcHomeCALSAVORunNo)(TheProgram.Main().BBIRunNo)
-                   For Each code As String In {"K12RA", "K12RB", "K12RA"}
+                   ' The blank prefix is refused by the form's rules, with no message.
+                   For Each code As String In {"K12RA", "K12RB", "K12RA", ""}
                        InDialog(Of FormCALSAVORunNo)(s.BtnNew, Sub(d)
                                                                    d.TxtCode.Text = code
                                                                    d.TxtDesc.Text = "Numbers " & code

@@ -94,11 +94,11 @@ Public Class FundTests
         Ui.Run(Sub()
                    Ui.Reset()
                    Dim uc As UnitReg.UcHomeCALSAVOFundCommissionCategory = TheProgram.Open(Of UnitReg.UcHomeCALSAVOFundCommissionCategory)(TheProgram.Main().BBIFundComCategory)
-                   Enter(Of UnitReg.FormCALSAVOFundCommissionCategory)(uc.BtnNew, {"F9M1", "F9M2", "F9M1"},
+                   Enter(Of UnitReg.FormCALSAVOFundCommissionCategory)(uc.BtnNew, {"F9M1", "F9M2", "F9M1", ""},
                        Sub(d, code)
                            d.TxtCode.Text = code
                            d.TxtDesc.Text = "Category " & code
-                       End Sub, Function(d) d.BtnSave)
+                       End Sub, Function(d) d.BtnSave, Function(d) d.TxtCode)
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("F9M1 already exist in the system!"))
                    Search(uc, "F9M")
                    Assert.Equal(2, Rows(uc.Grid_Data).Count)
