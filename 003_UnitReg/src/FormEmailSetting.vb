@@ -217,6 +217,18 @@ Public Class FormEmailSetting
 
                 Dim dt As New RS_GeneralService.dsGeneralCALSAVO._EmailSettingDataTable
                 dt = GeneralService.GetEmailSettingbyID(v_sEmailSettingCode)
+                ' A client with no setting yet gets a new one under a fresh running number, and the
+                ' client is linked to it.
+                If dt.Rows.Count = 0 And sClientCode <> "" Then
+                    Dim dr As RS_GeneralService.dsGeneralCALSAVO._EmailSettingRow = dt.New_EmailSettingRow
+                    dr.qEmailSettingID = UtilitiesService.FendarenRunningNo("STT", "")
+                    dt.Add_EmailSettingRow(dr)
+                    Dim dtClient As RS_AccountService.dsAccount.ClientCalsavoDataTable = AccountingService.GetClientSdfbyClientCode(sClientCode)
+                    For Each drClient As RS_AccountService.dsAccount.ClientCalsavoRow In dtClient
+                        drClient("qEmailSettingID") = dr.qEmailSettingID
+                    Next
+                    AccountingService.UpdateClientCalsavo(dtClient)
+                End If
 
                 ' Screen values are written only when the lookup returns a row, and only the first
                 ' row is edited.

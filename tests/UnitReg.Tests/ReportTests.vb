@@ -381,6 +381,22 @@ Public Class ReportTests
                    Assert.Contains("Confirm Delete " & id & "?", Ui.Messages)
                    Assert.DoesNotContain(id, Values(screen.GridView1, "qEmailSettingID"))
                    Assert.Contains("R15 Statement {ReportName}", Values(screen.GridView1, "EmailSubject"))
+                   ' Saved for a client with no setting yet, the values go to a new setting that the client is linked to.
+                   Dim clients As New CalteNia.RS_AccountService.dsAccount.ClientCalsavoDataTable
+                   Dim c As DataRow = clients.NewRow()
+                   c("qClientCode") = "R15C3" : c("Firstname") = "Ann" : c("ClientStatus") = "A"
+                   clients.Rows.Add(Filled(c))
+                   CalteNia.URServices.AccountingService.UpdateClientCalsavo(clients)
+                   Using d As New FormEmailSetting
+                       d.SetClientCode("R15C3")
+                       Ui.WhenModal(Sub(f) Later(f, Sub()
+                                                        d.TxtSubject.Text = "R15 Client {Date}"
+                                                        d.BtnSave.PerformClick()
+                                                    End Sub))
+                       d.ShowDialog()
+                   End Using
+                   Dim linked As String = CalteNia.URServices.AccountingService.GetClientSdfbyClientCode("R15C3")(0)("qEmailSettingID")
+                   Assert.Equal("R15 Client {Date}", CalteNia.URServices.GeneralService.GetEmailSettingbyID(linked)(0).EmailSubject)
                End Sub)
     End Sub
 
