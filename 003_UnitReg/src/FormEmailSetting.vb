@@ -100,8 +100,8 @@ Public Class FormEmailSetting
                     TextEmailAddress.Text = .EmailAddress
                     TxtUser.Text = .EmailUser
                     ' The stored password is decrypted with the user name as the key, so both must
-                    ' match what was used in EncryptString.
-                    TxtPassword.Text = DecryptString(.EmailPassword, .EmailUser)
+                    ' match what was used in EncryptString. A setting saved with no password has none.
+                    TxtPassword.Text = DecryptString(If(.IsNull("EmailPassword"), "", .EmailPassword), .EmailUser)
                     TxtHost.Text = .EmailHost
                     TxtPort.Text = .EmailPort
                 End With

@@ -391,12 +391,19 @@ Public Class ReportTests
                        d.SetClientCode("R15C3")
                        Ui.WhenModal(Sub(f) Later(f, Sub()
                                                         d.TxtSubject.Text = "R15 Client {Date}"
+                                                        d.TxtHost.Text = "mail.c3.test"
                                                         d.BtnSave.PerformClick()
                                                     End Sub))
                        d.ShowDialog()
                    End Using
                    Dim linked As String = CalteNia.URServices.AccountingService.GetClientSdfbyClientCode("R15C3")(0)("qEmailSettingID")
                    Assert.Equal("R15 Client {Date}", CalteNia.URServices.GeneralService.GetEmailSettingbyID(linked)(0).EmailSubject)
+                   ' That setting has no password: edited and saved unchanged, it keeps its host.
+                   screen.BtnRefresh.PerformClick()
+                   Ui.WhenModal(Sub(f) Later(f, Sub() CType(f, FormEmailSetting).BtnSave.PerformClick()))
+                   DoubleClickRow(screen.Grid_Data, screen.GridView1, "qEmailSettingID", linked)
+                   Assert.Equal("Data Successfully Saved.", Ui.Messages.Last())
+                   Assert.Equal("mail.c3.test", Values(screen.GridView1, "EmailHost")(Values(screen.GridView1, "qEmailSettingID").IndexOf(linked)))
                End Sub)
     End Sub
 
